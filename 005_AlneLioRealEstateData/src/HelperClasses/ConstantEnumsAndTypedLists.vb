@@ -1,0 +1,6 @@
+Imports System.Data.Common
+
+
+Namespace HelperClasses
+	
+End Namespace

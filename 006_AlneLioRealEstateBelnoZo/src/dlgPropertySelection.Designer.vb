@@ -1,0 +1,140 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class dlgPropertySelection
+    Inherits AlneLio.RealEstate.BelnoZo.dlgSelectionBase
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.colCity = New DevExpress.XtraGrid.Columns.GridColumn
+        Me.colState = New DevExpress.XtraGrid.Columns.GridColumn
+        Me.colZip = New DevExpress.XtraGrid.Columns.GridColumn
+        Me.colCounty = New DevExpress.XtraGrid.Columns.GridColumn
+        Me.colArea = New DevExpress.XtraGrid.Columns.GridColumn
+        Me.colPropertytype = New DevExpress.XtraGrid.Columns.GridColumn
+        CType(Me.BarManager1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GridControl1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GridView1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'GridControl1
+        '
+        '
+        'GridControl1.EmbeddedNavigator
+        '
+        Me.GridControl1.EmbeddedNavigator.Name = ""
+        Me.GridControl1.Size = New System.Drawing.Size(646, 351)
+        '
+        'GridView1
+        '
+        Me.GridView1.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.colCity, Me.colState, Me.colZip, Me.colCounty, Me.colArea, Me.colPropertytype})
+        Me.GridView1.OptionsDetail.AllowZoomDetail = False
+        Me.GridView1.OptionsDetail.EnableMasterViewMode = False
+        Me.GridView1.OptionsDetail.ShowDetailTabs = False
+        Me.GridView1.OptionsDetail.SmartDetailExpand = False
+        Me.GridView1.OptionsSelection.MultiSelect = True
+        Me.GridView1.OptionsView.ColumnAutoWidth = False
+        Me.GridView1.OptionsView.ShowGroupPanel = False
+        '
+        'Bar2
+        '
+        Me.Bar2.OptionsBar.MultiLine = True
+        Me.Bar2.OptionsBar.UseWholeRow = True
+        '
+        'Bar3
+        '
+        Me.Bar3.OptionsBar.AllowQuickCustomization = False
+        Me.Bar3.OptionsBar.DrawDragBorder = False
+        Me.Bar3.OptionsBar.UseWholeRow = True
+        '
+        'colSelectionvalue
+        '
+        Me.colSelectionvalue.Caption = "Address"
+        Me.colSelectionvalue.FieldName = "Address"
+        '
+        'colCity
+        '
+        Me.colCity.Caption = "City"
+        Me.colCity.FieldName = "City"
+        Me.colCity.Name = "colCity"
+        Me.colCity.Visible = True
+        Me.colCity.VisibleIndex = 1
+        Me.colCity.Width = 191
+        '
+        'colState
+        '
+        Me.colState.Caption = "State"
+        Me.colState.FieldName = "State"
+        Me.colState.Name = "colState"
+        Me.colState.Visible = True
+        Me.colState.VisibleIndex = 2
+        Me.colState.Width = 101
+        '
+        'colZip
+        '
+        Me.colZip.Caption = "Zip"
+        Me.colZip.FieldName = "Zip"
+        Me.colZip.Name = "colZip"
+        Me.colZip.Visible = True
+        Me.colZip.VisibleIndex = 3
+        Me.colZip.Width = 121
+        '
+        'colCounty
+        '
+        Me.colCounty.Caption = "County"
+        Me.colCounty.FieldName = "County"
+        Me.colCounty.Name = "colCounty"
+        Me.colCounty.Visible = True
+        Me.colCounty.VisibleIndex = 4
+        Me.colCounty.Width = 177
+        '
+        'colArea
+        '
+        Me.colArea.Caption = "Area"
+        Me.colArea.FieldName = "Area"
+        Me.colArea.Name = "colArea"
+        Me.colArea.Visible = True
+        Me.colArea.VisibleIndex = 5
+        Me.colArea.Width = 167
+        '
+        'colPropertytype
+        '
+        Me.colPropertytype.Caption = "Property Type"
+        Me.colPropertytype.FieldName = "Propertytype"
+        Me.colPropertytype.Name = "colPropertytype"
+        Me.colPropertytype.Visible = True
+        Me.colPropertytype.VisibleIndex = 6
+        Me.colPropertytype.Width = 168
+        '
+        'dlgPropertySelection
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.ClientSize = New System.Drawing.Size(701, 433)
+        Me.Name = "dlgPropertySelection"
+        Me.Text = "Property Leads"
+        CType(Me.BarManager1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GridControl1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GridView1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+
+    End Sub
+    Friend WithEvents colCity As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colState As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colZip As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colCounty As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colArea As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colPropertytype As DevExpress.XtraGrid.Columns.GridColumn
+End Class

@@ -1,0 +1,21 @@
+Imports AlneLio.RealEstate.Data
+Imports SD.LLBLGen.Pro.ORMSupportClasses
+Imports DevExpress.XtraGrid
+Imports DevExpress.XtraBars
+Imports System.Windows.Forms
+Imports DevExpress.XtraEditors
+Imports DevExpress.XtraLayout.Utils
+Imports DevExpress.XtraEditors.Repository
+Imports DevExpress.Utils
+Imports AlneLio.RealEstate.Data.HelperClasses
+Imports AlneLio.RealEstate.Data.EntityClasses
+Public Class frmNotebuyerScriptList
+    Public Sub New()
+        ' The NoteBuyerScriptEntity collection is what sets this window apart from the other
+        ' script lists.
+        MyBase.New(New uiScriptList(), New EntityCollection(Of NoteBuyerScriptEntity))
+        InitializeComponent()
+        ' Key for this window's saved grid layout. Keep it unique across the script windows.
+        GridLayoutName = "NotebuyerScriptList"
+    End Sub
+End Class

@@ -1,0 +1,50 @@
+Partial Class frmOwnerFinance
+    Inherits AlneLio.RealEstate.BelnoZo.frmDetail
+
+    Friend WithEvents itmEmploymentDelete As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents itmResidenceNew As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents itmResidenceOpen As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents itmResidenceDelete As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibbonPageGroup7 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents RibbonPageGroup8 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents UiBuyerCriteriaList1 As AlneLio.RealEstate.BelnoZo.uiBuyerCriteriaList
+    Friend WithEvents itmCriteriaNew As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents itmCriteriaOpen As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents itmCriteriaDelete As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibbonPage3 As DevExpress.XtraBars.Ribbon.RibbonPage
+    Friend WithEvents RibbonPageGroup9 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents UiOwnerFinanceBuyerDetail1 As AlneLio.RealEstate.BelnoZo.uiOwnerFinanceBuyerDetail
+    Friend WithEvents itmReminderNew As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents itmReminderOpen As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents itmReminderDelete As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents itmReminderDay As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents itmReminderWeek As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents itmReminderWorkWeek As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents itmReminderMonth As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents itmReminderTimeline As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibbonPage4 As DevExpress.XtraBars.Ribbon.RibbonPage
+    Friend WithEvents RibbonPageGroup10 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents RibbonPageGroup11 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents UiReminder1 As AlneLio.RealEstate.BelnoZo.uiSchedule
+    Friend WithEvents itmReminderPrint As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents itmReminderPrintPreview As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents popReminderPrint As DevExpress.XtraBars.PopupMenu
+    Friend WithEvents itmCall As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents itmNotes As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents itmFiles As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents itmResidence As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents itmEmployment As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents itmReminders As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents itmLoanDocs As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents ApplicationMenu1 As DevExpress.XtraBars.Ribbon.ApplicationMenu
+    Friend WithEvents PopupMenu1 As DevExpress.XtraBars.PopupMenu
+    Friend WithEvents PopupMenu2 As DevExpress.XtraBars.PopupMenu
+    Friend WithEvents PopupMenu3 As DevExpress.XtraBars.PopupMenu
+    Friend WithEvents PopupMenu4 As DevExpress.XtraBars.PopupMenu
+    Friend WithEvents PopupMenu5 As DevExpress.XtraBars.PopupMenu
+    Friend WithEvents PopupMenu7 As DevExpress.XtraBars.PopupMenu
+    Friend WithEvents PopupMenu6 As DevExpress.XtraBars.PopupMenu
+    Friend WithEvents itmCriteria As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents PopupMenu8 As DevExpress.XtraBars.PopupMenu
+    Friend WithEvents itmCustomize As DevExpress.XtraBars.BarButtonItem
+End Class

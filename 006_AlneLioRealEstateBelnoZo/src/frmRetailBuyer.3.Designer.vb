@@ -1,0 +1,4 @@
+Partial Class frmRetailBuyer
+    Inherits frmDetail
+    Protected WithEvents itmNew As DevExpress.XtraBars.BarButtonItem
+End Class

@@ -1,0 +1,4 @@
+Partial Class frmRetailBuyer
+    Inherits AlneLio.RealEstate.BelnoZo.frmDetail
+
+End Class

@@ -1,0 +1,16 @@
+Imports AlneLio.RealEstate.Data
+Imports AlneLio.RealEstate.Data.EntityClasses
+Imports AlneLio.RealEstate.Data.HelperClasses
+
+
+Public Class frmSellingTemplateList
+    Inherits AlneLio.RealEstate.BelnoZo.frmList
+    Public Sub New()
+        ' Shares the uiTemplateList view; only the entity collection type differs between template
+        ' lists.
+        MyBase.New(New uiTemplateList(), New EntityCollection(Of SellingtemplateEntity))
+        InitializeComponent()
+        ' Unique name keeps this window's saved grid layout separate from other lists.
+        Me.GridLayoutName = "SellingTemplateList"
+    End Sub
+End Class

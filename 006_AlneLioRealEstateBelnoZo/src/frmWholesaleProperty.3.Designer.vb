@@ -1,0 +1,54 @@
+Partial Class frmWholesaleProperty
+    Inherits frmDetail
+
+    Friend WithEvents itmCompImport As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rpgComparable As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents UiPropertyPicture1 As AlneLio.RealEstate.BelnoZo.UIPropertyPicture
+    Friend WithEvents rpgPicture As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents RibbonPageGroup5 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents itmCompCalculations As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbpOwner As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents itmOfferDelete As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbpOffers As DevExpress.XtraBars.Ribbon.RibbonPage
+    Friend WithEvents rbgOffer As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents UiPurchaseOfferList1 As AlneLio.RealEstate.BelnoZo.uiPurchaseOfferList
+    Friend WithEvents itmSellerRemove As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents itmCostEstimateNew As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents itmCostEstimateOpen As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbpCostEstimate As DevExpress.XtraBars.Ribbon.RibbonPage
+    Friend WithEvents rpgEstimate As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents itmRepairEstimateNew As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents itmRepairEstimateOpen As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents itmRepairEstimateDelete As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents itmCostEstimateDelete As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibbonPage2 As DevExpress.XtraBars.Ribbon.RibbonPage
+    Friend WithEvents RibbonPageGroup2 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents UiCostEstimates As AlneLio.RealEstate.BelnoZo.uiPropertyEstimateList
+    Friend WithEvents uiRepairEstimate As AlneLio.RealEstate.BelnoZo.uiPropertyEstimateList
+    Friend WithEvents itmRepairEstimateAdd As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents itmCostEstimateAdd As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents itmLegal As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents itmDirections As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents ApplicationMenu1 As DevExpress.XtraBars.Ribbon.ApplicationMenu
+    Friend WithEvents itmLiens As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents PopupMenu1 As DevExpress.XtraBars.PopupMenu
+    Friend WithEvents itmNotes As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents PopupMenu2 As DevExpress.XtraBars.PopupMenu
+    Friend WithEvents itmFiles As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents PopupMenu3 As DevExpress.XtraBars.PopupMenu
+    Friend WithEvents itmCamera As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents PopupMenu4 As DevExpress.XtraBars.PopupMenu
+    Friend WithEvents itmComparables As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents PopupMenu5 As DevExpress.XtraBars.PopupMenu
+    Friend WithEvents PopupMenu6 As DevExpress.XtraBars.PopupMenu
+    Friend WithEvents itmOffers As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents PopupMenu7 As DevExpress.XtraBars.PopupMenu
+    Friend WithEvents itmCostEstimates As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents PopupMenu8 As DevExpress.XtraBars.PopupMenu
+    Friend WithEvents itmRepairEstimates As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents PopupMenu9 As DevExpress.XtraBars.PopupMenu
+    Friend WithEvents itmComparableNew As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents itmComparableOpen As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents itmComparableDelete As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents itmReminderNew As DevExpress.XtraBars.BarButtonItem
+End Class

@@ -1,0 +1,4 @@
+Partial Class frmWorkEquity
+    Inherits AlneLio.RealEstate.BelnoZo.frmDetail
+
+End Class

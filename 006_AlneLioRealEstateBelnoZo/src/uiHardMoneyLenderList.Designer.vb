@@ -1,0 +1,476 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class uiHardMoneyLenderList
+    Inherits AlneLio.RealEstate.BelnoZo.uiListBase
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(uiHardMoneyLenderList))
+        Me.colName = New DevExpress.XtraGrid.Columns.GridColumn
+        Me.colAddress = New DevExpress.XtraGrid.Columns.GridColumn
+        Me.colCity = New DevExpress.XtraGrid.Columns.GridColumn
+        Me.colState = New DevExpress.XtraGrid.Columns.GridColumn
+        Me.colZip = New DevExpress.XtraGrid.Columns.GridColumn
+        Me.colCounty = New DevExpress.XtraGrid.Columns.GridColumn
+        Me.colPhone = New DevExpress.XtraGrid.Columns.GridColumn
+        Me.colFax = New DevExpress.XtraGrid.Columns.GridColumn
+        Me.colWorkphone = New DevExpress.XtraGrid.Columns.GridColumn
+        Me.colMobile = New DevExpress.XtraGrid.Columns.GridColumn
+        Me.colEmail = New DevExpress.XtraGrid.Columns.GridColumn
+        Me.colCreatetimestamp = New DevExpress.XtraGrid.Columns.GridColumn
+        Me.colFundingtime = New DevExpress.XtraGrid.Columns.GridColumn
+        Me.colMaxltv = New DevExpress.XtraGrid.Columns.GridColumn
+        Me.colPropertytypes = New DevExpress.XtraGrid.Columns.GridColumn
+        Me.colDealtypes = New DevExpress.XtraGrid.Columns.GridColumn
+        Me.colLoanterm = New DevExpress.XtraGrid.Columns.GridColumn
+        Me.colLendingarea = New DevExpress.XtraGrid.Columns.GridColumn
+        Me.colDocumentation = New DevExpress.XtraGrid.Columns.GridColumn
+        Me.colMinloanamount = New DevExpress.XtraGrid.Columns.GridColumn
+        Me.colMaxloanamount = New DevExpress.XtraGrid.Columns.GridColumn
+        Me.colLienpositions = New DevExpress.XtraGrid.Columns.GridColumn
+        Me.colApprovaltime = New DevExpress.XtraGrid.Columns.GridColumn
+        Me.colMinficoscore = New DevExpress.XtraGrid.Columns.GridColumn
+        Me.colWebsite = New DevExpress.XtraGrid.Columns.GridColumn
+        Me.colCredittypes = New DevExpress.XtraGrid.Columns.GridColumn
+        Me.colCompanyname = New DevExpress.XtraGrid.Columns.GridColumn
+        Me.colPrepaymentpenalty = New DevExpress.XtraGrid.Columns.GridColumn
+        Me.colPoints = New DevExpress.XtraGrid.Columns.GridColumn
+        Me.colInterestrate = New DevExpress.XtraGrid.Columns.GridColumn
+        Me.colPaymenttype = New DevExpress.XtraGrid.Columns.GridColumn
+        Me.RepositoryItemMemoExEdit1 = New DevExpress.XtraEditors.Repository.RepositoryItemMemoExEdit
+        Me.RepositoryItemMemoEdit1 = New DevExpress.XtraEditors.Repository.RepositoryItemMemoEdit
+        Me.RepositoryItemMemoEdit2 = New DevExpress.XtraEditors.Repository.RepositoryItemMemoEdit
+        Me.RepositoryItemMemoExEdit2 = New DevExpress.XtraEditors.Repository.RepositoryItemMemoExEdit
+        Me.RepositoryItemTimeEdit1 = New DevExpress.XtraEditors.Repository.RepositoryItemTimeEdit
+        Me.RepositoryItemMemoExEdit3 = New DevExpress.XtraEditors.Repository.RepositoryItemMemoExEdit
+        CType(Me.GridControl1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GridView1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.RepositoryItemMemoExEdit1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.RepositoryItemMemoEdit1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.RepositoryItemMemoEdit2, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.RepositoryItemMemoExEdit2, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.RepositoryItemTimeEdit1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.RepositoryItemMemoExEdit3, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'GridControl1
+        '
+        '
+        'GridControl1.EmbeddedNavigator
+        '
+        Me.GridControl1.EmbeddedNavigator.Name = ""
+        Me.GridControl1.RepositoryItems.AddRange(New DevExpress.XtraEditors.Repository.RepositoryItem() {Me.RepositoryItemMemoExEdit1, Me.RepositoryItemMemoEdit1, Me.RepositoryItemMemoEdit2, Me.RepositoryItemMemoExEdit2, Me.RepositoryItemTimeEdit1, Me.RepositoryItemMemoExEdit3})
+        '
+        'GridView1
+        '
+        Me.GridView1.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.colName, Me.colAddress, Me.colCity, Me.colState, Me.colZip, Me.colCounty, Me.colPhone, Me.colFax, Me.colWorkphone, Me.colMobile, Me.colEmail, Me.colCreatetimestamp, Me.colFundingtime, Me.colMaxltv, Me.colPropertytypes, Me.colDealtypes, Me.colLoanterm, Me.colLendingarea, Me.colDocumentation, Me.colMinloanamount, Me.colMaxloanamount, Me.colLienpositions, Me.colApprovaltime, Me.colMinficoscore, Me.colWebsite, Me.colCredittypes, Me.colCompanyname, Me.colPrepaymentpenalty, Me.colPoints, Me.colInterestrate, Me.colPaymenttype})
+        Me.GridView1.OptionsDetail.AllowZoomDetail = False
+        Me.GridView1.OptionsSelection.MultiSelect = True
+        Me.GridView1.OptionsView.ColumnAutoWidth = False
+        Me.GridView1.OptionsView.ShowAutoFilterRow = True
+        Me.GridView1.OptionsView.ShowChildrenInGroupPanel = True
+        Me.GridView1.OptionsView.ShowDetailButtons = False
+        '
+        'colName
+        '
+        Me.colName.Caption = "Contact Name"
+        Me.colName.FieldName = "Name"
+        Me.colName.Name = "colName"
+        Me.colName.Visible = True
+        Me.colName.VisibleIndex = 1
+        Me.colName.Width = 253
+        '
+        'colAddress
+        '
+        Me.colAddress.Caption = "Address"
+        Me.colAddress.FieldName = "Address"
+        Me.colAddress.Name = "colAddress"
+        Me.colAddress.Visible = True
+        Me.colAddress.VisibleIndex = 2
+        Me.colAddress.Width = 194
+        '
+        'colCity
+        '
+        Me.colCity.Caption = "City"
+        Me.colCity.FieldName = "City"
+        Me.colCity.Name = "colCity"
+        Me.colCity.Visible = True
+        Me.colCity.VisibleIndex = 3
+        Me.colCity.Width = 184
+        '
+        'colState
+        '
+        Me.colState.Caption = "State"
+        Me.colState.FieldName = "State"
+        Me.colState.Name = "colState"
+        Me.colState.Visible = True
+        Me.colState.VisibleIndex = 4
+        Me.colState.Width = 165
+        '
+        'colZip
+        '
+        Me.colZip.Caption = "Zip"
+        Me.colZip.FieldName = "Zip"
+        Me.colZip.Name = "colZip"
+        Me.colZip.Visible = True
+        Me.colZip.VisibleIndex = 5
+        Me.colZip.Width = 137
+        '
+        'colCounty
+        '
+        Me.colCounty.Caption = "County"
+        Me.colCounty.FieldName = "County"
+        Me.colCounty.Name = "colCounty"
+        Me.colCounty.Visible = True
+        Me.colCounty.VisibleIndex = 6
+        Me.colCounty.Width = 139
+        '
+        'colPhone
+        '
+        Me.colPhone.Caption = "Phone"
+        Me.colPhone.FieldName = "Phone"
+        Me.colPhone.Name = "colPhone"
+        Me.colPhone.Visible = True
+        Me.colPhone.VisibleIndex = 7
+        Me.colPhone.Width = 124
+        '
+        'colFax
+        '
+        Me.colFax.Caption = "Fax"
+        Me.colFax.FieldName = "Fax"
+        Me.colFax.Name = "colFax"
+        Me.colFax.Visible = True
+        Me.colFax.VisibleIndex = 8
+        Me.colFax.Width = 138
+        '
+        'colWorkphone
+        '
+        Me.colWorkphone.Caption = "Work Phone"
+        Me.colWorkphone.FieldName = "Workphone"
+        Me.colWorkphone.Name = "colWorkphone"
+        Me.colWorkphone.Visible = True
+        Me.colWorkphone.VisibleIndex = 9
+        Me.colWorkphone.Width = 129
+        '
+        'colMobile
+        '
+        Me.colMobile.Caption = "Mobile"
+        Me.colMobile.FieldName = "Mobile"
+        Me.colMobile.Name = "colMobile"
+        Me.colMobile.Visible = True
+        Me.colMobile.VisibleIndex = 10
+        Me.colMobile.Width = 146
+        '
+        'colEmail
+        '
+        Me.colEmail.Caption = "Email"
+        Me.colEmail.FieldName = "Email"
+        Me.colEmail.Name = "colEmail"
+        Me.colEmail.Visible = True
+        Me.colEmail.VisibleIndex = 11
+        Me.colEmail.Width = 177
+        '
+        'colCreatetimestamp
+        '
+        Me.colCreatetimestamp.Caption = "Date Created"
+        Me.colCreatetimestamp.DisplayFormat.FormatString = "d"
+        Me.colCreatetimestamp.DisplayFormat.FormatType = DevExpress.Utils.FormatType.DateTime
+        Me.colCreatetimestamp.FieldName = "Createtimestamp"
+        Me.colCreatetimestamp.GroupFormat.FormatString = "d"
+        Me.colCreatetimestamp.GroupFormat.FormatType = DevExpress.Utils.FormatType.DateTime
+        Me.colCreatetimestamp.Name = "colCreatetimestamp"
+        Me.colCreatetimestamp.Width = 182
+        '
+        'colFundingtime
+        '
+        Me.colFundingtime.Caption = "Funding Time"
+        Me.colFundingtime.FieldName = "Fundingtime"
+        Me.colFundingtime.Name = "colFundingtime"
+        Me.colFundingtime.Visible = True
+        Me.colFundingtime.VisibleIndex = 12
+        Me.colFundingtime.Width = 149
+        '
+        'colMaxltv
+        '
+        Me.colMaxltv.Caption = "Maximum LTV"
+        Me.colMaxltv.DisplayFormat.FormatString = "p"
+        Me.colMaxltv.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.colMaxltv.FieldName = "Maxltv"
+        Me.colMaxltv.GroupFormat.FormatString = "p"
+        Me.colMaxltv.GroupFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.colMaxltv.Name = "colMaxltv"
+        Me.colMaxltv.Visible = True
+        Me.colMaxltv.VisibleIndex = 13
+        Me.colMaxltv.Width = 159
+        '
+        'colPropertytypes
+        '
+        Me.colPropertytypes.Caption = "Property Types"
+        Me.colPropertytypes.ColumnEdit = Me.RepositoryItemMemoExEdit1
+        Me.colPropertytypes.FieldName = "Propertytypes"
+        Me.colPropertytypes.Name = "colPropertytypes"
+        Me.colPropertytypes.Visible = True
+        Me.colPropertytypes.VisibleIndex = 14
+        Me.colPropertytypes.Width = 163
+        '
+        'colDealtypes
+        '
+        Me.colDealtypes.Caption = "Deal Types"
+        Me.colDealtypes.ColumnEdit = Me.RepositoryItemMemoEdit1
+        Me.colDealtypes.FieldName = "Dealtypes"
+        Me.colDealtypes.Name = "colDealtypes"
+        Me.colDealtypes.Visible = True
+        Me.colDealtypes.VisibleIndex = 15
+        Me.colDealtypes.Width = 160
+        '
+        'colLoanterm
+        '
+        Me.colLoanterm.Caption = "Loan Term"
+        Me.colLoanterm.FieldName = "Loanterm"
+        Me.colLoanterm.Name = "colLoanterm"
+        Me.colLoanterm.Visible = True
+        Me.colLoanterm.VisibleIndex = 16
+        Me.colLoanterm.Width = 207
+        '
+        'colLendingarea
+        '
+        Me.colLendingarea.Caption = "Lending Area"
+        Me.colLendingarea.ColumnEdit = Me.RepositoryItemMemoExEdit2
+        Me.colLendingarea.FieldName = "Lendingarea"
+        Me.colLendingarea.Name = "colLendingarea"
+        Me.colLendingarea.Visible = True
+        Me.colLendingarea.VisibleIndex = 17
+        Me.colLendingarea.Width = 189
+        '
+        'colDocumentation
+        '
+        Me.colDocumentation.Caption = "Documentation"
+        Me.colDocumentation.ColumnEdit = Me.RepositoryItemMemoEdit2
+        Me.colDocumentation.FieldName = "Documentation"
+        Me.colDocumentation.Name = "colDocumentation"
+        Me.colDocumentation.Visible = True
+        Me.colDocumentation.VisibleIndex = 18
+        Me.colDocumentation.Width = 186
+        '
+        'colMinloanamount
+        '
+        Me.colMinloanamount.Caption = "Minimum Loan"
+        Me.colMinloanamount.DisplayFormat.FormatString = "c2"
+        Me.colMinloanamount.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.colMinloanamount.FieldName = "Minloanamount"
+        Me.colMinloanamount.GroupFormat.FormatString = "c2"
+        Me.colMinloanamount.GroupFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.colMinloanamount.Name = "colMinloanamount"
+        Me.colMinloanamount.Visible = True
+        Me.colMinloanamount.VisibleIndex = 19
+        Me.colMinloanamount.Width = 174
+        '
+        'colMaxloanamount
+        '
+        Me.colMaxloanamount.Caption = "Maximum Loan"
+        Me.colMaxloanamount.DisplayFormat.FormatString = "c2"
+        Me.colMaxloanamount.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.colMaxloanamount.FieldName = "Maxloanamount"
+        Me.colMaxloanamount.GroupFormat.FormatString = "c2"
+        Me.colMaxloanamount.GroupFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.colMaxloanamount.Name = "colMaxloanamount"
+        Me.colMaxloanamount.Visible = True
+        Me.colMaxloanamount.VisibleIndex = 20
+        Me.colMaxloanamount.Width = 193
+        '
+        'colLienpositions
+        '
+        Me.colLienpositions.Caption = "Lien Positions"
+        Me.colLienpositions.FieldName = "Lienpositions"
+        Me.colLienpositions.Name = "colLienpositions"
+        Me.colLienpositions.Visible = True
+        Me.colLienpositions.VisibleIndex = 21
+        Me.colLienpositions.Width = 177
+        '
+        'colApprovaltime
+        '
+        Me.colApprovaltime.Caption = "Approval Time"
+        Me.colApprovaltime.FieldName = "Approvaltime"
+        Me.colApprovaltime.Name = "colApprovaltime"
+        Me.colApprovaltime.Visible = True
+        Me.colApprovaltime.VisibleIndex = 22
+        Me.colApprovaltime.Width = 202
+        '
+        'colMinficoscore
+        '
+        Me.colMinficoscore.Caption = "Minimum FICO"
+        Me.colMinficoscore.FieldName = "Minficoscore"
+        Me.colMinficoscore.Name = "colMinficoscore"
+        Me.colMinficoscore.Visible = True
+        Me.colMinficoscore.VisibleIndex = 23
+        Me.colMinficoscore.Width = 169
+        '
+        'colWebsite
+        '
+        Me.colWebsite.Caption = "Website"
+        Me.colWebsite.FieldName = "Website"
+        Me.colWebsite.Name = "colWebsite"
+        Me.colWebsite.Visible = True
+        Me.colWebsite.VisibleIndex = 24
+        Me.colWebsite.Width = 158
+        '
+        'colCredittypes
+        '
+        Me.colCredittypes.Caption = "Credit Types"
+        Me.colCredittypes.ColumnEdit = Me.RepositoryItemMemoExEdit3
+        Me.colCredittypes.FieldName = "Credittypes"
+        Me.colCredittypes.Name = "colCredittypes"
+        Me.colCredittypes.Visible = True
+        Me.colCredittypes.VisibleIndex = 25
+        Me.colCredittypes.Width = 192
+        '
+        'colCompanyname
+        '
+        Me.colCompanyname.Caption = "Company"
+        Me.colCompanyname.FieldName = "Companyname"
+        Me.colCompanyname.Name = "colCompanyname"
+        Me.colCompanyname.Visible = True
+        Me.colCompanyname.VisibleIndex = 0
+        Me.colCompanyname.Width = 236
+        '
+        'colPrepaymentpenalty
+        '
+        Me.colPrepaymentpenalty.Caption = "Prepayment Penalty"
+        Me.colPrepaymentpenalty.FieldName = "Prepaymentpenalty"
+        Me.colPrepaymentpenalty.Name = "colPrepaymentpenalty"
+        Me.colPrepaymentpenalty.Visible = True
+        Me.colPrepaymentpenalty.VisibleIndex = 26
+        Me.colPrepaymentpenalty.Width = 158
+        '
+        'colPoints
+        '
+        Me.colPoints.Caption = "Points"
+        Me.colPoints.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.colPoints.FieldName = "Points"
+        Me.colPoints.GroupFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.colPoints.Name = "colPoints"
+        Me.colPoints.Visible = True
+        Me.colPoints.VisibleIndex = 27
+        Me.colPoints.Width = 123
+        '
+        'colInterestrate
+        '
+        Me.colInterestrate.Caption = "Interest Rate"
+        Me.colInterestrate.DisplayFormat.FormatString = "p"
+        Me.colInterestrate.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.colInterestrate.FieldName = "Interestrate"
+        Me.colInterestrate.GroupFormat.FormatString = "p"
+        Me.colInterestrate.GroupFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.colInterestrate.Name = "colInterestrate"
+        Me.colInterestrate.Visible = True
+        Me.colInterestrate.VisibleIndex = 28
+        Me.colInterestrate.Width = 137
+        '
+        'colPaymenttype
+        '
+        Me.colPaymenttype.Caption = "Payment Type"
+        Me.colPaymenttype.FieldName = "Paymenttype"
+        Me.colPaymenttype.Name = "colPaymenttype"
+        Me.colPaymenttype.Visible = True
+        Me.colPaymenttype.VisibleIndex = 29
+        Me.colPaymenttype.Width = 108
+        '
+        'RepositoryItemMemoExEdit1
+        '
+        Me.RepositoryItemMemoExEdit1.AutoHeight = False
+        Me.RepositoryItemMemoExEdit1.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
+        Me.RepositoryItemMemoExEdit1.Name = "RepositoryItemMemoExEdit1"
+        '
+        'RepositoryItemMemoEdit1
+        '
+        Me.RepositoryItemMemoEdit1.Name = "RepositoryItemMemoEdit1"
+        '
+        'RepositoryItemMemoEdit2
+        '
+        Me.RepositoryItemMemoEdit2.Name = "RepositoryItemMemoEdit2"
+        '
+        'RepositoryItemMemoExEdit2
+        '
+        Me.RepositoryItemMemoExEdit2.AutoHeight = False
+        Me.RepositoryItemMemoExEdit2.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
+        Me.RepositoryItemMemoExEdit2.Name = "RepositoryItemMemoExEdit2"
+        '
+        'RepositoryItemTimeEdit1
+        '
+        Me.RepositoryItemTimeEdit1.AutoHeight = False
+        Me.RepositoryItemTimeEdit1.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton()})
+        Me.RepositoryItemTimeEdit1.Name = "RepositoryItemTimeEdit1"
+        '
+        'RepositoryItemMemoExEdit3
+        '
+        Me.RepositoryItemMemoExEdit3.AutoHeight = False
+        Me.RepositoryItemMemoExEdit3.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
+        Me.RepositoryItemMemoExEdit3.Name = "RepositoryItemMemoExEdit3"
+        '
+        'uiHardMoneyLenderList
+        '
+        Me.Name = "uiHardMoneyLenderList"
+        CType(Me.GridControl1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GridView1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.RepositoryItemMemoExEdit1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.RepositoryItemMemoEdit1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.RepositoryItemMemoEdit2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.RepositoryItemMemoExEdit2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.RepositoryItemTimeEdit1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.RepositoryItemMemoExEdit3, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+
+    End Sub
+    Friend WithEvents colName As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colAddress As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colCity As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colState As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colZip As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colCounty As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colPhone As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colFax As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colWorkphone As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colMobile As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colEmail As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colCreatetimestamp As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colFundingtime As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colMaxltv As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colPropertytypes As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colDealtypes As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colLoanterm As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colLendingarea As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colDocumentation As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colMinloanamount As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colMaxloanamount As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colLienpositions As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colApprovaltime As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colMinficoscore As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colWebsite As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colCredittypes As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colCompanyname As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colPrepaymentpenalty As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colPoints As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colInterestrate As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colPaymenttype As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents RepositoryItemMemoExEdit1 As DevExpress.XtraEditors.Repository.RepositoryItemMemoExEdit
+    Friend WithEvents RepositoryItemMemoEdit1 As DevExpress.XtraEditors.Repository.RepositoryItemMemoEdit
+    Friend WithEvents RepositoryItemMemoEdit2 As DevExpress.XtraEditors.Repository.RepositoryItemMemoEdit
+    Friend WithEvents RepositoryItemMemoExEdit2 As DevExpress.XtraEditors.Repository.RepositoryItemMemoExEdit
+    Friend WithEvents RepositoryItemTimeEdit1 As DevExpress.XtraEditors.Repository.RepositoryItemTimeEdit
+    Friend WithEvents RepositoryItemMemoExEdit3 As DevExpress.XtraEditors.Repository.RepositoryItemMemoExEdit
+
+End Class

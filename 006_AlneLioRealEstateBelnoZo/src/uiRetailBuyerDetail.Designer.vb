@@ -1,0 +1,860 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class uiRetailBuyerDetail
+    Inherits uiDetailBase
+
+    'UserControl overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.LayoutControl1 = New DevExpress.XtraLayout.LayoutControl
+        Me.txtFax = New DevExpress.XtraEditors.TextEdit
+        Me.txtWork = New DevExpress.XtraEditors.TextEdit
+        Me.txtMobile = New DevExpress.XtraEditors.TextEdit
+        Me.txtPhone = New DevExpress.XtraEditors.TextEdit
+        Me.txtZip = New DevExpress.XtraEditors.TextEdit
+        Me.txtState = New DevExpress.XtraEditors.TextEdit
+        Me.txtCity = New AlneLio.RealEstate.BelnoZo.uiCityTextButton
+        Me.txtAddress = New DevExpress.XtraEditors.TextEdit
+        Me.txtLastName = New DevExpress.XtraEditors.TextEdit
+        Me.txtFirstName = New DevExpress.XtraEditors.TextEdit
+        Me.txtFullName = New DevExpress.XtraEditors.TextEdit
+        Me.txtEmail = New DevExpress.XtraEditors.TextEdit
+        Me.txtCreditScore = New DevExpress.XtraEditors.TextEdit
+        Me.txtSocialSecurity = New DevExpress.XtraEditors.TextEdit
+        Me.txtMoveInDate = New DevExpress.XtraEditors.DateEdit
+        Me.txtMonthlyPayment = New DevExpress.XtraEditors.TextEdit
+        Me.txtDownPayment = New DevExpress.XtraEditors.TextEdit
+        Me.UiLeadTypeTextButton1 = New AlneLio.RealEstate.BelnoZo.uiLeadTypeTextButton
+        Me.txtPaymentRange = New DevExpress.XtraEditors.TextEdit
+        Me.txtPriceRange = New DevExpress.XtraEditors.TextEdit
+        Me.LayoutControlGroup1 = New DevExpress.XtraLayout.LayoutControlGroup
+        Me.EmptySpaceItem1 = New DevExpress.XtraLayout.EmptySpaceItem
+        Me.EmptySpaceItem2 = New DevExpress.XtraLayout.EmptySpaceItem
+        Me.EmptySpaceItem3 = New DevExpress.XtraLayout.EmptySpaceItem
+        Me.EmptySpaceItem4 = New DevExpress.XtraLayout.EmptySpaceItem
+        Me.EmptySpaceItem5 = New DevExpress.XtraLayout.EmptySpaceItem
+        Me.EmptySpaceItem6 = New DevExpress.XtraLayout.EmptySpaceItem
+        Me.EmptySpaceItem7 = New DevExpress.XtraLayout.EmptySpaceItem
+        Me.LayoutControlItem4 = New DevExpress.XtraLayout.LayoutControlItem
+        Me.LayoutControlItem5 = New DevExpress.XtraLayout.LayoutControlItem
+        Me.LayoutControlItem9 = New DevExpress.XtraLayout.LayoutControlItem
+        Me.LayoutControlItem10 = New DevExpress.XtraLayout.LayoutControlItem
+        Me.LayoutControlItem11 = New DevExpress.XtraLayout.LayoutControlItem
+        Me.LayoutControlItem12 = New DevExpress.XtraLayout.LayoutControlItem
+        Me.LayoutControlItem13 = New DevExpress.XtraLayout.LayoutControlItem
+        Me.EmptySpaceItem8 = New DevExpress.XtraLayout.EmptySpaceItem
+        Me.LayoutControlItem6 = New DevExpress.XtraLayout.LayoutControlItem
+        Me.EmptySpaceItem9 = New DevExpress.XtraLayout.EmptySpaceItem
+        Me.EmptySpaceItem10 = New DevExpress.XtraLayout.EmptySpaceItem
+        Me.LayoutControlItem3 = New DevExpress.XtraLayout.LayoutControlItem
+        Me.LayoutControlItem14 = New DevExpress.XtraLayout.LayoutControlItem
+        Me.LayoutControlItem15 = New DevExpress.XtraLayout.LayoutControlItem
+        Me.LayoutControlItem1 = New DevExpress.XtraLayout.LayoutControlItem
+        Me.LayoutControlItem16 = New DevExpress.XtraLayout.LayoutControlItem
+        Me.LayoutControlItem17 = New DevExpress.XtraLayout.LayoutControlItem
+        Me.LayoutControlItem18 = New DevExpress.XtraLayout.LayoutControlItem
+        Me.LayoutControlItem7 = New DevExpress.XtraLayout.LayoutControlItem
+        Me.LayoutControlItem19 = New DevExpress.XtraLayout.LayoutControlItem
+        Me.LayoutControlItem20 = New DevExpress.XtraLayout.LayoutControlItem
+        Me.LayoutControlItem21 = New DevExpress.XtraLayout.LayoutControlItem
+        Me.EmptySpaceItem11 = New DevExpress.XtraLayout.EmptySpaceItem
+        Me.EmptySpaceItem12 = New DevExpress.XtraLayout.EmptySpaceItem
+        Me.LayoutControlItem2 = New DevExpress.XtraLayout.LayoutControlItem
+        CType(Me.LayoutControl1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.LayoutControl1.SuspendLayout()
+        CType(Me.txtFax.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtWork.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtMobile.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtPhone.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtZip.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtState.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtAddress.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtLastName.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtFirstName.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtFullName.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtEmail.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtCreditScore.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtSocialSecurity.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtMoveInDate.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtMonthlyPayment.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtDownPayment.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtPaymentRange.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtPriceRange.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.LayoutControlGroup1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.EmptySpaceItem1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.EmptySpaceItem2, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.EmptySpaceItem3, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.EmptySpaceItem4, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.EmptySpaceItem5, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.EmptySpaceItem6, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.EmptySpaceItem7, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.LayoutControlItem4, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.LayoutControlItem5, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.LayoutControlItem9, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.LayoutControlItem10, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.LayoutControlItem11, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.LayoutControlItem12, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.LayoutControlItem13, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.EmptySpaceItem8, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.LayoutControlItem6, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.EmptySpaceItem9, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.EmptySpaceItem10, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.LayoutControlItem3, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.LayoutControlItem14, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.LayoutControlItem15, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.LayoutControlItem1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.LayoutControlItem16, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.LayoutControlItem17, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.LayoutControlItem18, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.LayoutControlItem7, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.LayoutControlItem19, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.LayoutControlItem20, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.LayoutControlItem21, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.EmptySpaceItem11, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.EmptySpaceItem12, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.LayoutControlItem2, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'LayoutControl1
+        '
+        Me.LayoutControl1.Controls.Add(Me.txtFax)
+        Me.LayoutControl1.Controls.Add(Me.txtWork)
+        Me.LayoutControl1.Controls.Add(Me.txtMobile)
+        Me.LayoutControl1.Controls.Add(Me.txtPhone)
+        Me.LayoutControl1.Controls.Add(Me.txtZip)
+        Me.LayoutControl1.Controls.Add(Me.txtState)
+        Me.LayoutControl1.Controls.Add(Me.txtCity)
+        Me.LayoutControl1.Controls.Add(Me.txtAddress)
+        Me.LayoutControl1.Controls.Add(Me.txtLastName)
+        Me.LayoutControl1.Controls.Add(Me.txtFirstName)
+        Me.LayoutControl1.Controls.Add(Me.txtFullName)
+        Me.LayoutControl1.Controls.Add(Me.txtEmail)
+        Me.LayoutControl1.Controls.Add(Me.txtCreditScore)
+        Me.LayoutControl1.Controls.Add(Me.txtSocialSecurity)
+        Me.LayoutControl1.Controls.Add(Me.txtMoveInDate)
+        Me.LayoutControl1.Controls.Add(Me.txtMonthlyPayment)
+        Me.LayoutControl1.Controls.Add(Me.txtDownPayment)
+        Me.LayoutControl1.Controls.Add(Me.UiLeadTypeTextButton1)
+        Me.LayoutControl1.Controls.Add(Me.txtPaymentRange)
+        Me.LayoutControl1.Controls.Add(Me.txtPriceRange)
+        Me.LayoutControl1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.LayoutControl1.Location = New System.Drawing.Point(0, 0)
+        Me.LayoutControl1.Name = "LayoutControl1"
+        Me.LayoutControl1.OptionsFocus.MoveFocusDirection = DevExpress.XtraLayout.MoveFocusDirection.DownThenAcross
+        Me.LayoutControl1.Root = Me.LayoutControlGroup1
+        Me.LayoutControl1.Size = New System.Drawing.Size(994, 632)
+        Me.LayoutControl1.TabIndex = 0
+        Me.LayoutControl1.Text = "LayoutControl1"
+        '
+        'txtFax
+        '
+        Me.txtFax.Location = New System.Drawing.Point(211, 393)
+        Me.txtFax.Name = "txtFax"
+        Me.txtFax.Size = New System.Drawing.Size(251, 20)
+        Me.txtFax.StyleController = Me.LayoutControl1
+        Me.txtFax.TabIndex = 4
+        '
+        'txtWork
+        '
+        Me.txtWork.Location = New System.Drawing.Point(211, 362)
+        Me.txtWork.Name = "txtWork"
+        Me.txtWork.Size = New System.Drawing.Size(251, 20)
+        Me.txtWork.StyleController = Me.LayoutControl1
+        Me.txtWork.TabIndex = 3
+        '
+        'txtMobile
+        '
+        Me.txtMobile.Location = New System.Drawing.Point(211, 331)
+        Me.txtMobile.Name = "txtMobile"
+        Me.txtMobile.Size = New System.Drawing.Size(251, 20)
+        Me.txtMobile.StyleController = Me.LayoutControl1
+        Me.txtMobile.TabIndex = 2
+        '
+        'txtPhone
+        '
+        Me.txtPhone.Location = New System.Drawing.Point(211, 300)
+        Me.txtPhone.Name = "txtPhone"
+        Me.txtPhone.Size = New System.Drawing.Size(251, 20)
+        Me.txtPhone.StyleController = Me.LayoutControl1
+        Me.txtPhone.TabIndex = 1
+        '
+        'txtZip
+        '
+        Me.txtZip.Location = New System.Drawing.Point(386, 234)
+        Me.txtZip.Name = "txtZip"
+        Me.txtZip.Size = New System.Drawing.Size(76, 20)
+        Me.txtZip.StyleController = Me.LayoutControl1
+        Me.txtZip.TabIndex = 4
+        '
+        'txtState
+        '
+        Me.txtState.Location = New System.Drawing.Point(211, 234)
+        Me.txtState.Name = "txtState"
+        Me.txtState.Size = New System.Drawing.Size(83, 20)
+        Me.txtState.StyleController = Me.LayoutControl1
+        Me.txtState.TabIndex = 3
+        '
+        'txtCity
+        '
+        Me.txtCity.Location = New System.Drawing.Point(211, 203)
+        Me.txtCity.Name = "txtCity"
+        Me.txtCity.SelectedText = ""
+        Me.txtCity.Size = New System.Drawing.Size(251, 20)
+        Me.txtCity.TabIndex = 2
+        '
+        'txtAddress
+        '
+        Me.txtAddress.Location = New System.Drawing.Point(211, 172)
+        Me.txtAddress.Name = "txtAddress"
+        Me.txtAddress.Size = New System.Drawing.Size(251, 20)
+        Me.txtAddress.StyleController = Me.LayoutControl1
+        Me.txtAddress.TabIndex = 1
+        '
+        'txtLastName
+        '
+        Me.txtLastName.Location = New System.Drawing.Point(211, 113)
+        Me.txtLastName.Name = "txtLastName"
+        Me.txtLastName.Size = New System.Drawing.Size(251, 20)
+        Me.txtLastName.StyleController = Me.LayoutControl1
+        Me.txtLastName.TabIndex = 3
+        '
+        'txtFirstName
+        '
+        Me.txtFirstName.Location = New System.Drawing.Point(211, 82)
+        Me.txtFirstName.Name = "txtFirstName"
+        Me.txtFirstName.Size = New System.Drawing.Size(251, 20)
+        Me.txtFirstName.StyleController = Me.LayoutControl1
+        Me.txtFirstName.TabIndex = 2
+        '
+        'txtFullName
+        '
+        Me.txtFullName.Location = New System.Drawing.Point(211, 51)
+        Me.txtFullName.Name = "txtFullName"
+        Me.txtFullName.Size = New System.Drawing.Size(251, 20)
+        Me.txtFullName.StyleController = Me.LayoutControl1
+        Me.txtFullName.TabIndex = 1
+        '
+        'txtEmail
+        '
+        Me.txtEmail.Location = New System.Drawing.Point(211, 424)
+        Me.txtEmail.Name = "txtEmail"
+        Me.txtEmail.Size = New System.Drawing.Size(251, 20)
+        Me.txtEmail.StyleController = Me.LayoutControl1
+        Me.txtEmail.TabIndex = 3
+        '
+        'txtCreditScore
+        '
+        Me.txtCreditScore.Location = New System.Drawing.Point(589, 364)
+        Me.txtCreditScore.Name = "txtCreditScore"
+        Me.txtCreditScore.Properties.Mask.UseMaskAsDisplayFormat = True
+        Me.txtCreditScore.Properties.NullText = "0"
+        Me.txtCreditScore.Size = New System.Drawing.Size(78, 20)
+        Me.txtCreditScore.StyleController = Me.LayoutControl1
+        Me.txtCreditScore.TabIndex = 17
+        '
+        'txtSocialSecurity
+        '
+        Me.txtSocialSecurity.Location = New System.Drawing.Point(589, 333)
+        Me.txtSocialSecurity.Name = "txtSocialSecurity"
+        Me.txtSocialSecurity.Size = New System.Drawing.Size(232, 20)
+        Me.txtSocialSecurity.StyleController = Me.LayoutControl1
+        Me.txtSocialSecurity.TabIndex = 16
+        '
+        'txtMoveInDate
+        '
+        Me.txtMoveInDate.EditValue = Nothing
+        Me.txtMoveInDate.Location = New System.Drawing.Point(589, 211)
+        Me.txtMoveInDate.Name = "txtMoveInDate"
+        Me.txtMoveInDate.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
+        Me.txtMoveInDate.Properties.VistaDisplayMode = DevExpress.Utils.DefaultBoolean.[True]
+        Me.txtMoveInDate.Size = New System.Drawing.Size(120, 20)
+        Me.txtMoveInDate.StyleController = Me.LayoutControl1
+        Me.txtMoveInDate.TabIndex = 15
+        '
+        'txtMonthlyPayment
+        '
+        Me.txtMonthlyPayment.Location = New System.Drawing.Point(589, 180)
+        Me.txtMonthlyPayment.Name = "txtMonthlyPayment"
+        Me.txtMonthlyPayment.Properties.DisplayFormat.FormatString = "c2"
+        Me.txtMonthlyPayment.Properties.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.txtMonthlyPayment.Properties.EditFormat.FormatString = "c2"
+        Me.txtMonthlyPayment.Properties.EditFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.txtMonthlyPayment.Properties.Mask.EditMask = "c2"
+        Me.txtMonthlyPayment.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.Numeric
+        Me.txtMonthlyPayment.Properties.Mask.UseMaskAsDisplayFormat = True
+        Me.txtMonthlyPayment.Properties.NullText = "0"
+        Me.txtMonthlyPayment.Size = New System.Drawing.Size(232, 20)
+        Me.txtMonthlyPayment.StyleController = Me.LayoutControl1
+        Me.txtMonthlyPayment.TabIndex = 14
+        '
+        'txtDownPayment
+        '
+        Me.txtDownPayment.Location = New System.Drawing.Point(589, 149)
+        Me.txtDownPayment.Name = "txtDownPayment"
+        Me.txtDownPayment.Properties.DisplayFormat.FormatString = "c2"
+        Me.txtDownPayment.Properties.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.txtDownPayment.Properties.EditFormat.FormatString = "c2"
+        Me.txtDownPayment.Properties.EditFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.txtDownPayment.Properties.Mask.EditMask = "c2"
+        Me.txtDownPayment.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.Numeric
+        Me.txtDownPayment.Properties.Mask.UseMaskAsDisplayFormat = True
+        Me.txtDownPayment.Properties.NullText = "0"
+        Me.txtDownPayment.Size = New System.Drawing.Size(232, 20)
+        Me.txtDownPayment.StyleController = Me.LayoutControl1
+        Me.txtDownPayment.TabIndex = 13
+        '
+        'UiLeadTypeTextButton1
+        '
+        Me.UiLeadTypeTextButton1.Location = New System.Drawing.Point(589, 51)
+        Me.UiLeadTypeTextButton1.Name = "UiLeadTypeTextButton1"
+        Me.UiLeadTypeTextButton1.SelectedText = ""
+        Me.UiLeadTypeTextButton1.Size = New System.Drawing.Size(232, 25)
+        Me.UiLeadTypeTextButton1.TabIndex = 10
+        '
+        'txtPaymentRange
+        '
+        Me.txtPaymentRange.Location = New System.Drawing.Point(589, 118)
+        Me.txtPaymentRange.Name = "txtPaymentRange"
+        Me.txtPaymentRange.Properties.DisplayFormat.FormatString = "c2"
+        Me.txtPaymentRange.Properties.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.txtPaymentRange.Properties.EditFormat.FormatString = "c2"
+        Me.txtPaymentRange.Properties.EditFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.txtPaymentRange.Properties.Mask.EditMask = "c2"
+        Me.txtPaymentRange.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.Numeric
+        Me.txtPaymentRange.Properties.Mask.UseMaskAsDisplayFormat = True
+        Me.txtPaymentRange.Properties.NullText = "0"
+        Me.txtPaymentRange.Size = New System.Drawing.Size(232, 20)
+        Me.txtPaymentRange.StyleController = Me.LayoutControl1
+        Me.txtPaymentRange.TabIndex = 12
+        '
+        'txtPriceRange
+        '
+        Me.txtPriceRange.Location = New System.Drawing.Point(589, 87)
+        Me.txtPriceRange.Name = "txtPriceRange"
+        Me.txtPriceRange.Properties.DisplayFormat.FormatString = "c2"
+        Me.txtPriceRange.Properties.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.txtPriceRange.Properties.EditFormat.FormatString = "c2"
+        Me.txtPriceRange.Properties.EditFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.txtPriceRange.Properties.Mask.EditMask = "c2"
+        Me.txtPriceRange.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.Numeric
+        Me.txtPriceRange.Properties.Mask.UseMaskAsDisplayFormat = True
+        Me.txtPriceRange.Properties.NullText = "0"
+        Me.txtPriceRange.Size = New System.Drawing.Size(232, 20)
+        Me.txtPriceRange.StyleController = Me.LayoutControl1
+        Me.txtPriceRange.TabIndex = 11
+        '
+        'LayoutControlGroup1
+        '
+        Me.LayoutControlGroup1.Items.AddRange(New DevExpress.XtraLayout.BaseLayoutItem() {Me.EmptySpaceItem1, Me.EmptySpaceItem2, Me.EmptySpaceItem3, Me.EmptySpaceItem4, Me.EmptySpaceItem5, Me.EmptySpaceItem6, Me.EmptySpaceItem7, Me.LayoutControlItem4, Me.LayoutControlItem5, Me.LayoutControlItem9, Me.LayoutControlItem10, Me.LayoutControlItem11, Me.LayoutControlItem12, Me.LayoutControlItem13, Me.EmptySpaceItem8, Me.LayoutControlItem6, Me.EmptySpaceItem9, Me.EmptySpaceItem10, Me.LayoutControlItem3, Me.LayoutControlItem14, Me.LayoutControlItem15, Me.LayoutControlItem1, Me.LayoutControlItem16, Me.LayoutControlItem17, Me.LayoutControlItem18, Me.LayoutControlItem7, Me.LayoutControlItem19, Me.LayoutControlItem20, Me.LayoutControlItem21, Me.EmptySpaceItem11, Me.EmptySpaceItem12, Me.LayoutControlItem2})
+        Me.LayoutControlGroup1.Location = New System.Drawing.Point(0, 0)
+        Me.LayoutControlGroup1.Name = "LayoutControlGroup1"
+        Me.LayoutControlGroup1.Padding = New DevExpress.XtraLayout.Utils.Padding(0, 0, 0, 0)
+        Me.LayoutControlGroup1.Size = New System.Drawing.Size(994, 632)
+        Me.LayoutControlGroup1.Spacing = New DevExpress.XtraLayout.Utils.Padding(0, 0, 0, 0)
+        Me.LayoutControlGroup1.Text = "LayoutControlGroup1"
+        Me.LayoutControlGroup1.TextVisible = False
+        '
+        'EmptySpaceItem1
+        '
+        Me.EmptySpaceItem1.Location = New System.Drawing.Point(0, 44)
+        Me.EmptySpaceItem1.MaxSize = New System.Drawing.Size(123, 502)
+        Me.EmptySpaceItem1.MinSize = New System.Drawing.Size(123, 502)
+        Me.EmptySpaceItem1.Name = "EmptySpaceItem1"
+        Me.EmptySpaceItem1.Padding = New DevExpress.XtraLayout.Utils.Padding(5, 5, 5, 5)
+        Me.EmptySpaceItem1.ShowInCustomizationForm = False
+        Me.EmptySpaceItem1.Size = New System.Drawing.Size(123, 502)
+        Me.EmptySpaceItem1.SizeConstraintsType = DevExpress.XtraLayout.SizeConstraintsType.Custom
+        Me.EmptySpaceItem1.Spacing = New DevExpress.XtraLayout.Utils.Padding(0, 0, 0, 0)
+        Me.EmptySpaceItem1.Text = "EmptySpaceItem1"
+        Me.EmptySpaceItem1.TextSize = New System.Drawing.Size(0, 0)
+        '
+        'EmptySpaceItem2
+        '
+        Me.EmptySpaceItem2.Location = New System.Drawing.Point(825, 44)
+        Me.EmptySpaceItem2.Name = "EmptySpaceItem2"
+        Me.EmptySpaceItem2.Padding = New DevExpress.XtraLayout.Utils.Padding(5, 5, 5, 5)
+        Me.EmptySpaceItem2.ShowInCustomizationForm = False
+        Me.EmptySpaceItem2.Size = New System.Drawing.Size(167, 502)
+        Me.EmptySpaceItem2.Spacing = New DevExpress.XtraLayout.Utils.Padding(0, 0, 0, 0)
+        Me.EmptySpaceItem2.Text = "EmptySpaceItem2"
+        Me.EmptySpaceItem2.TextSize = New System.Drawing.Size(0, 0)
+        '
+        'EmptySpaceItem3
+        '
+        Me.EmptySpaceItem3.Location = New System.Drawing.Point(123, 448)
+        Me.EmptySpaceItem3.Name = "EmptySpaceItem3"
+        Me.EmptySpaceItem3.Padding = New DevExpress.XtraLayout.Utils.Padding(5, 5, 5, 5)
+        Me.EmptySpaceItem3.ShowInCustomizationForm = False
+        Me.EmptySpaceItem3.Size = New System.Drawing.Size(343, 98)
+        Me.EmptySpaceItem3.Spacing = New DevExpress.XtraLayout.Utils.Padding(0, 0, 0, 0)
+        Me.EmptySpaceItem3.Text = "EmptySpaceItem3"
+        Me.EmptySpaceItem3.TextSize = New System.Drawing.Size(0, 0)
+        '
+        'EmptySpaceItem4
+        '
+        Me.EmptySpaceItem4.Location = New System.Drawing.Point(466, 44)
+        Me.EmptySpaceItem4.Name = "EmptySpaceItem4"
+        Me.EmptySpaceItem4.Padding = New DevExpress.XtraLayout.Utils.Padding(5, 5, 5, 5)
+        Me.EmptySpaceItem4.ShowInCustomizationForm = False
+        Me.EmptySpaceItem4.Size = New System.Drawing.Size(35, 502)
+        Me.EmptySpaceItem4.Spacing = New DevExpress.XtraLayout.Utils.Padding(0, 0, 0, 0)
+        Me.EmptySpaceItem4.Text = "EmptySpaceItem4"
+        Me.EmptySpaceItem4.TextSize = New System.Drawing.Size(0, 0)
+        '
+        'EmptySpaceItem5
+        '
+        Me.EmptySpaceItem5.Location = New System.Drawing.Point(501, 388)
+        Me.EmptySpaceItem5.Name = "EmptySpaceItem5"
+        Me.EmptySpaceItem5.Padding = New DevExpress.XtraLayout.Utils.Padding(5, 5, 5, 5)
+        Me.EmptySpaceItem5.ShowInCustomizationForm = False
+        Me.EmptySpaceItem5.Size = New System.Drawing.Size(324, 158)
+        Me.EmptySpaceItem5.Spacing = New DevExpress.XtraLayout.Utils.Padding(0, 0, 0, 0)
+        Me.EmptySpaceItem5.Text = "Space"
+        Me.EmptySpaceItem5.TextSize = New System.Drawing.Size(0, 0)
+        '
+        'EmptySpaceItem6
+        '
+        Me.EmptySpaceItem6.Location = New System.Drawing.Point(0, 0)
+        Me.EmptySpaceItem6.Name = "EmptySpaceItem6"
+        Me.EmptySpaceItem6.Padding = New DevExpress.XtraLayout.Utils.Padding(5, 5, 5, 5)
+        Me.EmptySpaceItem6.ShowInCustomizationForm = False
+        Me.EmptySpaceItem6.Size = New System.Drawing.Size(992, 44)
+        Me.EmptySpaceItem6.Spacing = New DevExpress.XtraLayout.Utils.Padding(0, 0, 0, 0)
+        Me.EmptySpaceItem6.Text = "EmptySpaceItem6"
+        Me.EmptySpaceItem6.TextSize = New System.Drawing.Size(0, 0)
+        '
+        'EmptySpaceItem7
+        '
+        Me.EmptySpaceItem7.Location = New System.Drawing.Point(0, 546)
+        Me.EmptySpaceItem7.Name = "EmptySpaceItem7"
+        Me.EmptySpaceItem7.Padding = New DevExpress.XtraLayout.Utils.Padding(5, 5, 5, 5)
+        Me.EmptySpaceItem7.ShowInCustomizationForm = False
+        Me.EmptySpaceItem7.Size = New System.Drawing.Size(992, 84)
+        Me.EmptySpaceItem7.Spacing = New DevExpress.XtraLayout.Utils.Padding(0, 0, 0, 0)
+        Me.EmptySpaceItem7.Text = "EmptySpaceItem7"
+        Me.EmptySpaceItem7.TextSize = New System.Drawing.Size(0, 0)
+        '
+        'LayoutControlItem4
+        '
+        Me.LayoutControlItem4.Control = Me.txtPriceRange
+        Me.LayoutControlItem4.Location = New System.Drawing.Point(501, 80)
+        Me.LayoutControlItem4.Name = "LayoutControlItem4"
+        Me.LayoutControlItem4.Padding = New DevExpress.XtraLayout.Utils.Padding(5, 5, 5, 5)
+        Me.LayoutControlItem4.Size = New System.Drawing.Size(324, 31)
+        Me.LayoutControlItem4.Spacing = New DevExpress.XtraLayout.Utils.Padding(0, 0, 0, 0)
+        Me.LayoutControlItem4.Text = "Price Range"
+        Me.LayoutControlItem4.TextSize = New System.Drawing.Size(76, 20)
+        Me.LayoutControlItem4.TextVisible = True
+        '
+        'LayoutControlItem5
+        '
+        Me.LayoutControlItem5.Control = Me.txtPaymentRange
+        Me.LayoutControlItem5.Location = New System.Drawing.Point(501, 111)
+        Me.LayoutControlItem5.Name = "LayoutControlItem5"
+        Me.LayoutControlItem5.Padding = New DevExpress.XtraLayout.Utils.Padding(5, 5, 5, 5)
+        Me.LayoutControlItem5.Size = New System.Drawing.Size(324, 31)
+        Me.LayoutControlItem5.Spacing = New DevExpress.XtraLayout.Utils.Padding(0, 0, 0, 0)
+        Me.LayoutControlItem5.Text = "Payment Range"
+        Me.LayoutControlItem5.TextSize = New System.Drawing.Size(76, 20)
+        Me.LayoutControlItem5.TextVisible = True
+        '
+        'LayoutControlItem9
+        '
+        Me.LayoutControlItem9.Control = Me.txtDownPayment
+        Me.LayoutControlItem9.Location = New System.Drawing.Point(501, 142)
+        Me.LayoutControlItem9.Name = "LayoutControlItem9"
+        Me.LayoutControlItem9.Padding = New DevExpress.XtraLayout.Utils.Padding(5, 5, 5, 5)
+        Me.LayoutControlItem9.Size = New System.Drawing.Size(324, 31)
+        Me.LayoutControlItem9.Spacing = New DevExpress.XtraLayout.Utils.Padding(0, 0, 0, 0)
+        Me.LayoutControlItem9.Text = "Down Payment"
+        Me.LayoutControlItem9.TextSize = New System.Drawing.Size(76, 20)
+        Me.LayoutControlItem9.TextVisible = True
+        '
+        'LayoutControlItem10
+        '
+        Me.LayoutControlItem10.Control = Me.txtMonthlyPayment
+        Me.LayoutControlItem10.Location = New System.Drawing.Point(501, 173)
+        Me.LayoutControlItem10.Name = "LayoutControlItem10"
+        Me.LayoutControlItem10.Padding = New DevExpress.XtraLayout.Utils.Padding(5, 5, 5, 5)
+        Me.LayoutControlItem10.Size = New System.Drawing.Size(324, 31)
+        Me.LayoutControlItem10.Spacing = New DevExpress.XtraLayout.Utils.Padding(0, 0, 0, 0)
+        Me.LayoutControlItem10.Text = "Monthly Income"
+        Me.LayoutControlItem10.TextSize = New System.Drawing.Size(76, 20)
+        Me.LayoutControlItem10.TextVisible = True
+        '
+        'LayoutControlItem11
+        '
+        Me.LayoutControlItem11.Control = Me.txtMoveInDate
+        Me.LayoutControlItem11.Location = New System.Drawing.Point(501, 204)
+        Me.LayoutControlItem11.Name = "LayoutControlItem11"
+        Me.LayoutControlItem11.Padding = New DevExpress.XtraLayout.Utils.Padding(5, 5, 5, 5)
+        Me.LayoutControlItem11.Size = New System.Drawing.Size(212, 31)
+        Me.LayoutControlItem11.Spacing = New DevExpress.XtraLayout.Utils.Padding(0, 0, 0, 0)
+        Me.LayoutControlItem11.Text = "Move In"
+        Me.LayoutControlItem11.TextSize = New System.Drawing.Size(76, 20)
+        Me.LayoutControlItem11.TextVisible = True
+        '
+        'LayoutControlItem12
+        '
+        Me.LayoutControlItem12.Control = Me.txtSocialSecurity
+        Me.LayoutControlItem12.Location = New System.Drawing.Point(501, 326)
+        Me.LayoutControlItem12.Name = "LayoutControlItem12"
+        Me.LayoutControlItem12.Padding = New DevExpress.XtraLayout.Utils.Padding(5, 5, 5, 5)
+        Me.LayoutControlItem12.Size = New System.Drawing.Size(324, 31)
+        Me.LayoutControlItem12.Spacing = New DevExpress.XtraLayout.Utils.Padding(0, 0, 0, 0)
+        Me.LayoutControlItem12.Text = "Social Security"
+        Me.LayoutControlItem12.TextSize = New System.Drawing.Size(76, 20)
+        Me.LayoutControlItem12.TextVisible = True
+        '
+        'LayoutControlItem13
+        '
+        Me.LayoutControlItem13.Control = Me.txtCreditScore
+        Me.LayoutControlItem13.Location = New System.Drawing.Point(501, 357)
+        Me.LayoutControlItem13.Name = "LayoutControlItem13"
+        Me.LayoutControlItem13.Padding = New DevExpress.XtraLayout.Utils.Padding(5, 5, 5, 5)
+        Me.LayoutControlItem13.Size = New System.Drawing.Size(170, 31)
+        Me.LayoutControlItem13.Spacing = New DevExpress.XtraLayout.Utils.Padding(0, 0, 0, 0)
+        Me.LayoutControlItem13.Text = "Credit Score"
+        Me.LayoutControlItem13.TextSize = New System.Drawing.Size(76, 20)
+        Me.LayoutControlItem13.TextVisible = True
+        '
+        'EmptySpaceItem8
+        '
+        Me.EmptySpaceItem8.Location = New System.Drawing.Point(713, 204)
+        Me.EmptySpaceItem8.Name = "EmptySpaceItem8"
+        Me.EmptySpaceItem8.Padding = New DevExpress.XtraLayout.Utils.Padding(5, 5, 5, 5)
+        Me.EmptySpaceItem8.ShowInCustomizationForm = False
+        Me.EmptySpaceItem8.Size = New System.Drawing.Size(112, 31)
+        Me.EmptySpaceItem8.Spacing = New DevExpress.XtraLayout.Utils.Padding(0, 0, 0, 0)
+        Me.EmptySpaceItem8.Text = "EmptySpaceItem8"
+        Me.EmptySpaceItem8.TextSize = New System.Drawing.Size(0, 0)
+        '
+        'LayoutControlItem6
+        '
+        Me.LayoutControlItem6.Control = Me.UiLeadTypeTextButton1
+        Me.LayoutControlItem6.Location = New System.Drawing.Point(501, 44)
+        Me.LayoutControlItem6.Name = "LayoutControlItem6"
+        Me.LayoutControlItem6.Padding = New DevExpress.XtraLayout.Utils.Padding(5, 5, 5, 5)
+        Me.LayoutControlItem6.Size = New System.Drawing.Size(324, 36)
+        Me.LayoutControlItem6.Spacing = New DevExpress.XtraLayout.Utils.Padding(0, 0, 0, 0)
+        Me.LayoutControlItem6.Text = "Lead Type"
+        Me.LayoutControlItem6.TextSize = New System.Drawing.Size(76, 20)
+        Me.LayoutControlItem6.TextVisible = True
+        '
+        'EmptySpaceItem9
+        '
+        Me.EmptySpaceItem9.Location = New System.Drawing.Point(671, 357)
+        Me.EmptySpaceItem9.Name = "EmptySpaceItem9"
+        Me.EmptySpaceItem9.Padding = New DevExpress.XtraLayout.Utils.Padding(5, 5, 5, 5)
+        Me.EmptySpaceItem9.ShowInCustomizationForm = False
+        Me.EmptySpaceItem9.Size = New System.Drawing.Size(154, 31)
+        Me.EmptySpaceItem9.Spacing = New DevExpress.XtraLayout.Utils.Padding(0, 0, 0, 0)
+        Me.EmptySpaceItem9.Text = "EmptySpaceItem9"
+        Me.EmptySpaceItem9.TextSize = New System.Drawing.Size(0, 0)
+        '
+        'EmptySpaceItem10
+        '
+        Me.EmptySpaceItem10.Location = New System.Drawing.Point(501, 235)
+        Me.EmptySpaceItem10.Name = "EmptySpaceItem10"
+        Me.EmptySpaceItem10.Padding = New DevExpress.XtraLayout.Utils.Padding(5, 5, 5, 5)
+        Me.EmptySpaceItem10.ShowInCustomizationForm = False
+        Me.EmptySpaceItem10.Size = New System.Drawing.Size(324, 91)
+        Me.EmptySpaceItem10.Spacing = New DevExpress.XtraLayout.Utils.Padding(0, 0, 0, 0)
+        Me.EmptySpaceItem10.Text = "Space"
+        Me.EmptySpaceItem10.TextSize = New System.Drawing.Size(0, 0)
+        '
+        'LayoutControlItem3
+        '
+        Me.LayoutControlItem3.Control = Me.txtFullName
+        Me.LayoutControlItem3.Location = New System.Drawing.Point(123, 44)
+        Me.LayoutControlItem3.Name = "LayoutControlItem3"
+        Me.LayoutControlItem3.Padding = New DevExpress.XtraLayout.Utils.Padding(5, 5, 5, 5)
+        Me.LayoutControlItem3.Size = New System.Drawing.Size(343, 31)
+        Me.LayoutControlItem3.Spacing = New DevExpress.XtraLayout.Utils.Padding(0, 0, 0, 0)
+        Me.LayoutControlItem3.Text = "Full Name"
+        Me.LayoutControlItem3.TextSize = New System.Drawing.Size(76, 20)
+        Me.LayoutControlItem3.TextVisible = True
+        '
+        'LayoutControlItem14
+        '
+        Me.LayoutControlItem14.Control = Me.txtFirstName
+        Me.LayoutControlItem14.Location = New System.Drawing.Point(123, 75)
+        Me.LayoutControlItem14.Name = "LayoutControlItem14"
+        Me.LayoutControlItem14.Padding = New DevExpress.XtraLayout.Utils.Padding(5, 5, 5, 5)
+        Me.LayoutControlItem14.Size = New System.Drawing.Size(343, 31)
+        Me.LayoutControlItem14.Spacing = New DevExpress.XtraLayout.Utils.Padding(0, 0, 0, 0)
+        Me.LayoutControlItem14.Text = "First Name"
+        Me.LayoutControlItem14.TextSize = New System.Drawing.Size(76, 20)
+        Me.LayoutControlItem14.TextVisible = True
+        '
+        'LayoutControlItem15
+        '
+        Me.LayoutControlItem15.Control = Me.txtLastName
+        Me.LayoutControlItem15.Location = New System.Drawing.Point(123, 106)
+        Me.LayoutControlItem15.Name = "LayoutControlItem15"
+        Me.LayoutControlItem15.Padding = New DevExpress.XtraLayout.Utils.Padding(5, 5, 5, 5)
+        Me.LayoutControlItem15.Size = New System.Drawing.Size(343, 31)
+        Me.LayoutControlItem15.Spacing = New DevExpress.XtraLayout.Utils.Padding(0, 0, 0, 0)
+        Me.LayoutControlItem15.Text = "Last Name"
+        Me.LayoutControlItem15.TextSize = New System.Drawing.Size(76, 20)
+        Me.LayoutControlItem15.TextVisible = True
+        '
+        'LayoutControlItem1
+        '
+        Me.LayoutControlItem1.Control = Me.txtAddress
+        Me.LayoutControlItem1.Location = New System.Drawing.Point(123, 165)
+        Me.LayoutControlItem1.Name = "LayoutControlItem1"
+        Me.LayoutControlItem1.Padding = New DevExpress.XtraLayout.Utils.Padding(5, 5, 5, 5)
+        Me.LayoutControlItem1.Size = New System.Drawing.Size(343, 31)
+        Me.LayoutControlItem1.Spacing = New DevExpress.XtraLayout.Utils.Padding(0, 0, 0, 0)
+        Me.LayoutControlItem1.Text = "Address"
+        Me.LayoutControlItem1.TextSize = New System.Drawing.Size(76, 20)
+        Me.LayoutControlItem1.TextVisible = True
+        '
+        'LayoutControlItem16
+        '
+        Me.LayoutControlItem16.Control = Me.txtCity
+        Me.LayoutControlItem16.Location = New System.Drawing.Point(123, 196)
+        Me.LayoutControlItem16.Name = "LayoutControlItem16"
+        Me.LayoutControlItem16.Padding = New DevExpress.XtraLayout.Utils.Padding(5, 5, 5, 5)
+        Me.LayoutControlItem16.Size = New System.Drawing.Size(343, 31)
+        Me.LayoutControlItem16.Spacing = New DevExpress.XtraLayout.Utils.Padding(0, 0, 0, 0)
+        Me.LayoutControlItem16.Text = "City"
+        Me.LayoutControlItem16.TextSize = New System.Drawing.Size(76, 20)
+        Me.LayoutControlItem16.TextVisible = True
+        '
+        'LayoutControlItem17
+        '
+        Me.LayoutControlItem17.Control = Me.txtState
+        Me.LayoutControlItem17.Location = New System.Drawing.Point(123, 227)
+        Me.LayoutControlItem17.Name = "LayoutControlItem17"
+        Me.LayoutControlItem17.Padding = New DevExpress.XtraLayout.Utils.Padding(5, 5, 5, 5)
+        Me.LayoutControlItem17.Size = New System.Drawing.Size(175, 31)
+        Me.LayoutControlItem17.Spacing = New DevExpress.XtraLayout.Utils.Padding(0, 0, 0, 0)
+        Me.LayoutControlItem17.Text = "State"
+        Me.LayoutControlItem17.TextSize = New System.Drawing.Size(76, 20)
+        Me.LayoutControlItem17.TextVisible = True
+        '
+        'LayoutControlItem18
+        '
+        Me.LayoutControlItem18.Control = Me.txtZip
+        Me.LayoutControlItem18.Location = New System.Drawing.Point(298, 227)
+        Me.LayoutControlItem18.Name = "LayoutControlItem18"
+        Me.LayoutControlItem18.Padding = New DevExpress.XtraLayout.Utils.Padding(5, 5, 5, 5)
+        Me.LayoutControlItem18.Size = New System.Drawing.Size(168, 31)
+        Me.LayoutControlItem18.Spacing = New DevExpress.XtraLayout.Utils.Padding(0, 0, 0, 0)
+        Me.LayoutControlItem18.Text = "Zip"
+        Me.LayoutControlItem18.TextSize = New System.Drawing.Size(76, 20)
+        Me.LayoutControlItem18.TextVisible = True
+        '
+        'LayoutControlItem7
+        '
+        Me.LayoutControlItem7.Control = Me.txtPhone
+        Me.LayoutControlItem7.Location = New System.Drawing.Point(123, 293)
+        Me.LayoutControlItem7.Name = "LayoutControlItem7"
+        Me.LayoutControlItem7.Padding = New DevExpress.XtraLayout.Utils.Padding(5, 5, 5, 5)
+        Me.LayoutControlItem7.Size = New System.Drawing.Size(343, 31)
+        Me.LayoutControlItem7.Spacing = New DevExpress.XtraLayout.Utils.Padding(0, 0, 0, 0)
+        Me.LayoutControlItem7.Text = "Phone"
+        Me.LayoutControlItem7.TextSize = New System.Drawing.Size(76, 20)
+        Me.LayoutControlItem7.TextVisible = True
+        '
+        'LayoutControlItem19
+        '
+        Me.LayoutControlItem19.Control = Me.txtMobile
+        Me.LayoutControlItem19.Location = New System.Drawing.Point(123, 324)
+        Me.LayoutControlItem19.Name = "LayoutControlItem19"
+        Me.LayoutControlItem19.Padding = New DevExpress.XtraLayout.Utils.Padding(5, 5, 5, 5)
+        Me.LayoutControlItem19.Size = New System.Drawing.Size(343, 31)
+        Me.LayoutControlItem19.Spacing = New DevExpress.XtraLayout.Utils.Padding(0, 0, 0, 0)
+        Me.LayoutControlItem19.Text = "Mobile"
+        Me.LayoutControlItem19.TextSize = New System.Drawing.Size(76, 20)
+        Me.LayoutControlItem19.TextVisible = True
+        '
+        'LayoutControlItem20
+        '
+        Me.LayoutControlItem20.Control = Me.txtWork
+        Me.LayoutControlItem20.Location = New System.Drawing.Point(123, 355)
+        Me.LayoutControlItem20.Name = "LayoutControlItem20"
+        Me.LayoutControlItem20.Padding = New DevExpress.XtraLayout.Utils.Padding(5, 5, 5, 5)
+        Me.LayoutControlItem20.Size = New System.Drawing.Size(343, 31)
+        Me.LayoutControlItem20.Spacing = New DevExpress.XtraLayout.Utils.Padding(0, 0, 0, 0)
+        Me.LayoutControlItem20.Text = "Work Phone"
+        Me.LayoutControlItem20.TextSize = New System.Drawing.Size(76, 20)
+        Me.LayoutControlItem20.TextVisible = True
+        '
+        'LayoutControlItem21
+        '
+        Me.LayoutControlItem21.Control = Me.txtFax
+        Me.LayoutControlItem21.Location = New System.Drawing.Point(123, 386)
+        Me.LayoutControlItem21.Name = "LayoutControlItem21"
+        Me.LayoutControlItem21.Padding = New DevExpress.XtraLayout.Utils.Padding(5, 5, 5, 5)
+        Me.LayoutControlItem21.Size = New System.Drawing.Size(343, 31)
+        Me.LayoutControlItem21.Spacing = New DevExpress.XtraLayout.Utils.Padding(0, 0, 0, 0)
+        Me.LayoutControlItem21.Text = "Fax"
+        Me.LayoutControlItem21.TextSize = New System.Drawing.Size(76, 20)
+        Me.LayoutControlItem21.TextVisible = True
+        '
+        'EmptySpaceItem11
+        '
+        Me.EmptySpaceItem11.Location = New System.Drawing.Point(123, 137)
+        Me.EmptySpaceItem11.Name = "EmptySpaceItem11"
+        Me.EmptySpaceItem11.Padding = New DevExpress.XtraLayout.Utils.Padding(5, 5, 5, 5)
+        Me.EmptySpaceItem11.ShowInCustomizationForm = False
+        Me.EmptySpaceItem11.Size = New System.Drawing.Size(343, 28)
+        Me.EmptySpaceItem11.Spacing = New DevExpress.XtraLayout.Utils.Padding(0, 0, 0, 0)
+        Me.EmptySpaceItem11.Text = "EmptySpaceItem11"
+        Me.EmptySpaceItem11.TextSize = New System.Drawing.Size(0, 0)
+        '
+        'EmptySpaceItem12
+        '
+        Me.EmptySpaceItem12.Location = New System.Drawing.Point(123, 258)
+        Me.EmptySpaceItem12.Name = "EmptySpaceItem12"
+        Me.EmptySpaceItem12.Padding = New DevExpress.XtraLayout.Utils.Padding(5, 5, 5, 5)
+        Me.EmptySpaceItem12.ShowInCustomizationForm = False
+        Me.EmptySpaceItem12.Size = New System.Drawing.Size(343, 35)
+        Me.EmptySpaceItem12.Spacing = New DevExpress.XtraLayout.Utils.Padding(0, 0, 0, 0)
+        Me.EmptySpaceItem12.Text = "EmptySpaceItem12"
+        Me.EmptySpaceItem12.TextSize = New System.Drawing.Size(0, 0)
+        '
+        'LayoutControlItem2
+        '
+        Me.LayoutControlItem2.Control = Me.txtEmail
+        Me.LayoutControlItem2.Location = New System.Drawing.Point(123, 417)
+        Me.LayoutControlItem2.Name = "LayoutControlItem2"
+        Me.LayoutControlItem2.Padding = New DevExpress.XtraLayout.Utils.Padding(5, 5, 5, 5)
+        Me.LayoutControlItem2.Size = New System.Drawing.Size(343, 31)
+        Me.LayoutControlItem2.Spacing = New DevExpress.XtraLayout.Utils.Padding(0, 0, 0, 0)
+        Me.LayoutControlItem2.Text = "Email"
+        Me.LayoutControlItem2.TextSize = New System.Drawing.Size(76, 20)
+        Me.LayoutControlItem2.TextVisible = True
+        '
+        'uiRetailBuyerDetail
+        '
+        Me.Controls.Add(Me.LayoutControl1)
+        Me.Name = "uiRetailBuyerDetail"
+        CType(Me.LayoutControl1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.LayoutControl1.ResumeLayout(False)
+        CType(Me.txtFax.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtWork.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtMobile.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtPhone.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtZip.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtState.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtAddress.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtLastName.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtFirstName.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtFullName.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtEmail.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtCreditScore.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtSocialSecurity.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtMoveInDate.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtMonthlyPayment.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtDownPayment.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtPaymentRange.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtPriceRange.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.LayoutControlGroup1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.EmptySpaceItem1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.EmptySpaceItem2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.EmptySpaceItem3, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.EmptySpaceItem4, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.EmptySpaceItem5, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.EmptySpaceItem6, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.EmptySpaceItem7, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.LayoutControlItem4, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.LayoutControlItem5, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.LayoutControlItem9, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.LayoutControlItem10, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.LayoutControlItem11, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.LayoutControlItem12, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.LayoutControlItem13, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.EmptySpaceItem8, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.LayoutControlItem6, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.EmptySpaceItem9, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.EmptySpaceItem10, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.LayoutControlItem3, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.LayoutControlItem14, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.LayoutControlItem15, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.LayoutControlItem1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.LayoutControlItem16, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.LayoutControlItem17, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.LayoutControlItem18, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.LayoutControlItem7, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.LayoutControlItem19, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.LayoutControlItem20, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.LayoutControlItem21, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.EmptySpaceItem11, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.EmptySpaceItem12, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.LayoutControlItem2, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+
+    End Sub
+    Friend WithEvents LayoutControl1 As DevExpress.XtraLayout.LayoutControl
+    Friend WithEvents LayoutControlGroup1 As DevExpress.XtraLayout.LayoutControlGroup
+    Friend WithEvents EmptySpaceItem1 As DevExpress.XtraLayout.EmptySpaceItem
+    Friend WithEvents EmptySpaceItem2 As DevExpress.XtraLayout.EmptySpaceItem
+    Friend WithEvents EmptySpaceItem3 As DevExpress.XtraLayout.EmptySpaceItem
+    Friend WithEvents EmptySpaceItem4 As DevExpress.XtraLayout.EmptySpaceItem
+    Friend WithEvents EmptySpaceItem5 As DevExpress.XtraLayout.EmptySpaceItem
+    Friend WithEvents EmptySpaceItem6 As DevExpress.XtraLayout.EmptySpaceItem
+    Friend WithEvents EmptySpaceItem7 As DevExpress.XtraLayout.EmptySpaceItem
+    Friend WithEvents txtPriceRange As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents UiLeadTypeTextButton1 As AlneLio.RealEstate.BelnoZo.uiLeadTypeTextButton
+    Friend WithEvents txtPaymentRange As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtCreditScore As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtSocialSecurity As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtMoveInDate As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents txtMonthlyPayment As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtDownPayment As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LayoutControlItem4 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents LayoutControlItem5 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents LayoutControlItem9 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents LayoutControlItem10 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents LayoutControlItem11 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents LayoutControlItem12 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents LayoutControlItem13 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents EmptySpaceItem8 As DevExpress.XtraLayout.EmptySpaceItem
+    Friend WithEvents LayoutControlItem6 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents EmptySpaceItem9 As DevExpress.XtraLayout.EmptySpaceItem
+    Friend WithEvents EmptySpaceItem10 As DevExpress.XtraLayout.EmptySpaceItem
+    Friend WithEvents txtEmail As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtFullName As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LayoutControlItem3 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents txtFirstName As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LayoutControlItem14 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents txtLastName As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LayoutControlItem15 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents txtAddress As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LayoutControlItem1 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents txtCity As AlneLio.RealEstate.BelnoZo.uiCityTextButton
+    Friend WithEvents LayoutControlItem16 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents txtState As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LayoutControlItem17 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents txtZip As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LayoutControlItem18 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents txtPhone As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LayoutControlItem7 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents txtMobile As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LayoutControlItem19 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents txtWork As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LayoutControlItem20 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents txtFax As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LayoutControlItem21 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents EmptySpaceItem11 As DevExpress.XtraLayout.EmptySpaceItem
+    Friend WithEvents EmptySpaceItem12 As DevExpress.XtraLayout.EmptySpaceItem
+    Friend WithEvents LayoutControlItem2 As DevExpress.XtraLayout.LayoutControlItem
+
+End Class

@@ -1,0 +1,50 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class uiSelectionTextButton
+    Inherits DevExpress.XtraEditors.XtraUserControl
+
+    'UserControl overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.txtSelectionText = New DevExpress.XtraEditors.ButtonEdit
+        CType(Me.txtSelectionText.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'txtSelectionText
+        '
+        Me.txtSelectionText.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.txtSelectionText.Location = New System.Drawing.Point(0, 0)
+        Me.txtSelectionText.Name = "txtSelectionText"
+        Me.txtSelectionText.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton()})
+        Me.txtSelectionText.Size = New System.Drawing.Size(292, 20)
+        Me.txtSelectionText.TabIndex = 1
+        '
+        'uiSelectionTextButton
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.Controls.Add(Me.txtSelectionText)
+        Me.Name = "uiSelectionTextButton"
+        Me.Size = New System.Drawing.Size(292, 23)
+        CType(Me.txtSelectionText.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+
+    End Sub
+    Private WithEvents txtSelectionText As DevExpress.XtraEditors.ButtonEdit
+End Class
