@@ -1,0 +1,9 @@
+#!/bin/bash
+# Starts JalraTra under Mono; under Xvfb where no display is set.
+source "$(dirname "$0")/env.sh"
+EXE="$ROOT/002_AlneLioRealEstateJalraTra/src/bin/Release/JalraTra.exe"
+if [ -z "$DISPLAY" ]; then
+  exec xvfb-run -a -s "-screen 0 1280x1024x24" mono "$EXE" "$@"
+else
+  exec mono "$EXE" "$@"
+fi
