@@ -86,6 +86,7 @@ namespace DevExpress.XtraRichTextEdit {
 
 		public void EndDocumentUpdate() {
 			formatter.EndDocumentUpdate();
+			Invalidate();
 		}
 
 		#endregion
