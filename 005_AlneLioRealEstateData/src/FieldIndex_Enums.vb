@@ -152,6 +152,8 @@ Public Enum BirdogFieldIndex
 	Repid
 	Reppassword
 	AmountOfFields
+	' Names the merge fields and imports use for the same fields.
+	Password = Reppassword
 End Enum
 ''' <summary>Enumeration which defines all the fields for BuyerChart in this model.</summary>
 Public Enum BuyerChartFieldIndex
@@ -216,6 +218,9 @@ Public Enum BuyerFieldIndex
 	''' </summary>
 	Discriminator
 	AmountOfFields
+	' Names the merge fields and imports use for the same fields.
+	CreditScoreID = Creditscore : FundingTypeID = Fundingtype : IncomeTypeID = Incometype : LeadTypeID = Leadtype
+	MinimumCashflow = Mincashflow : PropertiesNeeded = Propertyamount
 End Enum
 ''' <summary>Enumeration which defines all the fields for BuyerReport in this model.</summary>
 Public Enum BuyerReportFieldIndex
@@ -456,6 +461,8 @@ Public Enum ComparablepropertyFieldIndex
 	Datesold
 	Pricesold
 	AmountOfFields
+	' Names the merge fields and imports use for the same fields.
+	DateListed = Listeddate
 End Enum
 ''' <summary>Enumeration which defines all the fields for ComparablesTypedList in this model.</summary>
 Public Enum ComparablesTypedListFieldIndex
@@ -493,6 +500,9 @@ Public Enum ContactFieldIndex
 	Website
 	Marketing
 	AmountOfFields
+	' Names the merge fields and imports use for the same fields.
+	StateID = State : ZipCode = Zip : CountyID = County : EmailAddress = Email
+	PartnerName = Name
 End Enum
 ''' <summary>Enumeration which defines all the fields for Contactlocations in this model.</summary>
 Public Enum ContactlocationsFieldIndex
@@ -538,6 +548,8 @@ Public Enum ContractorFieldIndex
 	Leadtype
 	Licensenumber
 	AmountOfFields
+	' Names the merge fields and imports use for the same fields.
+	Type = Contractortype
 End Enum
 ''' <summary>Enumeration which defines all the fields for Document in this model.</summary>
 Public Enum DocumentFieldIndex
@@ -807,6 +819,11 @@ Public Enum LenderFieldIndex
 	''' Discriminator at 50 gives 51 fields.
 	''' </summary>
 	AmountOfFields
+	' Names the merge fields and imports use for the same fields.
+	DealType = Dealtypes : DealTypeIDs = Dealtypes : LienPosition = Lienpositions : LienPositionIDs = Lienpositions
+	MaximumLoanAmount = Maxloanamount : MaximumLTV = Maxltv : Fico = Minficoscore : MinFICO = Minficoscore
+	MinimumloanAmount = Minloanamount : PropertyType = Propertytypes : PropertyTypeIDs = Propertytypes : AdvisorType = Advisortypes
+	CompanyID = Companyname : CreditScoreTypeIDs = Credittypes : PaymentTypeID = Paymenttype
 End Enum
 ''' <summary>Enumeration which defines all the fields for LenderReport in this model.</summary>
 Public Enum LenderReportFieldIndex
@@ -985,6 +1002,10 @@ Public Enum LienFieldIndex
 	''' Lienid at 0 through Lossmitigationlastname at 71 make 72.
 	''' </summary>
 	AmountOfFields
+	' Names the merge fields and imports use for the same fields.
+	AuctionWinner = Auctionwinnername : BPOPhone = Bpocontactphone : PrepaymentPenalty = Prepaypenalty : AttorneyZipCode = Attorneyzip
+	CompanyFax = Fax : LienPositionID = Lienposition : LoanTypeID = Loantype : PaymentZipCode = Paymentzip
+	PaymentPhone = Phone
 End Enum
 ''' <summary>Enumeration which defines all the fields for LienTypedList in this model.</summary>
 Public Enum LienTypedListFieldIndex

@@ -45,4 +45,10 @@ Public Enum PropertyFieldIndex
 	Area
 	''' <summary>It's the number of fields in the Property table/entity</summary>
 	AmountOfFields
+	' Names the merge fields and imports use for the same fields.
+	ListingDate = Listeddate : ListingPrice = Listedprice : sqft = Squarefeet : AreaID = Area
+	CoolingTypeID = Cooling : CountyID = County : DOM = Daysonmarket : ExteriorTypeID = Exterior
+	FoundationTypeID = Foundation : GarageTypeID = Garage : InsuranceAmount = Insurance : LegalDec = Legal
+	MLSNum = Mlsnumber : PropertyTypeID = Propertytype : SaleDate = Salesdate : SalePrice = Salesprice
+	StateID = State : StyleTypeID = Style : ZipCode = Zip
 End Enum

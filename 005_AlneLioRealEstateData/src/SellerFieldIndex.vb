@@ -35,4 +35,6 @@ Public Enum SellerFieldIndex
 	[Module]
 	''' <summary>It's the number of fields in the Seller table/entity</summary>
 	AmountOfFields
+	' Names the merge fields and imports use for the same fields.
+	LeadTypeID = Leadtype : SellReason = Sellingreason : CallDateTime = Calldate
 End Enum

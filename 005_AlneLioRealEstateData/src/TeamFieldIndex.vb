@@ -28,4 +28,6 @@ Public Enum TeamFieldIndex
 	Companyname
 	''' <summary>It's the number of fields in the Team table/entity</summary>
 	AmountOfFields
+	' Names the merge fields and imports use for the same fields.
+	ProfessionID = Profession
 End Enum

@@ -23,4 +23,6 @@ Public Enum UserFieldIndex
 	Skin
 	''' <summary>It's the number of fields in the User table/entity</summary>
 	AmountOfFields
+	' Names the merge fields and imports use for the same fields.
+	FullName = Name : StateID = State : ZipCode = Zip : EmailAddress = Email
 End Enum

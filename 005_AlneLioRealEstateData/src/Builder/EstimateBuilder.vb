@@ -21,6 +21,14 @@ Public Class EstimateBuilder
         MultiplyByGarageDoors
         MultiplyByInteriorDoors
         MultiplyDaysOnMarket
+        ' The names the lists and the estimate rules use for the same actions.
+        Item = LumpSum : Standard = LumpSum
+        Window = MultiplyByWindows : PerWindow = MultiplyByWindows
+        Square = MultiplyBySquareFeet : PerSquareFeet = MultiplyBySquareFeet
+        Bathrooms = MultpleByBathrooms : PerBath = MultpleByBathrooms
+        Garage = MultiplyByGarageDoors : PerGarageDoor = MultiplyByGarageDoors
+        Door = MultiplyByInteriorDoors
+        Day = MultiplyDaysOnMarket : PerDayonMarket = MultiplyDaysOnMarket
     End Enum
 
     ''' <summary>

@@ -21,7 +21,7 @@ Public Class LandlordBuilder
             Dim filter As PredicateExpression = New PredicateExpression
             ' The discriminator limits rows to landlord buyers, and every filter added below is
             ' ANDed with it.
-            filter.Add(BuyerFields.Discriminator = Data.Builder.BuyerBuilder.BuyerTypes.LandlordBuyer)
+            filter.Add(BuyerFields.Discriminator = Data.Builder.BuyerBuilder.BuyerTypes.Landlord)
 
             'Cashflow (greater than or equal)
             If Cashflow <> 0 Then
@@ -116,7 +116,7 @@ Public Class LandlordBuilder
     ''' </summary>
     Public Shared Function GetBuyers() As HelperClasses.EntityCollection(Of EntityClasses.BuyerEntity)
         Dim filter As PredicateExpression = New PredicateExpression
-        filter.Add(BuyerFields.Discriminator = Data.Builder.BuyerBuilder.BuyerTypes.LandlordBuyer)
+        filter.Add(BuyerFields.Discriminator = Data.Builder.BuyerBuilder.BuyerTypes.Landlord)
         Dim col As New HelperClasses.EntityCollection(Of EntityClasses.BuyerEntity)
         Dim bucket As IRelationPredicateBucket = New RelationPredicateBucket(filter)
         Database.GetCollection(col, bucket)

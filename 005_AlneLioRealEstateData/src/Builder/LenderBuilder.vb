@@ -117,6 +117,7 @@ Namespace Builder
             HardMoney
             NoteBuyer
             PrivateLender
+            [Private] = PrivateLender
         End Enum
 
     End Class

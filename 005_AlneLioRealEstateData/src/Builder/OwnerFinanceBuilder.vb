@@ -18,7 +18,7 @@ Public Class OwnerFinanceBuilder
         ' owner-finance buyers. GetBuyers gives the full list.
         If MoveInDate <> Nothing Or MonthlyIncome <> 0 Or MonthlyPayment <> 0 Or SalesPrice <> 0 Or DownPayment <> 0 Or FundingType <> "" Or FICO <> 0 Then
             Dim p As New SD.LLBLGen.Pro.ORMSupportClasses.PredicateExpression
-            p.Add(New SD.LLBLGen.Pro.ORMSupportClasses.FieldCompareValuePredicate(BuyerFields.Discriminator, Nothing, SD.LLBLGen.Pro.ORMSupportClasses.ComparisonOperator.Equal, BuyerBuilder.BuyerTypes.OwnerFinanceBuyer))
+            p.Add(New SD.LLBLGen.Pro.ORMSupportClasses.FieldCompareValuePredicate(BuyerFields.Discriminator, Nothing, SD.LLBLGen.Pro.ORMSupportClasses.ComparisonOperator.Equal, BuyerBuilder.BuyerTypes.OwnerFinance))
             ' Nothing for a Date is the default value, 1/1/0001, so only a real date adds this
             ' filter.
             If MoveInDate <> Nothing Then
@@ -111,7 +111,7 @@ Public Class OwnerFinanceBuilder
     Public Shared Function GetBuyers() As EntityCollection(Of BuyerEntity)
 
         Dim p As New SD.LLBLGen.Pro.ORMSupportClasses.PredicateExpression
-        p.Add(New SD.LLBLGen.Pro.ORMSupportClasses.FieldCompareValuePredicate(BuyerFields.Discriminator, Nothing, SD.LLBLGen.Pro.ORMSupportClasses.ComparisonOperator.Equal, BuyerBuilder.BuyerTypes.OwnerFinanceBuyer))
+        p.Add(New SD.LLBLGen.Pro.ORMSupportClasses.FieldCompareValuePredicate(BuyerFields.Discriminator, Nothing, SD.LLBLGen.Pro.ORMSupportClasses.ComparisonOperator.Equal, BuyerBuilder.BuyerTypes.OwnerFinance))
         Dim Results As New EntityCollection(Of BuyerEntity)
         Dim bucket As SD.LLBLGen.Pro.ORMSupportClasses.IRelationPredicateBucket = New SD.LLBLGen.Pro.ORMSupportClasses.RelationPredicateBucket(p)
         Database.GetCollection(Results, bucket)

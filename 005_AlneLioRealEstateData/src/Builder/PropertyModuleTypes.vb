@@ -13,6 +13,15 @@ Public Class PropertyModuleTypes
         ForeclosureProperty
         OwnerFinanceProperty
         WorkEquityProperty
+        ' Other names the lists, forms, imports and search use for the same modules.
+        Lead = PropertyLead : PropertyLeadProperty = PropertyLead : [Property] = PropertyLead
+        MLS = MLSProperty : MLSListing = MLSProperty
+        Rehab = RehabProperty : Rehabilitation = RehabProperty : RealEstate = RehabProperty
+        Retail = RetailInventory
+        Wholesale = WholesaleInventory : WholesaleProperty = WholesaleInventory
+        Foreclosure = ForeclosureProperty : Foreclosures = ForeclosureProperty : ForeclosureLead = ForeclosureProperty
+        OwnerFinance = OwnerFinanceProperty : OwnerFinanceInventory = OwnerFinanceProperty
+        WorkEquity = WorkEquityProperty : EQUITY = WorkEquityProperty : WorkOnEquity = WorkEquityProperty
     End Enum
 
     ''' <summary>

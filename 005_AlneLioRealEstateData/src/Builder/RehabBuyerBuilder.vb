@@ -20,7 +20,7 @@ Public Class RehabBuyerBuilder
             Dim p As New SD.LLBLGen.Pro.ORMSupportClasses.PredicateExpression
             ' The type condition is always added first, so other buyer kinds never appear in the
             ' results.
-            p.Add(New SD.LLBLGen.Pro.ORMSupportClasses.FieldCompareValuePredicate(BuyerFields.Discriminator, Nothing, SD.LLBLGen.Pro.ORMSupportClasses.ComparisonOperator.Equal, BuyerBuilder.BuyerTypes.RehabBuyer))
+            p.Add(New SD.LLBLGen.Pro.ORMSupportClasses.FieldCompareValuePredicate(BuyerFields.Discriminator, Nothing, SD.LLBLGen.Pro.ORMSupportClasses.ComparisonOperator.Equal, BuyerBuilder.BuyerTypes.Rehabber))
             If MinimumProfit <> 0 Then
                 ' This and the other LessEqual filters keep buyers whose stored value is at or
                 ' below the given figure.
@@ -111,7 +111,7 @@ Public Class RehabBuyerBuilder
     Public Shared Function GetBuyers() As EntityCollection(Of BuyerEntity)
 
         Dim p As New SD.LLBLGen.Pro.ORMSupportClasses.PredicateExpression
-        p.Add(New SD.LLBLGen.Pro.ORMSupportClasses.FieldCompareValuePredicate(BuyerFields.Discriminator, Nothing, SD.LLBLGen.Pro.ORMSupportClasses.ComparisonOperator.Equal, BuyerBuilder.BuyerTypes.RehabBuyer))
+        p.Add(New SD.LLBLGen.Pro.ORMSupportClasses.FieldCompareValuePredicate(BuyerFields.Discriminator, Nothing, SD.LLBLGen.Pro.ORMSupportClasses.ComparisonOperator.Equal, BuyerBuilder.BuyerTypes.Rehabber))
         Dim Results As New EntityCollection(Of BuyerEntity)
         Dim bucket As SD.LLBLGen.Pro.ORMSupportClasses.IRelationPredicateBucket = New SD.LLBLGen.Pro.ORMSupportClasses.RelationPredicateBucket(p)
         Database.GetCollection(Results, bucket)

@@ -21,7 +21,7 @@ Public Class RetailBuyerBuilder
             Dim filter As PredicateExpression = New PredicateExpression
             ' The discriminator limits rows to retail buyers, and every filter added below is
             ' ANDed with it.
-            filter.Add(BuyerFields.Discriminator = Data.Builder.BuyerBuilder.BuyerTypes.RetailBuyer)
+            filter.Add(BuyerFields.Discriminator = Data.Builder.BuyerBuilder.BuyerTypes.Retail)
 
             'MoveInDate (greater than or equal)
             If MoveInDate <> Nothing Then
@@ -112,7 +112,7 @@ Public Class RetailBuyerBuilder
 
     Public Shared Function GetBuyers() As HelperClasses.EntityCollection(Of EntityClasses.BuyerEntity)
         Dim filter As PredicateExpression = New PredicateExpression
-        filter.Add(BuyerFields.Discriminator = Data.Builder.BuyerBuilder.BuyerTypes.RetailBuyer)
+        filter.Add(BuyerFields.Discriminator = Data.Builder.BuyerBuilder.BuyerTypes.Retail)
         Dim col As New HelperClasses.EntityCollection(Of EntityClasses.BuyerEntity)
         Dim bucket As IRelationPredicateBucket = New RelationPredicateBucket(filter)
         Database.GetCollection(col, bucket)

@@ -20,6 +20,8 @@ Public Class SelectionTypeBuilder
         EstimateType
         ChartType
         ReportType
+        ' Other names the pickers use for the same lists.
+        Cities = City : TaskProfession = Profession : Template = TemplateType : Chart = ChartType
     End Enum
 
     ''' <summary>

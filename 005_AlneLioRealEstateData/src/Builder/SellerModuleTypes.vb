@@ -10,6 +10,7 @@ Public Class SellerModuleTypes
         ''' </summary>
         Divorce = 3
         Prospect
+        SellerLeads = SellerLead
     End Enum
 
 

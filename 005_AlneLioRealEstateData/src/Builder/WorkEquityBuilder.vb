@@ -27,7 +27,7 @@ Public Class WorkEquityBuilder
         If MoveInDate <> Nothing Or MonthlyIncome <> Nothing Or MonthlyPayment <> Nothing Or SalesPrice <> Nothing Or _
                 DownPayment <> Nothing Or FundingType <> "" Or FICO <> Nothing Or WorkType <> "" Then
             workfilter = New PredicateExpression()
-            workfilter.Add(New FieldCompareValuePredicate(BuyerFields.Discriminator, Nothing, ComparisonOperator.Equal, BuyerBuilder.BuyerTypes.WorkEquityBuyer))
+            workfilter.Add(New FieldCompareValuePredicate(BuyerFields.Discriminator, Nothing, ComparisonOperator.Equal, BuyerBuilder.BuyerTypes.WorkEquity))
             ' Each set value is a ceiling on the buyer field, except SalesPrice, which is a floor
             ' on the price range; Add joins all conditions with AND.
             If MoveInDate <> Nothing Then
@@ -133,7 +133,7 @@ Public Class WorkEquityBuilder
         Dim filter As PredicateExpression = New PredicateExpression()
         Dim bucket As IRelationPredicateBucket
 
-        filter.Add(New FieldCompareValuePredicate(BuyerFields.Discriminator, Nothing, ComparisonOperator.Equal, BuyerBuilder.BuyerTypes.WorkEquityBuyer))
+        filter.Add(New FieldCompareValuePredicate(BuyerFields.Discriminator, Nothing, ComparisonOperator.Equal, BuyerBuilder.BuyerTypes.WorkEquity))
 
         Dim collection As New EntityCollection(Of BuyerEntity)()
         bucket = New RelationPredicateBucket(filter)

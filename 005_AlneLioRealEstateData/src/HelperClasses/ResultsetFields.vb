@@ -69,6 +69,11 @@ Namespace HelperClasses
 			info.AddValue("_fields", fields, GetType(ArrayList))
 		End Sub
 
+		''' <summary>Defines the field object given as a resultset field (the form the typed lists call).</summary>
+		Public Sub DefineField(ByVal fieldToDefine As IEntityField2, ByVal indexInResultset As Integer, ByVal fieldAlias As String, ByVal entityAlias As String, ByVal aggregateFunctionToApply As AggregateFunction)
+			MyBase.DefineField(fieldToDefine, indexInResultset, fieldAlias, entityAlias, aggregateFunctionToApply)
+		End Sub
+
 		''' <summary>
 		''' Defines the field as a resultset field. Use in the code to further initialize some resultset fields provided in the source code in projects, for custom resultsets.
 		''' </summary>
@@ -107,7 +112,7 @@ Namespace HelperClasses
 		Public Sub DefineField(ByVal fieldToDefine As ActivationFieldIndex, ByVal indexInResultset As Integer, ByVal fieldAlias As String, ByVal entityAlias As String, ByVal aggregateFunctionToApply As AggregateFunction)
 			' MyBase is required here. These DefineField members are declared without Overloads,
 			' so Visual Basic treats them as Shadows and they hide every base DefineField by name.
-			' Me.DefineField would find no overload that takes an IEntityField2.
+			' Only the IEntityField2 overload above passes a field object on to the base.
 			' EntityFieldFactory.Create builds the field from the ActivationFieldIndex value.
 			MyBase.DefineField(EntityFieldFactory.Create(fieldToDefine), indexInResultset, fieldAlias, entityAlias, aggregateFunctionToApply)
 		End Sub

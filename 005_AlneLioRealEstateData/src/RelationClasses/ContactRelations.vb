@@ -19,7 +19,7 @@ Namespace RelationClasses
 
 		''' <summary>	Gets all relations of the ContactEntity as a list of IEntityRelation objects. </summary>
 		''' <returns>a list of IEntityRelation objects</returns>
-		Public Overridable Function GetAllRelations() As List(Of IEntityRelation)
+		Public Overridable Function GetAllRelations() As List(Of IEntityRelation) Implements IRelationFactory.GetAllRelations
 			' Every call builds a fresh list, and every relation property builds a fresh
 			' EntityRelation, so a caller may change what it gets back without affecting other
 			' callers. The subtype relations are not in this list; they are reached only through
