@@ -1,0 +1,135 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class uiContactList
+    Inherits uiListBase
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.colName = New DevExpress.XtraGrid.Columns.GridColumn
+        Me.colAddress = New DevExpress.XtraGrid.Columns.GridColumn
+        Me.colCity = New DevExpress.XtraGrid.Columns.GridColumn
+        Me.colState = New DevExpress.XtraGrid.Columns.GridColumn
+        Me.colZip = New DevExpress.XtraGrid.Columns.GridColumn
+        Me.colPhone = New DevExpress.XtraGrid.Columns.GridColumn
+        Me.colMobile = New DevExpress.XtraGrid.Columns.GridColumn
+        Me.colEmail = New DevExpress.XtraGrid.Columns.GridColumn
+        CType(Me.GridControl1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GridView1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'GridControl1
+        '
+        Me.GridControl1.EmbeddedNavigator.Name = ""
+        '
+        'GridView1
+        '
+        Me.GridView1.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.colName, Me.colAddress, Me.colCity, Me.colState, Me.colZip, Me.colPhone, Me.colMobile, Me.colEmail})
+        Me.GridView1.OptionsDetail.AllowZoomDetail = False
+        Me.GridView1.OptionsSelection.MultiSelect = True
+        Me.GridView1.OptionsView.ColumnAutoWidth = False
+        Me.GridView1.OptionsView.ShowAutoFilterRow = True
+        Me.GridView1.OptionsView.ShowDetailButtons = False
+        '
+        'colName
+        '
+        Me.colName.Caption = "Full Name"
+        Me.colName.FieldName = "Name"
+        Me.colName.Name = "colName"
+        Me.colName.Visible = True
+        Me.colName.VisibleIndex = 0
+        Me.colName.Width = 120
+        '
+        'colAddress
+        '
+        Me.colAddress.Caption = "Address"
+        Me.colAddress.FieldName = "Address"
+        Me.colAddress.Name = "colAddress"
+        Me.colAddress.Visible = True
+        Me.colAddress.VisibleIndex = 1
+        Me.colAddress.Width = 120
+        '
+        'colCity
+        '
+        Me.colCity.Caption = "City"
+        Me.colCity.FieldName = "City"
+        Me.colCity.Name = "colCity"
+        Me.colCity.Visible = True
+        Me.colCity.VisibleIndex = 2
+        Me.colCity.Width = 120
+        '
+        'colState
+        '
+        Me.colState.Caption = "State"
+        Me.colState.FieldName = "State"
+        Me.colState.Name = "colState"
+        Me.colState.Visible = True
+        Me.colState.VisibleIndex = 3
+        Me.colState.Width = 120
+        '
+        'colZip
+        '
+        Me.colZip.Caption = "Zip"
+        Me.colZip.FieldName = "Zip"
+        Me.colZip.Name = "colZip"
+        Me.colZip.Visible = True
+        Me.colZip.VisibleIndex = 4
+        Me.colZip.Width = 120
+        '
+        'colPhone
+        '
+        Me.colPhone.Caption = "Phone"
+        Me.colPhone.FieldName = "Phone"
+        Me.colPhone.Name = "colPhone"
+        Me.colPhone.Visible = True
+        Me.colPhone.VisibleIndex = 5
+        Me.colPhone.Width = 120
+        '
+        'colMobile
+        '
+        Me.colMobile.Caption = "Mobile"
+        Me.colMobile.FieldName = "Mobile"
+        Me.colMobile.Name = "colMobile"
+        Me.colMobile.Visible = True
+        Me.colMobile.VisibleIndex = 6
+        Me.colMobile.Width = 120
+        '
+        'colEmail
+        '
+        Me.colEmail.Caption = "Email"
+        Me.colEmail.FieldName = "Email"
+        Me.colEmail.Name = "colEmail"
+        Me.colEmail.Visible = True
+        Me.colEmail.VisibleIndex = 7
+        Me.colEmail.Width = 120
+        '
+        'uiContactList
+        '
+        Me.Name = "uiContactList"
+        CType(Me.GridControl1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GridView1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+
+    End Sub
+    Friend WithEvents colName As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colAddress As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colCity As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colState As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colZip As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colPhone As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colMobile As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colEmail As DevExpress.XtraGrid.Columns.GridColumn
+End Class
