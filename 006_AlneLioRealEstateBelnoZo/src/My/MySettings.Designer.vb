@@ -27,7 +27,7 @@ Namespace My
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.WebServiceUrl),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("http://www.accounts.example/accountservice.asmx")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:9/accountservice.asmx")>  _
         Public ReadOnly Property AlneLio_RealEstate_BelnoZo_com_privaropro_www_TigerAccountService() As String
             Get
                 Return CType(Me("AlneLio_RealEstate_BelnoZo_com_privaropro_www_TigerAccountService"),String)

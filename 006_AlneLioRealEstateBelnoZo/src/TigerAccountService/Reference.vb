@@ -51,7 +51,7 @@ Namespace TigerAccountService
             MyBase.New
             ' The endpoint comes from application settings, so it can be changed without
             ' rebuilding.
-            Me.Url = My.MySettings.Default.AlneLio_RealEstate_BelnoZo_com_zalvivex_www_TigerAccountService
+            Me.Url = My.MySettings.Default.AlneLio_RealEstate_BelnoZo_com_privaropro_www_TigerAccountService
             ' On a local address the Windows credentials are sent automatically. The flag stays
             ' False so that a later move to a remote URL turns them off again.
             If (Me.IsLocalFileSystemWebService(Me.Url) = true) Then
@@ -549,5 +549,29 @@ Namespace TigerAccountService
             End Get
         End Property
     End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.312")>  _
+    Public Delegate Sub GetCustomerCompletedEventHandler(ByVal sender As Object, ByVal e As GetCustomerCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.312")>  _
+    Public Delegate Sub ActivateCustomerCompletedEventHandler(ByVal sender As Object, ByVal e As ActivateCustomerCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.312")>  _
+    Public Delegate Sub SaveCustomerCompletedEventHandler(ByVal sender As Object, ByVal e As SaveCustomerCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.312")>  _
+    Public Delegate Sub DeleteModuleCompletedEventHandler(ByVal sender As Object, ByVal e As DeleteModuleCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.312")>  _
+    Public Delegate Sub DeleteCustomerCompletedEventHandler(ByVal sender As Object, ByVal e As DeleteCustomerCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.312")>  _
+    Public Delegate Sub GetAllCustomersCompletedEventHandler(ByVal sender As Object, ByVal e As GetAllCustomersCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.312")>  _
+    Public Delegate Sub GetCustomersByModuleCompletedEventHandler(ByVal sender As Object, ByVal e As GetCustomersByModuleCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.312")>  _
+    Public Delegate Sub EmailPasswordCompletedEventHandler(ByVal sender As Object, ByVal e As EmailPasswordCompletedEventArgs)
     
 End Namespace
