@@ -179,7 +179,7 @@ End Class
 Public Class RetailMergeFields
     Inherits BuyerMergeFields
     Sub New()
-        Me.AddFields("<<Move In Date>>", RetailBuyerFieldIndex.MoveInDate)
+        Me.AddFields("<<Move In Date>>", BuyerFieldIndex.MoveInDate)
     End Sub
 
     ''' <summary>
@@ -196,8 +196,8 @@ Public Class WorkEquityMergeFields
     Sub New()
         ' Retail, owner finance and this class each add "<<Move In Date>>" from their own enum.
         ' Each class has its own table, so the key does not clash.
-        Me.AddFields("<<Move In Date>>", WorkForEquityBuyerFieldIndex.MoveInDate)
-        Me.AddFields("<<Work Type>>", WorkForEquityBuyerFieldIndex.WorkTypeID)
+        Me.AddFields("<<Move In Date>>", BuyerFieldIndex.MoveInDate)
+        Me.AddFields("<<Work Type>>", BuyerFieldIndex.Worktype)
     End Sub
 
     Public Overloads Sub SetTreeItems(ByVal TreeView As TreeList)
@@ -208,7 +208,7 @@ End Class
 Public Class OwnerFinanceMergeFields
     Inherits BuyerMergeFields
     Sub New()
-        Me.AddFields("<<Move In Date>>", OwnerFinanceBuyerFieldIndex.MoveInDate)
+        Me.AddFields("<<Move In Date>>", BuyerFieldIndex.MoveInDate)
     End Sub
     Public Overloads Sub SetTreeItems(ByVal TreeView As TreeList)
         Dim RootNode As TreeListNode = TreeView.AppendNode(New Object() {"Owner Finance Buyers Fields"}, -1)
@@ -218,9 +218,9 @@ End Class
 Public Class LandlordMergeFields
     Inherits BuyerMergeFields
     Sub New()
-        Me.AddFields("<<Minimum Cashflow>>", LandlordBuyerFieldIndex.MinCashFlow)
-        Me.AddFields("<<Company Name>>", LandlordBuyerFieldIndex.CompanyName)
-        Me.AddFields("<<Property Amount>>", LandlordBuyerFieldIndex.PropertyHoldAmount)
+        Me.AddFields("<<Minimum Cashflow>>", BuyerFieldIndex.MinCashFlow)
+        Me.AddFields("<<Company Name>>", BuyerFieldIndex.CompanyName)
+        Me.AddFields("<<Property Amount>>", BuyerFieldIndex.Propertyamount)
     End Sub
     Public Overloads Sub SetTreeItems(ByVal TreeView As TreeList)
         Dim RootNode As TreeListNode = TreeView.AppendNode(New Object() {"Landlord Buyers Fields"}, -1)
@@ -230,9 +230,9 @@ End Class
 Public Class RehabberMergeFields
     Inherits BuyerMergeFields
     Sub New()
-        Me.AddFields("<<Minimum Profit>>", RehabBuyerFieldIndex.MinProfit)
-        Me.AddFields("<<Company Name>>", RehabBuyerFieldIndex.CompanyName)
-        Me.AddFields("<<Property Amount>>", RehabBuyerFieldIndex.PropertyHoldAmount)
+        Me.AddFields("<<Minimum Profit>>", BuyerFieldIndex.Minimumprofit)
+        Me.AddFields("<<Company Name>>", BuyerFieldIndex.CompanyName)
+        Me.AddFields("<<Property Amount>>", BuyerFieldIndex.Propertyamount)
     End Sub
     Public Overloads Sub SetTreeItems(ByVal TreeView As TreeList)
         Dim RootNode As TreeListNode = TreeView.AppendNode(New Object() {"Rehab Buyers Fields"}, -1)
@@ -322,16 +322,16 @@ Public Class HardmoneyLenderMergeFields
     Inherits LenderMergeFields
     Sub New()
         MyBase.New()
-        Me.AddFields("<<Interest Rate>>", HardMoneyLenderFieldIndex.InterestRate)
+        Me.AddFields("<<Interest Rate>>", LenderFieldIndex.InterestRate)
     End Sub
 End Class
 Public Class NotebuyerLenderMergeFields
     Inherits LenderMergeFields
     Sub New()
         MyBase.New()
-        Me.AddFields("<<Note Types>>", NoteBuyerLenderFieldIndex.NoteTypeIDs)
-        Me.AddFields("<<Yield>>", NoteBuyerLenderFieldIndex.Yield)
-        Me.AddFields("<<ITV>>", NoteBuyerLenderFieldIndex.InterestTerritorialValue)
+        Me.AddFields("<<Note Types>>", LenderFieldIndex.Notetypes)
+        Me.AddFields("<<Yield>>", LenderFieldIndex.Yield)
+        Me.AddFields("<<ITV>>", LenderFieldIndex.Itv)
     End Sub
 End Class
 ''' <summary>
@@ -343,13 +343,13 @@ Public Class PrivateLenderMergeFields
     Inherits LenderMergeFields
     Sub New()
         MyBase.New()
-        Me.AddFields("<<Private Type>>", PrivateLenderFieldIndex.LenderType)
-        Me.AddFields("<<Fico Score>>", PrivateLenderFieldIndex.FicoScore)
-        Me.AddFields("<<Gross Salary>>", PrivateLenderFieldIndex.GrossSalary)
-        Me.AddFields("<<Social Security>>", PrivateLenderFieldIndex.SocialSecurity)
-        Me.AddFields("<<Advisor Type>>", PrivateLenderFieldIndex.AdvisorType)
-        Me.AddFields("<<Interest Rate>>", PrivateLenderFieldIndex.InterestRate)
-        Me.AddFields("<<Lead Type>>", PrivateLenderFieldIndex.LeadType)
+        Me.AddFields("<<Private Type>>", LenderFieldIndex.Privatetype)
+        Me.AddFields("<<Fico Score>>", LenderFieldIndex.FicoScore)
+        Me.AddFields("<<Gross Salary>>", LenderFieldIndex.GrossSalary)
+        Me.AddFields("<<Social Security>>", LenderFieldIndex.SocialSecurity)
+        Me.AddFields("<<Advisor Type>>", LenderFieldIndex.AdvisorType)
+        Me.AddFields("<<Interest Rate>>", LenderFieldIndex.InterestRate)
+        Me.AddFields("<<Lead Type>>", LenderFieldIndex.LeadType)
     End Sub
 End Class
 ''' <summary>
@@ -387,7 +387,7 @@ Public Class LienMergeFields
         Me.AddFields("<<Interest Rate>>", LienFieldIndex.InterestRate)
         Me.AddFields("<<Lien Amount>>", LienFieldIndex.LienAmount)
         Me.AddFields("<<Lien Position>>", LienFieldIndex.LienPositionID)
-        Me.AddFields("<<Lender Name>>", LienFieldIndex.LenderName)
+        Me.AddFields("<<Lender Name>>", LienFieldIndex.Lender)
         Me.AddFields("<<Loan Cost>>", LienFieldIndex.LoanCost)
         Me.AddFields("<<Loan Number>>", LienFieldIndex.LoanNumber)
         Me.AddFields("<<Loan Term>>", LienFieldIndex.LoanTerm)
@@ -410,21 +410,21 @@ End Class
 Public Class PurchaseOffersMergeFields
     Inherits EntityMergeField
     Sub New()
-        Me.AddFields("<<Offer CashAmount>>", PurchaseOffersFieldIndex.CashAmount)
-        Me.AddFields("<<Offer CounterCash>>", PurchaseOffersFieldIndex.CounterCash)
-        Me.AddFields("<<Offer CounterInterestRate>>", PurchaseOffersFieldIndex.CounterInterestRate)
-        Me.AddFields("<<Offer CounterPayment>>", PurchaseOffersFieldIndex.CounterMonthlyPayment)
-        Me.AddFields("<<Offer CounterAmount>>", PurchaseOffersFieldIndex.CounterOfferAmount)
-        Me.AddFields("<<Offer CounterDate>>", PurchaseOffersFieldIndex.CounterOfferDate)
-        Me.AddFields("<<Offer CounterSchedule>>", PurchaseOffersFieldIndex.CounterPaymentSchedule)
-        Me.AddFields("<<Offer Description>>", PurchaseOffersFieldIndex.Description)
-        Me.AddFields("<<Offer InterestRate>>", PurchaseOffersFieldIndex.InterestRate)
-        Me.AddFields("<<Offer MonthlyPayment>>", PurchaseOffersFieldIndex.MonthlyPayment)
-        Me.AddFields("<<Offer Amount>>", PurchaseOffersFieldIndex.OfferAmount)
-        Me.AddFields("<<Offer Type>>", PurchaseOffersFieldIndex.OfferTypeID)
-        Me.AddFields("<<Offer PaymentSchedule>>", PurchaseOffersFieldIndex.PaymentSchedule)
-        Me.AddFields("<<Offer PropertyValue>>", PurchaseOffersFieldIndex.PropertyValue)
-        Me.AddFields("<<Offer SubmissionDate>>", PurchaseOffersFieldIndex.SubmissionDate)
+        Me.AddFields("<<Offer CashAmount>>", PurchaseofferFieldIndex.CashAmount)
+        Me.AddFields("<<Offer CounterCash>>", PurchaseofferFieldIndex.Countercashamount)
+        Me.AddFields("<<Offer CounterInterestRate>>", PurchaseofferFieldIndex.CounterInterestRate)
+        Me.AddFields("<<Offer CounterPayment>>", PurchaseofferFieldIndex.CounterMonthlyPayment)
+        Me.AddFields("<<Offer CounterAmount>>", PurchaseofferFieldIndex.CounterOfferAmount)
+        Me.AddFields("<<Offer CounterDate>>", PurchaseofferFieldIndex.CounterOfferDate)
+        Me.AddFields("<<Offer CounterSchedule>>", PurchaseofferFieldIndex.CounterPaymentSchedule)
+        Me.AddFields("<<Offer Description>>", PurchaseofferFieldIndex.Description)
+        Me.AddFields("<<Offer InterestRate>>", PurchaseofferFieldIndex.InterestRate)
+        Me.AddFields("<<Offer MonthlyPayment>>", PurchaseofferFieldIndex.MonthlyPayment)
+        Me.AddFields("<<Offer Amount>>", PurchaseofferFieldIndex.OfferAmount)
+        Me.AddFields("<<Offer Type>>", PurchaseofferFieldIndex.Offertype)
+        Me.AddFields("<<Offer PaymentSchedule>>", PurchaseofferFieldIndex.PaymentSchedule)
+        Me.AddFields("<<Offer PropertyValue>>", PurchaseofferFieldIndex.PropertyValue)
+        Me.AddFields("<<Offer SubmissionDate>>", PurchaseofferFieldIndex.SubmissionDate)
     End Sub
 End Class
 ''' <summary>
