@@ -129,8 +129,8 @@ Public Class ForeclosureOwnerItem
  Inherits MenuItem
 
  Public Sub New()
-  ' Uses the same form type as PropertyOwnerItem, but each entry gets a separate instance.
-  ListForm = New frmSellerList
+  ' Uses the same form type as PropertyOwnerItem, but its own instance lists foreclosure sellers.
+  ListForm = New frmSellerList With {.SellerModule = AlneLio.RealEstate.Data.Builder.SellerModuleTypes.SellerModules.Foreclosure}
   Text = "Foreclosure Owner"
   ImageKey = "ForeclosureSeller"
   Tag = Me

@@ -55,16 +55,16 @@ Public Class frmContainer
             End If
 
             ' Check to see if the Software is Activated
-            If False = objApplicationSetting.CheckActivationStatus(Company.EntityClasses.ModuleEntity.ModuleTypes.RealEstate) Then
+            If False = objApplicationSetting.CheckActivationStatus(Company.EntityClasses.ModuleEntity.ModuleTypes.JalraTra2) Then
                 Me.Close()
                 Exit Sub
             End If
 
             ' Log in the user automatically
-            objCurrentUser.LogIn("Admin", "<password>")
+            objCurrentUser.LogIn("Admin", "RealEstateSystem")
 
             ' Set active software Module
-            objSoftware.SoftwareBrand = RealEstate.BelnoZo.Software.SoftwareVersion.JalraTra
+            objSoftware.SoftwareBrand = RealEstate.BelnoZo.Software.SoftwareVersion.TigerProfessional
 
             ' Show the main screen
             Me.frmMain.MdiParent = Me

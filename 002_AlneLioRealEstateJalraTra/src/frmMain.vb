@@ -14,8 +14,8 @@ Public Class frmMain
     ''' instances. Field initializers run before the constructor body, so this exists when the
     ''' galleries are filled.
     ''' </summary>
-    Private OpenMenu As dlgMainMenu = New dlgMainMenu(dlgMainMenu.Programs.HomeFlowMaster)
-    Private NewMenu As dlgMainMenu = New dlgMainMenu(dlgMainMenu.Programs.HomeFlowMaster)
+    Private OpenMenu As dlgMainMenu = New dlgMainMenu(dlgMainMenu.Programs.Professional)
+    Private NewMenu As dlgMainMenu = New dlgMainMenu(dlgMainMenu.Programs.Professional)
     ''' <summary>
     ''' Saves the current user off the UI thread after a skin change; UpdateSkin starts it.
     ''' </summary>
@@ -237,8 +237,9 @@ Public Class frmMain
     Private Function GetItemMenuImage(ByVal width As Integer, ByVal height As Integer, ByVal indent As Integer,
                     ByVal Item As MenuItem) As Bitmap
 
-        ' A new Bitmap is built from the list image, so each gallery item gets its own bitmap.
-        Dim image As New Bitmap(Item.ImageList.Images(Item.ImageKey))
+        ' A new Bitmap is built from the list image, so each gallery item gets its own bitmap; a key
+        ' with no image in the list gets a blank bitmap of the gallery size.
+        Dim image As Bitmap = If(Item.ImageList Is Nothing OrElse Not Item.ImageList.Images.ContainsKey(Item.ImageKey), New Bitmap(width, height), New Bitmap(Item.ImageList.Images(Item.ImageKey)))
         Dim info As New StyleObjectInfoArgs(New GraphicsCache(System.Drawing.Graphics.FromImage(image)))
 
         info.Bounds = New System.Drawing.Rectangle(0, 0, width, height)
@@ -475,6 +476,22 @@ Public Class frmMain
 
         oScheduledLettersForm.MdiParent = Me.MdiParent
         oScheduledLettersForm.Show()
+
+    End Sub
+
+    Private Sub itmBackupData_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles itmBackupData.ItemClick
+
+        Dim oDatabase As New Database(Database.DatabaseType.SqlClient)
+
+        oDatabase.BackupData()
+
+    End Sub
+
+    Private Sub itmRestoreData_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles itmRestoreData.ItemClick
+
+        Dim oDatabase As New Database(Database.DatabaseType.SqlClient)
+
+        oDatabase.RestoreData()
 
     End Sub
 

@@ -36,6 +36,10 @@ Public Class ContactFactory
                 Return New frmSupplier(CType(item, SupplierEntity))
             Case TypeOf item Is ContractorEntity
                 Return New frmContractor(CType(item, ContractorEntity))
+            Case TypeOf item Is TeamEntity
+                Return New frmTeam(CType(item, TeamEntity))
+            Case TypeOf item Is BirdogEntity
+                Return New frmBirdog(CType(item, BirdogEntity))
             Case TypeOf item Is SellerEntity
                 ' Sellers, lenders and buyers are handed to their own factories, which pick the
                 ' form by module or discriminator.

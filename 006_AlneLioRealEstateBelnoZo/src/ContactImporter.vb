@@ -102,7 +102,7 @@ Friend Class ForeclosureLeadImportBuilder
     Inherits PropertyLeadImportBuilder
     Sub New()
         MyBase.New(PropertyModuleTypes.GetModuleName(PropertyModuleTypes.Modules.Foreclosures), _
-            SellerModuleTypes.GetModuleName(SellerModuleTypes.SellerModules.Default))
+            SellerModuleTypes.GetModuleName(SellerModuleTypes.SellerModules.Foreclosure))
     End Sub
 End Class
 

@@ -321,7 +321,7 @@ Partial Public Class frmRehabBuyer
 
             ' Handlers receive the buyer before anything is committed. If SaveUnitOfWork then
             ' throws, the event has already fired.
-            RaiseEvent SaveEntity_Click(Buyer)
+            If SaveEntity_Click IsNot Nothing Then SaveEntity_Click(Buyer)
 
             Database.SaveUnitOfWork(uow)
             ' Clear runs only after a successful commit. On failure, the queued deletions stay in

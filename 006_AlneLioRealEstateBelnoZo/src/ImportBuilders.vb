@@ -48,7 +48,7 @@ Public Class LienImport
             .Add(LienFieldIndex.InterestRate, "Interest Rate")
             .Add(LienFieldIndex.LienAmount, "Lien Amount")
             .Add(LienFieldIndex.LienPosition, "Lien Position")
-            .Add(LienFieldIndex.LenderName, "Lender Name")
+            .Add(LienFieldIndex.Lender, "Lender Name")
             .Add(LienFieldIndex.LoanCost, "Loan Cost")
             .Add(LienFieldIndex.LoanNumber, "Loan Number")
             .Add(LienFieldIndex.LoanTerm, "Loan Term")

@@ -16,7 +16,7 @@ Public MustInherit Class ImportBuilder
     Protected File, Delimiter As String
     Protected Process As New dlgProgress
     Protected Parser As Microsoft.VisualBasic.FileIO.TextFieldParser
-    Protected Entities As IEntityCollection2
+    Protected Entities As IEntityCollection2 = New EntityCollection
     Protected WithEvents SaveWorker As New System.ComponentModel.BackgroundWorker
     Protected Const FilePage As String = "FilePage"
 

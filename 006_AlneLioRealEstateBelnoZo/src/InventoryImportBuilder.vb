@@ -97,7 +97,7 @@ Class RetailInventoryImportBuilder
     Private Prop As New PropertyLeadImport
 
     Public Sub New()
-        MyBase.New(AlneLio.RealEstate.Data.Builder.PropertyModuleTypes.Modules.Wholesale)
+        MyBase.New(AlneLio.RealEstate.Data.Builder.PropertyModuleTypes.Modules.RetailInventory)
     End Sub
 
 End Class
@@ -110,7 +110,7 @@ Class OwnerFinanceInventoryImportBuilder
     Private Prop As New PropertyLeadImport
 
     Public Sub New()
-        MyBase.New(AlneLio.RealEstate.Data.Builder.PropertyModuleTypes.Modules.Wholesale)
+        MyBase.New(AlneLio.RealEstate.Data.Builder.PropertyModuleTypes.Modules.OwnerFinanceProperty)
     End Sub
 
 End Class

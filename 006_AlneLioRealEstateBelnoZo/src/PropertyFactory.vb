@@ -28,6 +28,9 @@ Public Class PropertyFactory
                 Dim propertyForm As New frmWholesaleProperty(item)
                 Return propertyForm
             Case PropertyModuleTypes.GetModuleName(PropertyModuleTypes.Modules.WorkEquityProperty)
+                Dim propertyForm As New frmWorkEquityProperty(item)
+                Return propertyForm
+            Case PropertyModuleTypes.GetModuleName(PropertyModuleTypes.Modules.RetailInventory)
                 Dim propertyForm As New frmRetailProperty(item)
                 Return propertyForm
             ' An unlisted module opens the same form as PropertyLeadProperty, so every lead gets a

@@ -43,15 +43,15 @@ Class PropertyLeadImportBuilder
     End Property
 
     Public Sub New()
-        ' With no arguments, both properties and sellers are stamped with the None module.
-        PropertyModuleName = Builder.PropertyModuleTypes.GetModuleName(Builder.PropertyModuleTypes.Modules.None)
-        SellerModuleName = Builder.SellerModuleTypes.GetModuleName(Builder.SellerModuleTypes.SellerModules.None)
+        ' With no arguments, properties are stamped as property leads and sellers as seller leads.
+        PropertyModuleName = Builder.PropertyModuleTypes.GetModuleName(Builder.PropertyModuleTypes.Modules.PropertyLead)
+        SellerModuleName = Builder.SellerModuleTypes.GetModuleName(Builder.SellerModuleTypes.SellerModules.SellerLead)
         Setup()
     End Sub
 
     Public Sub New(ByVal PropertyModule As String)
         PropertyModuleName = PropertyModule
-        SellerModuleName = Builder.SellerModuleTypes.GetModuleName(Builder.SellerModuleTypes.SellerModules.None)
+        SellerModuleName = Builder.SellerModuleTypes.GetModuleName(Builder.SellerModuleTypes.SellerModules.SellerLead)
         Setup()
     End Sub
 
@@ -68,7 +68,7 @@ Class PropertyLeadImportBuilder
     ''' created by SetLender are added to the same list, so they are matched on later runs too.
     ''' </summary>
     Private Sub Setup()
-        lenders = Builder.LenderBuilder.GetLenders(Builder.LenderBuilder.LenderTypes.None)
+        lenders = Builder.LenderBuilder.GetLenders(Builder.LenderBuilder.LenderTypes.Bank)
 
         Seller1 = New SellerImport
         Seller2 = New SellerImport

@@ -8,13 +8,11 @@ Public Class SellerFactory
         ' Sellers are routed by their Module string, compared with the names SellerModuleTypes
         ' gives; an unlisted module opens the general seller form.
         Select Case item.Module
-            Case SellerModuleTypes.GetModuleName(SellerModuleTypes.SellerModules.Expired)
-            Case SellerModuleTypes.GetModuleName(SellerModuleTypes.SellerModules.Fsbo)
             Case SellerModuleTypes.GetModuleName(SellerModuleTypes.SellerModules.Foreclosure)
                 Dim seller As New frmForeclosureSeller(item)
                 Return seller
-            ' Circles sellers share the general seller form with the Else branch.
-            Case SellerModuleTypes.GetModuleName(SellerModuleTypes.SellerModules.Circles)
+            ' Seller leads share the general seller form with the Else branch.
+            Case SellerModuleTypes.GetModuleName(SellerModuleTypes.SellerModules.SellerLead)
                 Return New frmSeller(item)
             Case Else
                 Return New frmSeller(item)

@@ -93,7 +93,7 @@ Public NotInheritable Class Software
         With uControl
             ' Unlike every other list, this item passes the module value and image index 0 along
             ' with the name.
-            .Properties.Items.Add(New ImageComboBoxItem(Builder.PropertyModuleTypes.GetModuleName(Builder.PropertyModuleTypes.Modules.Prospect), Builder.PropertyModuleTypes.Modules.Prospect, 0))
+            .Properties.Items.Add(New ImageComboBoxItem(Builder.PropertyModuleTypes.GetModuleName(Builder.PropertyModuleTypes.Modules.PropertyLead), Builder.PropertyModuleTypes.Modules.PropertyLead, 0))
         End With
     End Sub
     ''' <summary>
@@ -101,19 +101,19 @@ Public NotInheritable Class Software
     ''' </summary>
     Private Shared Sub TigerPropertyForeclosureModules(ByVal uControl As ImageComboBoxEdit)
         With uControl
-            .Properties.Items.Add(New ImageComboBoxItem(Builder.PropertyModuleTypes.GetModuleName(Builder.PropertyModuleTypes.Modules.Prospect)))
+            .Properties.Items.Add(New ImageComboBoxItem(Builder.PropertyModuleTypes.GetModuleName(Builder.PropertyModuleTypes.Modules.PropertyLead)))
         End With
     End Sub
     Private Shared Sub TigerPropertyWholesalerModules(ByVal uControl As ImageComboBoxEdit)
         With uControl
-            .Properties.Items.Add(New ImageComboBoxItem(Builder.PropertyModuleTypes.GetModuleName(Builder.PropertyModuleTypes.Modules.Prospect)))
-            .Properties.Items.Add(New ImageComboBoxItem(Builder.PropertyModuleTypes.GetModuleName(Builder.PropertyModuleTypes.Modules.Wholesaler)))
+            .Properties.Items.Add(New ImageComboBoxItem(Builder.PropertyModuleTypes.GetModuleName(Builder.PropertyModuleTypes.Modules.PropertyLead)))
+            .Properties.Items.Add(New ImageComboBoxItem(Builder.PropertyModuleTypes.GetModuleName(Builder.PropertyModuleTypes.Modules.WholesaleInventory)))
         End With
     End Sub
     Private Shared Sub TigerPropertySubToModules(ByVal uControl As ImageComboBoxEdit)
         With uControl
-            .Properties.Items.Add(New ImageComboBoxItem(Builder.PropertyModuleTypes.GetModuleName(Builder.PropertyModuleTypes.Modules.Prospect)))
-            .Properties.Items.Add(New ImageComboBoxItem(Builder.PropertyModuleTypes.GetModuleName(Builder.PropertyModuleTypes.Modules.REO)))
+            .Properties.Items.Add(New ImageComboBoxItem(Builder.PropertyModuleTypes.GetModuleName(Builder.PropertyModuleTypes.Modules.PropertyLead)))
+            .Properties.Items.Add(New ImageComboBoxItem(Builder.PropertyModuleTypes.GetModuleName(Builder.PropertyModuleTypes.Modules.RetailInventory)))
         End With
     End Sub
     ''' <summary>
@@ -121,9 +121,9 @@ Public NotInheritable Class Software
     ''' </summary>
     Private Shared Sub TigerPropertyStandardModules(ByVal uControl As ImageComboBoxEdit)
         With uControl
-            .Properties.Items.Add(New ImageComboBoxItem(Builder.PropertyModuleTypes.GetModuleName(Builder.PropertyModuleTypes.Modules.Prospect)))
-            .Properties.Items.Add(New ImageComboBoxItem(Builder.PropertyModuleTypes.GetModuleName(Builder.PropertyModuleTypes.Modules.REO)))
-            .Properties.Items.Add(New ImageComboBoxItem(Builder.PropertyModuleTypes.GetModuleName(Builder.PropertyModuleTypes.Modules.Wholesaler)))
+            .Properties.Items.Add(New ImageComboBoxItem(Builder.PropertyModuleTypes.GetModuleName(Builder.PropertyModuleTypes.Modules.PropertyLead)))
+            .Properties.Items.Add(New ImageComboBoxItem(Builder.PropertyModuleTypes.GetModuleName(Builder.PropertyModuleTypes.Modules.RetailInventory)))
+            .Properties.Items.Add(New ImageComboBoxItem(Builder.PropertyModuleTypes.GetModuleName(Builder.PropertyModuleTypes.Modules.WholesaleInventory)))
 
         End With
     End Sub
@@ -133,53 +133,53 @@ Public NotInheritable Class Software
     ''' </summary>
     Private Shared Sub TigerPropertyProfessionalModules(ByVal uControl As ImageComboBoxEdit)
         With uControl
-            .Properties.Items.Add(New ImageComboBoxItem(Builder.PropertyModuleTypes.GetModuleName(Builder.PropertyModuleTypes.Modules.Professional)))
-            .Properties.Items.Add(New ImageComboBoxItem(Builder.PropertyModuleTypes.GetModuleName(Builder.PropertyModuleTypes.Modules.Note)))
+            .Properties.Items.Add(New ImageComboBoxItem(Builder.PropertyModuleTypes.GetModuleName(Builder.PropertyModuleTypes.Modules.MLSProperty)))
+            .Properties.Items.Add(New ImageComboBoxItem(Builder.PropertyModuleTypes.GetModuleName(Builder.PropertyModuleTypes.Modules.OwnerFinanceProperty)))
             .Properties.Items.Add(New ImageComboBoxItem(Builder.PropertyModuleTypes.GetModuleName(Builder.PropertyModuleTypes.Modules.Foreclosure)))
-            .Properties.Items.Add(New ImageComboBoxItem(Builder.PropertyModuleTypes.GetModuleName(Builder.PropertyModuleTypes.Modules.Prospect)))
-            .Properties.Items.Add(New ImageComboBoxItem(Builder.PropertyModuleTypes.GetModuleName(Builder.PropertyModuleTypes.Modules.Owner)))
-            .Properties.Items.Add(New ImageComboBoxItem(Builder.PropertyModuleTypes.GetModuleName(Builder.PropertyModuleTypes.Modules.REO)))
-            .Properties.Items.Add(New ImageComboBoxItem(Builder.PropertyModuleTypes.GetModuleName(Builder.PropertyModuleTypes.Modules.Wholesaler)))
-            .Properties.Items.Add(New ImageComboBoxItem(Builder.PropertyModuleTypes.GetModuleName(Builder.PropertyModuleTypes.Modules.Match)))
+            .Properties.Items.Add(New ImageComboBoxItem(Builder.PropertyModuleTypes.GetModuleName(Builder.PropertyModuleTypes.Modules.PropertyLead)))
+            .Properties.Items.Add(New ImageComboBoxItem(Builder.PropertyModuleTypes.GetModuleName(Builder.PropertyModuleTypes.Modules.RehabProperty)))
+            .Properties.Items.Add(New ImageComboBoxItem(Builder.PropertyModuleTypes.GetModuleName(Builder.PropertyModuleTypes.Modules.RetailInventory)))
+            .Properties.Items.Add(New ImageComboBoxItem(Builder.PropertyModuleTypes.GetModuleName(Builder.PropertyModuleTypes.Modules.WholesaleInventory)))
+            .Properties.Items.Add(New ImageComboBoxItem(Builder.PropertyModuleTypes.GetModuleName(Builder.PropertyModuleTypes.Modules.WorkEquityProperty)))
         End With
     End Sub
 
     Private Shared Sub TigerSellerProspectModules(ByVal uControl As ImageComboBoxEdit)
         With uControl
-            .Properties.Items.Add(New ImageComboBoxItem(Builder.SellerModuleTypes.GetModuleName(Builder.SellerModuleTypes.SellerModules.Contact)))
+            .Properties.Items.Add(New ImageComboBoxItem(Builder.SellerModuleTypes.GetModuleName(Builder.SellerModuleTypes.SellerModules.SellerLead)))
 
         End With
     End Sub
     Private Shared Sub TigerSellerForeclosureModules(ByVal uControl As ImageComboBoxEdit)
         With uControl
-            .Properties.Items.Add(New ImageComboBoxItem(Builder.SellerModuleTypes.GetModuleName(Builder.SellerModuleTypes.SellerModules.Borrower)))
+            .Properties.Items.Add(New ImageComboBoxItem(Builder.SellerModuleTypes.GetModuleName(Builder.SellerModuleTypes.SellerModules.Foreclosure)))
 
         End With
     End Sub
     Private Shared Sub TigerSellerWholesalerModules(ByVal uControl As ImageComboBoxEdit)
         With uControl
-            .Properties.Items.Add(New ImageComboBoxItem(Builder.SellerModuleTypes.GetModuleName(Builder.SellerModuleTypes.SellerModules.Contact)))
+            .Properties.Items.Add(New ImageComboBoxItem(Builder.SellerModuleTypes.GetModuleName(Builder.SellerModuleTypes.SellerModules.SellerLead)))
 
         End With
     End Sub
     Private Shared Sub TigerSellerSubToModules(ByVal uControl As ImageComboBoxEdit)
         With uControl
-            .Properties.Items.Add(New ImageComboBoxItem(Builder.SellerModuleTypes.GetModuleName(Builder.SellerModuleTypes.SellerModules.Contact)))
+            .Properties.Items.Add(New ImageComboBoxItem(Builder.SellerModuleTypes.GetModuleName(Builder.SellerModuleTypes.SellerModules.SellerLead)))
 
         End With
     End Sub
     Private Shared Sub TigerSellerStandardModules(ByVal uControl As ImageComboBoxEdit)
         With uControl
-            .Properties.Items.Add(New ImageComboBoxItem(Builder.SellerModuleTypes.GetModuleName(Builder.SellerModuleTypes.SellerModules.Borrower)))
-            .Properties.Items.Add(New ImageComboBoxItem(Builder.SellerModuleTypes.GetModuleName(Builder.SellerModuleTypes.SellerModules.Contact)))
+            .Properties.Items.Add(New ImageComboBoxItem(Builder.SellerModuleTypes.GetModuleName(Builder.SellerModuleTypes.SellerModules.Foreclosure)))
+            .Properties.Items.Add(New ImageComboBoxItem(Builder.SellerModuleTypes.GetModuleName(Builder.SellerModuleTypes.SellerModules.SellerLead)))
 
 
         End With
     End Sub
     Private Shared Sub TigerSellerProfessionalModules(ByVal uControl As ImageComboBoxEdit)
         With uControl
-            .Properties.Items.Add(New ImageComboBoxItem(Builder.SellerModuleTypes.GetModuleName(Builder.SellerModuleTypes.SellerModules.Borrower)))
-            .Properties.Items.Add(New ImageComboBoxItem(Builder.SellerModuleTypes.GetModuleName(Builder.SellerModuleTypes.SellerModules.Contact)))
+            .Properties.Items.Add(New ImageComboBoxItem(Builder.SellerModuleTypes.GetModuleName(Builder.SellerModuleTypes.SellerModules.Foreclosure)))
+            .Properties.Items.Add(New ImageComboBoxItem(Builder.SellerModuleTypes.GetModuleName(Builder.SellerModuleTypes.SellerModules.SellerLead)))
         End With
     End Sub
 End Class

@@ -36,9 +36,6 @@ Public Class dlgAreaEstimateSelection
 
     Public ReadOnly Property SelectedEstimates() As SD.LLBLGen.Pro.ORMSupportClasses.IEntityCollection2
         Get
-            ' Callers get Nothing, not an empty collection, when no row is selected.
-            If GridView1.SelectedRowsCount = 0 Then Return Nothing
-
             Dim Index As Integer
             Dim Est As New EntityCollection
             For Index = 0 To GridView1.SelectedRowsCount - 1

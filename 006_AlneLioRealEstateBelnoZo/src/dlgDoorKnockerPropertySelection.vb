@@ -12,7 +12,7 @@ Public Class dlgDoorKnockerPropertySelection
         DoorknockerStatus.SetLabel(SchedulerStorage1)
         KnockingDate = Date.Now
         Try
-            Entities = GetPropertyLeads(Data.Builder.PropertyModuleTypes.Modules.DoorKnocker)
+            Entities = GetPropertyLeads(Data.Builder.PropertyModuleTypes.Modules.ForeclosureProperty)
         Catch ex As Exception
             XtraMessageBox.Show(ex.ToString, "Error Retrieving Data")
             Me.Close()

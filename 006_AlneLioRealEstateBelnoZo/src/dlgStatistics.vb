@@ -85,12 +85,12 @@ Public Class dlgStatistics
 
 
     Private Function IsControlChar(ByVal c As Char) As Boolean
-        Return (c < ControlChars.Space)
+        Return (c < " "c)
     End Function
 
     Private Function IsSpaceRet(ByVal c As Char) As Boolean
         Return (c = ControlChars.Lf Or c = ControlChars.Cr _
-                Or c = ControlChars.Space)
+                Or c = " "c)
     End Function
 
 
@@ -102,7 +102,7 @@ Public Class dlgStatistics
         Dim intWords As Integer = 0
         Dim i As Integer
         Dim prev As Char
-        prev = ControlChars.Space
+        prev = " "c
 
         For i = 0 To m_strData.Length - 1
             If Not IsSpaceRet(m_strData.Chars(i)) And _

@@ -429,7 +429,7 @@ Public Class frmAgent
     Private Sub UiMLSPropertyList1_ShowEntity_Click(ByVal Entity As SD.LLBLGen.Pro.ORMSupportClasses.IEntity2) Handles UiMLSPropertyList1.ShowEntity_Click
         If Entity.IsNew Then
             With CType(Entity, PropertyleadEntity)
-                .Module = PropertyModuleTypes.GetModuleName(PropertyModuleTypes.Modules.Agent)
+                .Module = PropertyModuleTypes.GetModuleName(PropertyModuleTypes.Modules.MLSProperty)
             End With
         End If
     End Sub

@@ -72,6 +72,11 @@ Public Class frmAgentList
         PrintItem.PrintLetter(uiList.GetSelectedRows)
     End Sub
 
+    Private Sub BarButtonItem1_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem1.ItemClick
+        If uiList.GetSelectedRows.Count = 0 Then Return
+        PrintItem.PrintEnvelopes(uiList.GetSelectedRows)
+    End Sub
+
     Private Sub itmPrintReport_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles itmPrintReport.ItemClick
     End Sub
 

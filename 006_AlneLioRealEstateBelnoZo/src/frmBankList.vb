@@ -90,6 +90,11 @@ Public Class frmBankList
 
     End Sub
 
+    Private Sub itmPrintEnvelope_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles itmPrintEnvelope.ItemClick
+        If uiList.GetSelectedRows.Count = 0 Then Return
+        PrintItem.PrintEnvelopes(uiList.GetSelectedRows)
+    End Sub
+
     Private Sub itmPrintReport_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles itmPrintReport.ItemClick
 
         ' Nothing is reported when no row is selected.

@@ -104,6 +104,7 @@ Public Class frmBirdog
         Me.UiFiles1.DocumentList = Birdog.File
         Me.UiNotes1.Notes = Birdog.Note
         Me.UiReminder1.ReminderList = Birdog.ReminderCollectionViaContactreminder
+        Me.UiPropertyLeadList1.Entities = Birdog.Propertylead
     End Sub
 
     Public Overloads Sub Save()

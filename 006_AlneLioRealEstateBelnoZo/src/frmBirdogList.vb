@@ -72,6 +72,11 @@ Public Class frmBirdogList
         PrintItem.PrintLetter(Me.uiList.GetSelectedRows)
     End Sub
 
+    Private Sub itmEnvelope_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles itmEnvelope.ItemClick
+        If uiList.GetSelectedRows.Count = 0 Then Return
+        PrintItem.PrintEnvelopes(uiList.GetSelectedRows)
+    End Sub
+
     Private Sub itmPrintReport_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles itmPrintReport.ItemClick
     End Sub
 

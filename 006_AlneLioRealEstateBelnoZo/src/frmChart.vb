@@ -35,7 +35,7 @@ Public Class frmChart
                 If DeleteEntity_Click IsNot Nothing Then
                     DeleteEntity_Click.Invoke(chart)
                 End If
-                InterfaceLayout.DeleteLayout(chart.Chartid, Database.DirectoryPath)
+                InterfaceLayout.DeleteLayout(chart.Chartid)
 
                 Database.DeleteEntity(chart)
                 Me.Close()

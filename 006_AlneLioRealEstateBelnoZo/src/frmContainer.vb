@@ -1,6 +1,6 @@
 Public Class frmContainer
 
-    Private WithEvents frm As frmDetail
+    Friend WithEvents frmManager As frmDetail
 
 #Region " Constructors "
 
@@ -11,9 +11,9 @@ Public Class frmContainer
     Public Sub New(ByVal DetailForm As Form)
         InitializeComponent()
         ' Throws InvalidCastException unless the form passed in is a frmDetail.
-        frm = CType(DetailForm, frmDetail)
+        frmManager = CType(DetailForm, frmDetail)
         ' Makes the detail form a tabbed child of this window.
-        frm.MdiParent = Me
+        frmManager.MdiParent = Me
     End Sub
 
 #End Region
@@ -22,6 +22,14 @@ Public Class frmContainer
 
     Public Sub CloseForm(ByVal sender As Object)
         Me.Close()
+    End Sub
+
+    ''' <summary>
+    ''' Showing the detail form shows this window too, so a detail form shown alone is not left
+    ''' inside a hidden container.
+    ''' </summary>
+    Private Sub frmManager_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles frmManager.VisibleChanged
+        If Not Me.Visible AndAlso Not Me.Disposing AndAlso Not Me.IsDisposed Then Me.Show()
     End Sub
 
 #End Region

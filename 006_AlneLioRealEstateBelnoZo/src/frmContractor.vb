@@ -50,11 +50,11 @@ Public Class frmContractor
 
     ''' <summary>
     ''' Each collection records the entities removed from it in its tracker, and Save queues those
-    ''' for delete. The Contactlocations removals are collected in ReminderContactTracker, and
+    ''' for delete. The Contactreminder removals are collected in ReminderContactTracker, and
     ''' reminder removals in ReminderTracker.
     ''' </summary>
     Private Sub SetTrackers()
-        Contractor.Contactlocations.RemovedEntitiesTracker = ReminderContactTracker
+        Contractor.Contactreminder.RemovedEntitiesTracker = ReminderContactTracker
         Contractor.File.RemovedEntitiesTracker = FileTracker
         Contractor.Note.RemovedEntitiesTracker = NoteTracker
         Contractor.Calllog.RemovedEntitiesTracker = CallTracker

@@ -97,7 +97,7 @@ Public Class frmDocument
     ''' that cannot be created, is swallowed and the bitmap is still returned, so one bad font never
     ''' stops the gallery from filling. In that case the image may be blank.
     ''' </summary>
-    Private Function GetFontImage(ByVal width As Integer, ByVal height As Integer, ByVal fontName As String, ByVal fontSize As Integer) As Image
+    Private Function GetFontImage(ByVal width As Integer, ByVal height As Integer, ByVal fontName As String, ByVal fontSize As Integer) As System.Drawing.Image
         Dim rec As New RectangleF(0, 0, width, height)
         Dim bmp As New Bitmap(width, height)
 
@@ -108,7 +108,7 @@ Public Class frmDocument
                 Using stringFormat As New StringFormat()
                     stringFormat.Alignment = StringAlignment.Center
                     stringFormat.LineAlignment = StringAlignment.Center
-                    g.TextRenderingHint = Drawing.Text.TextRenderingHint.AntiAlias
+                    g.TextRenderingHint = System.Drawing.Text.TextRenderingHint.AntiAlias
                     g.DrawString("Aa", f, Brushes.Black, rec, stringFormat)
                     g.Dispose()
                 End Using

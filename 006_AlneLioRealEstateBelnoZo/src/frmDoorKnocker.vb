@@ -499,7 +499,7 @@ Public Class frmDoorKnocker
     ''' </summary>
     Private Sub UiDoorKnockerSchedule1_Delete_Click(ByVal item As DoorknockerscheduleEntity) Handles UiDoorKnockerSchedule1.Delete_Click
         For Each entity As PropertyleadEntity In UiPropertyLeadList1.Entities
-            If entity.Propertyid = item.Property Then
+            If entity.Propertyleadid = item.Property Then
                 UiPropertyLeadList1.Entities.Remove(entity)
                 Return
             End If

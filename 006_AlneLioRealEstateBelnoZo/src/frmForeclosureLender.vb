@@ -406,7 +406,7 @@ Public Class frmForeclosureLender
         Else
             Dim frm As New frmForeclosureLender(New LenderEntity)
             Dim c As New frmContainer(frm)
-            AddHandler frm.CloseClick, AddressOf c.CloseForm
+            frm.CloseClick = AddressOf c.CloseForm
             c.Text = "Bank"
             frm.Show()
             frm = Nothing

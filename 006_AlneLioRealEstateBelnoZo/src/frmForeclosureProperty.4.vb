@@ -26,10 +26,10 @@ Partial Public Class frmForeclosureProperty
         ' An exception anywhere before that call reaches the catch without writing anything to the
         ' database.
         Try
-            ' VB treats Nothing as equal to "", so an unset module type also gets the NotAssigned
-            ' name. The lead's Module field is therefore never copied over as empty.
+            ' VB treats Nothing as equal to "", so an unset module type also gets the foreclosure
+            ' module name. The lead's Module field is therefore never copied over as empty.
             If UiPropertyInformation1.ModuleType = "" Then
-                UiPropertyInformation1.ModuleType = Builder.PropertyModuleTypes.GetModuleName(Builder.PropertyModuleTypes.Modules.NotAssigned)
+                UiPropertyInformation1.ModuleType = Builder.PropertyModuleTypes.GetModuleName(Builder.PropertyModuleTypes.Modules.ForeclosureProperty)
             End If
             'iterate through all collections and save information for child entities
             If Me.PropertyLead.Propertycostestimate.DirtyEntities.Count > 0 Then
@@ -213,7 +213,7 @@ Partial Public Class frmForeclosureProperty
 #Region "Menu item click handlers"
 
     Private Sub itmCompCalculations_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles itmCompCalculations.ItemClick
-        UiPropertyComparableList1.ShowCalculations()
+        UiPropertyComparableList1.ShowCalculations(Val(UiPropertyInformation1.SquareFeet))
     End Sub
 
     Private Sub itmCompAdd_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles itmCompAdd.ItemClick
@@ -332,9 +332,9 @@ Partial Public Class frmForeclosureProperty
 
     Private Sub itmPropertyNew_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles itmPropertyNew.ItemClick
         If NewEntity_Click Is Nothing Then
-            ' A new lead opens in a frmPropertyLead hosted in its own frmContainer. Its CloseClick
+            ' A new lead opens in a frmForeclosureProperty hosted in its own frmContainer. Its CloseClick
             ' goes to the container, so closing that form closes the container.
-            Dim pty As New frmPropertyLead(New PropertyleadEntity())
+            Dim pty As New frmForeclosureProperty(New PropertyleadEntity())
             Dim cntr As New frmContainer(pty)
             pty.CloseClick = AddressOf cntr.CloseForm
             cntr.Text = "Property"

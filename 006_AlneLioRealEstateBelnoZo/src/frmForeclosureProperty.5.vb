@@ -97,7 +97,7 @@ Partial Public Class frmForeclosureProperty
     ''' With no comparables there is nothing to base a value on, so the existing FMV is kept.
     ''' </summary>
     Private Sub UiPropertyInformation1_FMVButton_Clicked(ByVal value As Decimal) Handles UiPropertyInformation1.FMVButton_Clicked
-        If UiPropertyComparableList1.EntityCollection1.Count = 0 Then Return
+        If UiPropertyComparableList1.GetFMV(Val(UiPropertyInformation1.SquareFeet)) = 0 Then Return
 
         ' The value is derived from the comparables using this property's square footage. Square
         ' footage should be set before this is clicked.

@@ -43,7 +43,7 @@ Public Class frmForeclosureSeller
     ''' </summary>
     Private Sub SetTrackers()
         Seller.Propertyowner.RemovedEntitiesTracker = PropertyOwnerTracker
-        Seller.Contactlocations.RemovedEntitiesTracker = ReminderContactTracker
+        Seller.Contactreminder.RemovedEntitiesTracker = ReminderContactTracker
         Seller.File.RemovedEntitiesTracker = FileTracker
         Seller.Note.RemovedEntitiesTracker = NoteTracker
         Seller.Calllog.RemovedEntitiesTracker = CallTracker
@@ -123,7 +123,7 @@ Public Class frmForeclosureSeller
             ' This sets a default on the UI control rather than on Seller. It has to happen before
             ' the copy into Seller.Module further down.
             If UiSellerInformation1.ModuleType = "" Then
-                UiSellerInformation1.ModuleType = SellerModuleTypes.GetModuleName(SellerModuleTypes.SellerModules.Seller)
+                UiSellerInformation1.ModuleType = SellerModuleTypes.GetModuleName(SellerModuleTypes.SellerModules.Foreclosure)
             End If
 
             ' The DirtyEntities check skips the loop when nothing in the collection changed. Only
@@ -475,7 +475,7 @@ Public Class frmForeclosureSeller
 #Region "Property Ui Events"
 
     Private Sub itmPropertyAdd_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles itmPropertyAdd.ItemClick
-        UiContactPropertyList1.AddProperty(PropertyModuleTypes.Modules.Property_)
+        UiContactPropertyList1.AddProperty(PropertyModuleTypes.Modules.ForeclosureProperty)
     End Sub
 
     Private Sub itmPropertyDelete_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles itmPropertyDelete.ItemClick

@@ -82,6 +82,11 @@ Public Class frmHardMoneyList
         PrintItem.PrintLetter(uiList.GetSelectedRows)
     End Sub
 
+    Private Sub itmPrintEnvelope_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles itmPrintEnvelope.ItemClick
+        If uiList.GetSelectedRows.Count = 0 Then Return
+        PrintItem.PrintEnvelopes(uiList.GetSelectedRows)
+    End Sub
+
     Private Sub itmPrintReport_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles itmPrintReport.ItemClick
         If uiList.GetSelectedRows.Count = 0 Then Exit Sub
         ' Only the selected rows go into the lender report, not every row on display.

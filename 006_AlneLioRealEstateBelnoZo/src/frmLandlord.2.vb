@@ -13,27 +13,6 @@ Partial Public Class frmLandlord
     Inherits frmDetail
 
     ''' <summary>
-    ''' Instance initializers run before the constructor body, so every tracker already exists,
-    ''' empty, when SetTrackers is called. Each form gets its own set, and none is shared between
-    ''' windows.
-    ''' </summary>
-    Dim WithEvents ReminderTracker As New Data.HelperClasses.EntityCollection(Of Data.EntityClasses.ReminderEntity)
-    Dim WithEvents ReminderContactTracker As New Data.HelperClasses.EntityCollection(Of Data.EntityClasses.ContactreminderEntity)
-    Dim WithEvents NoteTracker As New Data.HelperClasses.EntityCollection(Of Data.EntityClasses.NoteEntity)
-    Dim WithEvents FileTracker As New Data.HelperClasses.EntityCollection(Of Data.EntityClasses.FileEntity)
-    Dim WithEvents CallTracker As New Data.HelperClasses.EntityCollection(Of Data.EntityClasses.CalllogEntity)
-    Dim WithEvents CriteriaTracker As New Data.HelperClasses.EntityCollection(Of Data.EntityClasses.BuyercriteriaEntity)
-    Dim WithEvents ResidenceTracker As New Data.HelperClasses.EntityCollection(Of Data.EntityClasses.ResidenceEntity)
-    Dim WithEvents EmploymentTracker As New Data.HelperClasses.EntityCollection(Of Data.EntityClasses.EmploymentEntity)
-    Dim WithEvents LoanTracker As New Data.HelperClasses.EntityCollection(Of Data.EntityClasses.LoanpacketEntity)
-
-    ''' <summary>
-    ''' One unit of work is created per form instance, alongside the trackers, and lives as long as
-    ''' the window.
-    ''' </summary>
-    Dim uow As New SD.LLBLGen.Pro.ORMSupportClasses.UnitOfWork2
-
-    ''' <summary>
     ''' Order matters here: the controls must exist before anything touches them, and Buyer is set
     ''' before SetLayouts and SetTrackers so both see the new, empty buyer entity rather than
     ''' Nothing.

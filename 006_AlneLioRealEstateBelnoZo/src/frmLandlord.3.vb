@@ -296,7 +296,7 @@ Partial Public Class frmLandlord
 
             ' Handlers receive the Buyer with the form values applied, before anything is
             ' committed.
-            RaiseEvent SaveEntity_Click(Buyer)
+            If SaveEntity_Click IsNot Nothing Then SaveEntity_Click(Buyer)
 
             Database.SaveUnitOfWork(uow)
 

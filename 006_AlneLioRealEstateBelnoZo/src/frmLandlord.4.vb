@@ -65,7 +65,7 @@ Partial Public Class frmLandlord
             NewEntity_Click(Me)
         Else
             ' This local Buyer is a new form and hides the Buyer field for the rest of this block.
-            Dim Buyer As New frmLandlord(New BuyerEntity)
+            Dim Buyer As New frmLandlord(New BuyerEntity With {.Discriminator = 2})
 
             Dim f As New frmContainer(Buyer)
             ' The new screen's close request is routed to its container, so closing it also closes

@@ -81,6 +81,11 @@ Public Class frmLandlordList
         PrintItem.PrintLetter(uiList.GetSelectedRows)
     End Sub
 
+    Private Sub itmPrintEnvelope_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles itmPrintEnvelope.ItemClick
+        If uiList.GetSelectedRows.Count = 0 Then Return
+        PrintItem.PrintEnvelopes(uiList.GetSelectedRows)
+    End Sub
+
     Private Sub itmPrintReport_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles itmPrintReport.ItemClick
         If uiList.GetSelectedRows.Count = 0 Then Exit Sub
 

@@ -4,7 +4,7 @@ Imports AlneLio.RealEstate.Data.HelperClasses
 Public Class frmLenderChartList
 
     Public Sub New()
-        MyBase.New(new uiChartList, new EntityCollection(Of SellerChartEntity))
+        MyBase.New(new uiChartList, new EntityCollection(Of LenderChartEntity))
 
         ' This call is required by the Windows Form Designer.
         InitializeComponent()

@@ -118,8 +118,8 @@ Inherits BelnoZo.frmDetail
             'ModuleType is bound to PropertyType so if the type isn't selected and the Binding didn't occur Then The ModuleType will be ""
             If Me.UiPropertyInformation1.ModuleType = "" Then
                 ' This ensures Module is never saved empty. With the example above, a lead whose
-                ' property type was never picked is saved under the Property module name.
-                Me.UiPropertyInformation1.ModuleType = PropertyModuleTypes.GetModuleName(PropertyModuleTypes.Modules.Property)
+                ' property type was never picked is saved under the MLS Property module name.
+                Me.UiPropertyInformation1.ModuleType = PropertyModuleTypes.GetModuleName(PropertyModuleTypes.Modules.MLSProperty)
             End If
 
             ' Only dirty entities are queued. The count check skips the loop when nothing in the
@@ -320,7 +320,7 @@ Inherits BelnoZo.frmDetail
             End If
 
             'pass the entity back to the Persistent list
-            RaiseEvent SaveEntity_Click(Me.PropertyLead)
+            If SaveEntity_Click IsNot Nothing Then SaveEntity_Click(Me.PropertyLead)
 
             'save the unit of work
             Database.SaveUnitOfWork(Me.uow)
@@ -342,10 +342,10 @@ Inherits BelnoZo.frmDetail
     ''' to the subscriber.
     ''' </summary>
     Protected Overridable Sub FormClose()
-        If Close_ClickEvent Is Nothing Then
+        If Close_Click Is Nothing Then
             Me.Close()
         Else
-            RaiseEvent Close_Click(Me)
+            Close_Click(Me)
         End If
     End Sub
 
@@ -357,7 +357,7 @@ Inherits BelnoZo.frmDetail
 #Region " - ItemClick - "
 
     Private Sub itmCompCalculations_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles itmCompCalculations.ItemClick
-        Me.UiPropertyComparableList1.ShowCalculations()
+        Me.UiPropertyComparableList1.ShowCalculations(Val(UiPropertyInformation1.SquareFeet))
     End Sub
 
     Private Sub itmCompAdd_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles itmCompAdd.ItemClick
@@ -449,7 +449,7 @@ Inherits BelnoZo.frmDetail
             Try
                 ' Listeners are told before the database delete. If the delete throws, they have
                 ' already been notified, and the form stays open with the error shown.
-                RaiseEvent DeleteEntity_Click(Me.PropertyLead)
+                If DeleteEntity_Click IsNot Nothing Then DeleteEntity_Click(Me.PropertyLead)
                 Database.DeleteEntity(Me.PropertyLead)
                 ' The form closes only after the delete succeeded.
                 Me.FormClose()
@@ -463,8 +463,8 @@ Inherits BelnoZo.frmDetail
     Private Sub itmPropertyNew_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles itmPropertyNew.ItemClick
         ' A subscriber to NewEntity_Click takes over creating the new property. Without one, a
         ' standalone property form is opened with an unsaved lead.
-        If Me.NewEntity_ClickEvent IsNot Nothing Then
-            RaiseEvent NewEntity_Click(Me)
+        If Me.NewEntity_Click IsNot Nothing Then
+            NewEntity_Click(Me)
         Else
 
 

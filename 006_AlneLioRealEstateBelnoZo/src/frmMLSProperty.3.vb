@@ -84,6 +84,9 @@ Partial Public Class frmMLSProperty
 
 
     Private Sub UiPropertyInformation1_FMVButton_Clicked(ByVal value As Decimal) Handles UiPropertyInformation1.FMVButton_Clicked
+        ' Kept as it is when there are no comparables or no square footage to base a value on.
+        If UiPropertyComparableList1.GetFMV(Val(UiPropertyInformation1.SquareFeet)) = 0 Then Return
+        UiPropertyInformation1.FMV = UiPropertyComparableList1.GetFMV(Val(UiPropertyInformation1.SquareFeet))
     End Sub
 
     Private Sub UiPropertyInformation1_GaragDoorQuantity_Changed(ByVal value As Integer) Handles UiPropertyInformation1.GaragDoorQuantity_Changed

@@ -41,12 +41,9 @@ Public Class frmMLSPropertyList
     End Sub
 
     Protected Overrides Sub Importing()
-        ' Requires uiList to be a uiPropertyLeadList, otherwise this cast throws.
-        Dim uiCast As uiPropertyLeadList = uiList
-        ' The module is passed in so imported rows belong to the MLS listing module, like leads
-        ' created here.
-        uiCast.Importing(PropertyModuleTypes.Modules.MLSListing)
-        uiCast = Nothing
+        ' The MLS list's own import stamps imported rows with the MLS module, like leads created
+        ' here.
+        uiList.Importing()
     End Sub
 
     Private Sub itmClose_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles itmClose.ItemClick

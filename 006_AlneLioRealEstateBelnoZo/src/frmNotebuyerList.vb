@@ -82,6 +82,11 @@ Public Class frmNotebuyerList
         PrintItem.PrintLetter(Me.uiList.GetSelectedRows())
     End Sub
 
+    Private Sub itmPrintEnvelope_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles itmPrintEnvelope.ItemClick
+        If uiList.GetSelectedRows.Count = 0 Then Return
+        PrintItem.PrintEnvelopes(uiList.GetSelectedRows)
+    End Sub
+
     Private Sub itmPrintReport_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles itmPrintReport.ItemClick
         If Me.uiList.GetSelectedRows.Count = 0 Then Exit Sub
         ' This report, like the chart, is built only from the selected rows and needs at least

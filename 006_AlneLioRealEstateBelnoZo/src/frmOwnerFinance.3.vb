@@ -95,7 +95,7 @@ Partial Public Class frmOwnerFinance
         If NewEntity_Click IsNot Nothing Then
             NewEntity_Click.Invoke(Me)
         Else
-            Dim f As frmOwnerFinance = New frmOwnerFinance(New AlneLio.RealEstate.Data.EntityClasses.BuyerEntity)
+            Dim f As frmOwnerFinance = New frmOwnerFinance(New AlneLio.RealEstate.Data.EntityClasses.BuyerEntity With {.Discriminator = 3})
             Dim c As frmContainer = New frmContainer(f)
             ' The new form's close requests are routed to the container that wraps it, so closing
             ' the form also closes its container.

@@ -96,6 +96,11 @@ Public Class frmOwnerFinanceList
 
     End Sub
 
+    Private Sub BarButtonItem1_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem1.ItemClick
+        If uiList.GetSelectedRows.Count = 0 Then Return
+        PrintItem.PrintEnvelopes(uiList.GetSelectedRows)
+    End Sub
+
     Private Sub itmPrintReport_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles itmPrintReport.ItemClick
         If uiList.GetSelectedRows().Count = 0 Then Exit Sub
 

@@ -12,12 +12,12 @@ Partial Public Class frmOwnerFinanceProperty
 
     Private Sub itmPropertyNew_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles itmPropertyNew.ItemClick
         ' When a caller supplies NewEntity_Click, creating the new lead is left to that handler.
-        ' Otherwise a blank frmPropertyLead opens in its own container.
+        ' Otherwise a blank frmOwnerFinanceProperty opens in its own container.
         If Not NewEntity_Click Is Nothing Then
             NewEntity_Click.Invoke(Me)
         Else
             Dim entity As New PropertyleadEntity
-            Dim frm As New frmPropertyLead(entity)
+            Dim frm As New frmOwnerFinanceProperty(entity)
             Dim container As New frmContainer(frm)
             ' Closing the new form through CloseClick also closes the container that hosts it.
             frm.CloseClick = AddressOf container.CloseForm
@@ -106,6 +106,9 @@ Partial Public Class frmOwnerFinanceProperty
         Me.UiPropertyInformation1.Equity = Me.UiPropertyInformation1.FMV - Me.UiLienList1.TotalLienAmount
     End Sub
     Private Sub UiPropertyInformation1_FMVButton_Clicked(ByVal value As Decimal) Handles UiPropertyInformation1.FMVButton_Clicked
+        ' Kept as it is when there are no comparables or no square footage to base a value on.
+        If UiPropertyComparableList1.GetFMV(Val(UiPropertyInformation1.SquareFeet)) = 0 Then Return
+        UiPropertyInformation1.FMV = UiPropertyComparableList1.GetFMV(Val(UiPropertyInformation1.SquareFeet))
     End Sub
 
     Private Sub UiPropertyInformation1_GaragDoorQuantity_Changed(ByVal value As Integer) Handles UiPropertyInformation1.GaragDoorQuantity_Changed

@@ -133,6 +133,12 @@ Public Class frmPrivateLender
             ' FullName on the control maps to the entity's Name.
             .FullName = PrivateLender.Name
             .LeadType = PrivateLender.Leadtype
+            .Company = PrivateLender.Companyname
+            .CreditTypes = PrivateLender.Credittypes
+            .LenderType = PrivateLender.Privatetype
+            .CreditScore = PrivateLender.Ficoscore
+            .MonthlyIncome = PrivateLender.Grosssalary
+            .InterestRate = PrivateLender.Interestrate
         End With
 
         UiFiles1.DocumentList = PrivateLender.File
@@ -264,6 +270,12 @@ Public Class frmPrivateLender
                 PrivateLender.Lienpositions = .LienPosition
                 PrivateLender.Documentation = .Documentation
                 PrivateLender.Leadtype = .LeadType
+                PrivateLender.Companyname = .Company
+                PrivateLender.Credittypes = .CreditTypes
+                PrivateLender.Privatetype = .LenderType
+                PrivateLender.Ficoscore = .CreditScore
+                PrivateLender.Grosssalary = .MonthlyIncome
+                PrivateLender.Interestrate = .InterestRate
             End With
 
             If PrivateLender.IsDirty Then

@@ -80,6 +80,11 @@ Public Class frmPrivateLenderList
 
     End Sub
 
+    Private Sub itmPrintEnvelope_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles itmPrintEnvelope.ItemClick
+        If uiList.GetSelectedRows.Count = 0 Then Return
+        PrintItem.PrintEnvelopes(uiList.GetSelectedRows)
+    End Sub
+
     Private Sub itmPrintReport_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles itmPrintReport.ItemClick
         If Me.uiList.GetSelectedRows.Count = 0 Then Return
         ' The report covers the selected rows, not every row in the list.
@@ -100,6 +105,13 @@ Public Class frmPrivateLenderList
         If Me.uiList.GetSelectedRows.Count = 0 Then Return
         With New ScheduleContactItem(Me.uiList.GetSelectedRows)
             .SetLetterSchedule()
+        End With
+    End Sub
+
+    Private Sub itmMailCampaign_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles itmMailCampaign.ItemClick
+        If Me.uiList.GetSelectedRows.Count = 0 Then Return
+        With New ScheduleContactItem(Me.uiList.GetSelectedRows)
+            .SetMailCampaign()
         End With
     End Sub
 

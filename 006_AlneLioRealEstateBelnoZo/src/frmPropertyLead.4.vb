@@ -140,7 +140,7 @@ Partial Public Class frmPropertyLead
 
         ' The value can only be estimated from comparables, so with none in the list the current
         ' fair market value is kept.
-        If UiPropertyComparableList1.EntityCollection1.Count = 0 Then Return
+        If UiPropertyComparableList1.GetFMV(Val(UiPropertyInformation1.SquareFeet)) = 0 Then Return
 
         ' The estimate is scaled to this property's own square footage.
         UiPropertyInformation1.FMV = UiPropertyComparableList1.GetFMV(UiPropertyInformation1.SquareFeet)

@@ -318,9 +318,10 @@ Public Class frmProspect
         ' container window.
         If NewEntity_Click Is Nothing Then
             With New frmContainer(New frmSeller(New SellerEntity))
-                .CloseClick = AddressOf .CloseForm
+                .frmManager.CloseClick = AddressOf .CloseForm
                 .Text = "Seller"
                 .Show()
+                .frmManager.Show()
             End With
         Else
             NewEntity_Click(Me)

@@ -25,10 +25,10 @@ Public Class frmProspectList
 #Region " Methods "
 
     ''' <summary>
-    ''' Loads only seller leads of the Seller module and replaces whatever the list held before.
+    ''' Loads only seller leads of the Prospect module and replaces whatever the list held before.
     ''' </summary>
     Protected Overrides Sub LoadEntities()
-        uiList.Entities = SellerBuilder.GetSellerLeads(SellerModuleTypes.SellerModules.Seller)
+        uiList.Entities = SellerBuilder.GetSellerLeads(SellerModuleTypes.SellerModules.Prospect)
     End Sub
 
 #End Region
@@ -44,7 +44,7 @@ Public Class frmProspectList
         ' Tag a new record with the same seller module that LoadEntities asks for, so it sits with
         ' the records this list loads. Existing records keep their module.
         If Seller.IsNew Then
-            Seller.Module = SellerModuleTypes.GetModuleName(SellerModuleTypes.SellerModules.Seller)
+            Seller.Module = SellerModuleTypes.GetModuleName(SellerModuleTypes.SellerModules.Prospect)
         End If
         Seller = Nothing
     End Sub

@@ -16,8 +16,8 @@ Partial Class frmRehabBuyer
     Friend WithEvents itmFileOpenContent As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents rbpCalls As DevExpress.XtraBars.Ribbon.RibbonPage
     Protected WithEvents itmNew As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents UiNotes1 As TigerGrid.uiNotes
-    Friend WithEvents UiFiles1 As TigerGrid.uiFiles
+    Friend WithEvents UiNotes1 As uiNotes
+    Friend WithEvents UiFiles1 As uiFiles
     Friend WithEvents rbpAttachFiles As DevExpress.XtraBars.Ribbon.RibbonPage
     Friend WithEvents rbpNotes As DevExpress.XtraBars.Ribbon.RibbonPage
     Friend WithEvents itmCallNew As DevExpress.XtraBars.BarButtonItem
@@ -31,7 +31,7 @@ Partial Class frmRehabBuyer
 	Friend WithEvents itmFileSaveAs As DevExpress.XtraBars.BarButtonItem
 	Friend WithEvents RibbonPageGroup5 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
 	Friend WithEvents RibbonPageGroup2 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
-	Friend WithEvents UiCalls1 As TigerGrid.uiCalls
+	Friend WithEvents UiCalls1 As uiCalls
 	Friend WithEvents itmLocationAdd As DevExpress.XtraBars.BarButtonItem
 	Friend WithEvents itmLocationRemove As DevExpress.XtraBars.BarButtonItem
 	Friend WithEvents rpgLoanPacket As DevExpress.XtraBars.Ribbon.RibbonPage
@@ -39,9 +39,9 @@ Partial Class frmRehabBuyer
 	Friend WithEvents itmPacketNew As DevExpress.XtraBars.BarButtonItem
 	Friend WithEvents itmPacketOpen As DevExpress.XtraBars.BarButtonItem
 	Friend WithEvents itmPacketDelete As DevExpress.XtraBars.BarButtonItem
-	Friend WithEvents UiLoanPackets1 As TigerGrid.uiLoanPacketList
-	Friend WithEvents UiResidenceList1 As TigerGrid.uiResidenceList
-	Friend WithEvents UiEmploymentList1 As TigerGrid.uiEmploymentList
+	Friend WithEvents UiLoanPackets1 As uiLoanPacketList
+	Friend WithEvents UiResidenceList1 As uiResidenceList
+	Friend WithEvents UiEmploymentList1 As uiEmploymentList
 	Friend WithEvents RibbonPage1 As DevExpress.XtraBars.Ribbon.RibbonPage
 	Friend WithEvents RibbonPage2 As DevExpress.XtraBars.Ribbon.RibbonPage
 	Friend WithEvents itmEmploymentNew As DevExpress.XtraBars.BarButtonItem

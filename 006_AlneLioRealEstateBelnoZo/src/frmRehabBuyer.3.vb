@@ -100,7 +100,7 @@ Partial Public Class frmRehabBuyer
         If Not NewEntity_Click Is Nothing Then
             NewEntity_Click(Me)
         Else
-            Dim f As New frmRehabBuyer(New Data.EntityClasses.BuyerEntity)
+            Dim f As New frmRehabBuyer(New Data.EntityClasses.BuyerEntity With {.Discriminator = 1})
             Dim c As New frmContainer(f)
             ' This links the new form's close request to its container, so closing the buyer form
             ' also closes the container window around it.

@@ -103,6 +103,11 @@ Public Class frmRehabBuyersList
         PrintItem.PrintLetter(uiList.GetSelectedRows)
     End Sub
 
+    Private Sub itmEnvelope_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles itmEnvelope.ItemClick
+        If uiList.GetSelectedRows.Count = 0 Then Return
+        PrintItem.PrintEnvelopes(uiList.GetSelectedRows)
+    End Sub
+
     Private Sub itmPrintReport_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles itmPrintReport.ItemClick
         If uiList.GetSelectedRows.Count = 0 Then
             Return

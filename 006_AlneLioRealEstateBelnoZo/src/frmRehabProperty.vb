@@ -444,13 +444,13 @@ Public Class frmRehabProperty
     End Sub
 
     Private Sub itmPropertyNew_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles itmPropertyNew.ItemClick
-        ' A host that set NewEntity_Click decides how a new lead is shown. Otherwise a lead form
+        ' A host that set NewEntity_Click decides how a new lead is shown. Otherwise a rehab form
         ' is opened inside a new container.
         If Me.NewEntity_Click IsNot Nothing Then
             Me.NewEntity_Click(Me)
         Else
             Dim Container As frmContainer
-            Dim LeadForm As New frmPropertyLead(New Data.EntityClasses.PropertyleadEntity)
+            Dim LeadForm As New frmRehabProperty(New Data.EntityClasses.PropertyleadEntity)
             Container = New frmContainer(LeadForm)
             ' Closing the lead form closes its container too.
             LeadForm.CloseClick = AddressOf Container.CloseForm

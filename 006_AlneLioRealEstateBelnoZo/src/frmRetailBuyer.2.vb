@@ -102,7 +102,7 @@ Partial Public Class frmRetailBuyer
         If Not Me.NewEntity_Click Is Nothing Then
             Me.NewEntity_Click.Invoke(Me)
         Else
-            Dim f As New frmRetailBuyer(New BuyerEntity)
+            Dim f As New frmRetailBuyer(New BuyerEntity With {.Discriminator = 0})
             Dim cont As New frmContainer(f)
             ' Wires the new form's close to its container, so closing the form also closes the
             ' frmContainer.

@@ -269,7 +269,7 @@ Public Partial Class frmRetailBuyer
 
             ' Handlers run before anything is written. An exception from a handler lands in the
             ' Catch, and nothing is committed.
-            RaiseEvent SaveEntity_Click(Buyer)
+            If SaveEntity_Click IsNot Nothing Then SaveEntity_Click(Buyer)
             Database.SaveUnitOfWork(uow)
             Clear()
         Catch ex As Exception

@@ -43,7 +43,7 @@ Partial Public Class frmRetailProperty
             Exit Sub
         End If
 
-        Dim PropertyForm As New frmPropertyLead(New PropertyleadEntity)
+        Dim PropertyForm As New frmRetailProperty(New PropertyleadEntity)
         Dim Confirm As New frmContainer(PropertyForm)
 
         ' Closing the property form also closes the container that hosts it.
@@ -159,7 +159,9 @@ Partial Public Class frmRetailProperty
     End Sub
 
     Private Sub UiPropertyInformation1_FMVButton_Clicked(ByVal value As Decimal) Handles UiPropertyInformation1.FMVButton_Clicked
-
+        ' Kept as it is when there are no comparables or no square footage to base a value on.
+        If UiPropertyComparableList1.GetFMV(Val(UiPropertyInformation1.SquareFeet)) = 0 Then Return
+        UiPropertyInformation1.FMV = UiPropertyComparableList1.GetFMV(Val(UiPropertyInformation1.SquareFeet))
     End Sub
 
     Private Sub UiPropertyInformation1_GaragDoorQuantity_Changed(ByVal value As Integer) Handles UiPropertyInformation1.GaragDoorQuantity_Changed

@@ -69,7 +69,7 @@ Public Class frmSeller
     ''' </summary>
     Private Sub SetTrackers()
         Seller.Propertyowner.RemovedEntitiesTracker = PropertyOwnerTracker
-        Seller.Contactlocations.RemovedEntitiesTracker = ReminderContactTracker
+        Seller.Contactreminder.RemovedEntitiesTracker = ReminderContactTracker
         Seller.File.RemovedEntitiesTracker = FileTracker
         Seller.Note.RemovedEntitiesTracker = NoteTracker
         Seller.Calllog.RemovedEntitiesTracker = CallTracker
@@ -143,7 +143,7 @@ Public Class frmSeller
             ' With block below copies every control value over the entity. This must therefore run
             ' before that copy.
             If Me.UiSellerInformation1.ModuleType = "" Then
-                Me.UiSellerInformation1.ModuleType = SellerModuleTypes.GetModuleName(SellerModuleTypes.SellerModules.Seller)
+                Me.UiSellerInformation1.ModuleType = SellerModuleTypes.GetModuleName(SellerModuleTypes.SellerModules.SellerLead)
             End If
 
             If Seller.Note.DirtyEntities.Count > 0 Then
@@ -467,7 +467,7 @@ Public Class frmSeller
     End Sub
 
     Private Sub itmPropertyAdd_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles itmPropertyAdd.ItemClick
-        UiContactPropertyList1.AddProperty(PropertyModuleTypes.Modules.Seller)
+        UiContactPropertyList1.AddProperty(PropertyModuleTypes.Modules.PropertyLead)
     End Sub
 
     Private Sub itmPropertyDelete_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles itmPropertyDelete.ItemClick

@@ -33,10 +33,16 @@ Public Class frmSellerList
 
 #Region "Override Methods"
 
+    ''' <summary>
+    ''' The seller module this list loads and stamps on new records: seller leads unless the menu
+    ''' entry asks for another, such as Foreclosure.
+    ''' </summary>
+    Public SellerModule As SellerModules = SellerModules.SellerLeads
+
     Protected Overrides Sub LoadEntities()
-        ' Only seller-lead records are loaded. The module stamped on new records in the open
+        ' Only records of SellerModule are loaded. The module stamped on new records in the open
         ' handler must match this, or a saved record drops out of the list on the next refresh.
-        uiList.Entities = SellerBuilder.GetSellerLeads(SellerModules.SellerLeads)
+        uiList.Entities = SellerBuilder.GetSellerLeads(SellerModule)
     End Sub
 
     Private Sub frmSellerList_OpenEntity_Click(ByVal entity As SD.LLBLGen.Pro.ORMSupportClasses.IEntity2) Handles Me.OpenEntity_Click
@@ -50,7 +56,7 @@ Public Class frmSellerList
         ' Only unsaved records get the module name, so opening an existing record never moves it
         ' to another module.
         If _contact.IsNew Then
-            _contact.Module = SellerModuleTypes.GetModuleName(SellerModuleTypes.SellerModules.SellerLeads)
+            _contact.Module = SellerModuleTypes.GetModuleName(SellerModule)
         End If
 
         _contact = Nothing
@@ -89,7 +95,7 @@ Public Class frmSellerList
     End Sub
 
     Private Sub itmImport_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles itmImport.ItemClick
-        Importing()
+        CType(uiList, uiSellerList).Importing(SellerModule)
     End Sub
 
     Private Sub itmNew_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles itmNew.ItemClick

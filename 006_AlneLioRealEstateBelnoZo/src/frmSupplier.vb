@@ -347,11 +347,11 @@ Public Class frmSupplier
     End Sub
 
     ''' <summary>
-    ''' Opens a separate form for a new supplier in its own container; this form and its pending
-    ''' changes stay as they are.
+    ''' A host's NewEntity_Click takes over; otherwise a separate form for a new supplier opens in
+    ''' its own container; this form and its pending changes stay as they are.
     ''' </summary>
     Private Sub itmNew_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles itmNew.ItemClick
-        If NewEntity_Click IsNot Nothing Then NewEntity_Click(Me)
+        If NewEntity_Click IsNot Nothing Then NewEntity_Click(Me) : Return
         Dim frm As New frmSupplier(New SupplierEntity)
         With frm
             Dim container = New frmContainer(frm)

@@ -78,6 +78,11 @@ Public Class frmTeamList
         belnozo.PrintItem.PrintLetter(Me.uiList.GetSelectedRows())
     End Sub
 
+    Private Sub Envelope_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles Envelope.ItemClick
+        If uiList.GetSelectedRows.Count = 0 Then Return
+        PrintItem.PrintEnvelopes(uiList.GetSelectedRows)
+    End Sub
+
     Private Sub itmPrintReport_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles itmPrintReport.ItemClick
     End Sub
 

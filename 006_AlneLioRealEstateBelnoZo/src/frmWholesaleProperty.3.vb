@@ -9,10 +9,10 @@ Partial Public Class frmWholesaleProperty
 
    Public Sub Save()
       Try
-         ' An empty module type gets the name at index 0 here, before the With block below copies
+         ' An empty module type gets the wholesale module name here, before the With block below copies
          ' ModuleType into PropertyLead.Module, so a property is never saved with an empty module.
          If UiPropertyInformation1.ModuleType = "" Then
-            UiPropertyInformation1.ModuleType = Data.Builder.PropertyModuleTypes.GetModuleName(0)
+            UiPropertyInformation1.ModuleType = Data.Builder.PropertyModuleTypes.GetModuleName(Data.Builder.PropertyModuleTypes.Modules.WholesaleInventory)
          End If
 
          'Propertycostestimate
@@ -214,7 +214,7 @@ Partial Public Class frmWholesaleProperty
 #Region "Property Menu Methods"
 
    Private Sub itmCompCalculations_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles itmCompCalculations.ItemClick
-      UiPropertyComparableList1.ShowCalculations()
+      UiPropertyComparableList1.ShowCalculations(Val(UiPropertyInformation1.SquareFeet))
    End Sub
    Private Sub itmCompAdd_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles itmCompAdd.ItemClick
       UiPropertyComparableList1.AddComparables()
@@ -306,9 +306,9 @@ Partial Public Class frmWholesaleProperty
    Private Sub itmPropertyNew_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles itmPropertyNew.ItemClick
       If NewEntity_Click Is Nothing Then
          Dim container As frmContainer
-         ' With no NewEntity handler, this opens a frmPropertyLead for a new PropertyleadEntity
-         ' inside a frmContainer, not another wholesale form.
-         Dim frm As New frmPropertyLead(New PropertyleadEntity)
+         ' With no NewEntity handler, this opens a frmWholesaleProperty for a new PropertyleadEntity
+         ' inside a frmContainer.
+         Dim frm As New frmWholesaleProperty(New PropertyleadEntity)
          container = New frmContainer(frm)
          ' Close clicks on the new form are routed to the container's CloseForm.
          frm.CloseClick = New frmDetail.CloseForm(AddressOf container.CloseForm)
@@ -408,7 +408,9 @@ Partial Public Class frmWholesaleProperty
       UiPropertyInformation1.Equity = UiPropertyInformation1.FMV - UiLienList1.TotalLienAmount
    End Sub
    Private Sub UiPropertyInformation1_FMVButton_Clicked(ByVal value As Decimal) Handles UiPropertyInformation1.FMVButton_Clicked
-
+      ' Kept as it is when there are no comparables or no square footage to base a value on.
+      If UiPropertyComparableList1.GetFMV(Val(UiPropertyInformation1.SquareFeet)) = 0 Then Return
+      UiPropertyInformation1.FMV = UiPropertyComparableList1.GetFMV(Val(UiPropertyInformation1.SquareFeet))
    End Sub
 
 

@@ -128,7 +128,7 @@ Partial Public Class frmWorkEquity
             Dim frm As frmContainer
             ' The new window edits a fresh, unsaved BuyerEntity rather than a copy of the current
             ' buyer.
-            Dim frmBuyer As New frmWorkEquity(New BuyerEntity)
+            Dim frmBuyer As New frmWorkEquity(New BuyerEntity With {.Discriminator = 4})
             frm = New frmContainer(frmBuyer)
             ' Wiring CloseClick to the container means the new form's FormClose path closes the
             ' container instead of only the inner form.

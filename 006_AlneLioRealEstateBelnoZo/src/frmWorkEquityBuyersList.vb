@@ -94,6 +94,11 @@ Public Class frmWorkEquityBuyersList
         PrintItem.PrintLetter(Me.uiList.GetSelectedRows)
     End Sub
 
+    Private Sub itmPrintEnvelope_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles itmPrintEnvelope.ItemClick
+        If uiList.GetSelectedRows.Count = 0 Then Return
+        PrintItem.PrintEnvelopes(uiList.GetSelectedRows)
+    End Sub
+
     Private Sub itmPrintReport_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles itmPrintReport.ItemClick
         If Me.uiList.GetSelectedRows.Count = 0 Then Return
         ' PrintReport takes an EntityCollection, so the selection is cast before it is passed with

@@ -278,7 +278,7 @@ Partial Public Class frmWorkEquityProperty
 
             ' Handlers run before the commit. They see the lead with the copied values, and they
             ' have already run if SaveUnitOfWork then throws.
-            RaiseEvent SaveEntity_Click(PropertyLead)
+            If SaveEntity_Click IsNot Nothing Then SaveEntity_Click(PropertyLead)
             Database.SaveUnitOfWork(uow)
             ' Clear is reached only when SaveUnitOfWork returns without throwing.
             Clear()
@@ -293,7 +293,7 @@ Partial Public Class frmWorkEquityProperty
     ''' The toolbar handlers below only forward to the matching control, and the work happens there.
     ''' </summary>
     Private Sub itmCompCalculations_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles itmCompCalculations.ItemClick
-        UiPropertyComparableList1.ShowCalculations()
+        UiPropertyComparableList1.ShowCalculations(Val(UiPropertyInformation1.SquareFeet))
     End Sub
 
     Private Sub itmCompAdd_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles itmCompAdd.ItemClick
@@ -377,15 +377,15 @@ Partial Public Class frmWorkEquityProperty
     End Sub
 
     ''' <summary>
-    ''' Close_ClickEvent is the backing field of the Close_Click event. It is Nothing when no
+    ''' Close_Click is the delegate set through CloseClick. It is Nothing when no
     ''' handler is attached, and then the form closes itself. Otherwise closing is left to the
     ''' handler, which receives this form.
     ''' </summary>
     Protected Overridable Sub FormClose()
-        If Close_ClickEvent Is Nothing Then
+        If Close_Click Is Nothing Then
             Me.Close()
         Else
-            RaiseEvent Close_Click(Me)
+            Close_Click(Me)
         End If
     End Sub
 

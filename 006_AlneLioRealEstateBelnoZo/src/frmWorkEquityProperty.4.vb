@@ -13,7 +13,7 @@ Partial Public Class frmWorkEquityProperty
         If XtraMessageBox.Show(Me, "Are you sure you want to delete the Current Property?", _
                           "Delete Confirm", MessageBoxButtons.YesNo) = DialogResult.Yes Then
             Try
-                RaiseEvent DeleteEntity_Click(PropertyLead)
+                If DeleteEntity_Click IsNot Nothing Then DeleteEntity_Click(PropertyLead)
                 Database.DeleteEntity(PropertyLead)
                 FormClose()
             Catch ex As Exception
@@ -25,14 +25,14 @@ Partial Public Class frmWorkEquityProperty
     End Sub
 
     Private Sub itmPropertyNew_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles itmPropertyNew.ItemClick
-        ' NewEntity_ClickEvent is the event's backing delegate, and it is Nothing when no one
+        ' NewEntity_Click is the delegate set through NewClick, and it is Nothing when no one
         ' listens. If a listener exists, it decides how a new property is opened and no form is
         ' created here.
-        If Not NewEntity_ClickEvent Is Nothing Then
-            RaiseEvent NewEntity_Click(Me)
+        If Not NewEntity_Click Is Nothing Then
+            NewEntity_Click(Me)
             Return
         End If
-        Dim frm As New frmPropertyLead(New PropertyleadEntity)
+        Dim frm As New frmWorkEquityProperty(New PropertyleadEntity)
         Dim container As New frmContainer(frm)
         ' Closing the property form calls the container's CloseForm, so the wrapper does not
         ' outlive the form it hosts.
@@ -125,7 +125,9 @@ Partial Public Class frmWorkEquityProperty
     End Sub
 
     Private Sub UiPropertyInformation1_FMVButton_Clicked(ByVal value As Decimal) Handles UiPropertyInformation1.FMVButton_Clicked
-
+        ' Kept as it is when there are no comparables or no square footage to base a value on.
+        If UiPropertyComparableList1.GetFMV(Val(UiPropertyInformation1.SquareFeet)) = 0 Then Return
+        UiPropertyInformation1.FMV = UiPropertyComparableList1.GetFMV(Val(UiPropertyInformation1.SquareFeet))
     End Sub
 
     Private Sub UiPropertyInformation1_GaragDoorQuantity_Changed(ByVal value As Integer) Handles UiPropertyInformation1.GaragDoorQuantity_Changed

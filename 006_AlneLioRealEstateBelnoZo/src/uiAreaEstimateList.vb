@@ -10,7 +10,7 @@ Public Class uiAreaEstimateList
         ' Overrides the designer's ColumnAutoWidth = False, so it must stay after
         ' InitializeComponent.
         GridView1.OptionsView.ColumnAutoWidth = True
-        Call AlneLio.RealEstate.Data.EstimateAction.AddActionTypes(Me.cbAction)
+        Call EstimateAction.AddActionTypes(Me.cbAction)
 
     End Sub
 

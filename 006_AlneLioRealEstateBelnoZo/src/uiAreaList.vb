@@ -56,6 +56,7 @@ Public Class uiAreaList
             Next
             For i = 0 To DataCollection.Count - 1
                 Me.Locations.Remove(DataCollection(i))
+                RaiseEvent RemoveArea_Click(DataCollection(i))
             Next
             GridView1.DeleteSelectedRows()
         End If

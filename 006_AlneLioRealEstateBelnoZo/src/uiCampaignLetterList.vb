@@ -51,7 +51,7 @@ Public Class uiCampaignLetterList
                 ' Each new letter is stamped with the current time and CurrentUser's UserID.
                 newcampaignletter.Updatetimestamp = Date.Now()
                 newcampaignletter.Updateuser = CurrentUser.GetCurrentUser.UserID
-                newcampaignletter.Maildays = alltemplates.Count
+                newcampaignletter.Maildays = Letters.Count
                 Letters.Add(newcampaignletter)
             Next
         End If

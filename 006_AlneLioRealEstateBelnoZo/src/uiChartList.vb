@@ -41,7 +41,7 @@ Public Class uiChartList
     Private Sub uiTemplateList_Delete_Click(ByVal item As IEntity2) Handles MyBase.Delete_Click
         Dim chart As ChartEntity = CType(item, ChartEntity)
         Try
-            InterfaceLayout.DeleteLayout(chart.Chartid, Database.DirectoryPath)
+            InterfaceLayout.DeleteLayout(chart.Chartid)
 
         Catch ex As Exception
             XtraMessageBox.Show(ex.ToString, "Chart Deletion Error")

@@ -44,6 +44,7 @@ Public Class uiContactPropertyList
         Form_.DeleteClick = AddressOf RemoveEntity
 
         ShowDetailForm(Form_)
+        Form_.Show()
 
     End Sub
 

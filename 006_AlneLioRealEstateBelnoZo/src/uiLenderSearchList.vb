@@ -46,11 +46,11 @@ Public Class uiLenderSearchList
 
     End Sub
 
-    Public Sub SaveLayout()
+    Public Overloads Sub SaveLayout()
         Me.SaveLayout(LayoutName)
     End Sub
 
-    Public Sub RestoreLayout()
+    Public Overloads Sub RestoreLayout()
         Me.RestoreLayout(LayoutName)
     End Sub
 

@@ -23,7 +23,7 @@ Partial Public Class uiListBase
     Private WithEvents _Entities As SD.LLBLGen.Pro.ORMSupportClasses.IEntityCollection2
 
     Protected RemoveTracker As New EntityCollection
-    Protected WithEvents SearchWorker As New System.ComponentModel.BackgroundWorker
+    Protected WithEvents SearchWorker As New System.ComponentModel.BackgroundWorker With {.WorkerSupportsCancellation = True}
     Protected uow As New SD.LLBLGen.Pro.ORMSupportClasses.UnitOfWork2
 
 
@@ -72,13 +72,9 @@ Partial Public Class uiListBase
 
 
     ''' <summary>
-    ''' Returns Nothing, not an empty collection, when no row is selected, so callers must check for
-    ''' Nothing first.
+    ''' Returns an empty collection when no row is selected, so callers can test Count.
     ''' </summary>
     Public Function GetSelectedRows() As SD.LLBLGen.Pro.ORMSupportClasses.IEntityCollection2
-        If GridView1.SelectedRowsCount = 0 Then
-            Return Nothing
-        End If
         Dim i As Integer
         Dim SelectedRows As New EntityCollection(Entities.EntityFactoryToUse)
         For i = 0 To GridView1.SelectedRowsCount - 1

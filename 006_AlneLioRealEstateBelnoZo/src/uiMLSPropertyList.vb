@@ -100,11 +100,11 @@ ExitLoop:
         objImportHandler = Nothing
     End Sub
 
-    Public Sub SaveLayout()
+    Public Overloads Sub SaveLayout()
         SaveLayout(LayoutName)
     End Sub
 
-    Public Sub RestoreLayout()
+    Public Overloads Sub RestoreLayout()
         RestoreLayout(LayoutName)
     End Sub
 

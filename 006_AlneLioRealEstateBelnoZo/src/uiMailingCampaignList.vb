@@ -35,11 +35,11 @@ Public Class uiMailingCampaignList
         dlg.Show()
     End Sub
 
-    Public Sub SaveLayout()
+    Public Overloads Sub SaveLayout()
         Me.SaveLayout(LayoutName)
     End Sub
 
-    Public Sub RestoreLayout()
+    Public Overloads Sub RestoreLayout()
         Me.RestoreLayout(LayoutName)
     End Sub
 

@@ -43,11 +43,11 @@ Public Class uiNoteBuyerLenderList
         End If
         importer = Nothing
     End Sub
-    Public Sub SaveLayout()
+    Public Overloads Sub SaveLayout()
         Me.SaveLayout(LayoutName)
     End Sub
 
-    Public Sub RestoreLayout()
+    Public Overloads Sub RestoreLayout()
         Me.RestoreLayout(LayoutName)
     End Sub
 End Class

@@ -11,7 +11,6 @@ Public Class uiPropertyComparableList
 
 #Region " Class Member Declarations "
     Private Comparables As New EntityCollection(Of ComparablepropertyEntity)
-    Private SquareFeet As Integer
 #End Region
 
 #Region " Events "
@@ -125,8 +124,8 @@ nextRecord:
     End Sub
 
     ''' <summary>
-    ''' The SquareFeet parameter hides the field of the same name. With one comparable sold at
-    ''' 200000 over 1000 sq ft, 1200 sq ft returns 240000.
+    ''' Subject square feet times the average price per square foot of the comparables; 0 with
+    ''' none. With one comparable sold at 200000 over 1000 sq ft, 1200 sq ft returns 240000.
     ''' </summary>
     Public Function GetFMV(ByVal SquareFeet As Double) As Double
         Dim tmp As ComparablepropertyEntity
@@ -134,14 +133,15 @@ nextRecord:
         For Each tmp In Me.Comparables
             sumSQF += CType(tmp.Salesprice / tmp.Squarefeet, System.Double)
         Next
-        Return SquareFeet * sumSQF
+        If Me.Comparables.Count = 0 Then Return 0
+        Return SquareFeet * sumSQF / Me.Comparables.Count
     End Function
 
     ''' <summary>
-    ''' Uses the SquareFeet field, not a parameter. The average price per square foot is the sum of
+    ''' SquareFeet is the subject's. The average price per square foot is the sum of
     ''' the ratios over the count, so ratios 200 and 250 give 225.
     ''' </summary>
-    Public Sub ShowCalculations()
+    Public Sub ShowCalculations(ByVal SquareFeet As Double)
 
         Dim tmp As ComparablepropertyEntity
         Dim numComps As Integer
@@ -159,7 +159,8 @@ nextRecord:
             SumSquareFeet += CType(tmp.Squarefeet, System.Double)
         Next
 
-        frm.FMV = CDec(SquareFeet * SumSqf)
+        If Me.Comparables.Count = 0 Then Return
+        frm.FMV = CDec(GetFMV(SquareFeet))
         frm.PricePerSqFeet = CDec(SumSqf / Me.Comparables.Count)
         frm.AverageSqFeet = CStr(SumSquareFeet / Me.Comparables.Count)
         ' VB "/" is floating-point division, so 7 days over 2 comparables shows as "3.5".

@@ -83,10 +83,10 @@ Public Class uiPropertySearchList
 
         ' New, Save and Delete on the detail form are routed back to this list; Close closes the
         ' container.
-        AddHandler frm.NewClick, AddressOf NewEntity
-        AddHandler frm.SaveClick, AddressOf AddEntity
-        AddHandler frm.DeleteClick, AddressOf RemoveEntity
-        AddHandler frm.CloseClick, AddressOf frmC.CloseForm
+        frm.NewClick = AddressOf NewEntity
+        frm.SaveClick = AddressOf AddEntity
+        frm.DeleteClick = AddressOf RemoveEntity
+        frm.CloseClick = AddressOf frmC.CloseForm
 
         ' VB string equality treats Nothing as equal to "", so a null address also gets the
         ' "Property" title.
@@ -108,11 +108,11 @@ Public Class uiPropertySearchList
     ''' </summary>
     Private Const LayoutName As String = "PropertySearchListLayout"
 
-    Public Sub SaveLayout()
+    Public Overloads Sub SaveLayout()
         Me.SaveLayout(LayoutName)
     End Sub
 
-    Public Sub RestoreLayout()
+    Public Overloads Sub RestoreLayout()
         Me.RestoreLayout(LayoutName)
     End Sub
 

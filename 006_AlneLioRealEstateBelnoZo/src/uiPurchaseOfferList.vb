@@ -40,11 +40,11 @@ Public Class uiPurchaseOfferList
 
 #Region " Methods "
 
-    Public Sub SaveLayout()
+    Public Overloads Sub SaveLayout()
         SaveLayout(LayoutName)
     End Sub
 
-    Public Sub RestoreLayout()
+    Public Overloads Sub RestoreLayout()
         RestoreLayout(LayoutName)
     End Sub
 

@@ -136,11 +136,11 @@ skip:
         ShowMaterial(New MaterialEntity)
     End Sub
 
-    Public Sub SaveLayout()
+    Public Overloads Sub SaveLayout()
         SaveLayout(LayoutName)
     End Sub
 
-    Public Sub RestoreLayout()
+    Public Overloads Sub RestoreLayout()
         RestoreLayout(LayoutName)
     End Sub
 

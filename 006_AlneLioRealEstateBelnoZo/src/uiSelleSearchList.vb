@@ -54,7 +54,7 @@ Public Class uiSelleSearchList
         ' Entities is replaced only on OK; cancelling keeps the current results.
         If dlock.ShowDialog() = DialogResult.OK Then
             With dlock
-                Entities = SellerBuilder.FilterCollection(.City, .County, .Zip, .Area, .PropertyType, .PropertyStatus, Convert.ToInt32(.Beds), Convert.ToInt32(.Baths), .FromSquareFeet, .ToSquareFeet, .ToFMV, .FromSquareFeet, .FirstName, .LastName, .LeadType, .Status)
+                Entities = SellerBuilder.FilterCollection(.City, .County, .Zip, .Area, .PropertyType, .PropertyStatus, Convert.ToInt32(.Beds), Convert.ToInt32(.Baths), .FromSquareFeet, .ToSquareFeet, .ToFMV, .FromFMV, .FirstName, .LastName, .LeadType, .Status)
             End With
         End If
         dlock = Nothing

@@ -43,9 +43,9 @@ Public Class uiSellerList
 
     Public Overrides Sub Search()
         Dim dlg As New dlgSellerSearch()
-        ' Cancelling keeps the current list. Results are always limited to the tigerseller module.
+        ' Cancelling keeps the current list. Results are always limited to the seller-lead module.
         If dlg.ShowDialog = DialogResult.OK Then
-            Entities = SellerBuilder.FilterCollection(dlg.UiLeadTypeTextButton1.SelectedText, dlg.UiSellerStatusTextButton1.SelectedText, dlg.City, dlg.State, SellerModuleTypes.GetModuleName(SellerModuleTypes.SellerModules.tigerseller))
+            Entities = SellerBuilder.FilterCollection(dlg.UiLeadTypeTextButton1.SelectedText, dlg.UiSellerStatusTextButton1.SelectedText, dlg.City, dlg.State, SellerModuleTypes.GetModuleName(SellerModuleTypes.SellerModules.SellerLead))
         End If
         dlg = Nothing
     End Sub
@@ -53,12 +53,12 @@ Public Class uiSellerList
 
         Dim im As PropertyLeadImportBuilder
 
-        ' Only tigerforeclosures uses the foreclosure importer; anything else imports as property
+        ' Only Foreclosure uses the foreclosure importer; anything else imports as property
         ' leads.
         Select Case value
-            Case SellerModuleTypes.SellerModules.tigerforeclosures
+            Case SellerModuleTypes.SellerModules.Foreclosure
                 im = New ForeclosureLeadImportBuilder
-            Case SellerModuleTypes.SellerModules.tigerseller
+            Case SellerModuleTypes.SellerModules.SellerLead
                 im = New PropertyLeadImportBuilder
             Case Else
                 im = New PropertyLeadImportBuilder
@@ -83,7 +83,7 @@ Public Class uiSellerList
     End Sub
     Public Overrides Sub Importing()
 
-        ImportSellers(SellerModuleTypes.SellerModules.tigerseller)
+        ImportSellers(SellerModuleTypes.SellerModules.SellerLead)
 
     End Sub
 

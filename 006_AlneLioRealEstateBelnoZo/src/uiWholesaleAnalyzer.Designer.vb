@@ -87,7 +87,7 @@ Partial Class uiWholesaleAnalyzer
         '
         'CashflowCollectionBindingSource
         '
-        Me.CashflowCollectionBindingSource.DataSource = GetType(AlneLio.RealEstate.Data.CashflowCollection)
+        Me.CashflowCollectionBindingSource.DataSource = GetType(CashflowCollection)
         '
         'fieldEquity
         '

@@ -56,7 +56,9 @@ Public Class SelectionTypeBuilder
                 Return "Chart Type"
             Case ListType.ReportType
                 Return "Report Type"
-            ' Any value without a case, ContractorType included, maps to "", which
+            Case ListType.ContractorType
+                Return "Contractor Type"
+            ' Any value without a case maps to "", which
             ' GetSelectionType treats as unknown.
             Case Else
                 Return ""
