@@ -47,6 +47,11 @@ Namespace TXTextControl
             End Set
         End Property
 
+        ''' <summary>Inserts RTF or plain text in place of the selection.</summary>
+        Public Sub Load(ByVal data As String, ByVal type As StringStreamType)
+            If type = StringStreamType.PlainText Then Box.SelectedText = data Else Box.SelectedRtf = data
+        End Sub
+
         Private ReadOnly Property CurrentFont As Font
             Get
                 Return If(Box.SelectionFont, Box.Font)
