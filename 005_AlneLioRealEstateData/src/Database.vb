@@ -33,14 +33,28 @@ Public Class Database
     Private Path As String
     Private Progress As New dlgProgress
 
-    Public Shared DirectoryPath As String = "C:\Program Files\Common Files\AlneLio\RealEstate2\"
+    Public Shared DirectoryPath As String = GetDirectoryPath("C:\Program Files\Common Files\AlneLio\RealEstate2\")
     ''' <summary>
     ''' DataPath is built once, when the type is first used. Changing DirectoryPath afterwards does
     ''' not change DataPath.
     ''' </summary>
     Public Shared DataPath As String = DirectoryPath & "PRIVAROREALESTATE.tgr"
 
-    Private Shared sqlCon As New FbConnectionStringBuilder
+    ''' <summary>
+    ''' The appSettings key DataDirectory of the executable's .config replaces the default folder. A
+    ''' relative value is taken from the executable's folder.
+    ''' </summary>
+    Private Shared Function GetDirectoryPath(ByVal defaultPath As String) As String
+        Dim setting As String = System.Configuration.ConfigurationManager.AppSettings("DataDirectory")
+        If String.IsNullOrEmpty(setting) Then Return defaultPath
+        Return IO.Path.GetFullPath(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, setting)).TrimEnd(IO.Path.DirectorySeparatorChar) & IO.Path.DirectorySeparatorChar
+    End Function
+
+    ''' <summary>
+    ''' Connections are not pooled: each closes its attachment at once on its own thread. Pooled
+    ''' attachments closed later by the pool's timer or at exit can hang the embedded engine.
+    ''' </summary>
+    Private Shared sqlCon As New FbConnectionStringBuilder With {.Pooling = False}
     Friend Shared Connection As String
 
     Public Enum VersionCheck
@@ -56,6 +70,7 @@ Public Class Database
         Web
         Network
         InternetNetwork
+        SqlClient
     End Enum
 
     ''' <summary>
@@ -109,6 +124,7 @@ Public Class Database
             Case VersionCheck.Failed
                 result = False
             Case VersionCheck.DatabaseIsOlder
+                result = UpdateDatabase()
             Case VersionCheck.DatabaseIsMoreNew
                 result = True
             Case VersionCheck.DatabaseNotFound
@@ -189,6 +205,8 @@ Public Class Database
 
             Dim entity As AppinfoEntity
             entity = New AppinfoEntity("Version")
+            ' Fetched first, so the save updates the existing row instead of inserting a second.
+            GetEntity(entity)
             entity.Value = Application.ProductVersion.ToString()
             SaveEntity(entity)
             entity = Nothing
@@ -202,20 +220,20 @@ Public Class Database
     End Function
 
     Private Function RunScript(ByVal SQL As TextReader) As Boolean
-        Dim Script As New FirebirdSql.Data.Isql.FbScript(SQL)
+        Dim Script As New FirebirdSql.Data.Isql.FbScript(SQL.ReadToEnd())
 
         Try
             Script.Parse()
 
             Using Con As New FbConnection(sqlCon.ToString())
-                Dim Line As String
+                Dim Line As FirebirdSql.Data.Isql.FbStatement
 
                 Dim batch As New FirebirdSql.Data.Isql.FbBatchExecution(Con)
                 For Each Line In Script.Results
-                    batch.SqlStatements.Add(Line)
+                    batch.Statements.Add(Line)
                 Next
 
-                batch.Execute()
+                batch.Execute(True)
             End Using
 
             Return True
@@ -327,7 +345,7 @@ Public Class Database
         archive.Open(Path)
         For Each entry As C1.C1Zip.C1ZipEntry In archive.Entries
             ' String = compares case-sensitively, so the entry name must match exactly.
-            If entry.FileName = "ALNELIO.TGR" Then
+            If entry.FileName = "PRIVAROREALESTATE.tgr" Then
                 backupSelected = True
                 Exit For
             End If

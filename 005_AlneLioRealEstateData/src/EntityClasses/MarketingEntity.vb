@@ -399,6 +399,10 @@ Namespace EntityClasses
 			Me.Validator = validator
 			InitClassMembers()
 
+			If Me.Fields.State = EntityState.New Then
+				Marketingid = Guid.NewGuid().ToString
+			End If
+
 			OnInitialized()
 		End Sub
 

@@ -451,6 +451,7 @@ Namespace EntityClasses
 			' the fields are in the New state. A fields object passed in from an earlier fetch
 			' keeps its stored value.
 			If Fields.State = EntityState.New Then
+				Me.Bidid = Guid.NewGuid().ToString
 				Me.Createtimestamp = Date.Now()
 			End If
 			' __LLBLGENPRO_USER_CODE_REGION_START InitClassEmpty
