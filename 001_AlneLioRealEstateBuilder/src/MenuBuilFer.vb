@@ -87,6 +87,7 @@ Public Class ProfessionalScriptMenuBuilder
   List.Listview.Items.Add(New HardMoneyScriptItem)
   List.Listview.Items.Add(New LandlordScriptItem)
   List.Listview.Items.Add(New NotebuyerScriptItem)
+  List.Listview.Items.Add(New PrivatLenderScriptItem)
   List.Listview.Items.Add(New OwnerfinanceScriptItem)
   List.Listview.Items.Add(New RehabBuyerScriptItem)
   List.Listview.Items.Add(New RetailBuyerScriptItem)

@@ -23,7 +23,7 @@ Public Class OwnerFinanceBuyerScript
         Buyer.Discriminator = 3
         SetFields()
     End Sub
-    Protected Overrides Sub SetFields()
+    Protected Overrides Sub SetFields() Implements IScript.SetFields
         ' Base fields are added first, so the type-specific fields come after them in the
         ' layout.
         MyBase.SetFields()
@@ -33,7 +33,7 @@ Public Class OwnerFinanceBuyerScript
 
         End With
     End Sub
-    Public Overrides Sub RefreshScript()
+    Public Overrides Sub RefreshScript() Implements IScript.RefreshScript
         MyBase.RefreshScript()
         MoveInDate.Text = String.Empty
     End Sub
@@ -58,11 +58,11 @@ Public Class OwnerFinanceBuyerScript
 
     End Sub
 
-    Public Overrides Sub RestoreLayout()
+    Public Overrides Sub RestoreLayout() Implements IScript.RestoreLayout
         MyBase.RestoreLayout()
     End Sub
 
-    Public Overrides Sub SaveLayout()
+    Public Overrides Sub SaveLayout() Implements IScript.SaveLayout
         MyBase.SaveLayout()
     End Sub
 
@@ -93,14 +93,14 @@ Public Class WorkEquityBuyerScript
         Buyer.Discriminator = 4
         SetFields()
     End Sub
-    Protected Overrides Sub SetFields()
+    Protected Overrides Sub SetFields() Implements IScript.SetFields
         MyBase.SetFields()
         With MyBase.Scriptlayout
             MoveInDate = .DateBox("Move In Date")
             WorkType = .TextBox("Work Type")
         End With
     End Sub
-    Public Overrides Sub RefreshScript()
+    Public Overrides Sub RefreshScript() Implements IScript.RefreshScript
         MyBase.RefreshScript()
         MoveInDate.Text = String.Empty
         WorkType.Text = String.Empty
@@ -120,11 +120,11 @@ Public Class WorkEquityBuyerScript
 
     End Sub
 
-    Public Overrides Sub RestoreLayout()
+    Public Overrides Sub RestoreLayout() Implements IScript.RestoreLayout
         MyBase.RestoreLayout()
     End Sub
 
-    Public Overrides Sub SaveLayout()
+    Public Overrides Sub SaveLayout() Implements IScript.SaveLayout
         MyBase.SaveLayout()
     End Sub
 
@@ -152,7 +152,7 @@ Public Class RehabBuyerScript
         Buyer.Discriminator = 1
         SetFields()
     End Sub
-    Protected Overrides Sub SetFields()
+    Protected Overrides Sub SetFields() Implements IScript.SetFields
         MyBase.SetFields()
         With MyBase.Scriptlayout
 
@@ -162,7 +162,7 @@ Public Class RehabBuyerScript
 
         End With
     End Sub
-    Public Overrides Sub RefreshScript()
+    Public Overrides Sub RefreshScript() Implements IScript.RefreshScript
         MyBase.RefreshScript()
         CompanyName.Text = String.Empty
         MinimumProfit.Text = String.Empty
@@ -188,11 +188,11 @@ Public Class RehabBuyerScript
 
     End Sub
 
-    Public Overrides Sub RestoreLayout()
+    Public Overrides Sub RestoreLayout() Implements IScript.RestoreLayout
         MyBase.RestoreLayout()
     End Sub
 
-    Public Overrides Sub SaveLayout()
+    Public Overrides Sub SaveLayout() Implements IScript.SaveLayout
         MyBase.SaveLayout()
     End Sub
 

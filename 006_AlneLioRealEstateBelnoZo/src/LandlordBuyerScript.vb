@@ -19,11 +19,11 @@ Public Class LandlordBuyerScript
         MyBase.New(Script, layout)
         ' The discriminator is set before any save so that the record is stored as a landlord
         ' buyer.
-        Buyer.Discriminator = EntityFlags.Landlord
+        Buyer.Discriminator = Data.Builder.BuyerBuilder.BuyerTypes.Landlord
         SetFields()
     End Sub
 
-    Protected Overrides Sub SetFields()
+    Protected Overrides Sub SetFields() Implements IScript.SetFields
         MyBase.SetFields()
         With Scriptlayout
             CompanyName = .TextBox(Fields.BuyerCompanyName)
@@ -32,7 +32,7 @@ Public Class LandlordBuyerScript
         End With
     End Sub
 
-    Public Overrides Sub RefreshScript()
+    Public Overrides Sub RefreshScript() Implements IScript.RefreshScript
         MyBase.RefreshScript()
         CompanyName.Text = ""
         Cashflow.Text = ""
@@ -57,11 +57,11 @@ Public Class LandlordBuyerScript
         End Try
     End Sub
 
-    Public Overrides Sub RestoreLayout()
+    Public Overrides Sub RestoreLayout() Implements IScript.RestoreLayout
         MyBase.RestoreLayout()
     End Sub
 
-    Public Overrides Sub SaveLayout()
+    Public Overrides Sub SaveLayout() Implements IScript.SaveLayout
         MyBase.SaveLayout()
     End Sub
 

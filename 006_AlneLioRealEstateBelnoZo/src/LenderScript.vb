@@ -201,7 +201,7 @@ Public Class NotebuyerScript
         Lender.Discriminator = 2
         SetFields()
     End Sub
-    Protected Overrides Sub SetFields()
+    Protected Overrides Sub SetFields() Implements IScript.SetFields
         MyBase.SetFields()
         With MyBase.Scriptlayout
 
@@ -211,7 +211,7 @@ Public Class NotebuyerScript
             ITV = .PercentageTextBox("ITV")
         End With
     End Sub
-    Public Overrides Sub RefreshScript()
+    Public Overrides Sub RefreshScript() Implements IScript.RefreshScript
         MyBase.RefreshScript()
         NoteTypes.Text = String.Empty
         Yield.EditValue = 0
@@ -236,11 +236,11 @@ Public Class NotebuyerScript
         End Try
 
     End Sub
-    Public Overrides Sub RestoreLayout()
+    Public Overrides Sub RestoreLayout() Implements IScript.RestoreLayout
         MyBase.RestoreLayout()
     End Sub
 
-    Public Overrides Sub SaveLayout()
+    Public Overrides Sub SaveLayout() Implements IScript.SaveLayout
         MyBase.SaveLayout()
     End Sub
 
@@ -270,13 +270,13 @@ Public Class HardmoneyScript
         Lender.Discriminator = 1
         SetFields()
     End Sub
-    Protected Overrides Sub SetFields()
+    Protected Overrides Sub SetFields() Implements IScript.SetFields
         MyBase.SetFields()
         With MyBase.Scriptlayout
             InterestRate = .PercentageTextBox("Interest Rate")
         End With
     End Sub
-    Public Overrides Sub RefreshScript()
+    Public Overrides Sub RefreshScript() Implements IScript.RefreshScript
         MyBase.RefreshScript()
         InterestRate.EditValue = 0
     End Sub
@@ -292,11 +292,11 @@ Public Class HardmoneyScript
             XtraMessageBox.Show(ex.ToString, "Error Saving")
         End Try
     End Sub
-    Public Overrides Sub RestoreLayout()
+    Public Overrides Sub RestoreLayout() Implements IScript.RestoreLayout
         MyBase.RestoreLayout()
     End Sub
 
-    Public Overrides Sub SaveLayout()
+    Public Overrides Sub SaveLayout() Implements IScript.SaveLayout
         MyBase.SaveLayout()
     End Sub
 
@@ -333,7 +333,7 @@ Public Class PrivatelenderScript
         Lender.Discriminator = 3
         SetFields()
     End Sub
-    Protected Overrides Sub SetFields()
+    Protected Overrides Sub SetFields() Implements IScript.SetFields
         MyBase.SetFields()
         With MyBase.Scriptlayout
             InterestRate = .PercentageTextBox("Interest Rate")
@@ -346,7 +346,7 @@ Public Class PrivatelenderScript
             .AddControl(LeadType, "Lead Type")
         End With
     End Sub
-    Public Overrides Sub RefreshScript()
+    Public Overrides Sub RefreshScript() Implements IScript.RefreshScript
         MyBase.RefreshScript()
         InterestRate.EditValue = 0
         PrivateType.Text = String.Empty
@@ -376,11 +376,11 @@ Public Class PrivatelenderScript
             XtraMessageBox.Show(ex.ToString, "Error Saving")
         End Try
     End Sub
-    Public Overrides Sub RestoreLayout()
+    Public Overrides Sub RestoreLayout() Implements IScript.RestoreLayout
         MyBase.RestoreLayout()
     End Sub
 
-    Public Overrides Sub SaveLayout()
+    Public Overrides Sub SaveLayout() Implements IScript.SaveLayout
         MyBase.SaveLayout()
     End Sub
     Public Sub DeleteScript() Implements IScript.DeleteScript

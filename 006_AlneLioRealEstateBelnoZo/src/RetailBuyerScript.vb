@@ -11,18 +11,18 @@ Public Class RetailBuyerScript
     Sub New(ByVal Script As RetailBuyerScriptEntity, ByVal layout As DevExpress.XtraLayout.LayoutControl)
         MyBase.New(Script, layout)
         ' The discriminator is set before any save so that the record is stored as a retail buyer.
-        Buyer.Discriminator = EntityFlags.Retail
+        Buyer.Discriminator = Data.Builder.BuyerBuilder.BuyerTypes.Retail
         SetFields()
     End Sub
 
-    Protected Overrides Sub SetFields()
+    Protected Overrides Sub SetFields() Implements IScript.SetFields
         MyBase.SetFields()
         With Scriptlayout
             MoveInDate = .DateBox(Fields.BuyerMoveInDate)
         End With
     End Sub
 
-    Public Overrides Sub RefreshScript()
+    Public Overrides Sub RefreshScript() Implements IScript.RefreshScript
         MyBase.RefreshScript()
         MoveInDate.Text = ""
     End Sub
@@ -42,11 +42,11 @@ Public Class RetailBuyerScript
 
     End Sub
 
-    Public Overrides Sub RestoreLayout()
+    Public Overrides Sub RestoreLayout() Implements IScript.RestoreLayout
         MyBase.RestoreLayout()
     End Sub
 
-    Public Overrides Sub SaveLayout()
+    Public Overrides Sub SaveLayout() Implements IScript.SaveLayout
         MyBase.SaveLayout()
     End Sub
 

@@ -50,13 +50,13 @@ Public Class SellerScript
         SetFields()
     End Sub
 
-    Public Sub RestoreLayout()
+    Public Sub RestoreLayout() Implements IScript.RestoreLayout
 
         LoadScriptLayout()
 
     End Sub
 
-    Public Sub SaveLayout()
+    Public Sub SaveLayout() Implements IScript.SaveLayout
 
         SaveScriptLayout()
 
@@ -208,7 +208,7 @@ Public Class SellerScript
     End Sub
 
 
-    Public Sub Save()
+    Public Sub Save() Implements IScript.Save
 
         ' The owner row is the only tie between the seller and the lead in this method. Adding it
         ' to both collections is how the lead and its liens join the graph saved through the
@@ -235,15 +235,13 @@ Public Class SellerScript
         seller.Calldate = SellerCallDate.EditValue
         seller.Sellby = SellerSellBy.Text
         seller.Sellingreason = SellerSellingReason.Text
-        ' Tags the seller with the lead-activity module name rather than a value taken from the
+        ' Tags the seller with the seller-lead module name rather than a value taken from the
         ' form.
-        seller.Module = SellerModuleTypes.GetModuleName(SellerModuleTypes.SellerModules.LeadActivity)
+        seller.Module = SellerModuleTypes.GetModuleName(SellerModuleTypes.SellerModules.SellerLead)
 
         PropertyLead.Propertytype = PropertyType.SelectedText
         PropertyLead.Status = PropertyStatus.SelectedText
         PropertyLead.Style = PropertyStyle.SelectedText
-        ' The area picker exposes its value through Area, not SelectedText.
-        PropertyLead.Area = PropertyArea.Area
         PropertyLead.Address = PropertyAddress.Text
         PropertyLead.City = PropertyCity.SelectedText
         PropertyLead.State = PropertyState.Text
@@ -390,7 +388,7 @@ Public Class SellerScript
         PropertyType.SelectedText = ""
         PropertyStatus.SelectedText = ""
         PropertyStyle.SelectedText = ""
-        ' The area picker is cleared through Area, matching how Save reads it.
+        ' Clears the picker's shown name only; the lead keeps the area last picked.
         PropertyArea.Area = ""
         PropertyAddress.Text = ""
         PropertyCity.SelectedText = ""
@@ -473,6 +471,13 @@ Public Class SellerScript
 
     End Sub
 
+    ''' <summary>
+    ''' The picker's Area is only the shown name; the lead takes the picked area itself.
+    ''' </summary>
+    Private Sub PropertyArea_Area_Changed(ByVal area As AreaEntity) Handles PropertyArea.Area_Changed
+        PropertyLead.Area_ = area
+    End Sub
+
 
     ''' <summary>
     ''' Editor fields stay Nothing until SetFields assigns them.
@@ -499,7 +504,7 @@ Public Class SellerScript
     Private PropertyType As uiPropertyTypeTextButton
     Private PropertyStatus As uiPropertyStatusTextButton
     Private PropertyStyle As uiPropertyStyleTextButton
-    Private PropertyArea As uiAreaTextButton
+    Private WithEvents PropertyArea As uiAreaTextButton
     Private PropertyAddress As DevExpress.XtraEditors.TextEdit
     Private PropertyCity As uiCityTextButton
     Private PropertyState As DevExpress.XtraEditors.TextEdit

@@ -25,6 +25,11 @@ Partial Public Class frmReport
     Public Delegate Sub NewEntity(ByVal Sender As Object)
     Public Delegate Sub CloseForm(ByVal sender As Object)
 
+    Private ReportItem As Data.EntityClasses.ReportEntity
+    Protected Close_Click As CloseForm
+    Protected NewEntity_Click As NewEntity
+    Protected DeleteEntity_Click As DeleteEntity
+    Protected SaveEntity_Click As SaveEntity
 
     ''' <summary>
     ''' If the host has supplied a CloseClick handler, it decides how the form closes; otherwise the

@@ -42,13 +42,13 @@ Partial Public Class uiScriptList
 
 #End Region
 
-    Public Sub SaveLayout()
+    Public Overloads Sub SaveLayout()
 
         SaveLayout(uiScriptList.LayoutName)
 
     End Sub
 
-    Public Sub RestoreLayout()
+    Public Overloads Sub RestoreLayout()
 
         RestoreLayout(uiScriptList.LayoutName)
 
