@@ -10,7 +10,7 @@ Public Class OwnerFinanceBuyerScript
     Inherits BuyerScript
     Implements IScript
     ''' <summary>
-    ''' One entity per form instance, so every Save writes to the same object.
+    ''' One entity per caller: Save writes it, RefreshScript starts a new one for the next caller.
     ''' </summary>
     Private Buyer As New BuyerEntity
     Private MoveInDate As DateEdit
@@ -36,6 +36,8 @@ Public Class OwnerFinanceBuyerScript
     Public Overrides Sub RefreshScript() Implements IScript.RefreshScript
         MyBase.RefreshScript()
         MoveInDate.Text = String.Empty
+        Buyer = New BuyerEntity
+        Buyer.Discriminator = 3
     End Sub
 
     ''' <summary>
@@ -104,6 +106,8 @@ Public Class WorkEquityBuyerScript
         MyBase.RefreshScript()
         MoveInDate.Text = String.Empty
         WorkType.Text = String.Empty
+        Buyer = New BuyerEntity
+        Buyer.Discriminator = 4
     End Sub
 
     Public Overloads Sub Save() Implements IScript.Save
@@ -167,6 +171,8 @@ Public Class RehabBuyerScript
         CompanyName.Text = String.Empty
         MinimumProfit.Text = String.Empty
         PropertyQuantity.Text = String.Empty
+        Buyer = New BuyerEntity
+        Buyer.Discriminator = 1
     End Sub
 
     ''' <summary>

@@ -8,7 +8,7 @@ Public Class LandlordBuyerScript
     Implements IScript
 
     ''' <summary>
-    ''' Created once per script, so every Save on this form writes the same entity object.
+    ''' One entity per caller: Save writes it, RefreshScript starts a new one for the next caller.
     ''' </summary>
     Private Buyer As New BuyerEntity
     Private CompanyName As DevExpress.XtraEditors.TextEdit
@@ -37,6 +37,8 @@ Public Class LandlordBuyerScript
         CompanyName.Text = ""
         Cashflow.Text = ""
         PropertyQuantity.Text = ""
+        Buyer = New BuyerEntity
+        Buyer.Discriminator = Data.Builder.BuyerBuilder.BuyerTypes.Landlord
     End Sub
 
     Public Overloads Sub Save() Implements IScript.Save

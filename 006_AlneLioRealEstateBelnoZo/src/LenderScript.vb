@@ -114,7 +114,7 @@ Public Class LenderScript
             .Lastname = LastName.Text
             .Address = LenderAddress.Text
             .City = LenderCity.SelectedText
-            .City = LenderState.Text
+            .State = LenderState.Text
             .Zip = LenderZip.Text
             .Phone = LenderPhone.Text
             .Fax = LenderFax.Text
@@ -123,7 +123,7 @@ Public Class LenderScript
             .Email = LenderEmail.Text
             .Website = LenderWebsite.Text
             .Fundingtime = FundingTime.Text
-            .Maxltv = CDec(MaximumLTV.Text)
+            .Maxltv = CDec(MaximumLTV.EditValue)
             .Propertytypes = PropertyTypes.Text
             .Dealtypes = DealTypes.Text
             .Loanterm = LoanTerm.Text
@@ -216,6 +216,8 @@ Public Class NotebuyerScript
         NoteTypes.Text = String.Empty
         Yield.EditValue = 0
         ITV.EditValue = 0
+        Lender = New LenderEntity
+        Lender.Discriminator = 2
     End Sub
 
     ''' <summary>
@@ -279,6 +281,8 @@ Public Class HardmoneyScript
     Public Overrides Sub RefreshScript() Implements IScript.RefreshScript
         MyBase.RefreshScript()
         InterestRate.EditValue = 0
+        Lender = New LenderEntity
+        Lender.Discriminator = 1
     End Sub
 
     Public Overloads Sub Save() Implements IScript.Save
@@ -355,6 +359,8 @@ Public Class PrivatelenderScript
         SocialSecurity.Text = 0
         Advisors.Text = String.Empty
         LeadType.SelectedText = String.Empty
+        Lender = New LenderEntity
+        Lender.Discriminator = 3
     End Sub
 
     Public Overloads Sub Save() Implements IScript.Save

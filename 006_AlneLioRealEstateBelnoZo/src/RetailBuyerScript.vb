@@ -25,6 +25,8 @@ Public Class RetailBuyerScript
     Public Overrides Sub RefreshScript() Implements IScript.RefreshScript
         MyBase.RefreshScript()
         MoveInDate.Text = ""
+        Buyer = New BuyerEntity
+        Buyer.Discriminator = Data.Builder.BuyerBuilder.BuyerTypes.Retail
     End Sub
 
     Public Overloads Sub Save() Implements IScript.Save

@@ -66,7 +66,7 @@ Public MustInherit Class Script
         InterfaceLayout.SaveLayout(Me.Script.Scriptid, LayoutCntrl, Database.DirectoryPath)
     End Sub
     Protected Sub DeleteScriptLayout()
-        InterfaceLayout.DeleteLayout(Me.Script.Scriptid, Database.DirectoryPath)
+        InterfaceLayout.DeleteLayout(Me.Script.Scriptid & ".xml", Database.DirectoryPath)
     End Sub
 
 End Class

@@ -363,6 +363,15 @@ Public Class SellerScript
     ''' </summary>
     Public Sub RefreshScript() Implements IScript.RefreshScript
 
+        ' New entities, so the next Save adds the next caller instead of updating this one.
+        seller = New SellerEntity
+        PropertyLead = New PropertyleadEntity
+        PropertyOwner = New PropertyownerEntity
+        Lien1 = New LienEntity
+        Lien2 = New LienEntity
+        Lien4 = New LienEntity
+        Lien5 = New LienEntity
+        Lien6 = New LienEntity
         FullName.Text = ""
         FirstName.Text = ""
         LastName.Text = ""

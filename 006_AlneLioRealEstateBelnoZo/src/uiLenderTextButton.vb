@@ -28,7 +28,7 @@ Public Class uiLenderTextButton
 
         Set(ByVal value As LenderEntity)
             SelectedBank = value
-            Me.txtLender.Text = SelectedBank.Companyname
+            Me.txtLender.Text = If(value Is Nothing, "", value.Companyname)
         End Set
     End Property
     Private Sub txtPropertyType_ButtonClick(ByVal sender As Object, ByVal e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles txtLender.ButtonClick
