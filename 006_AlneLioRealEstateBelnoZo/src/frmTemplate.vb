@@ -77,8 +77,8 @@ Public Class frmTemplate
         If Not Doc.IsNew Then
             LoadDocument()
         End If
-        ' The entity type picks the merge-field tree. Purchase and short-sale templates share
-        ' BuyingTreeBuilder, and letter and envelope templates share ContactTreeBuilder. Any other
+        ' The entity type picks the merge-field tree. Short-sale templates add the lien fields
+        ' to the buying ones, and letter and envelope templates share ContactTreeBuilder. Any other
         ' type gets no fields, and the field panel is hidden.
         If TypeOf template Is SellingtemplateEntity Then
             Dim px As New SellingTreeBuilder(UiMergeFieldTreeList1.FieldTree)
@@ -90,7 +90,7 @@ Public Class frmTemplate
             Me.Text = "Purchase Template"
 
         ElseIf TypeOf template Is ShortsaletemplateEntity Then
-            Dim px As New BuyingTreeBuilder(UiMergeFieldTreeList1.FieldTree)
+            Dim px As New ShortSaleTreeBuilder(UiMergeFieldTreeList1.FieldTree)
             px.SortAscending()
             Me.Text = "Short Sale Template"
         ElseIf TypeOf template Is LettertemplateEntity Then
@@ -834,11 +834,12 @@ Public Class frmTemplate
     End Sub
 
     Private Sub itmMergeFieldsDelete_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles itmMergeFieldsDelete.ItemClick
-
+        UiTextControl1.TXTextControl.TextFields.Remove(UiTextControl1.TXTextControl.TextFields.GetItem())
     End Sub
 
     Private Sub itmMergeFieldsAdd_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles itmMergeFieldsAdd.ItemClick
-
+        ' Only placeholder nodes carry a Tag; a group heading adds nothing.
+        If UiMergeFieldTreeList1.FieldTree.FocusedNode IsNot Nothing AndAlso UiMergeFieldTreeList1.FieldTree.FocusedNode.Tag IsNot Nothing Then UiTextControl1.AddTextField(UiMergeFieldTreeList1.FieldTree.FocusedNode.Tag)
     End Sub
 
     ''' <summary>

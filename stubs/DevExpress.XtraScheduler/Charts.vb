@@ -341,8 +341,8 @@ Namespace DevExpress.XtraCharts.Wizard
                 If f.ShowDialog() <> DialogResult.OK Then Return DialogResult.Cancel
                 Dim view As SeriesViewBase = {CType(New ManhattanBarSeriesView, SeriesViewBase), New LineSeriesView, New AreaSeriesView, New Pie3DSeriesView}(kinds.SelectedIndex)
                 chart.Diagram = If(TypeOf view Is Pie3DSeriesView, CType(New SimpleDiagram3D, Diagram), New XYDiagram)
-                chart.SeriesSerializable = {New Series With {.Name = name.Text, .View = view, .ArgumentDataMember = CStr(arg.SelectedItem),
-                    .ValueDataMembersSerializable = CStr(val.SelectedItem)}}
+                chart.SeriesSerializable = {New Series With {.Name = name.Text, .View = view, .ArgumentDataMember = If(CStr(arg.SelectedItem), ""),
+                    .ValueDataMembersSerializable = If(CStr(val.SelectedItem), "")}}
                 Return DialogResult.OK
             End Using
         End Function

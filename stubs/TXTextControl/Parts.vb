@@ -263,6 +263,11 @@ Namespace TXTextControl
             Return True
         End Function
 
+        ''' <summary>The field at the input position, or Nothing.</summary>
+        Public Function GetItem() As TextField
+            Return Me.FirstOrDefault(Function(f) Tracker.Box.SelectionStart >= f.Pos AndAlso Tracker.Box.SelectionStart <= f.Pos + f.Len)
+        End Function
+
         ''' <summary>Removes the field and its text.</summary>
         Public Sub Remove(ByVal field As TextField)
             If field IsNot Nothing AndAlso field.Tracker Is Tracker Then Tracker.Delete(field)

@@ -46,6 +46,8 @@ Namespace TXTextControl
         Private ReadOnly Format As StringFormat
         Private Pages As List(Of List(Of Line))
         Private PageIndex As Integer
+        ''' <summary>Per rendered page, its drawn text as invisible PDF text (points from the bottom left), so a PDF can be searched and copied.</summary>
+        Friend ReadOnly PdfText As New List(Of System.Text.StringBuilder)
 
         Friend Sub New(ByVal owner As TextControl)
             Me.Owner = owner
@@ -80,6 +82,7 @@ Namespace TXTextControl
                     g.Clear(Color.White)
                     g.PageUnit = GraphicsUnit.Pixel
                     Dim e As New PrintPageEventArgs(g, New Rectangle(100, 100, TextWidth, TextHeight), New Rectangle(0, 0, 850, 1100), Nothing)
+                    PdfText.Add(New System.Text.StringBuilder)
                     PrintPage(Me, e)
                     more = e.HasMorePages
                 End Using
@@ -88,8 +91,8 @@ Namespace TXTextControl
             Return result
         End Function
 
-        ''' <summary>Writes the pages as a PDF file, one JPEG image a Letter page.</summary>
-        Friend Shared Sub WritePdf(ByVal path As String, ByVal pages As List(Of Bitmap))
+        ''' <summary>Writes the pages as a PDF file, one JPEG image a Letter page with its text laid over it unseen.</summary>
+        Friend Shared Sub WritePdf(ByVal path As String, ByVal pages As List(Of Bitmap), ByVal texts As List(Of System.Text.StringBuilder))
             Using file As New IO.FileStream(path, IO.FileMode.Create)
                 Dim offsets As New List(Of Long)
                 Dim write = Sub(text As String)
@@ -106,8 +109,8 @@ Namespace TXTextControl
                 For i As Integer = 0 To pages.Count - 1
                     Dim jpeg As New IO.MemoryStream
                     pages(i).Save(jpeg, Imaging.ImageFormat.Jpeg)
-                    Dim content As String = "q 612 0 0 792 0 0 cm /Im0 Do Q"
-                    startObject("<< /Type /Page /Parent 2 0 R /MediaBox [0 0 612 792] /Resources << /XObject << /Im0 " & (5 + 3 * i) & " 0 R >> >> /Contents " & (4 + 3 * i) & " 0 R >>" & vbLf & "endobj" & vbLf)
+                    Dim content As String = "q 612 0 0 792 0 0 cm /Im0 Do Q " & texts(i).ToString()
+                    startObject("<< /Type /Page /Parent 2 0 R /MediaBox [0 0 612 792] /Resources << /Font << /F1 << /Type /Font /Subtype /Type1 /BaseFont /Helvetica >> >> /XObject << /Im0 " & (5 + 3 * i) & " 0 R >> >> /Contents " & (4 + 3 * i) & " 0 R >>" & vbLf & "endobj" & vbLf)
                     startObject("<< /Length " & content.Length & " >>" & vbLf & "stream" & vbLf & content & vbLf & "endstream" & vbLf & "endobj" & vbLf)
                     startObject("<< /Type /XObject /Subtype /Image /Width " & pages(i).Width & " /Height " & pages(i).Height & " /ColorSpace /DeviceRGB /BitsPerComponent 8 /Filter /DCTDecode /Length " & jpeg.Length & " >>" & vbLf & "stream" & vbLf)
                     jpeg.WriteTo(file)
@@ -264,6 +267,7 @@ Namespace TXTextControl
                     ElseIf p.Text.Trim() <> "" Then
                         Using brush As New SolidBrush(p.Color)
                             g.DrawString(p.Text, p.Font, brush, left + shift + p.X, y + ascent - p.Ascent, Format)
+                            If PdfText.Count > 0 Then PdfText.Last().AppendFormat(Globalization.CultureInfo.InvariantCulture, "BT /F1 {0:0.#} Tf 3 Tr {1:0.#} {2:0.#} Td ({3}) Tj ET ", p.Font.SizeInPoints, (left + shift + p.X) * 0.72, 792 - (y + ascent) * 0.72, p.Text.Replace("\", "\\").Replace("(", "\(").Replace(")", "\)"))
                         End Using
                     End If
                 Next

@@ -284,7 +284,9 @@ Namespace TXTextControl
             Select Case type
                 Case StreamType.RichTextFormat : File.WriteAllText(path, RtfOf(Me))
                 Case StreamType.PlainText : File.WriteAllText(path, Text)
-                Case StreamType.AdobePDF : Printer.WritePdf(path, New Printer(Me).Render())
+                Case StreamType.AdobePDF
+                    Dim pdf As New Printer(Me)
+                    Printer.WritePdf(path, pdf.Render(), pdf.PdfText)
                 Case Else
                     Dim data As Byte() = Nothing
                     Save(data, BinaryStreamType.InternalUnicodeFormat)
