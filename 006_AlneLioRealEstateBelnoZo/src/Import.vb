@@ -94,6 +94,9 @@ Public MustInherit Class Import
     ''' </summary>
     Public Sub SetFileFields()
         Dim I As Integer = 0
+        ' Coming back to the page reads the header again into a new list of columns.
+        ImportItems = New ImportItemCollection
+        ImportItems.BoundDataGrid(Grid.GridControl1)
         Parser.HasFieldsEnclosedInQuotes = True
         Parser.TextFieldType = FileIO.FieldType.Delimited
         Parser.Delimiters = New String() {Delimiter}

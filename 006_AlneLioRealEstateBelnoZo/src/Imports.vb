@@ -132,10 +132,11 @@ Public MustInherit Class ImportBuilder
 #Region "Data Access"
     Protected Overridable Sub SaveAll(ByVal Collection As IEntityCollection2)
         ' DoWork reads this field, so it must be assigned before the worker starts.
-        ' RunWorkerAsync throws InvalidOperationException if a previous save is still running.
         Entities = Collection
         SaveWorker.RunWorkerAsync()
         Process.ProgressText = "Please wait while imported information is saved."
+        ' Waits until the worker closes it, so callers list the rows once they are saved.
+        Process.StartProgress()
     End Sub
 
     Private Sub SaveWorker_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles SaveWorker.DoWork

@@ -238,6 +238,11 @@ Class PropertyLeadImportBuilder
         If Lien Is Nothing Then
             Return
         End If
+        ' An empty name column leaves the lien without a lender (an empty key names no lender row).
+        If Lien.Lender = "" Then
+            Lien.Lender = Nothing
+            Return
+        End If
         Dim Lender As LenderEntity
         For Each Lender In lenders
             If Lender.Companyname = Lien.Lender Then
