@@ -14,6 +14,7 @@ Public Class frmChart
 
         ' Add any initialization after the InitializeComponent() call.
         chart = item
+        UiChart1.Chart = chart
         Collection = items
         If chart.Name = "" Then
             Me.Text = "New Chart"

@@ -130,7 +130,7 @@ Partial Public Class frmReport
                     DeleteEntity_Click.Invoke(ReportItem)
 
                 End If
-                InterfaceLayout.DeleteLayout(ReportItem.Reportid, Database.DirectoryPath)
+                InterfaceLayout.DeleteLayout(Trim(ReportItem.Reportid) & ".repx", Database.DirectoryPath)
                 Database.DeleteEntity(ReportItem)
                 Me.Close()
             Catch ex As Exception

@@ -28,7 +28,9 @@ Public Class uiChartList
             ' The base deletion runs first; the unit of work is saved afterwards, and any error is
             ' reported, not rethrown.
             MyBase.DeleteEntities()
+            uow.AddCollectionForDelete(RemoveTracker)
             Database.SaveUnitOfWork(uow)
+            Clear()
         Catch ex As Exception
             XtraMessageBox.Show(ex.ToString, "Deletion Error")
         End Try
