@@ -183,6 +183,9 @@ Public Class frmComparable
                 Comparable.Listeddate = .ListingDate
                 Comparable.Datesold = .SoldDate
                 Comparable.Pricesold = .SoldPrice
+                ' The lists, the search and the FMV read the sale under the Property names.
+                Comparable.Salesdate = .SoldDate
+                Comparable.Salesprice = .SoldPrice
             End With
 
             Comparable.Directions = UiDirections1.Direction

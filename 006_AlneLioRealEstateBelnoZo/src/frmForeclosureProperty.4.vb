@@ -213,7 +213,7 @@ Partial Public Class frmForeclosureProperty
 #Region "Menu item click handlers"
 
     Private Sub itmCompCalculations_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles itmCompCalculations.ItemClick
-        UiPropertyComparableList1.ShowCalculations(Val(UiPropertyInformation1.SquareFeet))
+        UiPropertyComparableList1.ShowCalculations(CDec(UiPropertyInformation1.SquareFeet))
     End Sub
 
     Private Sub itmCompAdd_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles itmCompAdd.ItemClick

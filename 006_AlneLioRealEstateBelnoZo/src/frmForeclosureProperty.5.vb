@@ -97,7 +97,7 @@ Partial Public Class frmForeclosureProperty
     ''' With no comparables there is nothing to base a value on, so the existing FMV is kept.
     ''' </summary>
     Private Sub UiPropertyInformation1_FMVButton_Clicked(ByVal value As Decimal) Handles UiPropertyInformation1.FMVButton_Clicked
-        If UiPropertyComparableList1.GetFMV(Val(UiPropertyInformation1.SquareFeet)) = 0 Then Return
+        If UiPropertyComparableList1.GetFMV(CDec(UiPropertyInformation1.SquareFeet)) = 0 Then Return
 
         ' The value is derived from the comparables using this property's square footage. Square
         ' footage should be set before this is clicked.
@@ -180,9 +180,9 @@ Partial Public Class frmForeclosureProperty
     Private Sub itmLegal_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles itmLegal.ItemClick
         Dim frm As New dlgDescription
         frm.Title = "Legal Description"
-        frm.Text = PropertyLead.Legal
+        frm.Description = PropertyLead.Legal
         If frm.ShowDialog = Windows.Forms.DialogResult.OK Then
-            PropertyLead.Legal = frm.Text
+            PropertyLead.Legal = frm.Description
         End If
         frm = Nothing
     End Sub
@@ -194,9 +194,9 @@ Partial Public Class frmForeclosureProperty
     Private Sub itmDirections_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles itmDirections.ItemClick
         Dim frm As New dlgDescription
         frm.Title = "Property Directions"
-        frm.Text = PropertyLead.Directions
+        frm.Description = PropertyLead.Directions
         If frm.ShowDialog = Windows.Forms.DialogResult.OK Then
-            PropertyLead.Directions = frm.Text
+            PropertyLead.Directions = frm.Description
         End If
         frm = Nothing
     End Sub

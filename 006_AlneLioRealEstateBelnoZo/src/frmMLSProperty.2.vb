@@ -357,7 +357,7 @@ Inherits BelnoZo.frmDetail
 #Region " - ItemClick - "
 
     Private Sub itmCompCalculations_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles itmCompCalculations.ItemClick
-        Me.UiPropertyComparableList1.ShowCalculations(Val(UiPropertyInformation1.SquareFeet))
+        Me.UiPropertyComparableList1.ShowCalculations(CDec(UiPropertyInformation1.SquareFeet))
     End Sub
 
     Private Sub itmCompAdd_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles itmCompAdd.ItemClick
@@ -468,7 +468,7 @@ Inherits BelnoZo.frmDetail
         Else
 
 
-            Dim frm As New AlneLio.RealEstate.BelnoZo.frmPropertyLead(New PropertyleadEntity())
+            Dim frm As New AlneLio.RealEstate.BelnoZo.frmMLSProperty(New PropertyleadEntity())
 
             Dim cont As New frmContainer(frm)
             ' Close requests from the new form are routed to the container's CloseForm instead of

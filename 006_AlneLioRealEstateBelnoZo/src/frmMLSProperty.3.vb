@@ -85,8 +85,8 @@ Partial Public Class frmMLSProperty
 
     Private Sub UiPropertyInformation1_FMVButton_Clicked(ByVal value As Decimal) Handles UiPropertyInformation1.FMVButton_Clicked
         ' Kept as it is when there are no comparables or no square footage to base a value on.
-        If UiPropertyComparableList1.GetFMV(Val(UiPropertyInformation1.SquareFeet)) = 0 Then Return
-        UiPropertyInformation1.FMV = UiPropertyComparableList1.GetFMV(Val(UiPropertyInformation1.SquareFeet))
+        If UiPropertyComparableList1.GetFMV(CDec(UiPropertyInformation1.SquareFeet)) = 0 Then Return
+        UiPropertyInformation1.FMV = UiPropertyComparableList1.GetFMV(CDec(UiPropertyInformation1.SquareFeet))
     End Sub
 
     Private Sub UiPropertyInformation1_GaragDoorQuantity_Changed(ByVal value As Integer) Handles UiPropertyInformation1.GaragDoorQuantity_Changed
@@ -151,9 +151,9 @@ Partial Public Class frmMLSProperty
     Private Sub itmLegal_ItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles itmLegal.ItemClick
         Dim ofrm As New dlgDescription
         ofrm.Title = "Legal Description"
-        ofrm.Text = PropertyLead.Legal
+        ofrm.Description = PropertyLead.Legal
         If ofrm.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            PropertyLead.Legal = ofrm.Text
+            PropertyLead.Legal = ofrm.Description
         End If
         ofrm = Nothing
 
@@ -165,9 +165,9 @@ Partial Public Class frmMLSProperty
     Private Sub itmDirections_ItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles itmDirections.ItemClick
         Dim ofrm As New dlgDescription
         ofrm.Title = "Property Directions"
-        ofrm.Text = PropertyLead.Directions
+        ofrm.Description = PropertyLead.Directions
         If ofrm.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            PropertyLead.Directions = ofrm.Text
+            PropertyLead.Directions = ofrm.Description
         End If
         ofrm = Nothing
     End Sub

@@ -210,7 +210,7 @@ Partial Class frmOwnerFinanceProperty
     ''' owns the selection and the action.
     ''' </summary>
     Private Sub itmCompCalculations_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles itmCompCalculations.ItemClick
-        Me.UiPropertyComparableList1.ShowCalculations(Val(UiPropertyInformation1.SquareFeet))
+        Me.UiPropertyComparableList1.ShowCalculations(CDec(UiPropertyInformation1.SquareFeet))
     End Sub
 
     Private Sub itmCompAdd_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles itmCompAdd.ItemClick

@@ -107,8 +107,8 @@ Partial Public Class frmOwnerFinanceProperty
     End Sub
     Private Sub UiPropertyInformation1_FMVButton_Clicked(ByVal value As Decimal) Handles UiPropertyInformation1.FMVButton_Clicked
         ' Kept as it is when there are no comparables or no square footage to base a value on.
-        If UiPropertyComparableList1.GetFMV(Val(UiPropertyInformation1.SquareFeet)) = 0 Then Return
-        UiPropertyInformation1.FMV = UiPropertyComparableList1.GetFMV(Val(UiPropertyInformation1.SquareFeet))
+        If UiPropertyComparableList1.GetFMV(CDec(UiPropertyInformation1.SquareFeet)) = 0 Then Return
+        UiPropertyInformation1.FMV = UiPropertyComparableList1.GetFMV(CDec(UiPropertyInformation1.SquareFeet))
     End Sub
 
     Private Sub UiPropertyInformation1_GaragDoorQuantity_Changed(ByVal value As Integer) Handles UiPropertyInformation1.GaragDoorQuantity_Changed
@@ -174,19 +174,19 @@ Partial Public Class frmOwnerFinanceProperty
     Private Sub itmLegal_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles itmLegal.ItemClick
         Dim frm As New dlgDescription
         frm.Title = "Legal Description"
-        frm.Text = Me.PropertyLead.Legal
+        frm.Description = Me.PropertyLead.Legal
         ' The legal description changes only when the dialog returns OK. Cancelling leaves the
         ' stored value as it was.
-        If frm.ShowDialog = Windows.Forms.DialogResult.OK Then Me.PropertyLead.Legal = frm.Text
+        If frm.ShowDialog = Windows.Forms.DialogResult.OK Then Me.PropertyLead.Legal = frm.Description
         frm = Nothing
     End Sub
     Private Sub itmDirections_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles itmDirections.ItemClick
         Dim frm As New dlgDescription
         frm.Title = "Property Directions"
-        frm.Text = Me.PropertyLead.Directions
+        frm.Description = Me.PropertyLead.Directions
         ' The directions change only when the dialog returns OK. Cancelling leaves the stored
         ' value as it was.
-        If frm.ShowDialog = Windows.Forms.DialogResult.OK Then Me.PropertyLead.Directions = frm.Text
+        If frm.ShowDialog = Windows.Forms.DialogResult.OK Then Me.PropertyLead.Directions = frm.Description
         frm = Nothing
     End Sub
 

@@ -140,7 +140,7 @@ Partial Public Class frmPropertyLead
 
         ' The value can only be estimated from comparables, so with none in the list the current
         ' fair market value is kept.
-        If UiPropertyComparableList1.GetFMV(Val(UiPropertyInformation1.SquareFeet)) = 0 Then Return
+        If UiPropertyComparableList1.GetFMV(CDec(UiPropertyInformation1.SquareFeet)) = 0 Then Return
 
         ' The estimate is scaled to this property's own square footage.
         UiPropertyInformation1.FMV = UiPropertyComparableList1.GetFMV(UiPropertyInformation1.SquareFeet)
@@ -246,13 +246,13 @@ Partial Public Class frmPropertyLead
         Dim dlg As New dlgDescription
 
         dlg.Title = "Legal Description"
-        ' The dialog's Text carries the legal description in and back out. The heading goes in
+        ' The dialog's Description carries the legal description in and back out. The heading goes in
         ' Title.
-        dlg.Text = PropertyLead.Legal
+        dlg.Description = PropertyLead.Legal
 
         ' Only OK writes the text back. Cancel leaves the stored legal description unchanged.
         If dlg.ShowDialog = DialogResult.OK Then
-            PropertyLead.Legal = dlg.Text
+            PropertyLead.Legal = dlg.Description
         End If
         dlg = Nothing
 
@@ -268,11 +268,11 @@ Partial Public Class frmPropertyLead
 
         Dim dlg As New dlgDescription
         dlg.Title = "Property Directions"
-        dlg.Text = PropertyLead.Directions
+        dlg.Description = PropertyLead.Directions
 
         ' Only OK writes the text back. Cancel leaves the stored directions unchanged.
         If dlg.ShowDialog = DialogResult.OK Then
-            PropertyLead.Directions = dlg.Text
+            PropertyLead.Directions = dlg.Description
         End If
         dlg = Nothing
 

@@ -584,10 +584,10 @@ Public Class frmRehabProperty
         With New dlgDescription
             .Title = "Legal Description"
             ' Only OK writes the text back. The change stays on the lead until the next Save.
-            .Text = Me.PropertyLead.Legal
+            .Description = Me.PropertyLead.Legal
 
             If .ShowDialog() = Windows.Forms.DialogResult.OK Then
-                Me.PropertyLead.Legal = .Text
+                Me.PropertyLead.Legal = .Description
             End If
         End With
     End Sub
@@ -595,10 +595,10 @@ Public Class frmRehabProperty
     Private Sub itmDirections_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles itmDirections.ItemClick
         With New dlgDescription
             .Title = "Property Directions"
-            .Text = Me.PropertyLead.Directions
+            .Description = Me.PropertyLead.Directions
 
             If .ShowDialog() = Windows.Forms.DialogResult.OK Then
-                Me.PropertyLead.Directions = .Text
+                Me.PropertyLead.Directions = .Description
             End If
         End With
 

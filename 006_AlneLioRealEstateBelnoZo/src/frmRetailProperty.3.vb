@@ -272,7 +272,7 @@ Partial Public Class frmRetailProperty
     ''' only through Save.
     ''' </summary>
     Private Sub itmCompCalculations_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles itmCompCalculations.ItemClick
-        UiPropertyComparableList1.ShowCalculations(Val(UiPropertyInformation1.SquareFeet))
+        UiPropertyComparableList1.ShowCalculations(CDec(UiPropertyInformation1.SquareFeet))
     End Sub
 
     Private Sub itmCompAdd_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles itmCompAdd.ItemClick

@@ -160,8 +160,8 @@ Partial Public Class frmRetailProperty
 
     Private Sub UiPropertyInformation1_FMVButton_Clicked(ByVal value As Decimal) Handles UiPropertyInformation1.FMVButton_Clicked
         ' Kept as it is when there are no comparables or no square footage to base a value on.
-        If UiPropertyComparableList1.GetFMV(Val(UiPropertyInformation1.SquareFeet)) = 0 Then Return
-        UiPropertyInformation1.FMV = UiPropertyComparableList1.GetFMV(Val(UiPropertyInformation1.SquareFeet))
+        If UiPropertyComparableList1.GetFMV(CDec(UiPropertyInformation1.SquareFeet)) = 0 Then Return
+        UiPropertyInformation1.FMV = UiPropertyComparableList1.GetFMV(CDec(UiPropertyInformation1.SquareFeet))
     End Sub
 
     Private Sub UiPropertyInformation1_GaragDoorQuantity_Changed(ByVal value As Integer) Handles UiPropertyInformation1.GaragDoorQuantity_Changed
@@ -258,11 +258,11 @@ Partial Public Class frmRetailProperty
         Dim LegalDescription As New dlgDescription
         LegalDescription.Title = "Legal Description"
         ' The dialog opens with the current legal description.
-        LegalDescription.Text = CType(Me.PropertyLead, PropertyEntity).Legal
+        LegalDescription.Description = CType(Me.PropertyLead, PropertyEntity).Legal
         ' Only OK writes the edited text back; Cancel leaves the description unchanged.
         If LegalDescription.ShowDialog = Windows.Forms.DialogResult.OK Then
 
-            CType(Me.PropertyLead, PropertyEntity).Legal = LegalDescription.Text
+            CType(Me.PropertyLead, PropertyEntity).Legal = LegalDescription.Description
 
         End If
         LegalDescription = Nothing
@@ -273,11 +273,11 @@ Partial Public Class frmRetailProperty
         Dim Directions As New dlgDescription
         Directions.Title = "Property Directions"
         ' The dialog opens with the current directions.
-        Directions.Text = CType(Me.PropertyLead, PropertyEntity).Directions
+        Directions.Description = CType(Me.PropertyLead, PropertyEntity).Directions
         ' Only OK writes the edited text back; Cancel leaves the directions unchanged.
         If Directions.ShowDialog = Windows.Forms.DialogResult.OK Then
 
-            CType(Me.PropertyLead, PropertyEntity).Directions = Directions.Text
+            CType(Me.PropertyLead, PropertyEntity).Directions = Directions.Description
 
         End If
         Directions = Nothing

@@ -214,7 +214,7 @@ Partial Public Class frmWholesaleProperty
 #Region "Property Menu Methods"
 
    Private Sub itmCompCalculations_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles itmCompCalculations.ItemClick
-      UiPropertyComparableList1.ShowCalculations(Val(UiPropertyInformation1.SquareFeet))
+      UiPropertyComparableList1.ShowCalculations(CDec(UiPropertyInformation1.SquareFeet))
    End Sub
    Private Sub itmCompAdd_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles itmCompAdd.ItemClick
       UiPropertyComparableList1.AddComparables()
@@ -409,8 +409,8 @@ Partial Public Class frmWholesaleProperty
    End Sub
    Private Sub UiPropertyInformation1_FMVButton_Clicked(ByVal value As Decimal) Handles UiPropertyInformation1.FMVButton_Clicked
       ' Kept as it is when there are no comparables or no square footage to base a value on.
-      If UiPropertyComparableList1.GetFMV(Val(UiPropertyInformation1.SquareFeet)) = 0 Then Return
-      UiPropertyInformation1.FMV = UiPropertyComparableList1.GetFMV(Val(UiPropertyInformation1.SquareFeet))
+      If UiPropertyComparableList1.GetFMV(CDec(UiPropertyInformation1.SquareFeet)) = 0 Then Return
+      UiPropertyInformation1.FMV = UiPropertyComparableList1.GetFMV(CDec(UiPropertyInformation1.SquareFeet))
    End Sub
 
 

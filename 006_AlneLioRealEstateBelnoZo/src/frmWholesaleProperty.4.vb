@@ -68,11 +68,11 @@ Partial Class frmWholesaleProperty
     Private Sub itmLegal_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles itmLegal.ItemClick
         Dim d As New dlgDescription
         d.Title = "Legal Description"
-        d.Text = PropertyLead.Legal
+        d.Description = PropertyLead.Legal
         ' The lead's legal description is replaced only when the dialog closes with OK; any other
         ' result leaves it unchanged.
         If d.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            PropertyLead.Legal = d.Text
+            PropertyLead.Legal = d.Description
         End If
         d = Nothing
     End Sub
@@ -80,10 +80,10 @@ Partial Class frmWholesaleProperty
     Private Sub itmDirections_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles itmDirections.ItemClick
         Dim d As New dlgDescription
         d.Title = "Property Directions"
-        d.Text = PropertyLead.Directions
+        d.Description = PropertyLead.Directions
         ' As with the legal description, the directions are only written back on OK.
         If d.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            PropertyLead.Directions = d.Text
+            PropertyLead.Directions = d.Description
         End If
         d = Nothing
     End Sub

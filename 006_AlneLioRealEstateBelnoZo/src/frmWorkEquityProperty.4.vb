@@ -126,8 +126,8 @@ Partial Public Class frmWorkEquityProperty
 
     Private Sub UiPropertyInformation1_FMVButton_Clicked(ByVal value As Decimal) Handles UiPropertyInformation1.FMVButton_Clicked
         ' Kept as it is when there are no comparables or no square footage to base a value on.
-        If UiPropertyComparableList1.GetFMV(Val(UiPropertyInformation1.SquareFeet)) = 0 Then Return
-        UiPropertyInformation1.FMV = UiPropertyComparableList1.GetFMV(Val(UiPropertyInformation1.SquareFeet))
+        If UiPropertyComparableList1.GetFMV(CDec(UiPropertyInformation1.SquareFeet)) = 0 Then Return
+        UiPropertyInformation1.FMV = UiPropertyComparableList1.GetFMV(CDec(UiPropertyInformation1.SquareFeet))
     End Sub
 
     Private Sub UiPropertyInformation1_GaragDoorQuantity_Changed(ByVal value As Integer) Handles UiPropertyInformation1.GaragDoorQuantity_Changed
@@ -208,10 +208,10 @@ Partial Public Class frmWorkEquityProperty
     Private Sub itmLegal_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles itmLegal.ItemClick
         Dim dlg As New dlgDescription
         dlg.Title = "Legal Description"
-        dlg.Text = PropertyLead.Legal
+        dlg.Description = PropertyLead.Legal
         ' The edited text is written back only on OK. Cancel leaves the entity unchanged.
         If dlg.ShowDialog() = DialogResult.OK Then
-            PropertyLead.Legal = dlg.Text
+            PropertyLead.Legal = dlg.Description
         End If
         dlg = Nothing
     End Sub
@@ -219,11 +219,11 @@ Partial Public Class frmWorkEquityProperty
     Private Sub itmDirections_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles itmDirections.ItemClick
         Dim dlg As New dlgDescription
         dlg.Title = "Property Directions"
-        dlg.Text = PropertyLead.Directions
+        dlg.Description = PropertyLead.Directions
         ' The edited text is written back only on OK. Cancel leaves the stored directions
         ' unchanged.
         If dlg.ShowDialog() = DialogResult.OK Then
-            PropertyLead.Directions = dlg.Text
+            PropertyLead.Directions = dlg.Description
         End If
         dlg = Nothing
     End Sub

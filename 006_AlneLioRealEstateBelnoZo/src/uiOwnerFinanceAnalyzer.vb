@@ -58,6 +58,7 @@ Public Class uiOwnerFinanceAnalyzer
                 cfy.Year = year
 
                 cfy.CashROI += ir / ii      ' / CashROI+= cashflow / total investment
+                Items.Add(cfy)
             Next
         End If
     End Sub

@@ -41,6 +41,7 @@ Public Class uiWholesaleAnalyzer
                 Cashflowyear = New CashflowYear
                 Cashflowyear.Year = i
                 Cashflowyear.CashROI = Cashflowyear.CashROI + (WholesaleProfit / InitialInvestment)
+                Items.Add(Cashflowyear)
             Next
 
         End If

@@ -188,6 +188,7 @@ Namespace DevExpress.XtraGrid.Views.Base
                     UpdateTotalSummary()
                 End Sub
             AddHandler Grid.CurrentCellChanged, Sub(s, e) CloseEditor()
+            AddHandler Grid.HandleCreated, Sub(s, e) Grid.AllowUserToAddRows = OptionsBehavior.Editable AndAlso OptionsView.NewItemRowPosition <> NewItemRowPosition.None
             ' Widths and order the user gives the columns go back to Columns (layouts and exports read them there).
             AddHandler Grid.ColumnWidthChanged, Sub(s, e) CType(e.Column.Tag, GridColumn).Width = e.Column.Width
             AddHandler Grid.ColumnDisplayIndexChanged,
@@ -232,7 +233,9 @@ Namespace DevExpress.XtraGrid.Views.Base
             Next
             Grid.MultiSelect = OptionsSelection.MultiSelect
             Grid.ReadOnly = Not OptionsBehavior.Editable
-            Grid.AllowUserToAddRows = OptionsBehavior.Editable AndAlso OptionsView.NewItemRowPosition <> NewItemRowPosition.None
+            ' The new-item row comes once the grid is shown: Mono's DataGridView adds a row of its own when a
+            ' list bound before that grows.
+            Grid.AllowUserToAddRows = Grid.IsHandleCreated AndAlso OptionsBehavior.Editable AndAlso OptionsView.NewItemRowPosition <> NewItemRowPosition.None
             Grid.AutoSizeColumnsMode = If(OptionsView.ColumnAutoWidth, DataGridViewAutoSizeColumnsMode.Fill, DataGridViewAutoSizeColumnsMode.None)
             Grid.RowHeadersVisible = OptionsView.ShowIndicator
             Grid.AllowUserToOrderColumns = OptionsCustomization.AllowColumnMoving

@@ -1,0 +1,461 @@
+Imports System.Collections
+Imports System.Windows.Forms
+Imports SD.LLBLGen.Pro.ORMSupportClasses
+Imports AlneLio.RealEstate.BelnoZo
+Imports AlneLio.RealEstate.Builder
+Imports AlneLio.RealEstate.Data
+Imports AlneLio.RealEstate.Data.Builder
+Imports AlneLio.RealEstate.Data.EntityClasses
+Imports AlneLio.RealEstate.Data.HelperClasses
+
+''' <summary>
+''' The property jobs (P1-P23) and areas (B10) as the main menu runs them: the menu item's list form,
+''' New/Open on its list control, the detail form's fields and Save, on one file made by SetupDatabase.
+''' </summary>
+<Collection("Database")>
+Public Class PropertiesTests
+    Implements IDisposable
+
+    ''' <summary>Confirmations are answered Yes; an error box closes too and its caption is kept.</summary>
+    Private Answer As New DialogAnswer(DialogResult.Yes)
+    Private Shared Folder As String
+
+    Public Sub New()
+        If Folder Is Nothing Then
+            Folder = UseTempFolder()
+            Assert.True(New Database(Database.DatabaseType.Local).SetupDatabase(), String.Join(" | ", Answer.Captions))
+            Assert.True(CurrentUser.GetCurrentUser.LogIn("Admin", "RealEstateSystem"))
+        Else
+            Database.DirectoryPath = Folder
+            Database.DataPath = Folder & "PRIVAROREALESTATE.tgr"
+            Database.ConnectionType = Database.DatabaseType.Local
+        End If
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each form As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            form.Dispose()
+        Next
+        Answer.Dispose()
+    End Sub
+
+#Region " Helpers "
+
+    ''' <summary>A member (field or property, any access) of the object or its base classes, by name.</summary>
+    Private Shared Function Part(ByVal owner As Object, ByVal name As String) As Object
+        Dim t As Type = owner.GetType()
+        Const flags As Reflection.BindingFlags = Reflection.BindingFlags.Instance Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.DeclaredOnly
+        While t IsNot Nothing
+            Dim p As Reflection.PropertyInfo = t.GetProperty(name, flags)
+            If p IsNot Nothing Then Return p.GetValue(owner, Nothing)
+            Dim f As Reflection.FieldInfo = t.GetField(name, flags)
+            If f IsNot Nothing Then Return f.GetValue(owner)
+            t = t.BaseType
+        End While
+        Throw New MissingMemberException(owner.GetType().Name, name)
+    End Function
+
+    Private Shared Function ListOf(ByVal list As Form) As uiListBase
+        Return CType(Part(list, "uiList"), uiListBase)
+    End Function
+
+    ''' <summary>Runs the action and returns the one detail form it opens.</summary>
+    Private Shared Function Opened(ByVal action As Action) As frmDetail
+        Dim before As List(Of frmDetail) = Application.OpenForms.OfType(Of frmDetail)().ToList()
+        action()
+        Application.DoEvents()
+        Return Application.OpenForms.OfType(Of frmDetail)().Except(before).Single()
+    End Function
+
+    ''' <summary>Clicks the entity's row in the list's grid, as the user selects it.</summary>
+    Private Shared Sub SelectRow(ByVal ui As Object, ByVal entity As IEntity2)
+        Dim grid As DataGridView = Part(Part(ui, "GridControl1"), "Grid")
+        Dim row As Integer = CType(Part(Part(ui, "GridControl1"), "DataSource"), IList).IndexOf(entity)
+        grid.ClearSelection()
+        grid.CurrentCell = grid.Rows(row).Cells.Cast(Of DataGridViewCell)().First(Function(c) c.Visible)
+        grid.Rows(row).Selected = True
+    End Sub
+
+    Private Shared Function Rows(ByVal item As AlneLio.RealEstate.Builder.MenuItem, ByVal address As String) As List(Of PropertyEntity)
+        Return ListOf(item.ListForm).Entities.Cast(Of PropertyEntity)().Where(Function(e) e.Address = address).ToList()
+    End Function
+
+    ''' <summary>
+    ''' A property kind from its menu item: New opens the kind's form; two properties typed and saved
+    ''' list at once and after Refresh, the list holds its kind only, Open shows the same values in the
+    ''' same form, Delete plus Save removes one.
+    ''' </summary>
+    Private Sub RoundTrip(ByVal item As AlneLio.RealEstate.Builder.MenuItem, ByVal formType As Type, ByVal ofKind As Func(Of PropertyEntity, Boolean))
+        item.ListForm.Show()
+        Dim stamp As String = Guid.NewGuid().ToString("N").Substring(0, 8)
+        For Each address As String In {"1 " & stamp, "2 " & stamp}
+            Dim form As frmDetail = Opened(AddressOf item.NewDetail)
+            Assert.IsType(formType, form)
+            Dim info As Object = Part(form, "UiPropertyInformation1")
+            info.Address = address
+            info.City = "Springfield"
+            info.SquareFeet = "1200"
+            CObj(form).Save()
+            Assert.False(Rows(item, address).Single().IsNew, String.Join(" | ", Answer.Captions))
+        Next
+        CType(item.ListForm, frmContactList).RefreshData()
+        Assert.All(ListOf(item.ListForm).Entities.Cast(Of PropertyEntity)(), Sub(e) Assert.True(ofKind(e)))
+        Dim first As PropertyEntity = Rows(item, "1 " & stamp).Single()
+        SelectRow(ListOf(item.ListForm), first)
+        Dim again As frmDetail = Opened(AddressOf CType(item.ListForm, frmContactList).OpenItem)
+        Assert.IsType(formType, again)
+        Assert.Equal("Springfield", Part(again, "UiPropertyInformation1").City)
+        Assert.Equal(1200D, CDec(Part(again, "UiPropertyInformation1").SquareFeet))
+
+        SelectRow(ListOf(item.ListForm), Rows(item, "2 " & stamp).Single())
+        ListOf(item.ListForm).DeleteEntities()
+        CType(item.ListForm, frmContactList).SaveAll()
+        CType(item.ListForm, frmContactList).RefreshData()
+        Assert.Empty(Rows(item, "2 " & stamp))
+        Assert.Single(Rows(item, "1 " & stamp))
+        Assert.Empty(Answer.Captions.Where(Function(c) c <> "Delete Confirmation"))
+    End Sub
+
+    Private Shared Function OfModule(ByVal kind As PropertyModuleTypes.Modules) As Func(Of PropertyEntity, Boolean)
+        Return Function(e) CType(e, PropertyleadEntity).Module = PropertyModuleTypes.GetModuleName(kind)
+    End Function
+
+    ''' <summary>Until disposed, runs the action once on each modal window of the type this thread shows.</summary>
+    Private Class ModalDo
+        Implements IDisposable
+        Private WithEvents Timer As New Timer With {.Interval = 100}
+        Private ReadOnly Kind As Type
+        Private ReadOnly Work As Action(Of Form)
+        Private ReadOnly Done As New List(Of Form)
+        Private Failures As Integer
+        Public ReadOnly Others As New List(Of String)
+
+        Public Sub New(ByVal kind As Type, ByVal work As Action(Of Form))
+            Me.Kind = kind
+            Me.Work = work
+            Timer.Start()
+        End Sub
+
+        Private Sub Timer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Timer.Tick
+            ' Any other modal window (an error box) is closed and its caption kept.
+            For Each form As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal AndAlso Not Kind.IsInstanceOfType(f)).ToList()
+                Others.Add(form.Text)
+                form.DialogResult = DialogResult.Cancel
+            Next
+            For Each form As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal AndAlso Kind.IsInstanceOfType(f) AndAlso Not Done.Contains(f)).ToList()
+                ' A window still loading its rows is tried again on the next tick, for up to 3 s.
+                Try
+                    Work(form)
+                    Done.Add(form)
+                Catch ex As Exception
+                    Failures += 1
+                    If Failures > 30 Then form.DialogResult = DialogResult.Cancel
+                End Try
+            Next
+        End Sub
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+            Timer.Dispose()
+        End Sub
+    End Class
+
+    ''' <summary>Calls a private method of the object, as the control's own event would.</summary>
+    Private Shared Sub Raise(ByVal owner As Object, ByVal name As String, ByVal ParamArray args As Object())
+        owner.GetType().GetMethod(name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public).Invoke(owner, args)
+    End Sub
+
+    ''' <summary>A comparable typed into the comparable form opened from the property's Comparables page.</summary>
+    Private Shared Sub NewComparable(ByVal form As frmDetail, ByVal price As Decimal, ByVal squareFeet As String)
+        Dim comp As frmDetail = Opened(Sub() Part(form, "itmComparableNew").PerformClick())
+        Dim info As Object = Part(comp, "UiPropertyInformation1")
+        info.Address = "Comp " & squareFeet
+        info.SquareFeet = squareFeet
+        info.SoldPrice = price
+        CObj(comp).Save()
+    End Sub
+
+#End Region
+
+    <Fact>
+    Public Sub P13_FMVIsSquareFeetTimesTheAveragePricePerSquareFootOfTheComparables()
+        Dim item As New PropertyLeadItem
+        item.ListForm.Show()
+        Dim form As frmDetail = Opened(AddressOf item.NewDetail)
+        Dim info As Object = Part(form, "UiPropertyInformation1")
+        info.Address = "FMV " & Guid.NewGuid().ToString("N").Substring(0, 6)
+        info.SquareFeet = "1500"
+        ' 200, 250 and 150 a square foot: 200 on average, times 1500.
+        NewComparable(form, 200000D, "1000")
+        NewComparable(form, 300000D, "1200")
+        NewComparable(form, 165000D, "1100")
+        Raise(info, "txtFMV_ButtonClick", Nothing, Nothing)
+        Assert.Equal(300000D, CDec(info.FMV))
+        Raise(info, "txtEquity_ButtonClick", Nothing, Nothing)
+        Assert.Equal(300000D, CDec(info.Equity))
+        CObj(form).Save()
+        Dim lead As PropertyleadEntity = Rows(item, info.Address).Single()
+        Dim links As New EntityCollection(Of PropertycomparableEntity)
+        Database.GetCollection(links)
+        Assert.Equal(3, links.Cast(Of PropertycomparableEntity)().Count(Function(c) c.Propertyid = lead.Propertyleadid))
+        Assert.Empty(Answer.Captions)
+    End Sub
+
+    <Fact>
+    Public Sub B10_AreaWithEstimateRowsIsSavedAndShownAgain()
+        Dim list As New frmAreaList
+        list.Show()
+        Dim form As frmDetail = Opened(AddressOf list.NewEntity)
+        Dim name As String = "Area " & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Part(form, "UiArea1").AreaName = name
+        Part(form, "UiArea1").DaysonMarket = 45
+        Answer.Dispose()
+        Using New ModalDo(GetType(dlgAreaEstimate), Sub(dlg)
+                                                      Part(dlg, "txtEstimateName").Text = "Paint"
+                                                      Part(dlg, "txtAction").Text = EstimateBuilder.GetEstimateActionTypeValue(EstimateBuilder.EstimateActionType.MultiplyBySquareFeet)
+                                                      Part(dlg, "txtAmount").EditValue = 2D
+                                                      Part(dlg, "btnOK").PerformClick()
+                                                  End Sub)
+            Part(form, "itmExpenseEstimateAdd").PerformClick()
+        End Using
+        Answer = New DialogAnswer(DialogResult.Yes)
+        CObj(form).Save()
+        Part(list, "itmRefresh").PerformClick()
+        Dim area As AreaEntity = CType(Part(list, "uiList"), uiListBase).Entities.Cast(Of AreaEntity)().Single(Function(a) a.Areaname = name)
+        AreaBuilder.GetArea(area)
+        Assert.Equal(45, area.Daysonmarket)
+        Dim rows As List(Of AreacostestimateEntity) = area.Areacostestimate_.Cast(Of AreacostestimateEntity)().ToList()
+        Assert.Equal("Paint", rows.Single().Estimatename)
+        Assert.Equal(2D, rows.Single().Amount)
+        Assert.Equal(EstimateBuilder.GetEstimateActionTypeValue(EstimateBuilder.EstimateActionType.MultiplyBySquareFeet), rows.Single().Action)
+        Assert.Empty(Answer.Captions)
+    End Sub
+
+    <Fact>
+    Public Sub P16_CostEstimatesFromTheAreaCatalogueFollowTheirRule()
+        Dim area As New AreaEntity
+        area.Areaname = "Catalogue " & Guid.NewGuid().ToString("N").Substring(0, 6)
+        area.Daysonmarket = 30
+        For Each rule As Object() In {New Object() {"Paint", EstimateBuilder.EstimateActionType.MultiplyBySquareFeet, 2D},
+                                      New Object() {"Holding", EstimateBuilder.EstimateActionType.MultiplyDaysOnMarket, 10D},
+                                      New Object() {"Permit", EstimateBuilder.EstimateActionType.LumpSum, 500D}}
+            Dim estimate As New AreacostestimateEntity
+            estimate.Estimatename = rule(0)
+            estimate.Action = EstimateBuilder.GetEstimateActionTypeValue(rule(1))
+            estimate.Amount = rule(2)
+            area.Areacostestimate_.Add(estimate)
+        Next
+        Assert.True(Database.SaveEntity(area))
+
+        Dim item As New PropertyLeadItem
+        item.ListForm.Show()
+        Dim form As frmDetail = Opened(AddressOf item.NewDetail)
+        Part(form, "UiPropertyInformation1").SquareFeet = "1500"
+        Raise(form, "UiPropertyInformation1_Area_Changed", area)
+        Answer.Dispose()
+        Using New ModalDo(GetType(dlgAreaEstimateSelection), Sub(dlg)
+                                                                 CType(Part(Part(dlg, "GridControl1"), "Grid"), DataGridView).SelectAll()
+                                                                 Part(dlg, "itmSelect").PerformClick()
+                                                             End Sub)
+            Part(form, "itmCostEstimateAdd").PerformClick()
+        End Using
+        Answer = New DialogAnswer(DialogResult.Yes)
+        Dim amounts As Dictionary(Of String, Decimal) = CType(Part(form, "UiCostEstimates"), uiListBase).Entities.Cast(Of PropertycostestimateEntity)().ToDictionary(Function(e) e.Estimatename, Function(e) e.Amount)
+        Assert.Equal(3000D, amounts("Paint"))
+        Assert.Equal(300D, amounts("Holding"))
+        Assert.Equal(500D, amounts("Permit"))
+        Assert.Empty(Answer.Captions)
+    End Sub
+
+    ''' <summary>A new property lead from the menu with the address typed; returns its form.</summary>
+    Private Shared Function NewLead(ByVal address As String) As frmDetail
+        Dim item As New PropertyLeadItem
+        item.ListForm.Show()
+        Dim form As frmDetail = Opened(AddressOf item.NewDetail)
+        Part(form, "UiPropertyInformation1").Address = address
+        Return form
+    End Function
+
+    ''' <summary>The saved lead with this address, read again from the file with its children.</summary>
+    Private Shared Function Reloaded(ByVal address As String) As PropertyleadEntity
+        Dim leads As EntityCollection(Of PropertyleadEntity) = PropertyLeadBuilder.GetPropertyLeads(PropertyModuleTypes.Modules.PropertyLead)
+        Dim lead As PropertyleadEntity = leads.Cast(Of PropertyleadEntity)().Single(Function(l) l.Address = address)
+        PropertyLeadBuilder.GetPropertyLeadData(lead)
+        Return lead
+    End Function
+
+    <Fact>
+    Public Sub P15_OfferTypedInTheOfferDialogIsSavedWithTheProperty()
+        Dim address As String = "Offer " & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim form As frmDetail = NewLead(address)
+        Answer.Dispose()
+        Using New ModalDo(GetType(dlgOffer), Sub(dlg)
+                                                 Part(dlg, "txtOfferAmnt").EditValue = 95000D
+                                                 Part(dlg, "txtCash").EditValue = 20000D
+                                                 Part(dlg, "btnOK").PerformClick()
+                                             End Sub)
+            Part(form, "itmOfferNew").PerformClick()
+        End Using
+        Answer = New DialogAnswer(DialogResult.Yes)
+        CObj(form).Save()
+        Dim offer As PurchaseofferEntity = Reloaded(address).Purchaseoffer.Cast(Of PurchaseofferEntity)().Single()
+        Assert.Equal(95000D, offer.Offeramount)
+        Assert.Equal(20000D, offer.Cashamount)
+        Assert.Empty(Answer.Captions)
+    End Sub
+
+    <Fact>
+    Public Sub P18_LienIsSavedWithThePropertyAndLowersTheEquity()
+        Dim address As String = "Lien " & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim form As frmDetail = NewLead(address)
+        Dim info As Object = Part(form, "UiPropertyInformation1")
+        info.FMV = 300000D
+        Dim lien As frmDetail = Opened(Sub() Part(form, "itmLienNew").PerformClick())
+        Part(lien, "UiLienDetail1").LoanAmount = 120000D
+        Part(lien, "UiLienDetail1").LoanNumber = "L-1"
+        CObj(lien).Save()
+        Raise(info, "txtEquity_ButtonClick", Nothing, Nothing)
+        Assert.Equal(180000D, CDec(info.Equity))
+        CObj(form).Save()
+        Dim saved As LienEntity = Reloaded(address).Lien.Cast(Of LienEntity)().Single()
+        Assert.Equal("L-1", saved.Loannumber)
+        Assert.Equal(120000D, saved.Lienamount)
+        Assert.Empty(Answer.Captions)
+    End Sub
+
+    <Fact>
+    Public Sub P20_LegalDescriptionTypedInTheDialogIsSavedWithTheProperty()
+        Dim address As String = "Legal " & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim form As frmDetail = NewLead(address)
+        Answer.Dispose()
+        Dim title As String = Nothing
+        Using New ModalDo(GetType(dlgDescription), Sub(dlg)
+                                                       title = CType(dlg, dlgDescription).Title
+                                                       CType(dlg, dlgDescription).Description = "Lot 7 of Block 3"
+                                                       Part(dlg, "btnOK").PerformClick()
+                                                   End Sub)
+            Part(form, "itmLegal").PerformClick()
+        End Using
+        Answer = New DialogAnswer(DialogResult.Yes)
+        CObj(form).Save()
+        Assert.Equal("Legal Description", title)
+        Assert.Contains("Lot 7 of Block 3", Reloaded(address).Legal)
+        Assert.Empty(Answer.Captions)
+    End Sub
+
+    ''' <summary>In a selection window, selects the rows of its grid that match and clicks Select.</summary>
+    Private Shared Sub Pick(ByVal dlg As Form, ByVal list As Object, ByVal match As Func(Of Object, Boolean))
+        Dim grid As DataGridView = Part(Part(list, "GridControl1"), "Grid")
+        Dim rows As IList = CType(Part(list, "Entities"), IList)
+        grid.ClearSelection()
+        For i As Integer = 0 To rows.Count - 1
+            If match(rows(i)) Then grid.Rows(i).Selected = True
+        Next
+        Part(dlg, "itmSelect").PerformClick()
+    End Sub
+
+    <Fact>
+    Public Sub P11_OwnerChosenForThePropertyIsLinkedToIt()
+        Dim seller As New SellerEntity
+        seller.Firstname = "Owner " & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Assert.True(Database.SaveEntity(seller))
+        Dim address As String = "Owned " & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim form As frmDetail = NewLead(address)
+        Answer.Dispose()
+        Using chooser As New ModalDo(GetType(dlgSellerSelection), Sub(dlg) Pick(dlg, dlg, Function(r) CType(r, SellerEntity).Sellerid = seller.Sellerid))
+            Part(form, "itmSellerAdd").PerformClick()
+            Assert.Empty(chooser.Others)
+        End Using
+        Answer = New DialogAnswer(DialogResult.Yes)
+        CObj(form).Save()
+        Assert.Equal({seller.Sellerid}, Reloaded(address).Propertyowner.Cast(Of PropertyownerEntity)().Select(Function(o) o.Seller).ToArray())
+        Assert.Empty(Answer.Captions)
+    End Sub
+
+    <Fact>
+    Public Sub P12_ComparablesChosenInTheSearchAreLinkedToTheProperty()
+        Dim ids As New List(Of String)
+        For Each size As Integer In {900, 1000}
+            Dim comp As New ComparablepropertyEntity
+            comp.Address = "Search " & Guid.NewGuid().ToString("N").Substring(0, 6)
+            comp.Squarefeet = size
+            comp.Salesprice = size * 100
+            Assert.True(Database.SaveEntity(comp))
+            ids.Add(comp.Comparablepropertyid)
+        Next
+        Dim address As String = "Comps " & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim form As frmDetail = NewLead(address)
+        Answer.Dispose()
+        Using New ModalDo(GetType(dlgPropertyComparableSearch), Sub(dlg) Pick(dlg, Part(dlg, "UiComparableList1"), Function(r) ids.Contains(CType(r, ComparablepropertyEntity).Comparablepropertyid)))
+            Part(form, "itmCompAdd").PerformClick()
+        End Using
+        Answer = New DialogAnswer(DialogResult.Yes)
+        CObj(form).Save()
+        Assert.Equal(ids.OrderBy(Function(i) i), Reloaded(address).Propertycomparable.Cast(Of PropertycomparableEntity)().Select(Function(c) c.Comparableid).OrderBy(Function(i) i))
+        Assert.Empty(Answer.Captions)
+    End Sub
+
+    <Fact>
+    Public Sub P17_RepairTypedOnTheRehabPropertyIsSavedWithIt()
+        Dim item As New RehabInventoryItem
+        item.ListForm.Show()
+        Dim form As frmDetail = Opened(AddressOf item.NewDetail)
+        Dim address As String = "Rehab " & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Part(form, "UiPropertyInformation1").Address = address
+        Dim repair As frmDetail = Opened(Sub() Part(form, "itmRepairNew").PerformClick())
+        Part(repair, "UiRepairDetail1").RepairName = "Roof"
+        Part(repair, "UiRepairDetail1").StartDate = New DateTime(2026, 3, 2)
+        Part(repair, "UiRepairDetail1").EndDate = New DateTime(2026, 3, 6)
+        Raise(repair, "Save")
+        CObj(form).Save()
+        Dim lead As PropertyleadEntity = PropertyLeadBuilder.GetPropertyLeads(PropertyModuleTypes.Modules.Rehab).Cast(Of PropertyleadEntity)().Single(Function(l) l.Address = address)
+        PropertyLeadBuilder.GetRehabData(lead)
+        Assert.Equal({"Roof"}, lead.Repair.Cast(Of RepairEntity)().Select(Function(r) r.Repairname).ToArray())
+        Assert.Empty(Answer.Captions)
+    End Sub
+
+    <Fact>
+    Public Sub P1_PropertyLeadRoundTrip()
+        RoundTrip(New PropertyLeadItem, GetType(frmPropertyLead), OfModule(PropertyModuleTypes.Modules.PropertyLead))
+    End Sub
+
+    <Fact>
+    Public Sub P2_MLSPropertyRoundTrip()
+        RoundTrip(New MLSPropertyItem, GetType(frmMLSProperty), OfModule(PropertyModuleTypes.Modules.MLSProperty))
+    End Sub
+
+    <Fact>
+    Public Sub P3_ForeclosureLeadRoundTrip()
+        RoundTrip(New ForeclosureLeadItem, GetType(frmForeclosureProperty), OfModule(PropertyModuleTypes.Modules.ForeclosureProperty))
+    End Sub
+
+    <Fact>
+    Public Sub P4_RetailInventoryRoundTrip()
+        RoundTrip(New RetailInventoryItem, GetType(frmRetailProperty), OfModule(PropertyModuleTypes.Modules.RetailInventory))
+    End Sub
+
+    <Fact>
+    Public Sub P5_WholesaleInventoryRoundTrip()
+        RoundTrip(New WholesaleInventoryItem, GetType(frmWholesaleProperty), OfModule(PropertyModuleTypes.Modules.WholesaleInventory))
+    End Sub
+
+    <Fact>
+    Public Sub P6_RehabInventoryRoundTrip()
+        RoundTrip(New RehabInventoryItem, GetType(frmRehabProperty), OfModule(PropertyModuleTypes.Modules.RehabProperty))
+    End Sub
+
+    <Fact>
+    Public Sub P7_OwnerFinanceInventoryRoundTrip()
+        RoundTrip(New OwnerFinanceInventoryItem, GetType(frmOwnerFinanceProperty), OfModule(PropertyModuleTypes.Modules.OwnerFinanceProperty))
+    End Sub
+
+    <Fact>
+    Public Sub P8_WorkEquityInventoryRoundTrip()
+        RoundTrip(New WorkEquityInventoryItem, GetType(frmWorkEquityProperty), OfModule(PropertyModuleTypes.Modules.WorkEquityProperty))
+    End Sub
+
+    <Fact>
+    Public Sub P9_ComparableRoundTrip()
+        RoundTrip(New PropertyComparableItem, GetType(frmComparable), Function(e) TypeOf e Is ComparablepropertyEntity)
+    End Sub
+
+End Class
