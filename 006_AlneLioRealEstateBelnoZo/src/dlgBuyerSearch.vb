@@ -93,9 +93,9 @@ Public Class dlgBuyerSearch
     Public Property MonthlyIncome() As Decimal
         Get
             ' EditValue is read instead of Text because the "c2" mask shows a formatted currency
-            ' string such as "$1,250.00". A Nothing EditValue converts to 0, but the designer
-            ' starts this editor at an empty string, which CDec cannot convert, so assign
-            ' MonthlyIncome before reading it.
+            ' string such as "$1,250.00". The designer starts this editor at an empty string,
+            ' which is read as 0 like Nothing.
+            If "" & Me.txtMonthlyIncome.EditValue = "" Then Return 0
             Return CDec(Me.txtMonthlyIncome.EditValue)
         End Get
         Set(ByVal value As Decimal)

@@ -45,6 +45,7 @@ Partial Class frmBuyerSearch
         Me.pmPrint.ItemLinks.Add(Me.itmPrintLetter)
         Me.pmPrint.ItemLinks.Add(Me.itmPrintEnvelope)
         Me.pmPrint.ItemLinks.Add(Me.itmPrintReport)
+        Me.pmPrint.ItemLinks.Add(Me.itmChart)
         '
         'pmSchedule
         '

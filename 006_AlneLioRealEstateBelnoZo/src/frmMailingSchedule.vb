@@ -13,12 +13,13 @@ Public Class frmMailingSchedule
     Dim LetterRecipientTracker As New EntityCollection(Of LetterrecipientEntity)
     Dim CampaignTracker As New EntityCollection(Of LettercampaignEntity)
     ''' <summary>
-    ''' Background save for the delete and remove commands. Its DoWork saves the shared uow field.
-    ''' RunWorkerAsync throws while a previous run is still busy.
+    ''' Background save for the delete and remove commands. Its DoWork saves the unit of work
+    ''' handed to it by SaveInBackground.
     ''' </summary>
     Private WithEvents UpdateUOW As New System.ComponentModel.BackgroundWorker
     ''' <summary>
-    ''' Pending work for both save paths. It is replaced only by Clear after a successful Save.
+    ''' Pending work for both save paths. Clear replaces it after a successful Save or when the
+    ''' background save takes it.
     ''' </summary>
     Private uow As New UnitOfWork2
     Public Event LetterSelected(ByVal Letter As LetterscheduleEntity)
@@ -92,7 +93,7 @@ Public Class frmMailingSchedule
 
                 UiContactList1.Entities.Clear()
 
-                UpdateUOW.RunWorkerAsync()
+                SaveInBackground()
 
             Catch ex As Exception
 
@@ -127,7 +128,7 @@ Public Class frmMailingSchedule
 
                 UiContactList1.Entities.Clear()
 
-                UpdateUOW.RunWorkerAsync()
+                SaveInBackground()
 
             Catch ex As Exception
 
@@ -149,6 +150,18 @@ Public Class frmMailingSchedule
         LetterTracker.Clear()
         LetterRecipientTracker.Clear()
         CampaignTracker.Clear()
+
+    End Sub
+
+    ''' <summary>
+    ''' Hands the queued work to the worker and starts a new unit of work, so each change is sent
+    ''' once; waits for a run still busy.
+    ''' </summary>
+    Private Sub SaveInBackground()
+
+        Do While UpdateUOW.IsBusy : Application.DoEvents() : Loop
+        UpdateUOW.RunWorkerAsync(uow)
+        Clear()
 
     End Sub
 
@@ -311,7 +324,7 @@ Public Class frmMailingSchedule
             End Try
 
 
-            UpdateUOW.RunWorkerAsync()
+            SaveInBackground()
 
         End If
 
@@ -366,7 +379,7 @@ Public Class frmMailingSchedule
             End Try
 
 
-            UpdateUOW.RunWorkerAsync()
+            SaveInBackground()
 
         End If
 
@@ -403,7 +416,7 @@ Public Class frmMailingSchedule
 
         Try
 
-            Database.SaveUnitOfWork(uow)
+            Database.SaveUnitOfWork(e.Argument)
 
         Catch ex As Exception
 

@@ -43,6 +43,7 @@ Partial Class frmPropertySearch
         'pmPrint
         '
         Me.pmPrint.ItemLinks.Add(Me.itmPrintReport)
+        Me.pmPrint.ItemLinks.Add(Me.itmChart)
         '
         'pmSchedule
         '

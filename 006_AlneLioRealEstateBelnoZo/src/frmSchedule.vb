@@ -15,8 +15,8 @@ Imports DevExpress.XtraEditors
 Public Class frmSchedule
     Inherits frmDetail
     ''' <summary>
-    ''' Collects the link rows queued for deletion by the unlink handlers. Clear replaces it, which
-    ''' drops anything queued and not yet saved.
+    ''' Collects the link rows queued for deletion by the unlink handlers. Clear replaces it once
+    ''' SaveInBackground has handed it to the worker.
     ''' </summary>
     Private uow As New SD.LLBLGen.Pro.ORMSupportClasses.UnitOfWork2()
     ''' <summary>
@@ -54,6 +54,16 @@ Public Class frmSchedule
 
     Private Sub Clear()
         uow = New SD.LLBLGen.Pro.ORMSupportClasses.UnitOfWork2()
+    End Sub
+
+    ''' <summary>
+    ''' Hands the queued work to the worker and starts a new unit of work, so each change is sent
+    ''' once; waits for a run still busy.
+    ''' </summary>
+    Private Sub SaveInBackground()
+        Do While Me.UpdateUOW.IsBusy : Application.DoEvents() : Loop
+        Me.UpdateUOW.RunWorkerAsync(Me.uow)
+        Clear()
     End Sub
 
 #End Region
@@ -143,7 +153,7 @@ Public Class frmSchedule
                 Exit For
             End If
         Next
-        Me.UpdateUOW.RunWorkerAsync()
+        SaveInBackground()
 
         contact = Nothing
         crem = Nothing
@@ -224,7 +234,7 @@ Public Class frmSchedule
                 Exit For
             End If
         Next
-        Me.UpdateUOW.RunWorkerAsync()
+        SaveInBackground()
 
         objProperty = Nothing
         prem = Nothing
@@ -235,7 +245,7 @@ Public Class frmSchedule
         ' Runs on the worker thread. Errors are caught here, so they never reach
         ' RunWorkerCompleted as e.Error.
         Try
-            Database.SaveUnitOfWork(Me.uow)
+            Database.SaveUnitOfWork(e.Argument)
         Catch ex As System.Exception
             XtraMessageBox.Show(ex.ToString(), "Save Error")
         End Try

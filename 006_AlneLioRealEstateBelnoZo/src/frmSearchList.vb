@@ -200,6 +200,10 @@ Public Class frmSearchList
         PrintReports()
     End Sub
 
+    Private Sub itmChart_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles itmChart.ItemClick
+        PrintCharts()
+    End Sub
+
     Private Sub itmScheduleCampaign_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles itmScheduleCampaign.ItemClick
         ScheduleCampaign()
 

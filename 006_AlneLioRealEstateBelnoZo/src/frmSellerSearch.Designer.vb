@@ -50,6 +50,7 @@ Partial Class frmSellerSearch
         Me.pmPrint.ItemLinks.Add(Me.itmPrintLetter)
         Me.pmPrint.ItemLinks.Add(Me.itmPrintEnvelope)
         Me.pmPrint.ItemLinks.Add(Me.itmPrintReport)
+        Me.pmPrint.ItemLinks.Add(Me.itmChart)
         '
         'pmSchedule
         '

@@ -27,9 +27,9 @@ Namespace Builder
         End Function
 
         ''' <summary>
-        ''' Zero or an empty string means "don't filter on this criterion", and all added predicates
-        ''' must hold together. Lenders of every type are searched, because no discriminator
-        ''' condition is added here.
+        ''' Zero, an empty string or the payment type "<Null>" (None) means "don't filter on this
+        ''' criterion", and all added predicates must hold together. Lenders of every type are
+        ''' searched, because no discriminator condition is added here.
         ''' </summary>
         Public Shared Function FilterLenderCollection(ByVal LoanAmount As Decimal, ByVal ApprovalTime As String, ByVal FundingTime As String, ByVal Points As Decimal, ByVal MinFico As Integer, ByVal MaxLTV As Decimal, ByVal DocType As String, ByVal PropertyType As String, ByVal LendingArea As String, ByVal LienPosition As String, ByVal LoanTerms As String, ByVal PaymentType As String, ByVal CreditTypes As String) As EntityCollection(Of EntityClasses.LenderEntity)
             ' If none of these criteria is set, no query runs and an empty collection is returned
@@ -84,8 +84,8 @@ Namespace Builder
                     LienPosition = "%" & LienPosition & "%"
                     filter.Add(New FieldLikePredicate(LenderFields.Lienpositions, LienPosition))
                 End If
-                If PaymentType <> "" Then
-                    filter.Add(New FieldCompareValuePredicate(LenderFields.Paymenttype, Nothing, ComparisonOperator.GreaterEqual, PaymentType))
+                If PaymentType <> "" And PaymentType <> "<Null>" Then
+                    filter.Add(New FieldCompareValuePredicate(LenderFields.Paymenttype, Nothing, ComparisonOperator.Equal, PaymentType))
                 End If
                 If LoanTerms <> "" Then
                     filter.Add(New FieldCompareValuePredicate(LenderFields.Loanterm, Nothing, ComparisonOperator.GreaterEqual, LoanTerms))
