@@ -90,12 +90,14 @@ Public Class uiRepairTimeline
     ''' Removing the rows from Repairs takes them out of both bound views. Every selected
     ''' appointment is removed, not only the one in the event args.
     ''' </summary>
-    Private Sub SchedulerStorage1_AppointmentDeleting(ByVal sender As Object, ByVal e As DevExpress.XtraScheduler.PersistentObjectCancelEventArgs)
+    Private Sub SchedulerStorage1_AppointmentDeleting(ByVal sender As Object, ByVal e As DevExpress.XtraScheduler.PersistentObjectCancelEventArgs) Handles SchedulerStorage1.AppointmentDeleting
         If DevExpress.XtraEditors.XtraMessageBox.Show("Are you sure you want to delete the selected Repairs?", "Delete Confirmation", MessageBoxButtons.YesNo) = Windows.Forms.DialogResult.Yes Then
             Dim i As Integer
             For i = 0 To SchedulerControl1.SelectedAppointments.Count - 1
                 Repairs.Remove(SchedulerControl1.SelectedAppointments(i).GetRow(Me.SchedulerStorage1))
             Next
+        Else
+            e.Cancel = True
         End If
     End Sub
     ''' <summary>
