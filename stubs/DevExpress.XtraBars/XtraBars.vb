@@ -525,8 +525,15 @@ Namespace DevExpress.XtraBars
 
         Public Sub EndInit() Implements ISupportInitialize.EndInit
             Ready = True
+            ' Dock controls added without a side take top, bottom, left and right in the order they were added.
+            For i As Integer = 0 To Math.Min(DockControls.Count, 4) - 1
+                If DockControls(i).Dock = DockStyle.None Then DockControls(i).Dock = {DockStyle.Top, DockStyle.Bottom, DockStyle.Left, DockStyle.Right}(i)
+            Next
             For Each b As Bar In Bars
                 b.Build()
+            Next
+            For Each c As BarDockControl In DockControls
+                c.Fit()
             Next
             Dim f As Form = TryCast(Form, Form)
             If f IsNot Nothing Then

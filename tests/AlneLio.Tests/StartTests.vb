@@ -1,0 +1,271 @@
+Imports System.IO
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports AlneLio.RealEstate.Data
+Imports AlneLio.RealEstate.Data.EntityClasses
+Imports AlneLio.RealEstate.BelnoZo
+Imports AlneLio.RealEstate.Builder
+Imports AlneLio.Company.EntityClasses
+
+''' <summary>
+''' The start of the program (trial, login), the main menu's lookups and backup/restore, run
+''' through the classes frmContainer and frmMain call, on a database the program's setup creates.
+''' </summary>
+<Collection("Database")>
+Public Class StartTests
+
+    Private Shared Function NewDatabase() As Database
+        UseTempFolder()
+        Dim db As New Database(Database.DatabaseType.Local)
+        Using New DialogAnswer(DialogResult.No)
+            Assert.True(db.SetupDatabase())
+        End Using
+        Return db
+    End Function
+
+    Private Shared Function TrialLeft() As String
+        Dim activation As ActivationEntity = Builder.CommonBuilder.GetActivationModule(ModuleEntity.GetModuleName(ModuleEntity.ModuleTypes.JalraTra2))
+        Return New Encrypt().Decrypt(activation.ActivationTrialPeriod)
+    End Function
+
+    ''' <summary>A1/A4/A6: each Trial start counts down and is saved; Cancel stops; at 0 the trial ends.</summary>
+    <Fact>
+    Public Sub TrialStartCountsDownCancelStopsAndZeroEnds()
+        NewDatabase()
+        Using answer As New DialogAnswer(DialogResult.Ignore)
+            Assert.True(New ApplicationSetting().CheckActivationStatus(ModuleEntity.ModuleTypes.JalraTra2))
+            Assert.Equal("21", TrialLeft())
+            Assert.True(New ApplicationSetting().CheckActivationStatus(ModuleEntity.ModuleTypes.JalraTra2))
+            Assert.Equal("20", TrialLeft())
+            Assert.Contains("Trial Period", answer.Captions)
+        End Using
+        Using New DialogAnswer(DialogResult.Cancel)
+            Assert.False(New ApplicationSetting().CheckActivationStatus(ModuleEntity.ModuleTypes.JalraTra2))
+        End Using
+        Assert.Equal("20", TrialLeft())
+
+        Dim activation As ActivationEntity = Builder.CommonBuilder.GetActivationModule(ModuleEntity.GetModuleName(ModuleEntity.ModuleTypes.JalraTra2))
+        activation.ActivationTrialPeriod = New Encrypt().Encrypt("0")
+        Assert.True(Database.SaveEntity(activation))
+        Using answer As New DialogAnswer(DialogResult.Ignore)
+            Assert.False(New ApplicationSetting().CheckActivationStatus(ModuleEntity.ModuleTypes.JalraTra2))
+            Assert.Contains("Trial Ended", answer.Captions)
+        End Using
+    End Sub
+
+    Private Shared Function All(ByVal c As Control) As IEnumerable(Of Control)
+        Return c.Controls.Cast(Of Control)().SelectMany(Function(x) {x}.Concat(All(x)))
+    End Function
+
+    Private Shared Sub WaitWorker(ByVal owner As Object, ByVal field As String)
+        Dim w As System.ComponentModel.BackgroundWorker = CType(owner.GetType().GetField(field, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(owner), System.ComponentModel.BackgroundWorker)
+        Dim until As Date = Date.Now.AddSeconds(60)
+        While w.IsBusy AndAlso Date.Now < until
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        End While
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>A1/A2/A4/A6/A7/A8/B12: the shell starts on a new data folder through Trial to the main window; its Close saves the open contact lists' layouts.</summary>
+    <Fact>
+    Public Sub ShellStartsThroughTrialToTheMainWindowAndCloseSavesLayouts()
+        Dim folder As String = UseTempFolder()
+        Dim layout As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData), "AlneLio", "SellerList.xml")
+        If File.Exists(layout) Then File.Delete(layout)
+        Using answer As New DialogAnswer(DialogResult.Ignore)
+            Dim shell As New AlneLio.RealEstate.JalraTra.frmContainer()
+            shell.Show()
+            Application.DoEvents()
+            Assert.False(shell.IsDisposed, String.Join(" | ", answer.Captions))
+            Assert.True(File.Exists(folder & "PRIVAROREALESTATE.tgr"))
+            Assert.Contains("Trial Period", answer.Captions)
+            Assert.Equal("Admin", CurrentUser.GetCurrentUser().User.Userid)
+            Assert.Equal(Software.SoftwareVersion.TigerProfessional, Software.GetSoftwareVersion().SoftwareBrand)
+            Dim main As Form = Assert.Single(shell.MdiChildren)
+            Assert.True(main.Visible)
+
+            Dim sellers As New frmSellerList() With {.MdiParent = shell}
+            sellers.Show()
+            Application.DoEvents()
+            All(main).OfType(Of ToolStrip)().SelectMany(Function(t) t.Items.Cast(Of ToolStripItem)()).First(Function(i) i.Text = "&Close").PerformClick()
+            Application.DoEvents()
+            Assert.True(shell.IsDisposed)
+        End Using
+        Assert.True(File.Exists(layout))
+    End Sub
+
+    ''' <summary>B1: a skin picked in the main window's gallery is stored on the user and applied when the main window loads again.</summary>
+    <Fact>
+    Public Sub SkinPickedInTheGalleryIsStoredAndAppliedAgain()
+        NewDatabase()
+        CurrentUser.GetCurrentUser().LogIn("Admin", "RealEstateSystem")
+        Dim skin As String = DevExpress.Skins.SkinManager.Default.Skins.Cast(Of DevExpress.Skins.SkinContainer)().First(Function(c) c.SkinName.IndexOf("Office") = -1).SkinName
+        Using main As New AlneLio.RealEstate.JalraTra.frmMain()
+            main.Show()
+            Application.DoEvents()
+            All(main).OfType(Of FlowLayoutPanel)().First().Controls.OfType(Of Button)().First().PerformClick()
+            WaitWorker(main, "_UpdatUserWorker")
+        End Using
+        Dim stored As New UserEntity("Admin")
+        Database.GetEntity(stored)
+        Assert.Equal(skin, stored.Skin)
+
+        DevExpress.LookAndFeel.UserLookAndFeel.Default.SetSkinStyle("Caramel")
+        CurrentUser.GetCurrentUser().LogIn("Admin", "RealEstateSystem")
+        Using main As New AlneLio.RealEstate.JalraTra.frmMain()
+            main.Show()
+            Application.DoEvents()
+        End Using
+        Assert.Equal(skin, DevExpress.LookAndFeel.UserLookAndFeel.Default.SkinName)
+    End Sub
+
+    ''' <summary>B11: the profile dialog that Users opens saves what is typed into it on the current user.</summary>
+    <Fact>
+    Public Sub ProfileDialogSavesTheCurrentUser()
+        NewDatabase()
+        CurrentUser.GetCurrentUser().LogIn("Admin", "RealEstateSystem")
+        Using dialog As New dlgCurrentUser()
+            dialog.Show()
+            Dim field As Func(Of String, Control) = Function(name) All(dialog).First(Function(c) c.Name = name)
+            field("txtCompany").Text = "North Homes"
+            field("txtEmail").Text = "admin@example.org"
+            field("txtPhone").Text = "555-0100"
+            All(field("txtCity")).First(Function(c) c.Name = "txtSelectionText").Text = "Springfield"
+            CType(field("btnOK"), Button).PerformClick()
+        End Using
+        Dim stored As New UserEntity("Admin")
+        Database.GetEntity(stored)
+        Assert.Equal("North Homes", stored.Companyname)
+        Assert.Equal("admin@example.org", stored.Email)
+        Assert.Equal("555-0100", stored.Phone)
+        Assert.Equal("Springfield", stored.City)
+    End Sub
+
+    ''' <summary>B3/M7: New > Contacts > Property Owner opens an empty seller detail form in its own window.</summary>
+    <Fact>
+    Public Sub NewMenuItemOpensAnEmptyDetailForm()
+        NewDatabase()
+        CurrentUser.GetCurrentUser().LogIn("Admin", "RealEstateSystem")
+        Using menu As New dlgMainMenu(dlgMainMenu.Programs.Professional)
+            Dim before As Form() = Application.OpenForms.Cast(Of Form)().ToArray()
+            menu.ContactMenuItem("Property Owner").NewDetail()
+            Application.DoEvents()
+            Dim opened As Form() = Application.OpenForms.Cast(Of Form)().Except(before).ToArray()
+            Dim detail As frmDetail = opened.SelectMany(Function(f) {f}.Concat(f.MdiChildren).Concat(All(f).OfType(Of Form)())).OfType(Of frmDetail)().FirstOrDefault()
+            For Each f As Form In opened
+                f.Close()
+            Next
+            Assert.NotNull(detail)
+            Assert.Contains("Seller", detail.GetType().Name)
+        End Using
+    End Sub
+
+    ''' <summary>A7: the automatic login of frmContainer finds the Admin user the setup seeds; a wrong password is refused.</summary>
+    <Fact>
+    Public Sub AutoLoginFindsTheSeededAdmin()
+        NewDatabase()
+        Dim user As CurrentUser = CurrentUser.GetCurrentUser()
+        Assert.False(user.LogIn("Admin", "wrong"))
+        Assert.True(user.LogIn("Admin", "RealEstateSystem"))
+        Assert.Equal("Admin", user.User.Userid)
+    End Sub
+
+    ''' <summary>B4/B5/M1/M2: every gallery caption finds its menu item; Property Owner opens the seller list.</summary>
+    <Fact>
+    Public Sub GalleryCaptionsFindTheirMenuItems()
+        NewDatabase()
+        CurrentUser.GetCurrentUser().LogIn("Admin", "RealEstateSystem")
+        Using menu As New dlgMainMenu(dlgMainMenu.Programs.Professional)
+            Assert.Equal(17, menu.ContactItemCollection().Count)
+            For Each item As AlneLio.RealEstate.Builder.MenuItem In menu.ContactItemCollection()
+                Assert.Same(item, menu.ContactMenuItem(item.Text))
+            Next
+            Assert.Equal(9, menu.PropertyItemCollection().Count)
+            For Each item As AlneLio.RealEstate.Builder.MenuItem In menu.PropertyItemCollection()
+                Assert.Same(item, menu.PropertyMenuItem(item.Text))
+            Next
+            Assert.IsType(Of frmSellerList)(menu.ContactMenuItem("Property Owner").ListForm)
+            Assert.Null(menu.ContactMenuItem("No Such List"))
+        End Using
+    End Sub
+
+    ''' <summary>Types the file name into the file dialog and presses its Save/Open button, as a user would; answers other windows with OK.</summary>
+    Private Class FileAnswer
+        Implements IDisposable
+        Private WithEvents Timer As New Timer With {.Interval = 200}
+        Private ReadOnly FileName As String
+        Public Sub New(ByVal fileName As String)
+            Me.FileName = fileName
+            Timer.Start()
+        End Sub
+        Private Sub Timer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Timer.Tick
+            For Each form As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal).ToList()
+                Dim name As ComboBox = All(form).OfType(Of ComboBox)().FirstOrDefault(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown)
+                Dim ok As Button = All(form).OfType(Of Button)().FirstOrDefault(Function(b) b.Text = "Save" OrElse b.Text = "Open")
+                If name IsNot Nothing AndAlso ok IsNot Nothing Then
+                    name.Text = FileName
+                    ok.PerformClick()
+                Else
+                    form.DialogResult = DialogResult.OK
+                End If
+            Next
+        End Sub
+        Public Sub Dispose() Implements IDisposable.Dispose
+            Timer.Dispose()
+        End Sub
+    End Class
+
+    ''' <summary>
+    ''' Runs RestoreData's work on the chosen file. (Mono's open-file dialog fails now and then
+    ''' under Xvfb while painting its file list, so the restore is started past its dialogs.)
+    ''' </summary>
+    Private Shared Sub Restore(ByVal zip As String)
+        Dim db As New Database(Database.DatabaseType.Local)
+        GetType(Database).GetField("Path", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(db, zip)
+        GetType(Database).GetMethod("RestoreWorker_DoWork", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(db, {Nothing, Nothing})
+    End Sub
+
+    ''' <summary>K1/K2: a backup holds the data file; restoring it drops records saved after it; a zip without the data file is refused.</summary>
+    <Fact>
+    Public Sub BackupThenRestoreDropsLaterRecords()
+        Dim db As Database = NewDatabase()
+        Dim before As New AreaEntity With {.Areaname = "Before"}
+        Assert.True(Database.SaveEntity(before))
+        ' Zips go to a folder of their own: the file dialog lists the folder it was last in.
+        Dim zips As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "alnelio-zips-" & Guid.NewGuid().ToString("N"))).FullName
+        Dim zip As String = Path.Combine(zips, "backup.zip")
+
+        Using New FileAnswer(zip)
+            db.BackupData()
+            WaitWorker(db, "_BackupWorker")
+        End Using
+        Dim backup As New C1.C1Zip.C1ZipFile
+        backup.Open(zip)
+        Assert.Contains(backup.Entries.Cast(Of C1.C1Zip.C1ZipEntry)(), Function(e) e.FileName = "PRIVAROREALESTATE.tgr")
+
+        Dim after As New AreaEntity With {.Areaname = "After"}
+        Assert.True(Database.SaveEntity(after))
+        Restore(zip)
+        Dim kept As New AreaEntity(before.Areaid)
+        Database.GetEntity(kept)
+        Assert.Equal("Before", kept.Areaname)
+        Dim gone As New AreaEntity(after.Areaid)
+        Database.GetEntity(gone)
+        Assert.True(gone.IsNew)
+
+        Dim other As String = Path.Combine(zips, "other.zip")
+        Dim notes As String = Path.Combine(zips, "notes.txt")
+        File.WriteAllText(notes, "not a backup")
+        Dim wrong As New C1.C1Zip.C1ZipFile
+        wrong.Create(other)
+        wrong.Entries.Add(notes)
+        Using answer As New DialogAnswer(DialogResult.OK)
+            Restore(other)
+            Assert.Contains("Backup File Error", answer.Captions)
+        End Using
+        Database.GetEntity(kept)
+        Assert.Equal("Before", kept.Areaname)
+    End Sub
+
+End Class
