@@ -59,7 +59,7 @@ Public Class frmBuyerCriteria
     End Sub
 
     Protected Overrides Sub SetFields()
-        If Me.Criteria.IsNew = False Then Builder.BuyerCriteriaBuilder.GetBuyerCriteriaArea(Criteria)
+        If Me.Criteria.IsNew = False Then Builder.BuyerCriteriaBuilder.GetBuyerCriteriaData(Criteria)
         With UiPropertyCriteria1
             .PropertyType = Criteria.Propertytype
             .PropertyStyle = Criteria.Style
@@ -97,7 +97,7 @@ Public Class frmBuyerCriteria
 
             ' Areas dropped from the criteria are deleted in the same unit of work as the saves.
             If AreaTracker.Count > 0 Then uow.AddCollectionForDelete(AreaTracker)
-            If NoteTracker.Count > 0 Then uow.AddCollectionForSave(NoteTracker)
+            If NoteTracker.Count > 0 Then uow.AddCollectionForDelete(NoteTracker)
 
             With UiPropertyCriteria1
                 Criteria.Propertytype = .PropertyType

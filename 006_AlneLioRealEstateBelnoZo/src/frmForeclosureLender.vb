@@ -157,6 +157,7 @@ Public Class frmForeclosureLender
             'add the note collection being used
             Me.UiNotes1.Notes = Bank.Note
             Me.UiShortSaleBankRequirements1.ShortSaleForms = Bank.Shortsalerequirement
+            Me.UiForeclosureLienList1.Entities = Bank.Lien
             'add the contact reminder data and then populate the tags
             Me.UiReminder1.ReminderList = Bank.ReminderCollectionViaContactreminder
 

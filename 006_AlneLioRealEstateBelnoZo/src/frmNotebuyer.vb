@@ -106,6 +106,7 @@ Public Class frmNotebuyer
         ' edits land on the entities that Save walks.
         Me.UiFiles1.DocumentList = Notebuyer.File
         Me.UiNotes1.Notes = Notebuyer.Note
+        UiLienList1.Entities = Notebuyer.Lien
         UiReminder1.ReminderList = Notebuyer.ReminderCollectionViaContactreminder
 
     End Sub

@@ -63,7 +63,7 @@ Public Event Property_Added(ByVal item As PropertyleadEntity)
     Public Sub NewAppointment()
         Dim selector As New dlgDoorKnockerPropertySelection()
         If selector.ShowDialog = Windows.Forms.DialogResult.OK Then
-            If selector.SelectedProperties.Count = 0 Then Exit Sub
+            If selector.SelectedProperties Is Nothing Then Exit Sub
             For Each Prop As PropertyleadEntity In selector.SelectedProperties
 
                 ' One visit per chosen property, all sharing the dialog's date, status and label.

@@ -591,7 +591,7 @@ Namespace SD.LLBLGen.Pro.ORMSupportClasses
                                                       Return c
                                                   End Function).ToList()
                 Else
-                    Dim rootIsPk = el.TypeOfRelation = RelationType.OneToMany OrElse (el.TypeOfRelation = RelationType.OneToOne AndAlso r.StartEntityIsPkSide)
+                    Dim rootIsPk = r.StartEntityIsPkSide
                     rootFields = Enumerable.Range(0, r.AmountFields).Select(Function(i) If(rootIsPk, r.GetPKEntityFieldCore(i), r.GetFKEntityFieldCore(i))).ToList()
                     keyFields = Enumerable.Range(0, r.AmountFields).Select(Function(i) If(rootIsPk, r.GetFKEntityFieldCore(i), r.GetPKEntityFieldCore(i))).ToList()
                 End If

@@ -11,11 +11,15 @@ Public Class BankBuilder
         Lender.File.Clear()
         Lender.Note.Clear()
         Lender.Contactreminder.Clear()
+        Lender.Lien.Clear()
+        Lender.Shortsalerequirement.Clear()
 
         Dim bb As IPrefetchPath2 = New PrefetchPath2(34)
         bb.Add(ContactEntity.PrefetchPathFile)
         bb.Add(ContactEntity.PrefetchPathNote)
         bb.Add(ContactEntity.PrefetchPathContactreminder)
+        bb.Add(LenderEntity.PrefetchPathLien)
+        bb.Add(LenderEntity.PrefetchPathShortsalerequirement)
 
         ' Errors are shown to the user and not rethrown, so the caller gets no signal and Lender
         ' may be only partly loaded.

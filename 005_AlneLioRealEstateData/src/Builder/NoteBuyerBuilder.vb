@@ -15,11 +15,13 @@ Public Class NoteBuyerBuilder
     Public Shared Sub GetNoteBuyerLender(ByVal Lender As LenderEntity)
         Lender.File.Clear()
         Lender.Note.Clear()
+        Lender.Lien.Clear()
         Lender.Contactreminder.Clear()
         Dim myprefetch As IPrefetchPath2
         myprefetch = New PrefetchPath2(34)
         myprefetch.Add(ContactEntity.PrefetchPathFile)
         myprefetch.Add(ContactEntity.PrefetchPathNote)
+        myprefetch.Add(LenderEntity.PrefetchPathLien)
         myprefetch.Add(ContactEntity.PrefetchPathContactreminder)
         Try
             Using Adapter As New DataAccessAdapter
