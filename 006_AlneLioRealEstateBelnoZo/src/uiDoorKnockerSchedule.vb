@@ -139,6 +139,8 @@ Public Event Property_Added(ByVal item As PropertyleadEntity)
             Catch ex As Exception
                 DevExpress.XtraEditors.XtraMessageBox.Show(ex.ToString, "Delete Error")
             End Try
+        Else
+            e.Cancel = True
         End If
     End Sub
 
