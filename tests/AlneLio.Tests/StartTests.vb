@@ -268,4 +268,33 @@ Public Class StartTests
         Assert.Equal("Before", kept.Areaname)
     End Sub
 
+    ''' <summary>B2: a list opened again after its own Close is the same window, shown whole in its tab; the main window keeps its size.</summary>
+    <Fact>
+    Public Sub ListOpenedAgainAfterItsCloseIsShownWhole()
+        UseTempFolder()
+        Using New DialogAnswer(DialogResult.Ignore)
+            Dim shell As New AlneLio.RealEstate.JalraTra.frmContainer()
+            shell.Show()
+            Application.DoEvents()
+            Dim main As Form = Assert.Single(shell.MdiChildren)
+            Dim size As Drawing.Size = main.Parent.ClientSize
+            Dim list As New frmBankList() With {.MdiParent = shell}
+            list.Show()
+            Application.DoEvents()
+            All(list).OfType(Of ToolStrip)().SelectMany(Function(t) t.Items.Cast(Of ToolStripItem)()).First(Function(i) i.Text = "Close").PerformClick()
+            Application.DoEvents()
+            Assert.False(list.Visible)
+            Assert.Equal(size, main.Size)
+            list.MdiParent = shell
+            list.Show()
+            Application.DoEvents()
+            Assert.Same(list, shell.ActiveMdiChild)
+            Assert.Same(list, list.Parent.Controls(0))
+            Assert.True(list.Visible)
+            Assert.Equal(size, list.Size)
+            Assert.Equal(size, main.Size)
+            shell.Close()
+        End Using
+    End Sub
+
 End Class
