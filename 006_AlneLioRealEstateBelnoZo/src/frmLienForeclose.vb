@@ -126,8 +126,8 @@ Public Class frmLienForeclose
             .WinningBidder = Lien.Auctionwinnername
             .RedemptionDate = Lien.Redemptiondate
             ' Bpoamount is held as a string; CDec converts it for the decimal editor using the
-            ' current culture.
-            .BPOAmount = CDec(Lien.Bpoamount)
+            ' current culture; a lien with none shows 0.
+            .BPOAmount = If(Lien.Bpoamount = "", 0D, CDec(Lien.Bpoamount))
             .BPOContact = Lien.Bpocontact
             .BPOPhone = Lien.Bpocontactphone
             .AttorneyAddress = Lien.Attorneyaddress
@@ -181,8 +181,8 @@ Public Class frmLienForeclose
     ''' </summary>
     Public Sub Save()
         Dim Attorney As ShortsaleformEntity
-        If ShortSaleTracker.DirtyEntities.Count > 0 Then
-            For Each Attorney In ShortSaleTracker
+        If Lien.Shortsaleform.DirtyEntities.Count > 0 Then
+            For Each Attorney In Lien.Shortsaleform
                 If Attorney.IsDirty Then
                     uow.AddForSave(Attorney, Nothing, True, True)
                 End If
@@ -337,6 +337,22 @@ Public Class frmLienForeclose
     End Sub
 #End Region
 
+
+    Private Sub itmDocNew_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles itmDocNew.ItemClick
+        UiShortSalePackage1.DocumentNew()
+    End Sub
+
+    Private Sub itmDocOpenContent_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles itmDocOpenContent.ItemClick
+        UiShortSalePackage1.DocumentOpen()
+    End Sub
+
+    Private Sub itmDocSaveAs_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles itmDocSaveAs.ItemClick
+        UiShortSalePackage1.DocumentSaveAs()
+    End Sub
+
+    Private Sub itmDocDelete_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles itmDocDelete.ItemClick
+        UiShortSalePackage1.DocumentDelete()
+    End Sub
 
     Private Sub itmCallDelete_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles itmCallDelete.ItemClick
         UiCalls1.Delete()

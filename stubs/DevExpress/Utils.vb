@@ -58,7 +58,11 @@ Namespace DevExpress.Utils
             Dim f = TryCast(value, IFormattable)
             If f IsNot Nothing AndAlso FormatType <> FormatType.None AndAlso FormatString <> "" Then
                 If FormatString.Contains("{") Then Return String.Format(FormatString, value)
-                Return f.ToString(FormatString, Nothing)
+                Try
+                    Return f.ToString(FormatString, Nothing)
+                Catch ex As FormatException
+                    ' A format that does not fit the value's type ("d" on a decimal) shows the value as it is.
+                End Try
             End If
             Return value.ToString()
         End Function

@@ -458,4 +458,142 @@ Public Class PropertiesTests
         RoundTrip(New PropertyComparableItem, GetType(frmComparable), Function(e) TypeOf e Is ComparablepropertyEntity)
     End Sub
 
+    ''' <summary>Until disposed, answers each file dialog this thread shows with the path.</summary>
+    Private Class FileAnswer
+        Implements IDisposable
+        Private WithEvents Timer As New Timer With {.Interval = 100}
+        Private ReadOnly FilePath As String
+        Public Sub New(ByVal filePath As String)
+            Me.FilePath = filePath
+            Timer.Start()
+        End Sub
+        Private Sub Timer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Timer.Tick
+            For Each form As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal).ToList()
+                Dim controls As List(Of Control) = All(form).ToList()
+                Dim name As ComboBox = controls.OfType(Of ComboBox)().FirstOrDefault(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)
+                Dim ok As Button = controls.OfType(Of Button)().FirstOrDefault(Function(b) b.Text.Replace("&", "") = "Open" OrElse b.Text.Replace("&", "") = "Save")
+                If name Is Nothing OrElse ok Is Nothing Then
+                    form.DialogResult = DialogResult.OK
+                    Continue For
+                End If
+                name.Text = FilePath
+                ok.PerformClick()
+            Next
+        End Sub
+        Private Shared Iterator Function All(ByVal parent As Control) As IEnumerable(Of Control)
+            For Each c As Control In parent.Controls
+                Yield c
+                For Each d As Control In All(c)
+                    Yield d
+                Next
+            Next
+        End Function
+        Public Sub Dispose() Implements IDisposable.Dispose
+            Timer.Dispose()
+        End Sub
+    End Class
+
+    <Fact>
+    Public Sub P10_PropertyEditedInTheGridKeepsItsValueAndIsExported()
+        Dim item As New PropertyLeadItem
+        Dim address As String = "Grid " & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim form As frmDetail = NewLead(address)
+        CObj(form).Save()
+        ' The grid edits the bound row; Save writes it and Refresh reads it back.
+        Dim list As frmContactList = CType(item.ListForm, frmContactList)
+        list.Show()
+        Dim grid As DataGridView = Part(Part(ListOf(list), "GridControl1"), "Grid")
+        Dim row As Integer = ListOf(list).Entities.IndexOf(Rows(item, address).Single())
+        grid.Rows(row).Cells.Cast(Of DataGridViewCell)().Single(Function(c) c.OwningColumn.DataPropertyName = "City").Value = "Gridville"
+        list.SaveAll()
+        list.RefreshData()
+        Assert.Equal("Gridville", Rows(item, address).Single().City)
+        Dim target As String = IO.Path.Combine(Folder, "leads.html")
+        Answer.Dispose()
+        Using New FileAnswer(target)
+            CallByName(list, "ExportHTML", CallType.Method)
+        End Using
+        Answer = New DialogAnswer(DialogResult.Yes)
+        Assert.Contains(address, IO.File.ReadAllText(target))
+        Assert.Empty(Answer.Captions)
+    End Sub
+
+    <Fact>
+    Public Sub P14_PicturesLoadedOnThePropertyAreSavedAndBrowsedAfterReopen()
+        Dim address As String = "Pictures " & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim form As frmDetail = NewLead(address)
+        Answer.Dispose()
+        For Each size As Integer In {3, 5}
+            Dim file As String = IO.Path.Combine(Folder, "pict" & size & ".bmp")
+            Using bmp As New Drawing.Bitmap(size, size)
+                bmp.Save(file, Drawing.Imaging.ImageFormat.Bmp)
+            End Using
+            Using New FileAnswer(file)
+                Part(form, "itmImageLoad").PerformClick()
+            End Using
+        Next
+        Answer = New DialogAnswer(DialogResult.Yes)
+        CObj(form).Save()
+        Dim pictures As List(Of PropertypictureEntity) = Reloaded(address).Propertypicture.Cast(Of PropertypictureEntity)().ToList()
+        Dim widths As Integer() = pictures.Select(Function(p) New Drawing.Bitmap(New IO.MemoryStream(p.Picture)).Width).OrderBy(Function(w) w).ToArray()
+        Assert.Equal({3, 5}, widths)
+        ' Reopened from its list, Next moves the editor from the first picture to the second.
+        Dim item As New PropertyLeadItem
+        item.ListForm.Show()
+        SelectRow(ListOf(item.ListForm), Rows(item, address).Single())
+        Dim again As frmDetail = Opened(AddressOf CType(item.ListForm, frmContactList).OpenItem)
+        Dim shown As List(Of PropertypictureEntity) = CType(Part(again, "UiPropertyPicture1"), UIPropertyPicture).Pictures.Cast(Of PropertypictureEntity)().ToList()
+        Part(again, "itmImageNext").PerformClick()
+        Assert.Equal(shown(1).Picture, CType(Part(Part(again, "UiPropertyPicture1"), "PictureEdit1").EditValue, Byte()))
+        Assert.Empty(Answer.Captions)
+    End Sub
+
+    <Fact>
+    Public Sub P19_ForeclosureLienKeepsItsAuctionAndShortSaleData()
+        Dim item As New ForeclosureBankItem
+        item.ListForm.Show()
+        Dim bankForm As frmDetail = Opened(AddressOf item.NewDetail)
+        Dim company As String = "Auction Bank " & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Part(bankForm, "UiBankDetail1").Company = company
+        CObj(bankForm).Save()
+        Dim bank As LenderEntity = ListOf(item.ListForm).Entities.Cast(Of LenderEntity)().Single(Function(b) b.Companyname = company)
+        Dim lien As New LienEntity
+        lien.Lender = bank.Contactid
+        lien.Lienamount = 150000D
+        Assert.True(Database.SaveEntity(lien))
+        SelectRow(ListOf(item.ListForm), bank)
+        Dim again As frmDetail = Opened(AddressOf CType(item.ListForm, frmContactList).OpenItem)
+        Dim liens As uiListBase = Part(again, "UiForeclosureLienList1")
+        SelectRow(liens, liens.Entities.Cast(Of LienEntity)().Single())
+        Dim lienForm As frmDetail = Opened(Sub() Part(again, "itmLienOpen").PerformClick())
+        Assert.IsType(Of frmLienForeclose)(lienForm)
+        Dim document As String = IO.Path.Combine(Folder, "payoff.txt")
+        IO.File.WriteAllText(document, "payoff letter")
+        Answer.Dispose()
+        Using New FileAnswer(document)
+            Part(lienForm, "itmDocNew").PerformClick()
+        End Using
+        Using New ModalDo(GetType(dlgLossMitigation), Sub(dlg)
+                                                          Part(dlg, "txtLastName").Text = "Mitigator"
+                                                          Part(dlg, "btnOK").PerformClick()
+                                                      End Sub)
+            Part(lienForm, "itmLossMitigation").PerformClick()
+        End Using
+        Answer = New DialogAnswer(DialogResult.Yes)
+        CObj(lienForm).Save()
+        Part(lienForm, "UiAuctionDetail1").AuctionAmount = 140000D
+        Part(lienForm, "UiAuctionDetail1").WinningBidder = "High Bidder"
+        Part(lienForm, "UiShortSalePackage1").DiscountAmount = 20000D
+        CObj(lienForm).Save()
+        Dim saved As New LienEntity(lien.Lienid)
+        LienBuilder.GetLien(saved)
+        Assert.Equal(140000D, saved.Auctionamount)
+        Assert.Equal("High Bidder", saved.Auctionwinnername)
+        Assert.Equal(20000D, saved.Discountamount)
+        Assert.Equal(150000D, saved.Lienamount)
+        Assert.Equal("Mitigator", saved.Lossmitigationlastname)
+        Assert.Equal({"payoff"}, saved.Shortsaleform.Cast(Of ShortsaleformEntity)().Select(Function(f) f.Requirementname).ToArray())
+        Assert.Empty(Answer.Captions)
+    End Sub
+
 End Class
