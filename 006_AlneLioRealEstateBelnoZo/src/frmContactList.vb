@@ -106,6 +106,7 @@ Public Class frmContactList
 
     Private Sub frmBaseList_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         LoadList()
+        RestoreLayout()
     End Sub
 
 #End Region
