@@ -8,8 +8,6 @@ Namespace DevExpress.XtraBars.Docking
 
     Public Enum DockingStyle
         Float
-        Top
-        Bottom
         Left
         Right
         Fill
@@ -18,7 +16,6 @@ Namespace DevExpress.XtraBars.Docking
     Public Enum DockVisibility
         Visible
         Hidden
-        AutoHide
     End Enum
 
     ''' <summary>The client area of a dock panel.</summary>
@@ -60,9 +57,8 @@ Namespace DevExpress.XtraBars.Docking
             End Get
             Set(ByVal value As DockingStyle)
                 mDock = value
-                MyBase.Dock = If(value = DockingStyle.Top, DockStyle.Top, If(value = DockingStyle.Bottom, DockStyle.Bottom,
-                              If(value = DockingStyle.Left, DockStyle.Left, If(value = DockingStyle.Right, DockStyle.Right,
-                              If(value = DockingStyle.Fill, DockStyle.Fill, DockStyle.None)))))
+                MyBase.Dock = If(value = DockingStyle.Left, DockStyle.Left, If(value = DockingStyle.Right, DockStyle.Right,
+                              If(value = DockingStyle.Fill, DockStyle.Fill, DockStyle.None)))
             End Set
         End Property
 

@@ -28,11 +28,6 @@ Namespace DevExpress.XtraBars.Ribbon
 
     Public Class GalleryItemCollection
         Inherits System.Collections.ObjectModel.Collection(Of GalleryItem)
-        Public Sub AddRange(ByVal items As GalleryItem())
-            For Each i As GalleryItem In items
-                Add(i)
-            Next
-        End Sub
     End Class
 
     Public Class GalleryItemGroup
@@ -60,11 +55,9 @@ Namespace DevExpress.XtraBars.Ribbon
 
     Public Class GalleryItemClickEventArgs
         Inherits GalleryItemEventArgs
-        Public Sub New(ByVal item As GalleryItem, ByVal gallery As BaseGallery)
+        Public Sub New(ByVal item As GalleryItem)
             MyBase.New(item)
-            Me.Gallery = gallery
         End Sub
-        Public ReadOnly Property Gallery As BaseGallery
     End Class
 
     Public Class GalleryItemCustomDrawEventArgs
@@ -83,12 +76,10 @@ Namespace DevExpress.XtraBars.Ribbon
 
     Public Class InplaceGalleryEventArgs
         Inherits EventArgs
-        Public Sub New(ByVal popup As InDropDownGallery, ByVal item As RibbonGalleryBarItem)
+        Public Sub New(ByVal popup As InDropDownGallery)
             PopupGallery = popup
-            Me.Item = item
         End Sub
         Public ReadOnly Property PopupGallery As InDropDownGallery
-        Public ReadOnly Property Item As RibbonGalleryBarItem
     End Class
 
     Public Delegate Sub GalleryItemClickEventHandler(ByVal sender As Object, ByVal e As GalleryItemClickEventArgs)
@@ -179,7 +170,7 @@ Namespace DevExpress.XtraBars.Ribbon.Gallery
         End Sub
 
         Friend Sub Click(ByVal item As GalleryItem)
-            RaiseEvent ItemClick(Me, New GalleryItemClickEventArgs(item, Me))
+            RaiseEvent ItemClick(Me, New GalleryItemClickEventArgs(item))
         End Sub
 
         ''' <summary>The item's image at the gallery's image size, painted by the custom-draw handler when there is one.</summary>
@@ -242,20 +233,16 @@ End Namespace
 
 Namespace DevExpress.XtraBars
 
-    ''' <summary>A gallery inside a ribbon group: its first items as image buttons and a drop-down of them all.</summary>
+    ''' <summary>A gallery inside a ribbon group: its first ColumnCount columns of items as image buttons and a drop-down of them all.</summary>
     Public Class RibbonGalleryBarItem
         Inherits BarItem
-        Private Const InlineCount As Integer = 12
-
         Public Event GalleryItemClick As GalleryItemClickEventHandler
         Public Event GalleryInitDropDownGallery As InplaceGalleryEventHandler
         Public Event GalleryCustomDrawItemImage As GalleryItemCustomDrawEventHandler
-        Public Event GalleryCustomDrawItemText As GalleryItemCustomDrawEventHandler
 
         Public Sub New()
             AddHandler Gallery.ItemClick, Sub(s, e) RaiseEvent GalleryItemClick(Me, e)
             AddHandler Gallery.CustomDrawItemImage, Sub(s, e) RaiseEvent GalleryCustomDrawItemImage(Me, e)
-            AddHandler Gallery.CustomDrawItemText, Sub(s, e) RaiseEvent GalleryCustomDrawItemText(Me, e)
         End Sub
         Public ReadOnly Property Gallery As New InRibbonGallery()
 
@@ -267,7 +254,7 @@ Namespace DevExpress.XtraBars
             If GalleryInitDropDownGalleryEvent Is Nothing Then Return Gallery
             Dim popup As New InDropDownGallery()
             popup.CreateFrom(Gallery)
-            RaiseEvent GalleryInitDropDownGallery(Me, New InplaceGalleryEventArgs(popup, Me))
+            RaiseEvent GalleryInitDropDownGallery(Me, New InplaceGalleryEventArgs(popup))
             AddHandler popup.ItemClick, Sub(s, e) RaiseEvent GalleryItemClick(Me, e)
             Return popup
         End Function
@@ -286,10 +273,11 @@ Namespace DevExpress.XtraBars
             Dim panel As New FlowLayoutPanel() With {.AutoScroll = True, .BackColor = SystemColors.Window, .Dock = DockStyle.Fill}
             Dim w As Integer = Math.Max(Gallery.ImageSize.Width, 16) + 6, h As Integer = Math.Max(Gallery.ImageSize.Height, 16) + 6
             Dim shown As Integer = 0
+            Dim rows As Integer = Math.Max(1, 74 \ (h + 2))
             For Each g As GalleryItemGroup In Gallery.Groups
                 If Not g.Visible Then Continue For
                 For Each i As GalleryItem In g.Items
-                    If shown = InlineCount Then Exit For
+                    If shown = Gallery.ColumnCount * rows Then Exit For
                     Dim item As GalleryItem = i
                     Dim b As New Button() With {.Size = New Size(w, h), .Image = Gallery.ItemImage(i), .FlatStyle = FlatStyle.Flat, .Margin = New System.Windows.Forms.Padding(1)}
                     b.FlatAppearance.BorderSize = 0
@@ -298,7 +286,6 @@ Namespace DevExpress.XtraBars
                     shown += 1
                 Next
             Next
-            Dim rows As Integer = Math.Max(1, 74 \ (h + 2))
             Dim cols As Integer = Math.Max(1, CInt(Math.Ceiling(shown / rows)))
             Dim arrow As New Button() With {.Text = "v", .Dock = DockStyle.Right, .Width = 18, .FlatStyle = FlatStyle.Flat}
             AddHandler arrow.Click, Sub()

@@ -8,11 +8,8 @@ Imports System.Windows.Forms
 Namespace DevExpress.XtraBars.Ribbon
 
     <Flags()> Public Enum RibbonItemStyles
-        [Default] = 0
         Large = 1
-        SmallWithText = 2
         SmallWithoutText = 4
-        All = 7
     End Enum
 
     Public Class RibbonForm
@@ -28,10 +25,6 @@ Namespace DevExpress.XtraBars.Ribbon
 
     Public Class RibbonPageGroupEventArgs
         Inherits EventArgs
-        Public Sub New(ByVal group As RibbonPageGroup)
-            PageGroup = group
-        End Sub
-        Public ReadOnly Property PageGroup As RibbonPageGroup
     End Class
 
     Public Delegate Sub RibbonPageGroupEventHandler(ByVal sender As Object, ByVal e As RibbonPageGroupEventArgs)
@@ -53,7 +46,6 @@ Namespace DevExpress.XtraBars.Ribbon
         Public Property ShowCaptionButton As Boolean = True
         Public Property Glyph As Image
         Public Property SuperTip As DevExpress.Utils.SuperToolTip
-        Public Property Tag As Object
 
         Public Property Text As String
             Get
@@ -86,7 +78,7 @@ Namespace DevExpress.XtraBars.Ribbon
         End Property
 
         Friend Sub OnCaptionButton()
-            RaiseEvent CaptionButtonClick(Me, New RibbonPageGroupEventArgs(Me))
+            RaiseEvent CaptionButtonClick(Me, New RibbonPageGroupEventArgs())
         End Sub
     End Class
 
@@ -113,7 +105,6 @@ Namespace DevExpress.XtraBars.Ribbon
     Public Class RibbonPage
         Inherits Component
         Private mText As String = ""
-        Private mVisible As Boolean = True
         Friend Ribbon As RibbonControl
 
         Public Sub New()
@@ -122,7 +113,6 @@ Namespace DevExpress.XtraBars.Ribbon
         Public ReadOnly Property Groups As New RibbonPageGroupCollection()
         Public Property Name As String
         Public Property KeyTip As String
-        Public Property Tag As Object
 
         Public Property Text As String
             Get
@@ -130,16 +120,6 @@ Namespace DevExpress.XtraBars.Ribbon
             End Get
             Set(ByVal value As String)
                 mText = value
-                Changed()
-            End Set
-        End Property
-
-        Public Property Visible As Boolean
-            Get
-                Return mVisible
-            End Get
-            Set(ByVal value As Boolean)
-                mVisible = value
                 Changed()
             End Set
         End Property
@@ -177,15 +157,6 @@ Namespace DevExpress.XtraBars.Ribbon
         Public ReadOnly Property ItemLinks As New BarItemLinkCollection()
     End Class
 
-    ''' <summary>The bar manager a ribbon hands to popups (RibbonControl.Manager).</summary>
-    Public Class RibbonBarManager
-        Inherits BarManager
-        Friend Sub New(ByVal ribbon As RibbonControl)
-            Me.Ribbon = ribbon
-        End Sub
-        Public ReadOnly Property Ribbon As RibbonControl
-    End Class
-
     ''' <summary>Page tabs (with the application button and quick-access items) over the selected page's items.</summary>
     Public Class RibbonControl
         Inherits Control
@@ -196,7 +167,7 @@ Namespace DevExpress.XtraBars.Ribbon
         Private ReadOnly Spans As New List(Of KeyValuePair(Of RibbonPageGroup, ToolStripItem()))
         Private mSelected As RibbonPage
         Private Dirty As Boolean = True
-        Private mManager As RibbonBarManager
+        Private mManager As BarManager
 
         Public Event SelectedPageChanged As EventHandler
 
@@ -238,7 +209,7 @@ Namespace DevExpress.XtraBars.Ribbon
 
         Public ReadOnly Property Manager As BarManager
             Get
-                If mManager Is Nothing Then mManager = New RibbonBarManager(Me) With {.Form = FindForm()}
+                If mManager Is Nothing Then mManager = New BarManager() With {.Form = FindForm()}
                 Return mManager
             End Get
         End Property
@@ -294,7 +265,6 @@ Namespace DevExpress.XtraBars.Ribbon
             Toolbar.ItemLinks.Fill(Header.Items, False, False)
             Header.Items.Add(New ToolStripSeparator())
             For Each p As RibbonPage In Pages
-                If Not p.Visible Then Continue For
                 Dim page As RibbonPage = p
                 Dim tab As New ToolStripButton(p.Text) With {.Checked = p Is SelectedPage}
                 AddHandler tab.Click, Sub() SelectedPage = page
@@ -367,8 +337,6 @@ Namespace DevExpress.XtraBars.Ribbon
     ''' <summary>The menu of the application button.</summary>
     Public Class ApplicationMenu
         Inherits PopupMenu
-        Public Sub New()
-        End Sub
         Public Sub New(ByVal container As IContainer)
             MyBase.New(container)
         End Sub

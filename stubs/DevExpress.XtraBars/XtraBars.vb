@@ -1,5 +1,5 @@
 ' Stand-in for DevExpress.XtraBars (bar manager, bars, bar items, popup menus): written from this program's calls
-' only. Items show as WinForms ToolStrip buttons and menu items and raise ItemClick with the item.
+' only. Items show as WinForms ToolStrip buttons and menu items and raise ItemClick.
 Imports System.ComponentModel
 Imports System.Drawing
 Imports System.Windows.Forms
@@ -10,20 +10,15 @@ Namespace DevExpress.XtraBars
         [Default]
         DropDown
         Check
-        CheckDropDown
     End Enum
 
     Public Enum BarItemVisibility
         Always
         Never
-        OnlyInCustomizing
-        OnlyInRuntime
     End Enum
 
     Public Enum BarItemPaintStyle
         Standard
-        Caption
-        CaptionInMenu
         CaptionGlyph
     End Enum
 
@@ -35,29 +30,15 @@ Namespace DevExpress.XtraBars
     End Enum
 
     Public Enum BarDockStyle
-        None
-        Left
         Top
-        Right
         Bottom
-        Standalone
     End Enum
 
     <Flags()> Public Enum BarCanDockStyle
-        None = 0
-        Floating = 1
-        Left = 2
-        Top = 4
-        Right = 8
         Bottom = 16
-        Standalone = 32
-        All = 63
     End Enum
 
     Public Enum BarMdiMenuMergeStyle
-        Always
-        WhenChildActivated
-        OnlyWhenChildMaximized
         Never
     End Enum
 
@@ -65,12 +46,6 @@ Namespace DevExpress.XtraBars
 
     Public Class ItemClickEventArgs
         Inherits EventArgs
-        Public Sub New(ByVal item As BarItem, ByVal link As BarItemLink)
-            Me.Item = item
-            Me.Link = link
-        End Sub
-        Public ReadOnly Property Item As BarItem
-        Public ReadOnly Property Link As BarItemLink
     End Class
 
     Public Class BarShortcut
@@ -94,12 +69,7 @@ Namespace DevExpress.XtraBars
         Public Sub New(ByVal item As BarItem)
             Me.Item = item
         End Sub
-        Public Sub New(ByVal item As BarItem, ByVal beginGroup As Boolean)
-            Me.Item = item
-            Me.BeginGroup = beginGroup
-        End Sub
         Public ReadOnly Property Item As BarItem
-        Public Property BeginGroup As Boolean
     End Class
 
     Public Class BarItemLinkCollection
@@ -155,7 +125,6 @@ Namespace DevExpress.XtraBars
         Private mVisibility As BarItemVisibility = BarItemVisibility.Always
         Private mGlyph As Image
         Private mLargeGlyph As Image
-        Private mHint As String
         Friend ReadOnly Views As New List(Of ToolStripItem)
 
         Public Event ItemClick As ItemClickEventHandler
@@ -163,7 +132,6 @@ Namespace DevExpress.XtraBars
         Public Property Id As Integer
         Public Property Name As String
         Public Property Description As String
-        Public Property Tag As Object
         Public Property PaintStyle As BarItemPaintStyle
         Public Property SuperTip As DevExpress.Utils.SuperToolTip
         Public Property LargeGlyphDisabled As Image
@@ -177,16 +145,6 @@ Namespace DevExpress.XtraBars
             End Get
             Set(ByVal value As String)
                 mCaption = value
-                Refresh()
-            End Set
-        End Property
-
-        Public Property Hint As String
-            Get
-                Return mHint
-            End Get
-            Set(ByVal value As String)
-                mHint = value
                 Refresh()
             End Set
         End Property
@@ -236,7 +194,7 @@ Namespace DevExpress.XtraBars
         End Sub
 
         Protected Friend Overridable Sub OnClick(ByVal link As BarItemLink)
-            RaiseEvent ItemClick(Me, New ItemClickEventArgs(Me, link))
+            RaiseEvent ItemClick(Me, New ItemClickEventArgs())
         End Sub
 
         ''' <summary>Makes the tool strip item that shows this item in a bar (large: ribbon size) or a menu.</summary>
@@ -272,7 +230,7 @@ Namespace DevExpress.XtraBars
             v.Text = mCaption
             v.Enabled = mEnabled
             v.Available = mVisibility <> BarItemVisibility.Never
-            v.ToolTipText = If(String.IsNullOrEmpty(mHint), Description, mHint)
+            v.ToolTipText = Description
             If kind = "L" Then
                 v.Image = If(Not mEnabled AndAlso LargeGlyphDisabled IsNot Nothing, LargeGlyphDisabled, mLargeGlyph)
                 v.ImageScaling = ToolStripItemImageScaling.None
@@ -331,32 +289,17 @@ Namespace DevExpress.XtraBars
         End Function
     End Class
 
-    ''' <summary>An editor in a bar; shows its caption and value.</summary>
+    ''' <summary>An editor in a bar; shows its caption and its combo box items.</summary>
     Public Class BarEditItem
         Inherits BarItem
-        Private mValue As Object
         Public Property Edit As DevExpress.XtraEditors.Repository.RepositoryItem
         Public Property Width As Integer
-        Public Event EditValueChanged As EventHandler
-
-        Public Property EditValue As Object
-            Get
-                Return mValue
-            End Get
-            Set(ByVal value As Object)
-                If Object.Equals(mValue, value) Then Return
-                mValue = value
-                RaiseEvent EditValueChanged(Me, EventArgs.Empty)
-            End Set
-        End Property
 
         Friend Overrides Function CreateView(ByVal link As BarItemLink, ByVal inMenu As Boolean, ByVal large As Boolean) As ToolStripItem
             Dim box As New ToolStripComboBox() With {.ToolTipText = Caption}
             If Width > 0 Then box.Width = Width
             Dim combo = TryCast(Edit, DevExpress.XtraEditors.Repository.RepositoryItemComboBox)
             If combo IsNot Nothing Then box.Items.AddRange(combo.Items.Cast(Of Object).ToArray())
-            box.Text = Convert.ToString(mValue)
-            AddHandler box.TextChanged, Sub() EditValue = box.Text
             Return box
         End Function
     End Class
@@ -414,7 +357,7 @@ Namespace DevExpress.XtraBars
         Public Property DockCol As Integer
         Public Property DockRow As Integer
         Public Property DockStyle As BarDockStyle = BarDockStyle.Top
-        Public Property CanDockStyle As BarCanDockStyle = BarCanDockStyle.All
+        Public Property CanDockStyle As BarCanDockStyle
         Public ReadOnly Property OptionsBar As New BarOptions()
         Public ReadOnly Property LinksPersistInfo As New LinksInfo()
         Public Property Manager As BarManager
@@ -446,7 +389,7 @@ Namespace DevExpress.XtraBars
             Strip.Items.Clear()
             Dim links As New BarItemLinkCollection()
             For Each info As LinkPersistInfo In LinksPersistInfo
-                links.Add(info.Item, info.BeginGroup)
+                links.Add(info.Item)
             Next
             links.Fill(Strip.Items, False, False)
             Strip.Visible = mVisible
@@ -513,7 +456,7 @@ Namespace DevExpress.XtraBars
         Public Property MdiMenuMergeStyle As BarMdiMenuMergeStyle
 
         Friend Function DockControlFor(ByVal style As BarDockStyle) As BarDockControl
-            Dim want As DockStyle = If(style = BarDockStyle.Bottom, DockStyle.Bottom, If(style = BarDockStyle.Left, DockStyle.Left, If(style = BarDockStyle.Right, DockStyle.Right, DockStyle.Top)))
+            Dim want As DockStyle = If(style = BarDockStyle.Bottom, DockStyle.Bottom, DockStyle.Top)
             For Each c As BarDockControl In DockControls
                 If c.Dock = want Then Return c
             Next
@@ -543,11 +486,10 @@ Namespace DevExpress.XtraBars
         End Sub
     End Class
 
-    ''' <summary>A context menu of item links, shown as a ContextMenuStrip.</summary>
+    ''' <summary>A menu of item links, shown as the drop-down of a button.</summary>
     Public Class PopupMenu
         Inherits Component
         Implements ISupportInitialize
-        Private Menu As ContextMenuStrip
 
         Public Sub New()
         End Sub
@@ -557,7 +499,6 @@ Namespace DevExpress.XtraBars
 
         Public ReadOnly Property ItemLinks As New BarItemLinkCollection()
         Public Property Name As String
-        Public Property Manager As BarManager
         Public Property Ribbon As DevExpress.XtraBars.Ribbon.RibbonControl
         Public Property MenuDrawMode As MenuDrawMode
         Public Event Popup As EventHandler
@@ -581,22 +522,6 @@ Namespace DevExpress.XtraBars
             If v.DropDownItems.Count = 0 Then v.DropDownItems.Add(New ToolStripMenuItem("") With {.Enabled = False})
         End Sub
 
-        Public Sub ShowPopup(ByVal p As Point)
-            RaiseEvent Popup(Me, EventArgs.Empty)
-            If Menu IsNot Nothing Then Menu.Dispose()
-            Menu = New ContextMenuStrip() With {.ImageScalingSize = ImageSize()}
-            FillItems(Menu.Items)
-            Menu.Show(p)
-        End Sub
-
-        Public Sub ShowPopup(ByVal manager As BarManager, ByVal p As Point)
-            ShowPopup(p)
-        End Sub
-
-        Public Sub HidePopup()
-            If Menu IsNot Nothing Then Menu.Close()
-        End Sub
-
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
         Public Sub EndInit() Implements ISupportInitialize.EndInit
@@ -607,7 +532,6 @@ Namespace DevExpress.XtraBars
     Public Class PopupControlContainer
         Inherits Panel
         Private Host As ToolStripDropDown
-        Public Property Manager As BarManager
         Public Property Ribbon As DevExpress.XtraBars.Ribbon.RibbonControl
 
         Public Sub ShowPopup(ByVal manager As BarManager, ByVal p As Point)
@@ -620,10 +544,6 @@ Namespace DevExpress.XtraBars
             End If
             Visible = True
             Host.Show(p)
-        End Sub
-
-        Public Sub ShowPopup(ByVal p As Point)
-            ShowPopup(Nothing, p)
         End Sub
 
         Public Sub HidePopup()

@@ -29,13 +29,10 @@ End Namespace
 Namespace DevExpress.XtraLayout
 
     Public Enum MoveFocusDirection
-        AcrossThenDown
         DownThenAcross
     End Enum
 
     Public Enum SizeConstraintsType
-        [Default]
-        SupportHorzAlignment
         Custom
     End Enum
 
@@ -70,7 +67,6 @@ Namespace DevExpress.XtraLayout
         Public Property TextToControlDistance As Integer = 5
         Public ReadOnly Property AppearanceItemCaption As New DevExpress.Utils.AppearanceObject()
         Public Property Parent As LayoutControlGroup
-        Public Property Tag As Object
 
         Public Property Text As String
             Get

@@ -97,8 +97,6 @@ End Namespace
 Namespace DevExpress.XtraGrid.Views.Base
 
     Public Enum ScrollVisibility
-        Never
-        Always
         Auto
     End Enum
 

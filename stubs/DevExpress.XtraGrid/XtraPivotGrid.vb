@@ -1,5 +1,5 @@
 ' Stand-in for the DevExpress XtraPivotGrid (PivotGridControl, PivotGridField, PivotGridGroup): a read-only table of
-' the data-area fields summed per distinct row-area value (and per column-area value when fields are put there).
+' the data-area fields summed per distinct row-area value.
 Imports System.ComponentModel
 Imports System.Data
 Imports System.Windows.Forms
@@ -8,15 +8,12 @@ Namespace DevExpress.XtraPivotGrid
 
     Public Enum PivotArea
         RowArea
-        ColumnArea
         FilterArea
         DataArea
     End Enum
 
     Public Enum PivotDataArea
-        None
         ColumnArea
-        RowArea
     End Enum
 
     Public Class PivotGridField
@@ -80,14 +77,11 @@ Namespace DevExpress.XtraPivotGrid
             If list Is Nothing Then Grid.DataSource = Nothing : Return
             Dim props = ListBindingHelper.GetListItemProperties(fDataSource)
             Dim inArea = Function(a As PivotArea) Fields.Where(Function(f) f.Area = a AndAlso props.Find(f.FieldName, True) IsNot Nothing).OrderBy(Function(f) f.AreaIndex).ToArray()
-            Dim rowFields = inArea(PivotArea.RowArea), colFields = inArea(PivotArea.ColumnArea), dataFields = inArea(PivotArea.DataArea)
+            Dim rowFields = inArea(PivotArea.RowArea), dataFields = inArea(PivotArea.DataArea)
             Dim key = Function(item As Object, fs As PivotGridField()) String.Join(" | ", fs.Select(Function(f) Convert.ToString(props.Find(f.FieldName, True).GetValue(item))))
-            Dim colKeys = list.Cast(Of Object).Select(Function(i) key(i, colFields)).Distinct().ToArray()
             Dim t As New DataTable, rows As New Dictionary(Of String, DataRow)
             For Each f In rowFields : t.Columns.Add(f.Title()) : Next
-            For Each ck In colKeys
-                For Each f In dataFields : t.Columns.Add(If(ck = "", "", ck & " - ") & f.Title(), GetType(Decimal)).DefaultValue = 0D : Next
-            Next
+            For Each f In dataFields : t.Columns.Add(f.Title(), GetType(Decimal)).DefaultValue = 0D : Next
             For Each item In list
                 Dim rk = key(item, rowFields), r As DataRow = Nothing
                 If Not rows.TryGetValue(rk, r) Then
@@ -95,10 +89,9 @@ Namespace DevExpress.XtraPivotGrid
                     For Each f In rowFields : r(f.Title()) = Convert.ToString(props.Find(f.FieldName, True).GetValue(item)) : Next
                     t.Rows.Add(r) : rows(rk) = r
                 End If
-                Dim ck = key(item, colFields)
                 For Each f In dataFields
                     Dim v = props.Find(f.FieldName, True).GetValue(item)
-                    If v IsNot Nothing AndAlso Not IsDBNull(v) AndAlso IsNumeric(v) Then r(If(ck = "", "", ck & " - ") & f.Title()) += CDec(v)
+                    If v IsNot Nothing AndAlso Not IsDBNull(v) AndAlso IsNumeric(v) Then r(f.Title()) += CDec(v)
                 Next
             Next
             Grid.DataSource = t

@@ -10,15 +10,12 @@ Imports System.Xml.Linq
 Namespace DevExpress.XtraCharts
 
     Public Enum ScaleType
-        Qualitative
         Numerical
     End Enum
     Public Enum PointView
-        Values
         ArgumentAndValues
     End Enum
     Public Enum LegendAlignmentVertical
-        Top
         Center
     End Enum
 
@@ -51,7 +48,7 @@ Namespace DevExpress.XtraCharts
     End Class
     Public Class PointOptions
         Inherits ChartElement
-        Public Property PointView As PointView = PointView.Values
+        Public Property PointView As PointView
         Public Property HiddenSerializableString As String
     End Class
     Public Class PiePointOptions
@@ -119,7 +116,6 @@ Namespace DevExpress.XtraCharts
     End Class
     Public Class SimpleDiagram3D : Inherits Diagram3D : End Class
     Public Class Legend
-        Public Property Visible As Boolean = True
         Public Property AlignmentVertical As LegendAlignmentVertical
         Public Property EquallySpacedItems As Boolean = True
     End Class

@@ -186,7 +186,6 @@ End Namespace
 Namespace DevExpress.XtraReports.UserDesigner
 
     Public Enum ReportState
-        None
         Opened
         Changed
         Saved

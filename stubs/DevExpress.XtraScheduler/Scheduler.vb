@@ -27,10 +27,8 @@ Namespace DevExpress.XtraScheduler
         Pattern
         Occurrence
         ChangedOccurrence
-        DeletedOccurrence
     End Enum
     Public Enum AppointmentTimeVisibility
-        Auto
         Never
     End Enum
     Public Enum UsedAppointmentType
@@ -39,14 +37,12 @@ Namespace DevExpress.XtraScheduler
     End Enum
     Public Enum ToolTipVisibility
         Standard
-        Never
     End Enum
 
     ''' <summary>A coloured, named mark of an appointment (base of labels and statuses).</summary>
     Public MustInherit Class AppointmentMarkBase
         Public Property Color As Color
         Public Property DisplayName As String
-        Public Property MenuCaption As String
         Public Function CreateBitmap(width As Integer, height As Integer) As Bitmap
             Dim b As New Bitmap(width, height)
             Using g = Graphics.FromImage(b), br As New SolidBrush(Color)
@@ -66,30 +62,21 @@ Namespace DevExpress.XtraScheduler
             Me.New(color, displayName, displayName)
         End Sub
         Public Sub New(color As Color, displayName As String, menuCaption As String)
-            Me.Color = color : Me.DisplayName = displayName : Me.MenuCaption = menuCaption
+            Me.Color = color : Me.DisplayName = displayName
         End Sub
     End Class
 
     Public Class AppointmentStatus
         Inherits AppointmentMarkBase
-        Public Property Type As AppointmentStatusType
         Public Sub New(type As AppointmentStatusType, displayName As String)
-            Me.New(type, DefaultColor(type), displayName, displayName)
+            Me.New(type, Color.White, displayName, displayName)
         End Sub
         Public Sub New(type As AppointmentStatusType, color As Color, displayName As String)
             Me.New(type, color, displayName, displayName)
         End Sub
         Public Sub New(type As AppointmentStatusType, color As Color, displayName As String, menuCaption As String)
-            Me.Type = type : Me.Color = color : Me.DisplayName = displayName : Me.MenuCaption = menuCaption
+            Me.Color = color : Me.DisplayName = displayName
         End Sub
-        Private Shared Function DefaultColor(type As AppointmentStatusType) As Color
-            Select Case type
-                Case AppointmentStatusType.Tentative : Return Color.LightBlue
-                Case AppointmentStatusType.Busy : Return Color.Blue
-                Case AppointmentStatusType.OutOfOffice : Return Color.Purple
-                Case Else : Return Color.White
-            End Select
-        End Function
     End Class
 
     ''' <summary>A list of marks that tells the editors showing it when it changes.</summary>
@@ -130,7 +117,6 @@ Namespace DevExpress.XtraScheduler
         Public Property Start As Date
         Public Property [End] As Date
         Public Property Subject As String = ""
-        Public Property Description As String = ""
         Public Property StatusId As Integer
         Public Property LabelId As Integer
         Public Property Type As AppointmentType
@@ -157,20 +143,12 @@ Namespace DevExpress.XtraScheduler
 
     Public Class PersistentObjectCancelEventArgs
         Inherits CancelEventArgs
-        Public ReadOnly Property [Object] As Object
-        Public Sub New(o As Object)
-            [Object] = o
-        End Sub
     End Class
     Public Delegate Sub PersistentObjectCancelEventHandler(sender As Object, e As PersistentObjectCancelEventArgs)
 
     Public Class AppointmentFormEventArgs
         Inherits EventArgs
-        Public ReadOnly Property Appointment As Appointment
         Public Property Handled As Boolean
-        Public Sub New(apt As Appointment)
-            Appointment = apt
-        End Sub
     End Class
     Public Delegate Sub AppointmentFormEventHandler(sender As Object, e As AppointmentFormEventArgs)
 
@@ -215,16 +193,6 @@ Namespace DevExpress.XtraScheduler
         Private Sub OnListChanged(sender As Object, e As ListChangedEventArgs)
             Reload()
         End Sub
-        Public ReadOnly Property Count As Integer
-            Get
-                Return items.Count
-            End Get
-        End Property
-        Default Public ReadOnly Property Item(index As Integer) As Appointment
-            Get
-                Return items(index)
-            End Get
-        End Property
         Friend ReadOnly Property All As List(Of Appointment)
             Get
                 Return items
@@ -241,7 +209,6 @@ Namespace DevExpress.XtraScheduler
                     a.End = CDate(If(Read(row, Mappings.End), a.Start))
                     If a.End < a.Start Then a.End = a.Start
                     a.Subject = CStr(If(Read(row, Mappings.Subject), ""))
-                    a.Description = CStr(If(Read(row, Mappings.Description), ""))
                     a.StatusId = CInt(If(Read(row, Mappings.Status), 0))
                     a.LabelId = CInt(If(Read(row, Mappings.Label), 0))
                     a.Type = CType(CInt(If(Read(row, Mappings.Type), 0)), AppointmentType)
@@ -259,7 +226,7 @@ Namespace DevExpress.XtraScheduler
         End Function
         ''' <summary>Deletes an appointment: raises the cancelable AppointmentDeleting, then removes its row from the list.</summary>
         Public Sub Remove(apt As Appointment)
-            If owner.RaiseDeleting(apt) Then Exit Sub
+            If owner.RaiseDeleting() Then Exit Sub
             Dim l = List
             If l IsNot Nothing AndAlso l.Contains(apt.Row) Then l.Remove(apt.Row)
             If bound Is Nothing Then Reload()
@@ -289,8 +256,8 @@ Namespace DevExpress.XtraScheduler
             Return r
         End Function
         ''' <summary>Returns True when a handler cancelled the deletion.</summary>
-        Friend Function RaiseDeleting(apt As Appointment) As Boolean
-            Dim e As New PersistentObjectCancelEventArgs(apt)
+        Friend Function RaiseDeleting() As Boolean
+            Dim e As New PersistentObjectCancelEventArgs
             RaiseEvent AppointmentDeleting(Me, e)
             Return e.Cancel
         End Function
@@ -304,7 +271,6 @@ Namespace DevExpress.XtraScheduler
     End Class
 
     Public Class TimeRuler
-        Public Property Caption As String = ""
     End Class
     Public Class AppointmentDisplayOptions
         Public Property StartTimeVisibility As AppointmentTimeVisibility
@@ -320,7 +286,6 @@ Namespace DevExpress.XtraScheduler
         Public ReadOnly Property WorkWeekView As New SchedulerViewBase
         Public ReadOnly Property WeekView As New SchedulerViewBase
         Public ReadOnly Property MonthView As New SchedulerViewBase
-        Public ReadOnly Property TimelineView As New SchedulerViewBase
     End Class
     Public Class SchedulerOptionsBehavior
         Public Property ShowRemindersForm As Boolean = True
@@ -497,7 +462,7 @@ Namespace DevExpress.XtraScheduler
         Protected Overrides Sub OnDoubleClick(e As EventArgs)
             MyBase.OnDoubleClick(e)
             Dim a = HitTest(PointToClient(MousePosition))
-            If a IsNot Nothing Then RaiseEvent EditAppointmentFormShowing(Me, New AppointmentFormEventArgs(a))
+            If a IsNot Nothing Then RaiseEvent EditAppointmentFormShowing(Me, New AppointmentFormEventArgs)
         End Sub
         Protected Overrides Sub OnKeyDown(e As KeyEventArgs)
             MyBase.OnKeyDown(e)

@@ -33,11 +33,6 @@ Namespace DevExpress.XtraEditors
             fProps = item
             OnPropertiesChanged()
         End Sub
-        Public ReadOnly Property Properties As RepositoryItem
-            Get
-                Return fProps
-            End Get
-        End Property
         Public Property StyleController As Object
         Public Property EditValue As Object
             Get
@@ -64,7 +59,6 @@ Namespace DevExpress.XtraEditors
         End Function
         Protected Overridable Sub OnEditValueChanged()
             RaiseEvent EditValueChanged(Me, EventArgs.Empty)
-            fProps.RaiseEditValueChanged(Me)
         End Sub
         ''' <summary>Shows the current value.</summary>
         Protected Overridable Sub UpdateDisplay()
@@ -78,11 +72,6 @@ Namespace DevExpress.XtraEditors
             OnPropertiesChanged()
             UpdateDisplay()
             PerformLayout()
-        End Sub
-        Public Overridable Sub SelectAll()
-        End Sub
-        Public Overridable Sub Reset()
-            EditValue = Nothing
         End Sub
     End Class
 
@@ -136,9 +125,6 @@ Namespace DevExpress.XtraEditors
                 Box.SelectedText = value
             End Set
         End Property
-        Public Overrides Sub SelectAll()
-            Box.SelectAll()
-        End Sub
         Private Sub ShowText(t As String)
             fInternal = True
             Box.ForeColor = If(fNullShown, SystemColors.GrayText, TextColor)
@@ -202,16 +188,6 @@ Namespace DevExpress.XtraEditors
                 Return DirectCast(fProps, RepositoryItemMemoEdit)
             End Get
         End Property
-        Friend Overrides Sub OnPropertiesChanged()
-            MyBase.OnPropertiesChanged()
-            Box.WordWrap = Properties.WordWrap
-            Box.ScrollBars = Properties.ScrollBars
-        End Sub
-        Public ReadOnly Property Lines As String()
-            Get
-                Return Box.Lines
-            End Get
-        End Property
     End Class
 
     ''' <summary>A text editor with buttons at its right; a click raises ButtonClick.</summary>
@@ -260,7 +236,7 @@ Namespace DevExpress.XtraEditors
             Next
         End Sub
         Protected Overridable Sub OnButtonClick(b As EditorButton)
-            Properties.RaiseButtonClick(Me, New ButtonPressedEventArgs(b))
+            Properties.RaiseButtonClick(Me, New ButtonPressedEventArgs)
         End Sub
         Friend Overrides Sub OnPropertiesChanged()
             MyBase.OnPropertiesChanged()
@@ -278,9 +254,9 @@ Namespace DevExpress.XtraEditors
         Protected Overrides Sub OnPaint(e As PaintEventArgs)
             Dim st = If(Enabled, ButtonState.Normal, ButtonState.Inactive)
             Select Case Kind
-                Case ButtonPredefines.Combo, ButtonPredefines.Down, ButtonPredefines.DropDown, ButtonPredefines.SpinDown
+                Case ButtonPredefines.Combo, ButtonPredefines.Down, ButtonPredefines.SpinDown
                     ControlPaint.DrawScrollButton(e.Graphics, ClientRectangle, ScrollButton.Down, st)
-                Case ButtonPredefines.Up, ButtonPredefines.SpinUp
+                Case ButtonPredefines.SpinUp
                     ControlPaint.DrawScrollButton(e.Graphics, ClientRectangle, ScrollButton.Up, st)
                 Case Else
                     ControlPaint.DrawButton(e.Graphics, ClientRectangle, st)
@@ -309,15 +285,13 @@ Namespace DevExpress.XtraEditors
                 Return DirectCast(fProps, RepositoryItemPopupBase)
             End Get
         End Property
-        Public Event QueryPopUp As CancelEventHandler
-        Public Event Closed As EventHandler
         ''' <summary>The item's buttons, after a drop-down button of its own when the item has no opener.</summary>
         Protected Overrides Function ShownButtons() As IList(Of EditorButton)
             If Properties.Buttons.Any(AddressOf IsOpener) Then Return Properties.Buttons
             Return {fOpener}.Concat(Properties.Buttons).ToList()
         End Function
         Private Shared Function IsOpener(b As EditorButton) As Boolean
-            Return b.Kind = ButtonPredefines.Combo OrElse b.Kind = ButtonPredefines.DropDown OrElse b.Kind = ButtonPredefines.Down OrElse b.Kind = ButtonPredefines.Ellipsis
+            Return b.Kind = ButtonPredefines.Combo OrElse b.Kind = ButtonPredefines.Down OrElse b.Kind = ButtonPredefines.Ellipsis
         End Function
         Protected Overrides Sub OnButtonClick(b As EditorButton)
             If b IsNot ShownButtons().First(AddressOf IsOpener) OrElse Properties.ShowDropDown = ShowDropDown.Never Then
@@ -356,9 +330,7 @@ Namespace DevExpress.XtraEditors
         ''' <summary>Shows the drop-down in a borderless window under the editor; a click outside it, Esc or Enter closes it.</summary>
         Public Sub ShowPopup()
             If IsPopupOpen OrElse (Date.Now - fClosedAt).TotalMilliseconds < 300 Then Return
-            Dim e As New CancelEventArgs
-            RaiseEvent QueryPopUp(Me, e)
-            If e.Cancel OrElse Not Properties.RaiseQueryPopUp(Me) Then Return
+            If Not Properties.RaiseQueryPopUp(Me) Then Return
             If fContent Is Nothing Then
                 fContent = CreatePopupControl()
                 If fContent Is Nothing Then Return
@@ -386,8 +358,6 @@ Namespace DevExpress.XtraEditors
             Application.RemoveMessageFilter(fFilter)
             fDrop.Hide()
             OnPopupClosed()
-            Properties.RaiseClosed(Me)
-            RaiseEvent Closed(Me, EventArgs.Empty)
         End Sub
         Protected Overrides Sub Dispose(disposing As Boolean)
             If disposing AndAlso fDrop IsNot Nothing Then
@@ -419,8 +389,6 @@ Namespace DevExpress.XtraEditors
                 Return DirectCast(fProps, RepositoryItemComboBox)
             End Get
         End Property
-        Public Event SelectedIndexChanged As EventHandler
-        Public Event SelectedValueChanged As EventHandler
         Protected Overridable ReadOnly Property ListItems As IList
             Get
                 Return Properties.Items
@@ -472,8 +440,6 @@ Namespace DevExpress.XtraEditors
         End Property
         Protected Overrides Sub OnEditValueChanged()
             MyBase.OnEditValueChanged()
-            RaiseEvent SelectedIndexChanged(Me, EventArgs.Empty)
-            RaiseEvent SelectedValueChanged(Me, EventArgs.Empty)
             Properties.RaiseSelectedIndexChanged(Me)
         End Sub
     End Class
@@ -497,14 +463,6 @@ Namespace DevExpress.XtraEditors
         Protected Overrides Function ItemValue(item As Object) As Object
             Return DirectCast(item, ImageComboBoxItem).Value
         End Function
-        Public Shadows Property SelectedItem As ImageComboBoxItem
-            Get
-                Return DirectCast(MyBase.SelectedItem, ImageComboBoxItem)
-            End Get
-            Set(value As ImageComboBoxItem)
-                MyBase.SelectedItem = value
-            End Set
-        End Property
     End Class
 
     ''' <summary>A date editor with a calendar drop-down; its value is a Date or Nothing.</summary>
@@ -530,7 +488,7 @@ Namespace DevExpress.XtraEditors
             Return fCal
         End Function
         Protected Overrides Sub OnButtonClick(b As EditorButton)
-            If b.Kind = ButtonPredefines.Close OrElse b.Kind = ButtonPredefines.Delete Then EditValue = Nothing
+            If b.Kind = ButtonPredefines.Close Then EditValue = Nothing
             MyBase.OnButtonClick(b)
         End Sub
         Protected Overrides Sub OnPopupShowing()
@@ -543,19 +501,6 @@ Namespace DevExpress.XtraEditors
             Set(value As Date)
                 EditValue = value
             End Set
-        End Property
-    End Class
-
-    ''' <summary>A time editor; its value is a Date.</summary>
-    Public Class TimeEdit
-        Inherits ButtonEdit
-        Protected Overrides Function CreateProperties() As RepositoryItem
-            Return New RepositoryItemTimeEdit
-        End Function
-        Public Shadows ReadOnly Property Properties As RepositoryItemTimeEdit
-            Get
-                Return DirectCast(fProps, RepositoryItemTimeEdit)
-            End Get
         End Property
     End Class
 
@@ -577,7 +522,7 @@ Namespace DevExpress.XtraEditors
         End Function
         Protected Overrides Sub OnButtonClick(b As EditorButton)
             Select Case b.Kind
-                Case ButtonPredefines.SpinUp, ButtonPredefines.Up : Value = Properties.Clamp(Value + Properties.Increment)
+                Case ButtonPredefines.SpinUp : Value = Properties.Clamp(Value + Properties.Increment)
                 Case ButtonPredefines.SpinDown, ButtonPredefines.Down : Value = Properties.Clamp(Value - Properties.Increment)
                 Case Else : MyBase.OnButtonClick(b)
             End Select
@@ -638,7 +583,7 @@ Namespace DevExpress.XtraEditors
         End Sub
     End Class
 
-    ''' <summary>An editor whose drop-down shows a PopupContainerControl; QueryResultValue gives the value on close.</summary>
+    ''' <summary>An editor whose drop-down shows a PopupContainerControl; QueryResultValue is raised on close.</summary>
     Public Class PopupContainerEdit
         Inherits PopupBaseEdit
         Protected Overrides Function CreateProperties() As RepositoryItem
@@ -649,16 +594,11 @@ Namespace DevExpress.XtraEditors
                 Return DirectCast(fProps, RepositoryItemPopupContainerEdit)
             End Get
         End Property
-        Public Event QueryResultValue As QueryResultValueEventHandler
         Protected Overrides Function CreatePopupControl() As Control
-            Dim p = Properties.PopupControl
-            If p IsNot Nothing Then p.OwnerEdit = Me
-            Return p
+            Return Properties.PopupControl
         End Function
         Protected Overrides Sub OnPopupClosed()
-            Dim e As New QueryResultValueEventArgs(EditValue)
-            RaiseEvent QueryResultValue(Me, e)
-            EditValue = Properties.RaiseQueryResultValue(Me, e.Value)
+            Properties.RaiseQueryResultValue(Me)
         End Sub
     End Class
 
@@ -669,7 +609,7 @@ Namespace DevExpress.XtraEditors
             TextColor = Color.Blue
             Box.Cursor = Cursors.Hand
             AddHandler Box.DoubleClick, Sub() ShowBrowser()
-            AddHandler Box.MouseUp, Sub(s, e) If Properties.SingleClick OrElse ModifierKeys = Keys.Control Then ShowBrowser()
+            AddHandler Box.MouseUp, Sub(s, e) If ModifierKeys = Keys.Control Then ShowBrowser()
         End Sub
         Protected Overrides Function CreateProperties() As RepositoryItem
             Return New RepositoryItemHyperLinkEdit
@@ -695,7 +635,7 @@ Namespace DevExpress.XtraEditors
         End Event
         Public Sub ShowBrowser()
             If EditValue Is Nothing OrElse EditValue.ToString() = "" Then Return
-            If Properties.RaiseOpenLink(Me, EditValue) Then Return
+            Properties.RaiseOpenLink(Me)
             Try
                 Process.Start(EditValue.ToString())
             Catch ex As Exception
@@ -785,7 +725,7 @@ Namespace DevExpress.XtraEditors
             fPanel.FlowDirection = If(Properties.Columns = 1, FlowDirection.TopDown, FlowDirection.LeftToRight)
             For i = 0 To Properties.Items.Count - 1
                 Dim index = i
-                Dim rb As New RadioButton With {.Text = Properties.Items(i).Description, .AutoSize = True, .Enabled = Properties.Items(i).Enabled}
+                Dim rb As New RadioButton With {.Text = Properties.Items(i).Description, .AutoSize = True}
                 AddHandler rb.CheckedChanged, Sub() If rb.Checked AndAlso Not fInternal Then SelectedIndex = index
                 fPanel.Controls.Add(rb)
             Next
@@ -820,7 +760,6 @@ Namespace DevExpress.XtraEditors
             If i = fIndex Then Return
             fIndex = i
             RaiseEvent SelectedIndexChanged(Me, EventArgs.Empty)
-            Properties.RaiseSelectedIndexChanged(Me)
         End Sub
         Friend Overrides Sub OnPropertiesChanged()
             MyBase.OnPropertiesChanged()
@@ -831,7 +770,7 @@ Namespace DevExpress.XtraEditors
     ''' <summary>Shows a picture; EditValue is the picture as a byte array (or an Image when so stored).</summary>
     Public Class PictureEdit
         Inherits BaseEdit
-        Private ReadOnly fPic As New PictureBox With {.Dock = DockStyle.Fill, .SizeMode = PictureBoxSizeMode.Zoom, .BorderStyle = Windows.Forms.BorderStyle.FixedSingle}
+        Private ReadOnly fPic As New PictureBox With {.Dock = DockStyle.Fill, .SizeMode = PictureBoxSizeMode.CenterImage, .BorderStyle = Windows.Forms.BorderStyle.FixedSingle}
         Private ReadOnly fMenu As ContextMenuStrip
         Public Sub New()
             Controls.Add(fPic)
@@ -856,7 +795,7 @@ Namespace DevExpress.XtraEditors
                 Return fPic.Image
             End Get
             Set(value As Image)
-                If value Is Nothing OrElse Properties.PictureStoreMode = PictureStoreMode.Image OrElse Properties.PictureStoreMode = PictureStoreMode.Object Then
+                If value Is Nothing Then
                     EditValue = value
                 Else
                     Using ms As New IO.MemoryStream
@@ -891,8 +830,6 @@ Namespace DevExpress.XtraEditors
         Friend Overrides Sub OnPropertiesChanged()
             MyBase.OnPropertiesChanged()
             fPic.ContextMenuStrip = If(Properties.ShowMenu, fMenu, Nothing)
-            fPic.SizeMode = If(Properties.SizeMode = PictureSizeMode.Clip, PictureBoxSizeMode.CenterImage,
-                               If(Properties.SizeMode = PictureSizeMode.Stretch, PictureBoxSizeMode.StretchImage, PictureBoxSizeMode.Zoom))
         End Sub
     End Class
 

@@ -115,8 +115,6 @@ Namespace DevExpress.LookAndFeel
     ''' <summary>Component that holds the application's default look and feel.</summary>
     Public Class DefaultLookAndFeel
         Inherits Component
-        Public Sub New()
-        End Sub
         Public Sub New(container As IContainer)
             container?.Add(Me)
         End Sub

@@ -13,10 +13,6 @@ Namespace DevExpress.XtraEditors.Mask
         None
         Numeric
         DateTime
-        DateTimeAdvancingCaret
-        Simple
-        Regular
-        RegEx
     End Enum
 
     ''' <summary>The edit mask: its type decides the editor's value type (Decimal or Date), EditMask its format.</summary>
@@ -35,33 +31,15 @@ Namespace DevExpress.XtraEditors.Controls
     Public Enum BorderStyles
         [Default]
         NoBorder
-        Simple
-        Flat
-        HotFlat
-        UltraFlat
-        Style3D
-        Office2003
     End Enum
     Public Enum ButtonPredefines
         Glyph = -5
         Close = 0
-        Right
-        Left
-        Up
         Down
         Ellipsis
         Combo
-        Minus
-        Plus
-        OK
-        Delete
-        Undo
-        Redo
         SpinUp
         SpinDown
-        SpinLeft
-        SpinRight
-        DropDown
     End Enum
     Public Enum TextEditStyles
         Standard
@@ -70,28 +48,13 @@ Namespace DevExpress.XtraEditors.Controls
     End Enum
     Public Enum ShowDropDown
         SingleClick
-        DoubleClick
         Never
     End Enum
     Public Enum PictureStoreMode
-        [Default]
-        [Object]
-        Image
         ByteArray
-    End Enum
-    Public Enum PictureSizeMode
-        Clip
-        Stretch
-        Zoom
-        Squeeze
-        StretchHorizontal
-        StretchVertical
     End Enum
     Public Enum DateEditCalendarViewType
         MonthInfo
-        YearInfo
-        YearsInfo
-        YearsGroupInfo
     End Enum
 
     ''' <summary>A button shown at the right of a button editor.</summary>
@@ -101,12 +64,7 @@ Namespace DevExpress.XtraEditors.Controls
         Public Property Width As Integer = -1
         Public Property Enabled As Boolean = True
         Public Property Visible As Boolean = True
-        Public Property IsLeft As Boolean
-        Public Property ImageAlignment As HorzAlignment
         Public Property Image As Image
-        Public Property Tag As Object
-        Public Property ToolTip As String
-        Public Property Shortcut As Object
         Public Sub New()
         End Sub
         Public Sub New(kind As ButtonPredefines)
@@ -115,19 +73,16 @@ Namespace DevExpress.XtraEditors.Controls
         Public Sub New(kind As ButtonPredefines, caption As String, width As Integer, enabled As Boolean, visible As Boolean,
                        isLeft As Boolean, imageAlignment As HorzAlignment, image As Image)
             Me.Kind = kind : Me.Caption = caption : Me.Width = width : Me.Enabled = enabled
-            Me.Visible = visible : Me.IsLeft = isLeft : Me.ImageAlignment = imageAlignment : Me.Image = image
+            Me.Visible = visible : Me.Image = image
         End Sub
         ''' <summary>What the button shows.</summary>
         Public ReadOnly Property DisplayText As String
             Get
                 If Caption <> "" Then Return Caption
                 Select Case Kind
-                    Case ButtonPredefines.Combo, ButtonPredefines.Down, ButtonPredefines.DropDown : Return "▾"
-                    Case ButtonPredefines.Close, ButtonPredefines.Delete : Return "×"
-                    Case ButtonPredefines.Up, ButtonPredefines.SpinUp : Return "▴"
-                    Case ButtonPredefines.Plus : Return "+"
-                    Case ButtonPredefines.Minus : Return "-"
-                    Case ButtonPredefines.OK : Return "OK"
+                    Case ButtonPredefines.Combo, ButtonPredefines.Down : Return "▾"
+                    Case ButtonPredefines.Close : Return "×"
+                    Case ButtonPredefines.SpinUp : Return "▴"
                     Case Else : Return "…"
                 End Select
             End Get
@@ -140,29 +95,16 @@ Namespace DevExpress.XtraEditors.Controls
 
     Public Class ButtonPressedEventArgs
         Inherits EventArgs
-        Public ReadOnly Property Button As EditorButton
-        Public Sub New(button As EditorButton)
-            Me.Button = button
-        End Sub
     End Class
     Public Delegate Sub ButtonPressedEventHandler(sender As Object, e As ButtonPressedEventArgs)
 
     Public Class OpenLinkEventArgs
         Inherits EventArgs
-        Public Property EditValue As Object
-        Public Property Handled As Boolean
-        Public Sub New(value As Object)
-            EditValue = value
-        End Sub
     End Class
     Public Delegate Sub OpenLinkEventHandler(sender As Object, e As OpenLinkEventArgs)
 
     Public Class QueryResultValueEventArgs
         Inherits EventArgs
-        Public Property Value As Object
-        Public Sub New(value As Object)
-            Me.Value = value
-        End Sub
     End Class
     Public Delegate Sub QueryResultValueEventHandler(sender As Object, e As QueryResultValueEventArgs)
 
@@ -181,14 +123,11 @@ Namespace DevExpress.XtraEditors.Controls
     Public Class ImageComboBoxItem
         Public Property Description As String
         Public Property Value As Object
-        Public Property ImageIndex As Integer = -1
-        Public Sub New()
-        End Sub
         Public Sub New(description As String)
             Me.Description = description : Value = description
         End Sub
         Public Sub New(description As String, value As Object, imageIndex As Integer)
-            Me.Description = description : Me.Value = value : Me.ImageIndex = imageIndex
+            Me.Description = description : Me.Value = value
         End Sub
         Public Overrides Function ToString() As String
             Return Description
@@ -199,9 +138,6 @@ Namespace DevExpress.XtraEditors.Controls
     Public Class RadioGroupItem
         Public Property Value As Object
         Public Property Description As String
-        Public Property Enabled As Boolean = True
-        Public Sub New()
-        End Sub
         Public Sub New(value As Object, description As String)
             Me.Value = value : Me.Description = description
         End Sub
@@ -269,16 +205,11 @@ Namespace DevExpress.XtraEditors.Repository
             End Set
         End Property
         Public Property BorderStyle As BorderStyles
-        Public Property Tag As Object
         Public Property NullText As String = ""
         Public Property DisplayFormat As New FormatInfo
         Public Property EditFormat As New FormatInfo
         ''' <summary>The editor the item belongs to (Nothing for a repository item of a grid).</summary>
         Public Property OwnerEdit As BaseEdit
-        Public Event EditValueChanged As EventHandler
-        Friend Sub RaiseEditValueChanged(sender As Object)
-            RaiseEvent EditValueChanged(sender, EventArgs.Empty)
-        End Sub
         ''' <summary>Creates an editor of this item's kind that uses this item's settings and events.</summary>
         Public Function CreateEditor() As BaseEdit
             Dim e = NewEditor()
@@ -345,7 +276,7 @@ Namespace DevExpress.XtraEditors.Repository
                     Dim d As Decimal
                     If Not Decimal.TryParse(t.Replace("%", "").Trim(), Globalization.NumberStyles.Any, Nothing, d) Then Return Nothing
                     Return If(pct OrElse Mask.EditMask.StartsWith("p", StringComparison.OrdinalIgnoreCase), d / 100D, d)
-                Case MaskType.DateTime, MaskType.DateTimeAdvancingCaret
+                Case MaskType.DateTime
                     Dim d As Date
                     If Mask.EditMask <> "" AndAlso Date.TryParseExact(text.Trim(), Mask.EditMask, Nothing, Globalization.DateTimeStyles.None, d) Then Return d
                     If Date.TryParse(text.Trim(), d) Then Return d
@@ -357,8 +288,6 @@ Namespace DevExpress.XtraEditors.Repository
 
     Public Class RepositoryItemMemoEdit
         Inherits RepositoryItemTextEdit
-        Public Property WordWrap As Boolean = True
-        Public Property ScrollBars As ScrollBars = ScrollBars.Vertical
         Protected Overrides Function NewEditor() As BaseEdit
             Return New MemoEdit
         End Function
@@ -384,17 +313,11 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property CloseOnOuterMouseClick As Boolean = True
         Public Property CloseOnLostFocus As Boolean = True
         Public Event QueryPopUp As CancelEventHandler
-        Public Event Popup As EventHandler
-        Public Event Closed As EventHandler
         Friend Function RaiseQueryPopUp(sender As Object) As Boolean
             Dim e As New CancelEventArgs
             RaiseEvent QueryPopUp(sender, e)
-            If Not e.Cancel Then RaiseEvent Popup(sender, EventArgs.Empty)
             Return Not e.Cancel
         End Function
-        Friend Sub RaiseClosed(sender As Object)
-            RaiseEvent Closed(sender, EventArgs.Empty)
-        End Sub
     End Class
 
     Public Class RepositoryItemComboBox
@@ -402,10 +325,8 @@ Namespace DevExpress.XtraEditors.Repository
         Public ReadOnly Property Items As New ComboBoxItemCollection
         Public Property DropDownRows As Integer = 7
         Public Property Sorted As Boolean
-        Public Event SelectedIndexChanged As EventHandler
         Public Event SelectedValueChanged As EventHandler
         Friend Sub RaiseSelectedIndexChanged(sender As Object)
-            RaiseEvent SelectedIndexChanged(sender, EventArgs.Empty)
             RaiseEvent SelectedValueChanged(sender, EventArgs.Empty)
         End Sub
         Protected Overrides Function NewEditor() As BaseEdit
@@ -417,7 +338,6 @@ Namespace DevExpress.XtraEditors.Repository
         Inherits RepositoryItemComboBox
         Public Shadows ReadOnly Property Items As New ImageComboBoxItemCollection
         Public Property SmallImages As Object
-        Public Property LargeImages As Object
         Public Function GetItem(value As Object) As ImageComboBoxItem
             Return Items.FirstOrDefault(Function(i) Object.Equals(i.Value, value) OrElse
                 (i.Value IsNot Nothing AndAlso value IsNot Nothing AndAlso i.Value.ToString() = value.ToString()))
@@ -439,9 +359,6 @@ Namespace DevExpress.XtraEditors.Repository
         Inherits RepositoryItemPopupBase
         Public ReadOnly Property VistaTimeProperties As New RepositoryItemTimeEdit
         Public Property VistaDisplayMode As DefaultBoolean
-        Public Property MinValue As Date
-        Public Property MaxValue As Date
-        Public Property CalendarView As DateEditCalendarViewType
         Public Sub New()
             Mask.MaskType = MaskType.DateTime
             Mask.EditMask = "d"
@@ -472,14 +389,6 @@ Namespace DevExpress.XtraEditors.Repository
             Mask.EditMask = "t"
             Mask.UseMaskAsDisplayFormat = True
         End Sub
-        Public Overrides Function ParseText(text As String) As Object
-            Dim d As Date
-            If Date.TryParse(text.Trim(), d) Then Return d
-            Return Nothing
-        End Function
-        Protected Overrides Function NewEditor() As BaseEdit
-            Return New TimeEdit
-        End Function
     End Class
 
     Public Class RepositoryItemSpinEdit
@@ -515,9 +424,6 @@ Namespace DevExpress.XtraEditors.Repository
 
     Public Class RepositoryItemMemoExEdit
         Inherits RepositoryItemPopupBase
-        Public Property ShowIcon As Boolean = True
-        Public Property ScrollBars As ScrollBars = ScrollBars.Vertical
-        Public Property WordWrap As Boolean = True
         Protected Overrides Function NewEditor() As BaseEdit
             Return New MemoExEdit
         End Function
@@ -528,11 +434,9 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property PopupControl As PopupContainerControl
         Public Property ShowPopupCloseButton As Boolean = True
         Public Event QueryResultValue As QueryResultValueEventHandler
-        Friend Function RaiseQueryResultValue(sender As Object, value As Object) As Object
-            Dim e As New QueryResultValueEventArgs(value)
-            RaiseEvent QueryResultValue(sender, e)
-            Return e.Value
-        End Function
+        Friend Sub RaiseQueryResultValue(sender As Object)
+            RaiseEvent QueryResultValue(sender, New QueryResultValueEventArgs)
+        End Sub
         Protected Overrides Function NewEditor() As BaseEdit
             Return New PopupContainerEdit
         End Function
@@ -540,14 +444,10 @@ Namespace DevExpress.XtraEditors.Repository
 
     Public Class RepositoryItemHyperLinkEdit
         Inherits RepositoryItemTextEdit
-        Public Property SingleClick As Boolean
-        Public Property Caption As String = ""
         Public Event OpenLink As OpenLinkEventHandler
-        Friend Function RaiseOpenLink(sender As Object, value As Object) As Boolean
-            Dim e As New OpenLinkEventArgs(value)
-            RaiseEvent OpenLink(sender, e)
-            Return e.Handled
-        End Function
+        Friend Sub RaiseOpenLink(sender As Object)
+            RaiseEvent OpenLink(sender, New OpenLinkEventArgs)
+        End Sub
         Protected Overrides Function NewEditor() As BaseEdit
             Return New HyperLinkEdit
         End Function
@@ -570,10 +470,6 @@ Namespace DevExpress.XtraEditors.Repository
         Inherits RepositoryItem
         Public ReadOnly Property Items As New RadioGroupItemCollection
         Public Property Columns As Integer
-        Public Event SelectedIndexChanged As EventHandler
-        Friend Sub RaiseSelectedIndexChanged(sender As Object)
-            RaiseEvent SelectedIndexChanged(sender, EventArgs.Empty)
-        End Sub
         Protected Overrides Function NewEditor() As BaseEdit
             Return New RadioGroup
         End Function
@@ -582,31 +478,14 @@ Namespace DevExpress.XtraEditors.Repository
     Public Class RepositoryItemPictureEdit
         Inherits RepositoryItem
         Public Property PictureStoreMode As PictureStoreMode
-        Public Property SizeMode As PictureSizeMode
         Public Property ShowMenu As Boolean = True
         Protected Overrides Function NewEditor() As BaseEdit
             Return New PictureEdit
         End Function
     End Class
 
-    Public Class RepositoryItemProgressBar
-        Inherits RepositoryItem
-        Public Property Minimum As Integer
-        Public Property Maximum As Integer = 100
-        Public Property [Step] As Integer = 10
-    End Class
-
     Public Class RepositoryItemMarqueeProgressBar
         Inherits RepositoryItem
-    End Class
-
-    Public Class RepositoryItemCollection
-        Inherits System.Collections.ObjectModel.Collection(Of RepositoryItem)
-        Public Sub AddRange(items As RepositoryItem())
-            For Each i In items
-                Add(i)
-            Next
-        End Sub
     End Class
 
 End Namespace

@@ -1,5 +1,5 @@
 ' Stand-in for the DevExpress utility namespaces (DevExpress.Utils, .Utils.Drawing, DevExpress.Data):
-' appearances, formats, tool tips, image collections and the shared enums, as this program uses them.
+' appearances, formats, tool tips, image list resources and the shared enums, as this program uses them.
 Imports System.ComponentModel
 Imports System.Drawing
 Imports System.Windows.Forms
@@ -9,7 +9,6 @@ Namespace DevExpress.Utils
     Public Enum DefaultBoolean
         [True]
         [False]
-        [Default]
     End Enum
     Public Enum HorzAlignment
         [Default]
@@ -20,11 +19,9 @@ Namespace DevExpress.Utils
     Public Enum VertAlignment
         [Default]
         Top
-        Center
         Bottom
     End Enum
     Public Enum WordWrap
-        [Default]
         Wrap
         NoWrap
     End Enum
@@ -32,21 +29,13 @@ Namespace DevExpress.Utils
         None
         Numeric
         DateTime
-        Custom
     End Enum
     Public Enum Locations
-        [Default]
-        Left
         Top
-        Right
-        Bottom
     End Enum
     Public Enum ToolTipIconType
         None
         Information
-        Warning
-        [Error]
-        Question
     End Enum
 
     ''' <summary>Format of a value for display or edit: FormatString applied to numbers and dates.</summary>
@@ -171,10 +160,6 @@ Namespace DevExpress.Utils
         Public Property ToolTip As String
         Public Property Title As String
         Public Property IconType As ToolTipIconType
-        Public Property SelectedObject As Object
-        Public Property SelectedControl As Control
-        Public Property Show As Boolean = True
-        Public Property SuperTip As SuperToolTip
     End Class
     Public Delegate Sub ToolTipControllerBeforeShowEventHandler(sender As Object, e As ToolTipControllerShowEventArgs)
 
@@ -184,8 +169,6 @@ Namespace DevExpress.Utils
         Private ReadOnly fTip As New ToolTip
         Private fLast As Control
         Public Event BeforeShow As ToolTipControllerBeforeShowEventHandler
-        Public Sub New()
-        End Sub
         Public Sub New(container As IContainer)
             container?.Add(Me)
         End Sub
@@ -201,9 +184,9 @@ Namespace DevExpress.Utils
         ''' <summary>Raises BeforeShow for the hint of an object and shows the resulting text at a point of the control.</summary>
         Public Sub ShowHint(text As String, activeObject As Object, c As Control, location As Point)
             Me.ActiveObject = activeObject
-            Dim e As New ToolTipControllerShowEventArgs With {.ToolTip = text, .Title = "", .SelectedObject = activeObject, .SelectedControl = c}
+            Dim e As New ToolTipControllerShowEventArgs With {.ToolTip = text, .Title = ""}
             RaiseEvent BeforeShow(Me, e)
-            If Not e.Show OrElse String.IsNullOrEmpty(e.ToolTip) Then Return
+            If String.IsNullOrEmpty(e.ToolTip) Then Return
             fTip.ToolTipTitle = e.Title
             fLast = c
             fTip.Show(e.ToolTip, c, location.X + 12, location.Y + 12, 5000)
@@ -220,40 +203,12 @@ Namespace DevExpress.Utils
     ''' <summary>Image list data kept in resources (the stand-in keeps an ImageList stream or nothing).</summary>
     Public Class ImageCollectionStreamer
         Public Property Images As New List(Of Image)
-        Public Sub New()
-        End Sub
         ''' <summary>Reads the images of a resource stream when it holds a plain picture; other data gives none.</summary>
         Public Sub New(stream As IO.Stream)
             Try
                 Images.Add(Image.FromStream(stream))
             Catch ex As ArgumentException
             End Try
-        End Sub
-    End Class
-
-    ''' <summary>A list of images addressed by index, e.g. for glyphs.</summary>
-    Public Class ImageCollection
-        Inherits Component
-        Implements ISupportInitialize
-        Public ReadOnly Property Images As New List(Of Image)
-        Public Property ImageSize As Size = New Size(16, 16)
-        Public Sub New()
-        End Sub
-        Public Sub New(container As IContainer)
-            container?.Add(Me)
-        End Sub
-        Public Property ImageStream As ImageCollectionStreamer
-            Get
-                Return New ImageCollectionStreamer With {.Images = New List(Of Image)(Images)}
-            End Get
-            Set(value As ImageCollectionStreamer)
-                Images.Clear()
-                If value IsNot Nothing Then Images.AddRange(value.Images)
-            End Set
-        End Property
-        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
-        End Sub
-        Public Sub EndInit() Implements ISupportInitialize.EndInit
         End Sub
     End Class
 
@@ -288,20 +243,15 @@ Namespace DevExpress.Utils.Drawing
     Public Class ObjectInfoArgs
         Public Property Cache As GraphicsCache
         Public Property Bounds As Rectangle
-        Public Sub New()
-        End Sub
         Public Sub New(cache As GraphicsCache)
             Me.Cache = cache
         End Sub
     End Class
     Public Class StyleObjectInfoArgs
         Inherits ObjectInfoArgs
-        Public Sub New()
-        End Sub
         Public Sub New(cache As GraphicsCache)
             MyBase.New(cache)
         End Sub
-        Public Property BackAppearance As New AppearanceObject
     End Class
 
     ''' <summary>Draws an element in the colours of a look and feel.</summary>
@@ -338,11 +288,6 @@ Namespace DevExpress.Data
 
     Public Enum SummaryItemType
         Sum
-        Min
-        Max
-        Count
-        Average
-        Custom
         None
     End Enum
 

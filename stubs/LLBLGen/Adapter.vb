@@ -155,7 +155,7 @@ Namespace SD.LLBLGen.Pro.ORMSupportClasses
                 If so Is Nothing AndAlso eo Is Nothing Then Throw New ORMException("Relation to " & endName & " does not connect to the query.")
                 Dim existing = If(so, eo), newIsPk = If(so Is Nothing, r.StartEntityIsPkSide, Not r.StartEntityIsPkSide)
                 Dim newName = If(so Is Nothing, startName, endName), newAlias = If(so Is Nothing, sAlias, eAlias)
-                Dim kind = If(relations.ObeyWeakRelations OrElse r.HintForJoins = JoinHint.Left, "LEFT JOIN", "INNER JOIN")
+                Dim kind = If(relations.ObeyWeakRelations, "LEFT JOIN", "INNER JOIN")
                 Dim relation = r
                 Dim newField0 = DirectCast(If(newIsPk, r.GetPKEntityFieldCore(0), r.GetFKEntityFieldCore(0)), EntityField2)
                 AddOcc(Registry.Find(newName), newAlias, kind, newField0.Info.DeclaringEntityName,
@@ -525,23 +525,16 @@ Namespace SD.LLBLGen.Pro.ORMSupportClasses
         End Sub
         ''' <summary>The first matching entity, or a new empty one from the factory when none matches.</summary>
         Public Function FetchNewEntity(entityFactoryToUse As IEntityFactory2, filterBucket As IRelationPredicateBucket) As IEntity2
-            Return FetchNewEntity(entityFactoryToUse, filterBucket, Nothing)
-        End Function
-        Public Function FetchNewEntity(entityFactoryToUse As IEntityFactory2, filterBucket As IRelationPredicateBucket, prefetchPath As IPrefetchPath2) As IEntity2
             Dim rk As List(Of Object()) = Nothing
             Dim list = FetchEntities(MetaOfFactory(entityFactoryToUse), entityFactoryToUse, filterBucket, Nothing, Nothing, 1, Nothing, Nothing, rk)
             If list.Count = 0 Then Return entityFactoryToUse.Create()
-            FetchPrefetchPath(list, prefetchPath)
             Return list(0)
         End Function
         Public Function FetchEntity(entityToFetch As IEntity2) As Boolean
             Return FetchEntity(entityToFetch, Nothing)
         End Function
-        Public Function FetchEntity(entityToFetch As IEntity2, prefetchPath As IPrefetchPath2) As Boolean
-            Return FetchEntity(entityToFetch, prefetchPath, Nothing)
-        End Function
         ''' <summary>Reads the row with the entity's primary key into it. False when there is none.</summary>
-        Public Function FetchEntity(entityToFetch As IEntity2, prefetchPath As IPrefetchPath2, contextToUse As Context) As Boolean
+        Public Function FetchEntity(entityToFetch As IEntity2, prefetchPath As IPrefetchPath2) As Boolean
             Dim e = DirectCast(entityToFetch, EntityBase2)
             Dim m = MetaOf(e)
             Dim filter As New PredicateExpression()
@@ -650,12 +643,7 @@ Namespace SD.LLBLGen.Pro.ORMSupportClasses
                 Dim p = DirectCast(q.PersistenceOf(f), FieldPersistenceInfo)
                 If p.IsBlob Then distinct = False
                 pinfos.Add(p)
-                Dim c = q.Column(f)
-                Select Case f.AggregateFunctionToApply
-                    Case AggregateFunction.None
-                    Case Else : c = f.AggregateFunctionToApply.ToString().ToUpperInvariant() & "(" & c & ")"
-                End Select
-                cols.Add(c)
+                cols.Add(q.Column(f))
             Next
             cmd.CommandText = "SELECT " & If(maxNumberOfItemsToReturn > 0, CreateDynamicQueryEngine().TopClause(maxNumberOfItemsToReturn), "") & If(distinct, "DISTINCT ", "") & String.Join(", ", cols) & " FROM " & q.FromSql.ToString() & q.WhereSql()
             Dim rows = ReadRows(cmd)
@@ -693,9 +681,6 @@ Namespace SD.LLBLGen.Pro.ORMSupportClasses
                                   End Function)
             Done()
             Return r
-        End Function
-        Public Function SaveEntityCollection(collectionToSave As IEntityCollection2) As Integer
-            Return SaveEntityCollection(collectionToSave, False, True)
         End Function
         Public Function SaveEntityCollection(collectionToSave As IEntityCollection2, refetchSavedEntitiesAfterSave As Boolean, recurse As Boolean) As Integer
             Dim n = InTransaction(Function()
@@ -859,11 +844,6 @@ Namespace SD.LLBLGen.Pro.ORMSupportClasses
         Public Sub AddForSave(entityToSave As IEntity2, restriction As IPredicateExpression, refetch As Boolean, recurse As Boolean)
             If entityToSave Is Nothing OrElse _saves.Exists(Function(s) s(0) Is entityToSave) Then Return
             _saves.Add(New Object() {entityToSave, refetch, recurse})
-        End Sub
-        Public Sub AddCollectionForSave(collectionToSave As IEntityCollection2)
-            For Each e As IEntity2 In collectionToSave
-                AddForSave(e)
-            Next
         End Sub
         Public Sub AddForDelete(entityToDelete As IEntity2)
             If entityToDelete IsNot Nothing AndAlso Not _deletes.Contains(entityToDelete) Then _deletes.Add(entityToDelete)

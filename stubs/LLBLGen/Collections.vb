@@ -16,10 +16,7 @@ Namespace SD.LLBLGen.Pro.ORMSupportClasses
         Property RemovedEntitiesTracker As IEntityCollection2
         ReadOnly Property DirtyEntities As IList
         Shadows Property IsReadOnly As Boolean
-        Property ActiveContext As Context
-        Property DoNotPerformAddIfPresent As Boolean
         ReadOnly Property DefaultView As IEntityView2
-        Sub SetContainingEntityInfo(containingEntity As IEntity2, fieldNameOnContainingEntity As String)
     End Interface
 
     ''' <summary>A list of entities. When it belongs to an entity (SetContainingEntityInfo), adding an entity
@@ -76,15 +73,15 @@ Namespace SD.LLBLGen.Pro.ORMSupportClasses
                 IsReadOnly = value
             End Set
         End Property
-        Public Property ActiveContext As Context Implements IEntityCollection2.ActiveContext
-        Public Property DoNotPerformAddIfPresent As Boolean = True Implements IEntityCollection2.DoNotPerformAddIfPresent
+        Public Property ActiveContext As Context
+        Public Property DoNotPerformAddIfPresent As Boolean = True
         Public Property AllowNew As Boolean = True
         ''' <summary>Designer settings kept only so the forms' designer code runs.</summary>
         Public Property Capacity As Integer
         Public Property ConcurrencyPredicateFactoryToUse As IConcurrencyPredicateFactory
         Public Property AllowEdit As Boolean = True
         Public Property AllowRemove As Boolean = True
-        Public Sub SetContainingEntityInfo(containingEntity As IEntity2, fieldNameOnContainingEntity As String) Implements IEntityCollection2.SetContainingEntityInfo
+        Public Sub SetContainingEntityInfo(containingEntity As IEntity2, fieldNameOnContainingEntity As String)
             _owner = DirectCast(containingEntity, EntityBase2)
             _ownerField = fieldNameOnContainingEntity
         End Sub
@@ -97,11 +94,6 @@ Namespace SD.LLBLGen.Pro.ORMSupportClasses
         Private ReadOnly Property DirtyEntitiesList As IList Implements IEntityCollection2.DirtyEntities
             Get
                 Return DirtyEntities
-            End Get
-        End Property
-        Public ReadOnly Property DefaultView As EntityView2(Of TEntity)
-            Get
-                Return New EntityView2(Of TEntity)(Me)
             End Get
         End Property
         Private ReadOnly Property DefaultViewOfBase As IEntityView2 Implements IEntityCollection2.DefaultView
@@ -350,7 +342,6 @@ Namespace SD.LLBLGen.Pro.ORMSupportClasses
     End Interface
 
     Public Interface IEntityView2
-        ReadOnly Property Count As Integer
     End Interface
 
     Public Interface IEntityPropertyProjector
@@ -371,21 +362,11 @@ Namespace SD.LLBLGen.Pro.ORMSupportClasses
 
     ''' <summary>A view on a collection's entities.</summary>
     Public Class EntityView2(Of TEntity As {EntityBase2, IEntity2})
-        Implements IEntityView2, IEnumerable(Of TEntity)
+        Implements IEntityView2
         Private ReadOnly _source As IEnumerable(Of TEntity)
         Public Sub New(source As IEnumerable(Of TEntity))
             _source = source
         End Sub
-        Public ReadOnly Property Count As Integer Implements IEntityView2.Count
-            Get
-                Return _source.Count()
-            End Get
-        End Property
-        Default Public ReadOnly Property Item(index As Integer) As TEntity
-            Get
-                Return _source.ElementAt(index)
-            End Get
-        End Property
         ''' <summary>One row per entity, one column per projector, in list order.</summary>
         Public Sub CreateProjection(propertyProjectors As List(Of IEntityPropertyProjector), projectionDestination As DataTable)
             For Each p In propertyProjectors
@@ -403,11 +384,5 @@ Namespace SD.LLBLGen.Pro.ORMSupportClasses
                 projectionDestination.Rows.Add(row)
             Next
         End Sub
-        Public Function GetEnumerator() As IEnumerator(Of TEntity) Implements IEnumerable(Of TEntity).GetEnumerator
-            Return _source.GetEnumerator()
-        End Function
-        Private Function GetEnumerator1() As IEnumerator Implements IEnumerable.GetEnumerator
-            Return GetEnumerator()
-        End Function
     End Class
 End Namespace

@@ -13,14 +13,9 @@ End Namespace
 
 Namespace SD.LLBLGen.Pro.DQE.SqlServer
     Public Enum CatalogNameUsage
-        [Default]
-        Clear
-        ForceName
         NoChange
     End Enum
     Public Enum SqlServerCompatibilityLevel
-        SqlServer7
-        SqlServer2000
         SqlServer2005
     End Enum
     Public Class CatalogNameOverwriteHashtable
@@ -40,9 +35,6 @@ Namespace SD.LLBLGen.Pro.DQE.SqlServer
         Public Shared Property CompatibilityLevel As SqlServerCompatibilityLevel = SqlServerCompatibilityLevel.SqlServer2005
         Public Property PerCallCatalogNameOverwrites As CatalogNameOverwriteHashtable
         Public Property PerCallSchemaNameOverwrites As SchemaNameOverwriteHashtable
-        Friend Overrides Function TopClause(maxItems As Integer) As String
-            Return "TOP " & maxItems & " "
-        End Function
         Public Function GetNewPerCallStoredProcedureName(currentName As String) As String
             Return currentName
         End Function

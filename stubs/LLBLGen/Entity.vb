@@ -14,22 +14,8 @@ Namespace SD.LLBLGen.Pro.ORMSupportClasses
         Property IsNew As Boolean
         Property IsDirty As Boolean
         ReadOnly Property LLBLGenProEntityName As String
-        ReadOnly Property LLBLGenProEntityTypeValue As Integer
         ReadOnly Property PrimaryKeyFields As List(Of IEntityField2)
-        Property ActiveContext As Context
-        Property MarkedForDeletion As Boolean
         Sub SetRelatedEntity(relatedEntity As IEntity2, fieldName As String)
-        Sub UnsetRelatedEntity(relatedEntity As IEntity2, fieldName As String, signalRelatedEntityManyToOne As Boolean)
-        Sub UnsetRelatedEntity(relatedEntity As IEntity2, fieldName As String)
-        Sub SetRelatedEntityProperty(propertyName As String, entity As IEntity2)
-        Function GetDependingRelatedEntities() As List(Of IEntity2)
-        Function GetDependentRelatedEntities() As List(Of IEntity2)
-        Function GetMemberEntityCollections() As List(Of IEntityCollection2)
-        Function GetRelatedData() As Dictionary(Of String, Object)
-        Function GetCurrentFieldValue(fieldIndex As Integer) As Object
-        Function SetNewFieldValue(fieldIndex As Integer, value As Object) As Boolean
-        Sub ReadXml(xmlData As String)
-        Sub WriteXml(aspects As XmlFormatAspect, ByRef entityXml As String)
     End Interface
 
     <Serializable()>
@@ -146,9 +132,9 @@ Namespace SD.LLBLGen.Pro.ORMSupportClasses
         <Browsable(False)>
         Public Property Validator As IValidator
         <Browsable(False)>
-        Public Property MarkedForDeletion As Boolean Implements IEntity2.MarkedForDeletion
+        Public Property MarkedForDeletion As Boolean
         <Browsable(False)>
-        Public Property ActiveContext As Context Implements IEntity2.ActiveContext
+        Public Property ActiveContext As Context
         <Browsable(False)>
         Public ReadOnly Property LLBLGenProEntityName As String Implements IEntity2.LLBLGenProEntityName
             Get
@@ -156,7 +142,7 @@ Namespace SD.LLBLGen.Pro.ORMSupportClasses
             End Get
         End Property
         <Browsable(False)>
-        Public Overridable ReadOnly Property LLBLGenProEntityTypeValue As Integer Implements IEntity2.LLBLGenProEntityTypeValue
+        Public Overridable ReadOnly Property LLBLGenProEntityTypeValue As Integer
             Get
                 Return 0
             End Get
@@ -225,9 +211,6 @@ Namespace SD.LLBLGen.Pro.ORMSupportClasses
             Return v
         End Function
         Protected Function SetValue(fieldIndex As Integer, value As Object) As Boolean
-            Return SetValue(fieldIndex, value, True)
-        End Function
-        Protected Function SetValue(fieldIndex As Integer, value As Object, performDesyncForFKFields As Boolean) As Boolean
             Dim f = _fields(fieldIndex)
             If f.DataType IsNot Nothing AndAlso value IsNot Nothing AndAlso Not f.DataType.IsInstanceOfType(value) AndAlso TypeOf value Is IConvertible Then
                 value = Convert.ChangeType(value, If(Nullable.GetUnderlyingType(f.DataType), f.DataType), CultureInfo.CurrentCulture)
@@ -236,15 +219,9 @@ Namespace SD.LLBLGen.Pro.ORMSupportClasses
             f.CurrentValue = value
             f.IsChanged = True
             _fields.IsDirty = True
-            If performDesyncForFKFields AndAlso f.IsForeignKey Then PerformDesyncSetupFKFieldChange(fieldIndex)
+            If f.IsForeignKey Then PerformDesyncSetupFKFieldChange(fieldIndex)
             OnPropertyChanged(f.Name)
             Return True
-        End Function
-        Public Function GetCurrentFieldValue(fieldIndex As Integer) As Object Implements IEntity2.GetCurrentFieldValue
-            Return GetValue(fieldIndex, False)
-        End Function
-        Public Function SetNewFieldValue(fieldIndex As Integer, value As Object) As Boolean Implements IEntity2.SetNewFieldValue
-            Return SetValue(fieldIndex, value)
         End Function
         Protected Function CheckIfCurrentFieldValueIsNull(fieldIndex As Integer) As Boolean
             Return _fields(fieldIndex).IsNull
@@ -266,29 +243,29 @@ Namespace SD.LLBLGen.Pro.ORMSupportClasses
         Protected Overridable Function CheckOneWayRelations(propertyName As String) As Boolean
             Return False
         End Function
-        Public Overridable Sub SetRelatedEntityProperty(propertyName As String, entity As IEntity2) Implements IEntity2.SetRelatedEntityProperty
+        Public Overridable Sub SetRelatedEntityProperty(propertyName As String, entity As IEntity2)
         End Sub
         Public Overridable Sub SetRelatedEntity(relatedEntity As IEntity2, fieldName As String) Implements IEntity2.SetRelatedEntity
         End Sub
-        Public Overridable Sub UnsetRelatedEntity(relatedEntity As IEntity2, fieldName As String, signalRelatedEntityManyToOne As Boolean) Implements IEntity2.UnsetRelatedEntity
+        Public Overridable Sub UnsetRelatedEntity(relatedEntity As IEntity2, fieldName As String, signalRelatedEntityManyToOne As Boolean)
         End Sub
-        Public Sub UnsetRelatedEntity(relatedEntity As IEntity2, fieldName As String) Implements IEntity2.UnsetRelatedEntity
+        Public Sub UnsetRelatedEntity(relatedEntity As IEntity2, fieldName As String)
             UnsetRelatedEntity(relatedEntity, fieldName, True)
         End Sub
         Protected Overridable Sub OnRelatedEntitySet(relatedEntity As IEntity2, fieldName As String)
         End Sub
         Protected Overridable Sub OnRelatedEntityUnset(relatedEntity As IEntity2, fieldName As String)
         End Sub
-        Public Overridable Function GetDependingRelatedEntities() As List(Of IEntity2) Implements IEntity2.GetDependingRelatedEntities
+        Public Overridable Function GetDependingRelatedEntities() As List(Of IEntity2)
             Return New List(Of IEntity2)
         End Function
-        Public Overridable Function GetDependentRelatedEntities() As List(Of IEntity2) Implements IEntity2.GetDependentRelatedEntities
+        Public Overridable Function GetDependentRelatedEntities() As List(Of IEntity2)
             Return New List(Of IEntity2)
         End Function
-        Public Overridable Function GetMemberEntityCollections() As List(Of IEntityCollection2) Implements IEntity2.GetMemberEntityCollections
+        Public Overridable Function GetMemberEntityCollections() As List(Of IEntityCollection2)
             Return New List(Of IEntityCollection2)
         End Function
-        Public Overridable Function GetRelatedData() As Dictionary(Of String, Object) Implements IEntity2.GetRelatedData
+        Public Overridable Function GetRelatedData() As Dictionary(Of String, Object)
             Return New Dictionary(Of String, Object)
         End Function
         Public Overridable Function GetAllRelations() As List(Of IEntityRelation)
@@ -372,7 +349,7 @@ Namespace SD.LLBLGen.Pro.ORMSupportClasses
 
 #Region "XML"
         ''' <summary>Writes this entity, its field values and its filled member collections as XML.</summary>
-        Public Sub WriteXml(aspects As XmlFormatAspect, ByRef entityXml As String) Implements IEntity2.WriteXml
+        Public Sub WriteXml(aspects As XmlFormatAspect, ByRef entityXml As String)
             Dim doc As New XmlDocument()
             doc.AppendChild(ToXml(doc))
             entityXml = doc.OuterXml
@@ -401,7 +378,7 @@ Namespace SD.LLBLGen.Pro.ORMSupportClasses
             Return el
         End Function
         ''' <summary>Reads what WriteXml wrote: field values and member collections.</summary>
-        Public Sub ReadXml(xmlData As String) Implements IEntity2.ReadXml
+        Public Sub ReadXml(xmlData As String)
             Dim doc As New XmlDocument()
             doc.LoadXml(xmlData)
             FromXml(doc.DocumentElement)
@@ -468,10 +445,6 @@ Namespace SD.LLBLGen.Pro.ORMSupportClasses
         Function Create() As IEntity2
         Function Create(fields As IEntityFields2) As IEntity2
         Function CreateFields() As IEntityFields2
-        Function CreateEntityFromEntityTypeValue(entityTypeValue As Integer) As IEntity2
-        Function CreateHierarchyRelations() As IRelationCollection
-        Function GetEntityFactory(fieldValues As Object(), entityFieldStartIndexesPerEntity As Dictionary(Of String, Integer)) As IEntityFactory2
-        Function GetEntityTypeFilter(negate As Boolean) As IPredicateExpression
         ReadOnly Property ForEntityName As String
     End Interface
 
@@ -489,10 +462,10 @@ Namespace SD.LLBLGen.Pro.ORMSupportClasses
         Public Overridable Function CreateHierarchyFields() As IEntityFields2
             Return CreateFields()
         End Function
-        Public MustOverride Function CreateEntityFromEntityTypeValue(entityTypeValue As Integer) As IEntity2 Implements IEntityFactory2.CreateEntityFromEntityTypeValue
-        Public MustOverride Function CreateHierarchyRelations() As IRelationCollection Implements IEntityFactory2.CreateHierarchyRelations
-        Public MustOverride Function GetEntityFactory(fieldValues As Object(), entityFieldStartIndexesPerEntity As Dictionary(Of String, Integer)) As IEntityFactory2 Implements IEntityFactory2.GetEntityFactory
-        Public MustOverride Function GetEntityTypeFilter(negate As Boolean) As IPredicateExpression Implements IEntityFactory2.GetEntityTypeFilter
+        Public MustOverride Function CreateEntityFromEntityTypeValue(entityTypeValue As Integer) As IEntity2
+        Public MustOverride Function CreateHierarchyRelations() As IRelationCollection
+        Public MustOverride Function GetEntityFactory(fieldValues As Object(), entityFieldStartIndexesPerEntity As Dictionary(Of String, Integer)) As IEntityFactory2
+        Public MustOverride Function GetEntityTypeFilter(negate As Boolean) As IPredicateExpression
         Public MustOverride ReadOnly Property ForEntityName As String Implements IEntityFactory2.ForEntityName
     End Class
 

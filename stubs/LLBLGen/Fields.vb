@@ -13,18 +13,11 @@ Namespace SD.LLBLGen.Pro.ORMSupportClasses
     Public Enum ComparisonOperator
         Equal
         NotEqual
-        GreaterThan
         GreaterEqual
-        LesserThan
         LessEqual
     End Enum
     Public Enum AggregateFunction
         None
-        Count
-        Sum
-        Max
-        Min
-        Avg
     End Enum
     Public Enum InheritanceHierarchyType
         None
@@ -33,9 +26,6 @@ Namespace SD.LLBLGen.Pro.ORMSupportClasses
     End Enum
     Public Enum JoinHint
         None
-        Inner
-        Left
-        Right
     End Enum
     Public Enum RelationType
         OneToOne
@@ -44,7 +34,6 @@ Namespace SD.LLBLGen.Pro.ORMSupportClasses
         ManyToMany
     End Enum
     Public Enum PredicateType
-        Undefined
         PredicateExpression
         FieldBetweenPredicate
         FieldCompareNullPredicate
@@ -68,7 +57,6 @@ Namespace SD.LLBLGen.Pro.ORMSupportClasses
         Fast
     End Enum
     Public Enum XmlFormatAspect
-        None
         Compact
     End Enum
 
@@ -86,9 +74,7 @@ Namespace SD.LLBLGen.Pro.ORMSupportClasses
     <AttributeUsage(AttributeTargets.Property)>
     Public Class TypeContainedAttribute
         Inherits Attribute
-        Public ReadOnly Property TypeContainedInCollection As Type
         Public Sub New(typeContained As Type)
-            TypeContainedInCollection = typeContained
         End Sub
     End Class
 
@@ -102,24 +88,10 @@ Namespace SD.LLBLGen.Pro.ORMSupportClasses
         Public Sub New(message As String)
             MyBase.New(message)
         End Sub
-        Public Sub New(message As String, inner As Exception)
-            MyBase.New(message, inner)
-        End Sub
     End Class
 
 #Region "Field metadata"
     Public Interface IFieldInfo
-        ReadOnly Property ContainingObjectName As String
-        ReadOnly Property Name As String
-        ReadOnly Property DataType As Type
-        ReadOnly Property IsPrimaryKey As Boolean
-        ReadOnly Property IsForeignKey As Boolean
-        ReadOnly Property IsReadOnly As Boolean
-        ReadOnly Property IsNullable As Boolean
-        ReadOnly Property FieldIndex As Integer
-        ReadOnly Property MaxLength As Integer
-        ReadOnly Property Scale As Integer
-        ReadOnly Property Precision As Integer
     End Interface
 
     ''' <summary>Field metadata. ContainingObjectName is the entity the field is read through;
@@ -127,18 +99,13 @@ Namespace SD.LLBLGen.Pro.ORMSupportClasses
     <Serializable()>
     Public Class FieldInfo
         Implements IFieldInfo
-        Public Property ContainingObjectName As String Implements IFieldInfo.ContainingObjectName
+        Public Property ContainingObjectName As String
         Public Property DeclaringEntityName As String
-        Public Property Name As String Implements IFieldInfo.Name
-        Public Property DataType As Type Implements IFieldInfo.DataType
-        Public Property IsPrimaryKey As Boolean Implements IFieldInfo.IsPrimaryKey
-        Public Property IsForeignKey As Boolean Implements IFieldInfo.IsForeignKey
-        Public Property IsReadOnly As Boolean Implements IFieldInfo.IsReadOnly
-        Public Property IsNullable As Boolean Implements IFieldInfo.IsNullable
-        Public Property FieldIndex As Integer Implements IFieldInfo.FieldIndex
-        Public Property MaxLength As Integer Implements IFieldInfo.MaxLength
-        Public Property Scale As Integer Implements IFieldInfo.Scale
-        Public Property Precision As Integer Implements IFieldInfo.Precision
+        Public Property Name As String
+        Public Property DataType As Type
+        Public Property IsPrimaryKey As Boolean
+        Public Property IsForeignKey As Boolean
+        Public Property FieldIndex As Integer
         Friend Function CopyFor(entityName As String) As FieldInfo
             Dim c As FieldInfo = DirectCast(MemberwiseClone(), FieldInfo)
             c.ContainingObjectName = entityName
@@ -147,10 +114,6 @@ Namespace SD.LLBLGen.Pro.ORMSupportClasses
     End Class
 
     Public Interface IFieldPersistenceInfo
-        ReadOnly Property SourceObjectName As String
-        ReadOnly Property SourceColumnName As String
-        ReadOnly Property SourceColumnIsNullable As Boolean
-        ReadOnly Property SourceColumnDbType As Integer
         ReadOnly Property TypeConverterToUse As TypeConverter
         ReadOnly Property ActualDotNetType As Type
     End Interface
@@ -158,13 +121,9 @@ Namespace SD.LLBLGen.Pro.ORMSupportClasses
     <Serializable()>
     Public Class FieldPersistenceInfo
         Implements IFieldPersistenceInfo
-        Public Property SourceObjectName As String Implements IFieldPersistenceInfo.SourceObjectName
-        Public Property SourceColumnName As String Implements IFieldPersistenceInfo.SourceColumnName
-        Public Property SourceColumnIsNullable As Boolean Implements IFieldPersistenceInfo.SourceColumnIsNullable
-        Public Property SourceColumnDbType As Integer Implements IFieldPersistenceInfo.SourceColumnDbType
+        Public Property SourceColumnName As String
         Public Property TypeConverterToUse As TypeConverter Implements IFieldPersistenceInfo.TypeConverterToUse
         Public Property ActualDotNetType As Type Implements IFieldPersistenceInfo.ActualDotNetType
-        Public Property MaxLength As Integer
         ''' <summary>True for CHAR columns, whose values come back padded.</summary>
         Public Property IsFixedChar As Boolean
         Public Property IsBlob As Boolean
@@ -253,23 +212,16 @@ Namespace SD.LLBLGen.Pro.ORMSupportClasses
     Public Interface IEntityFieldCore
         ReadOnly Property Name As String
         ReadOnly Property ContainingObjectName As String
-        ReadOnly Property FieldIndex As Integer
         ReadOnly Property DataType As Type
         ReadOnly Property IsPrimaryKey As Boolean
         ReadOnly Property IsForeignKey As Boolean
-        ReadOnly Property IsNullable As Boolean
-        ReadOnly Property IsReadOnly As Boolean
-        ReadOnly Property MaxLength As Integer
         Property CurrentValue As Object
         Property DbValue As Object
         Property IsChanged As Boolean
         ReadOnly Property IsNull As Boolean
         Property [Alias] As String
         Property ObjectAlias As String
-        Property AggregateFunctionToApply As AggregateFunction
-        ReadOnly Property FieldInfo As IFieldInfo
         Sub ForcedCurrentValueWrite(value As Object)
-        Sub ForcedCurrentValueWrite(value As Object, dbValue As Object)
         Function Clone() As IEntityFieldCore
     End Interface
 
@@ -287,11 +239,6 @@ Namespace SD.LLBLGen.Pro.ORMSupportClasses
             _info = DirectCast(info, FieldInfo)
         End Sub
 
-        Public ReadOnly Property FieldInfo As IFieldInfo Implements IEntityFieldCore.FieldInfo
-            Get
-                Return _info
-            End Get
-        End Property
         Friend ReadOnly Property Info As FieldInfo
             Get
                 Return _info
@@ -307,11 +254,6 @@ Namespace SD.LLBLGen.Pro.ORMSupportClasses
                 Return _info.ContainingObjectName
             End Get
         End Property
-        Public ReadOnly Property FieldIndex As Integer Implements IEntityFieldCore.FieldIndex
-            Get
-                Return _info.FieldIndex
-            End Get
-        End Property
         Public ReadOnly Property DataType As Type Implements IEntityFieldCore.DataType
             Get
                 Return _info.DataType
@@ -325,21 +267,6 @@ Namespace SD.LLBLGen.Pro.ORMSupportClasses
         Public ReadOnly Property IsForeignKey As Boolean Implements IEntityFieldCore.IsForeignKey
             Get
                 Return _info.IsForeignKey
-            End Get
-        End Property
-        Public ReadOnly Property IsNullable As Boolean Implements IEntityFieldCore.IsNullable
-            Get
-                Return _info.IsNullable
-            End Get
-        End Property
-        Public ReadOnly Property IsReadOnly As Boolean Implements IEntityFieldCore.IsReadOnly
-            Get
-                Return _info.IsReadOnly
-            End Get
-        End Property
-        Public ReadOnly Property MaxLength As Integer Implements IEntityFieldCore.MaxLength
-            Get
-                Return _info.MaxLength
             End Get
         End Property
         Public Property CurrentValue As Object Implements IEntityFieldCore.CurrentValue
@@ -360,15 +287,10 @@ Namespace SD.LLBLGen.Pro.ORMSupportClasses
             End Set
         End Property
         Public Property ObjectAlias As String = "" Implements IEntityFieldCore.ObjectAlias
-        Public Property AggregateFunctionToApply As AggregateFunction Implements IEntityFieldCore.AggregateFunctionToApply
 
         Public Sub ForcedCurrentValueWrite(value As Object) Implements IEntityFieldCore.ForcedCurrentValueWrite
             CurrentValue = value
             IsChanged = True
-        End Sub
-        Public Sub ForcedCurrentValueWrite(value As Object, dbValue As Object) Implements IEntityFieldCore.ForcedCurrentValueWrite
-            CurrentValue = value
-            Me.DbValue = dbValue
         End Sub
         Public Function Clone() As IEntityFieldCore Implements IEntityFieldCore.Clone
             Return DirectCast(MemberwiseClone(), EntityField2)
@@ -401,7 +323,6 @@ Namespace SD.LLBLGen.Pro.ORMSupportClasses
         Property IsDirty As Boolean
         ReadOnly Property PrimaryKeyFields As List(Of IEntityField2)
         Sub AcceptChanges()
-        Function Clone() As IEntityFields2
     End Interface
 
     <Serializable()>
@@ -454,11 +375,6 @@ Namespace SD.LLBLGen.Pro.ORMSupportClasses
             Next
             IsDirty = False
         End Sub
-        Public Function Clone() As IEntityFields2 Implements IEntityFields2.Clone
-            Dim c As EntityFields2 = DirectCast(MemberwiseClone(), EntityFields2)
-            c._fields = _fields.Select(Function(f) DirectCast(f.Clone(), IEntityField2)).ToArray()
-            Return c
-        End Function
         Public Function GetEnumerator() As IEnumerator Implements IEnumerable.GetEnumerator
             Return _fields.GetEnumerator()
         End Function
@@ -467,7 +383,6 @@ Namespace SD.LLBLGen.Pro.ORMSupportClasses
             Dim f As IEntityField2 = DirectCast(fieldToDefine.Clone(), IEntityField2)
             f.Alias = fieldAlias
             f.ObjectAlias = If(entityAlias, "")
-            f.AggregateFunctionToApply = aggregateFunctionToApply
             _fields(indexInResultset) = f
         End Sub
     End Class
@@ -491,8 +406,7 @@ Namespace SD.LLBLGen.Pro.ORMSupportClasses
             Dim m As EntityMeta = Registry.Get(entityName)
             If Not _entities.Contains(entityName) Then _entities.Add(entityName)
             m.OwnFields.Add(New FieldInfo With {.ContainingObjectName = entityName, .DeclaringEntityName = entityName, .Name = fieldName, .DataType = dataType,
-                .IsPrimaryKey = isPrimaryKey, .IsForeignKey = isForeignKey, .IsReadOnly = isReadOnly, .IsNullable = isNullable,
-                .FieldIndex = fieldIndex, .MaxLength = maxLength, .Scale = scale, .Precision = precision})
+                .IsPrimaryKey = isPrimaryKey, .IsForeignKey = isForeignKey, .FieldIndex = fieldIndex})
         End Sub
         ''' <summary>Builds each entity's full field list: the supertypes' fields first, then its own.</summary>
         Protected Sub ConstructElementFieldStructures(inheritanceInfoProvider As IInheritanceInfoProvider)
@@ -535,9 +449,8 @@ Namespace SD.LLBLGen.Pro.ORMSupportClasses
         End Sub
         Protected Sub AddElementFieldMapping(entityName As String, fieldName As String, sourceColumnName As String, isSourceColumnNullable As Boolean, sourceColumnDbType As Integer, sourceColumnMaxLength As Integer, sourceColumnScale As Integer, sourceColumnPrecision As Integer, isIdentityField As Boolean, identityValueSequenceName As String, typeConverterToUse As TypeConverter, actualDotNetType As Type, fieldIndex As Integer)
             Dim m As EntityMeta = Registry.Get(entityName)
-            m.Columns(fieldName) = New FieldPersistenceInfo With {.SourceObjectName = m.Table, .SourceColumnName = sourceColumnName,
-                .SourceColumnIsNullable = isSourceColumnNullable, .SourceColumnDbType = sourceColumnDbType, .TypeConverterToUse = typeConverterToUse,
-                .ActualDotNetType = actualDotNetType, .MaxLength = sourceColumnMaxLength,
+            m.Columns(fieldName) = New FieldPersistenceInfo With {.SourceColumnName = sourceColumnName, .TypeConverterToUse = typeConverterToUse,
+                .ActualDotNetType = actualDotNetType,
                 .IsFixedChar = (sourceColumnDbType = CInt(FirebirdSql.Data.FirebirdClient.FbDbType.Char) AndAlso actualDotNetType Is GetType(String)),
                 .IsBlob = (sourceColumnDbType = CInt(FirebirdSql.Data.FirebirdClient.FbDbType.Text) OrElse sourceColumnDbType = CInt(FirebirdSql.Data.FirebirdClient.FbDbType.Binary))}
         End Sub
@@ -558,17 +471,11 @@ Namespace SD.LLBLGen.Pro.ORMSupportClasses
     End Interface
 
     Public Interface IInheritanceInfo
-        ReadOnly Property EntityName As String
-        ReadOnly Property SuperTypeEntityName As String
-        ReadOnly Property HierarchyType As InheritanceHierarchyType
     End Interface
 
     <Serializable()>
     Public Class InheritanceInfo
         Implements IInheritanceInfo
-        Public Property EntityName As String Implements IInheritanceInfo.EntityName
-        Public Property SuperTypeEntityName As String Implements IInheritanceInfo.SuperTypeEntityName
-        Public Property HierarchyType As InheritanceHierarchyType Implements IInheritanceInfo.HierarchyType
     End Class
 
     Public Interface IInheritanceInfoProvider
@@ -577,7 +484,6 @@ Namespace SD.LLBLGen.Pro.ORMSupportClasses
         Function GetEntityFactory(entityName As String, fieldValues As Object(), entityFieldStartIndexesPerEntity As Dictionary(Of String, Integer)) As IEntityFactory2
         Function GetEntityTypeFilter(entityName As String, negate As Boolean) As IPredicateExpression
         Function CheckIfIsSubTypeOf(entityName As String, typeOfEntity As String) As Boolean
-        Function GetEntityFields(entityName As String) As IEntityFieldCore()
         Function GetHierarchyFields(entityName As String) As IEntityFieldCore()
     End Interface
 
@@ -617,7 +523,7 @@ Namespace SD.LLBLGen.Pro.ORMSupportClasses
         Public Function GetInheritanceInfo(entityName As String, pkSide As Boolean) As IInheritanceInfo Implements IInheritanceInfoProvider.GetInheritanceInfo
             Dim m = Registry.Find(entityName)
             If m Is Nothing OrElse m.HierarchyType = InheritanceHierarchyType.None Then Return Nothing
-            Return New InheritanceInfo With {.EntityName = entityName, .SuperTypeEntityName = m.SuperName, .HierarchyType = m.HierarchyType}
+            Return New InheritanceInfo()
         End Function
         Public Function GetHierarchyRelations(entityName As String) As IRelationCollection Implements IInheritanceInfoProvider.GetHierarchyRelations
             Return New RelationCollection()
@@ -647,7 +553,7 @@ Namespace SD.LLBLGen.Pro.ORMSupportClasses
             Dim m = Registry.Find(entityName)
             Return m IsNot Nothing AndAlso m.Name <> typeOfEntity AndAlso m.IsA(typeOfEntity)
         End Function
-        Public MustOverride Function GetEntityFields(entityName As String) As IEntityFieldCore() Implements IInheritanceInfoProvider.GetEntityFields
+        Public MustOverride Function GetEntityFields(entityName As String) As IEntityFieldCore()
         ''' <summary>The entity's fields followed by its subtypes' own fields.</summary>
         Public Function GetHierarchyFields(entityName As String) As IEntityFieldCore() Implements IInheritanceInfoProvider.GetHierarchyFields
             Dim m = Registry.Get(entityName)

@@ -8,13 +8,12 @@ Namespace SD.LLBLGen.Pro.ORMSupportClasses
 #Region "Predicates"
     Public Interface IPredicate
         ReadOnly Property InstanceType As Integer
-        Property Negate As Boolean
     End Interface
 
     <Serializable()>
     Public MustInherit Class Predicate
         Implements IPredicate
-        Public Property Negate As Boolean Implements IPredicate.Negate
+        Public Property Negate As Boolean
         Public MustOverride ReadOnly Property InstanceType As Integer Implements IPredicate.InstanceType
         Friend MustOverride Function ToSql(q As QueryBuilder) As String
         Friend Function Wrap(sql As String) As String
@@ -124,10 +123,6 @@ Namespace SD.LLBLGen.Pro.ORMSupportClasses
             [Operator] = comparisonOperator
             Me.Value = value
         End Sub
-        Public Sub New(field As IEntityField2, persistenceInfo As IFieldPersistenceInfo, comparisonOperator As ComparisonOperator, value As Object, objectAlias As String)
-            Me.New(DirectCast(field.Clone(), IEntityField2), persistenceInfo, comparisonOperator, value)
-            FieldCore.ObjectAlias = objectAlias
-        End Sub
         Public Overrides ReadOnly Property InstanceType As Integer
             Get
                 Return PredicateType.FieldCompareValuePredicate
@@ -139,7 +134,7 @@ Namespace SD.LLBLGen.Pro.ORMSupportClasses
                 If [Operator] = ComparisonOperator.Equal Then Return Wrap(col & " IS NULL")
                 If [Operator] = ComparisonOperator.NotEqual Then Return Wrap(col & " IS NOT NULL")
             End If
-            Dim ops = {"=", "<>", ">", ">=", "<", "<="}
+            Dim ops = {"=", "<>", ">=", "<="}
             Return Wrap(col & " " & ops(CInt([Operator])) & " " & q.Param(Value, q.PersistenceOf(FieldCore)))
         End Function
     End Class
@@ -167,18 +162,12 @@ Namespace SD.LLBLGen.Pro.ORMSupportClasses
 
     <Serializable()>
     Public Class FieldCompareNullPredicate
-        Inherits FieldPredicate
-        Public Sub New(field As IEntityField2, persistenceInfo As IFieldPersistenceInfo)
-            MyBase.New(field, persistenceInfo)
-        End Sub
+        Inherits UnusedFieldPredicate
         Public Overrides ReadOnly Property InstanceType As Integer
             Get
                 Return PredicateType.FieldCompareNullPredicate
             End Get
         End Property
-        Friend Overrides Function ToSql(q As QueryBuilder) As String
-            Return Wrap(q.Column(FieldCore) & " IS NULL")
-        End Function
     End Class
 
     ''' <summary>Predicate kinds the adapters name but this program never builds.</summary>
@@ -256,7 +245,6 @@ Namespace SD.LLBLGen.Pro.ORMSupportClasses
     End Class
 
     Public Interface ISortExpression
-        ReadOnly Property Count As Integer
     End Interface
     Public Interface IGroupByCollection
     End Interface
@@ -266,13 +254,11 @@ Namespace SD.LLBLGen.Pro.ORMSupportClasses
     Public Interface IEntityRelation
         ReadOnly Property TypeOfRelation As RelationType
         ReadOnly Property StartEntityIsPkSide As Boolean
-        ReadOnly Property MappedFieldName As String
         ReadOnly Property AmountFields As Integer
         Property InheritanceInfoPkSideEntity As IInheritanceInfo
         Property InheritanceInfoFkSideEntity As IInheritanceInfo
         Property AliasStartEntity As String
         Property AliasEndEntity As String
-        Property HintForJoins As JoinHint
         Sub AddEntityFieldPair(primaryKeyField As IEntityField2, foreignKeyField As IEntityField2)
         Function GetPKEntityFieldCore(index As Integer) As IEntityFieldCore
         Function GetFKEntityFieldCore(index As Integer) As IEntityFieldCore
@@ -286,23 +272,15 @@ Namespace SD.LLBLGen.Pro.ORMSupportClasses
         Implements IEntityRelation
         Private _pk As New List(Of IEntityField2), _fk As New List(Of IEntityField2)
 
-        Public Sub New()
-        End Sub
-        Public Sub New(typeOfRelation As RelationType)
-            Me.TypeOfRelation = typeOfRelation
-            StartEntityIsPkSide = (typeOfRelation <> RelationType.ManyToOne)
-        End Sub
         Public Sub New(typeOfRelation As RelationType, startEntityIsPkSide As Boolean)
             Me.New(typeOfRelation, "", startEntityIsPkSide)
         End Sub
         Public Sub New(typeOfRelation As RelationType, mappedFieldName As String, startEntityIsPkSide As Boolean)
             Me.TypeOfRelation = typeOfRelation
-            Me.MappedFieldName = mappedFieldName
             Me.StartEntityIsPkSide = startEntityIsPkSide
         End Sub
         Public Property TypeOfRelation As RelationType Implements IEntityRelation.TypeOfRelation
         Public Property StartEntityIsPkSide As Boolean Implements IEntityRelation.StartEntityIsPkSide
-        Public Property MappedFieldName As String Implements IEntityRelation.MappedFieldName
         Public ReadOnly Property AmountFields As Integer Implements IEntityRelation.AmountFields
             Get
                 Return _pk.Count
@@ -312,7 +290,6 @@ Namespace SD.LLBLGen.Pro.ORMSupportClasses
         Public Property InheritanceInfoFkSideEntity As IInheritanceInfo Implements IEntityRelation.InheritanceInfoFkSideEntity
         Public Property AliasStartEntity As String = "" Implements IEntityRelation.AliasStartEntity
         Public Property AliasEndEntity As String = "" Implements IEntityRelation.AliasEndEntity
-        Public Property HintForJoins As JoinHint Implements IEntityRelation.HintForJoins
         Public Sub AddEntityFieldPair(primaryKeyField As IEntityField2, foreignKeyField As IEntityField2) Implements IEntityRelation.AddEntityFieldPair
             _pk.Add(primaryKeyField)
             _fk.Add(foreignKeyField)
@@ -373,7 +350,6 @@ Namespace SD.LLBLGen.Pro.ORMSupportClasses
         Public Function Add(relationToAdd As IEntityRelation, aliasStartEntity As String, aliasEndEntity As String, hint As JoinHint) As Integer Implements IRelationCollection.Add
             Dim r = relationToAdd.Clone()
             r.SetAliases(aliasStartEntity, aliasEndEntity)
-            r.HintForJoins = hint
             _list.Add(r)
             Return _list.Count - 1
         End Function
@@ -416,9 +392,7 @@ Namespace SD.LLBLGen.Pro.ORMSupportClasses
 #Region "Prefetch paths"
     Public Interface IPrefetchPath2
         Inherits IEnumerable
-        ReadOnly Property Count As Integer
         Default ReadOnly Property Item(index As Integer) As IPrefetchPathElement2
-        ReadOnly Property EntityType As Integer
         Function Add(elementToAdd As IPrefetchPathElement2) As IPrefetchPathElement2
     End Interface
 
@@ -427,14 +401,7 @@ Namespace SD.LLBLGen.Pro.ORMSupportClasses
         Implements IPrefetchPath2
         Private ReadOnly _list As New List(Of IPrefetchPathElement2)
         Public Sub New(entityType As Integer)
-            Me.EntityType = entityType
         End Sub
-        Public ReadOnly Property EntityType As Integer Implements IPrefetchPath2.EntityType
-        Public ReadOnly Property Count As Integer Implements IPrefetchPath2.Count
-            Get
-                Return _list.Count
-            End Get
-        End Property
         Default Public ReadOnly Property Item(index As Integer) As IPrefetchPathElement2 Implements IPrefetchPath2.Item
             Get
                 Return _list(index)
@@ -454,12 +421,9 @@ Namespace SD.LLBLGen.Pro.ORMSupportClasses
         ReadOnly Property Relation As IEntityRelation
         ReadOnly Property PropertyName As String
         ReadOnly Property TypeOfRelation As RelationType
-        ReadOnly Property ToFetchEntityType As Integer
         Property SubPath As IPrefetchPath2
         Property Filter As IPredicateExpression
         Property FilterRelations As IRelationCollection
-        Property MaxAmountOfItemsToReturn As Integer
-        Property Sorter As ISortExpression
     End Interface
 
     ''' <summary>One related set to fetch along with the root entities.</summary>
@@ -469,9 +433,6 @@ Namespace SD.LLBLGen.Pro.ORMSupportClasses
         Public Sub New(retrievalCollection As IEntityCollection2, relation As IEntityRelation, entityType As Integer, toFetchEntityType As Integer, maxAmountOfItemsToReturn As Integer, sorter As ISortExpression, filter As IPredicateExpression, filterRelations As IRelationCollection, entityFactoryToUse As IEntityFactory2, propertyName As String, typeOfRelation As RelationType)
             Me.RetrievalCollection = retrievalCollection
             Me.Relation = relation
-            Me.ToFetchEntityType = toFetchEntityType
-            Me.MaxAmountOfItemsToReturn = maxAmountOfItemsToReturn
-            Me.Sorter = sorter
             Me.Filter = filter
             Me.FilterRelations = filterRelations
             Me.PropertyName = propertyName
@@ -482,12 +443,9 @@ Namespace SD.LLBLGen.Pro.ORMSupportClasses
         Public ReadOnly Property Relation As IEntityRelation Implements IPrefetchPathElement2.Relation
         Public ReadOnly Property PropertyName As String Implements IPrefetchPathElement2.PropertyName
         Public ReadOnly Property TypeOfRelation As RelationType Implements IPrefetchPathElement2.TypeOfRelation
-        Public ReadOnly Property ToFetchEntityType As Integer Implements IPrefetchPathElement2.ToFetchEntityType
         Public Property SubPath As IPrefetchPath2 Implements IPrefetchPathElement2.SubPath
         Public Property Filter As IPredicateExpression Implements IPrefetchPathElement2.Filter
         Public Property FilterRelations As IRelationCollection Implements IPrefetchPathElement2.FilterRelations
-        Public Property MaxAmountOfItemsToReturn As Integer Implements IPrefetchPathElement2.MaxAmountOfItemsToReturn
-        Public Property Sorter As ISortExpression Implements IPrefetchPathElement2.Sorter
     End Class
 #End Region
 End Namespace

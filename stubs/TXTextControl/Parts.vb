@@ -168,12 +168,6 @@ Namespace TXTextControl
             Me.Tracker = tracker
         End Sub
 
-        Public ReadOnly Property Count As Integer
-            Get
-                Return Tracker.Parts.OfType(Of T)().Count()
-            End Get
-        End Property
-
         ''' <summary>The item at the current input position, or Nothing.</summary>
         Public Function GetItem() As T
             Return Tracker.At(Of T)()

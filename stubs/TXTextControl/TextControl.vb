@@ -734,12 +734,6 @@ Namespace TXTextControl
             Me.Owner = owner
         End Sub
 
-        Public ReadOnly Property Count As Integer
-            Get
-                Return Items.Count
-            End Get
-        End Property
-
         ''' <summary>Places the frame on the line of textPosition (-1: the input position), aligned in the view.</summary>
         Public Function Add(ByVal frame As TextFrame, ByVal alignment As HorizontalAlignment, ByVal textPosition As Integer, ByVal mode As TextFrameInsertionMode) As Boolean
             Dim k As Single = Owner.Dpi / 1440
