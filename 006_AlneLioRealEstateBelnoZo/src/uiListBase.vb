@@ -36,7 +36,7 @@ Partial Public Class uiListBase
     ''' <summary>
     ''' Assigning a collection makes it editable, binds it to the grid and points its removal
     ''' tracker at RemoveTracker, so later Remove calls become pending deletes. Assigning Nothing
-    ''' leaves the grid bound to its previous data source.
+    ''' empties the grid.
     ''' </summary>
     Public Property Entities() As SD.LLBLGen.Pro.ORMSupportClasses.IEntityCollection2
         Get
@@ -50,6 +50,8 @@ Partial Public Class uiListBase
                 ' Without this link, rows removed from the collection would never reach the delete
                 ' batch in SaveAll.
                 _Entities.RemovedEntitiesTracker = RemoveTracker
+            Else
+                GridControl1.DataSource = Nothing
             End If
         End Set
     End Property

@@ -202,7 +202,9 @@ Namespace DevExpress.XtraGrid.Views.Base
             AddHandler Grid.CellFormatting,
                 Sub(s, e)
                     Dim c = If(e.ColumnIndex < 0, Nothing, TryCast(Grid.Columns(e.ColumnIndex).Tag, GridColumn))
-                    If c Is Nothing OrElse Not TypeOf c.ColumnEdit Is RepositoryItemImageComboBox Then Return
+                    ' A display format goes through FormatInfo: one that does not fit the value ("d" on a decimal) shows the value.
+                    If c Is Nothing OrElse Not TypeOf c.ColumnEdit Is RepositoryItemImageComboBox AndAlso
+                        (c.DisplayFormat.FormatType = FormatType.None OrElse TypeOf c.ColumnEdit Is RepositoryItemCheckEdit) Then Return
                     e.Value = c.GetDisplayText(e.Value) : e.FormattingApplied = True
                 End Sub
             AddHandler Grid.CellBeginEdit,

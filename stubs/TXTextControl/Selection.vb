@@ -43,7 +43,10 @@ Namespace TXTextControl
                 Return Box.SelectedText
             End Get
             Set(ByVal value As String)
-                Box.SelectedText = If(value, "").Replace(vbCrLf, vbLf)
+                Dim start As Integer = Box.SelectionStart
+                value = If(value, "").Replace(vbCrLf, vbLf)
+                Box.SelectedText = value
+                Box.Select(start + value.Length, 0)
             End Set
         End Property
 

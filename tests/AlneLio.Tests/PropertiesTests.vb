@@ -519,6 +519,20 @@ Public Class PropertiesTests
     End Sub
 
     <Fact>
+    Public Sub C3_LeadListShowsTheBathsOfASavedLead()
+        Dim item As New PropertyLeadItem
+        Dim address As String = "Baths " & Guid.NewGuid().ToString("N").Substring(0, 6)
+        CObj(NewLead(address)).Save()
+        Dim list As frmContactList = CType(item.ListForm, frmContactList)
+        list.Show()
+        Dim grid As DataGridView = Part(Part(ListOf(list), "GridControl1"), "Grid")
+        Dim row As Integer = ListOf(list).Entities.IndexOf(Rows(item, address).Single())
+        ' The Baths column's "d" format does not fit a decimal: the cell shows the value as it is.
+        Dim cell As DataGridViewCell = grid.Rows(row).Cells.Cast(Of DataGridViewCell)().Single(Function(c) c.OwningColumn.DataPropertyName = "Baths")
+        Assert.Equal(cell.Value.ToString(), cell.FormattedValue)
+    End Sub
+
+    <Fact>
     Public Sub P14_PicturesLoadedOnThePropertyAreSavedAndBrowsedAfterReopen()
         Dim address As String = "Pictures " & Guid.NewGuid().ToString("N").Substring(0, 6)
         Dim form As frmDetail = NewLead(address)

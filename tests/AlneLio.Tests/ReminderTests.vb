@@ -260,7 +260,7 @@ Public Class ReminderTests
         schedule.SetLetterSchedule()
         Assert.Contains("Letters", Answer.Captions)
 
-        ' C8: the letter shows on its date; Print Letter previews one merged page per recipient.
+        ' C8: the letter shows on its date; Print Letter previews one merged page per recipient, each with text.
         Dim window As New frmMailingSchedule
         Dim calendar As uiMailShedule = Part(window, "UiMailShedule1")
         Dim scheduled As LetterscheduleEntity = calendar.LetterSchedule.Single(Function(l) l.Lettertemplate = letter.Templateid)
@@ -268,13 +268,18 @@ Public Class ReminderTests
         SelectAppointment(calendar, scheduled)
         Dim recipients As uiContactList = Part(window, "UiContactList1")
         Assert.Equal(2, recipients.Entities.Count)
-        Dim pages As Integer
+        Dim pages As Integer, blank As Integer
         Answer.Fill(Of Form)(Sub(d)
                                  pages = d.Controls(0).Controls.Count
+                                 For Each page As PictureBox In d.Controls(0).Controls
+                                     Dim image As System.Drawing.Bitmap = page.Image
+                                     If Not Enumerable.Range(100, 30).Any(Function(y) Enumerable.Range(100, 650).Any(Function(x) image.GetPixel(x, y).R < 128)) Then blank += 1
+                                 Next
                                  d.Close()
                              End Sub)
         Click(window, "itmPrintLetter")
         Assert.Equal(2, pages)
+        Assert.Equal(0, blank)
 
         ' Remove one recipient, then Save: the removal and the print date are kept.
         SelectRows(Part(recipients, "GridControl1"), {recipients.Entities.Cast(Of ContactEntity)().Single(Function(c) c.Contactid = a.Contactid)})
@@ -395,13 +400,23 @@ Public Class ReminderTests
                                    End Sub)
         Dim schedule As New SchedulePropertyItem(picked)
         schedule.SetReminders()
+        Dim seller As New EntityCollection(New FactoryClasses.SellerEntityFactory)
+        seller.Add(NewSeller("Sue", "Before"))
+        Answer.Fill(Of dlgReminder)(Sub(d)
+                                       CType(Part(d, "txtSubject"), Control).Text = "Call"
+                                       CType(Part(d, "btnOK"), Button).PerformClick()
+                                   End Sub)
+        Call New ScheduleContactItem(seller).SetReminders()
 
-        ' C1: selecting the reminder lists both properties; Remove on both deletes only the links,
-        ' the second while the background save of the first may still run.
+        ' C1: selecting the reminder lists both properties and no contacts of the one selected
+        ' before; Remove on both deletes only the links, the second while the background save of
+        ' the first may still run.
         Dim window As New frmSchedule
         Dim calendar As uiSchedule = Part(window, "UiReminder1")
+        SelectAppointment(calendar, calendar.ReminderList.Single(Function(r) r.Subject = "Call"))
         Dim reminder As ReminderEntity = calendar.ReminderList.Single(Function(r) r.Subject = "Inspect")
         SelectAppointment(calendar, reminder)
+        Assert.Null(CType(Part(Part(window, "UiContactList1"), "GridControl1"), DevExpress.XtraGrid.GridControl).DataSource)
         Dim properties As uiListBase = Part(window, "UiPropertyList1")
         Assert.Equal(2, properties.Entities.Count)
         SelectRows(Part(properties, "GridControl1"), properties.Entities.Cast(Of Object)().ToList())
