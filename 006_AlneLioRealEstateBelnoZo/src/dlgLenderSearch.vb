@@ -34,7 +34,9 @@ Public Class dlgLenderSearch
     Public Property LoanAmount() As Decimal
         Get
             ' EditValue is an Object here and is converted implicitly to Decimal; the "c2" mask
-            ' keeps two decimal places.
+            ' keeps two decimal places. The designer starts this editor at an empty string, which is
+            ' read as 0 like Nothing.
+            If "" & Me.txtLoanAmount.EditValue = "" Then Return 0
             Return Me.txtLoanAmount.EditValue
         End Get
         Set(ByVal value As Decimal)

@@ -168,6 +168,7 @@ Partial Class frmSearchList
         'itmExport
         '
         Me.itmExport.ActAsDropDown = True
+        Me.itmExport.ButtonStyle = DevExpress.XtraBars.BarButtonStyle.DropDown
         Me.itmExport.Caption = "Export"
         Me.itmExport.Description = "Export current list to specified formats"
         Me.itmExport.DropDownControl = Me.pmExport
@@ -188,8 +189,10 @@ Partial Class frmSearchList
         'itmScheduleTasks
         '
         Me.itmScheduleTasks.ActAsDropDown = True
+        Me.itmScheduleTasks.ButtonStyle = DevExpress.XtraBars.BarButtonStyle.DropDown
         Me.itmScheduleTasks.Caption = "Schedule"
         Me.itmScheduleTasks.Description = "Schedule Tasks"
+        Me.itmScheduleTasks.DropDownControl = Me.pmSchedule
         Me.itmScheduleTasks.Id = 15
         Me.itmScheduleTasks.LargeGlyph = My.Resources.Resources.Schedule32
         Me.itmScheduleTasks.Name = "itmScheduleTasks"
@@ -197,7 +200,9 @@ Partial Class frmSearchList
         'itmPrint
         '
         Me.itmPrint.ActAsDropDown = True
+        Me.itmPrint.ButtonStyle = DevExpress.XtraBars.BarButtonStyle.DropDown
         Me.itmPrint.Caption = "Print"
+        Me.itmPrint.DropDownControl = Me.pmPrint
         Me.itmPrint.Id = 16
         Me.itmPrint.LargeGlyph = My.Resources.Resources.Print32
         Me.itmPrint.Name = "itmPrint"

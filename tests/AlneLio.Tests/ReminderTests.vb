@@ -375,6 +375,23 @@ Public Class ReminderTests
     End Sub
 
     <Fact>
+    Public Sub B8_LenderSearchByAreaAloneLeavesTheLoanAmountEmptyAndItsMenusOpenTheirLists()
+        Dim area As String = "Area" & Guid.NewGuid().ToString("N").Substring(0, 8)
+        Dim lender As New LenderEntity With {.Firstname = "LA", .Lendingarea = area, .Discriminator = 0}
+        Assert.True(Database.SaveEntity(lender))
+        Assert.True(Database.SaveEntity(New LenderEntity With {.Firstname = "LB", .Lendingarea = "Elsewhere", .Discriminator = 0}))
+        Dim window As New frmLenderSearch
+        Dim found As List(Of IEntity2) = Search(Of dlgLenderSearch)(window, Sub(d)
+                                                                                d.LendingArea = area
+                                                                                d.PaymentType = "<Null>"
+                                                                            End Sub)
+        Assert.Equal({lender.Contactid}, found.Cast(Of LenderEntity)().Select(Function(s) s.Contactid))
+        ' The application menu's Print and Schedule items drop down their item lists.
+        Assert.Same(Part(window, "pmPrint"), CType(Part(window, "itmPrint"), DevExpress.XtraBars.BarButtonItem).DropDownControl)
+        Assert.Same(Part(window, "pmSchedule"), CType(Part(window, "itmScheduleTasks"), DevExpress.XtraBars.BarButtonItem).DropDownControl)
+    End Sub
+
+    <Fact>
     Public Sub B9_PropertySearchListsTheTwoMatchesOfTheTickedKinds()
         Dim expected As New List(Of String) From {Lead(611111D, PropertyModuleTypes.Modules.Property).Propertyleadid, Lead(622222D, PropertyModuleTypes.Modules.Rehab).Propertyleadid}
         Lead(633333D, PropertyModuleTypes.Modules.MLS)
