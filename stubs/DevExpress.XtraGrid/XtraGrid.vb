@@ -169,6 +169,7 @@ Namespace DevExpress.XtraGrid.Views.Base
         Private Selection As New List(Of Integer)
         Private Holding As Boolean
         Private Watched As IBindingList
+        Private DragColumn As GridColumn
 
         Public Sub New()
             Columns = New GridColumnCollection(Me)
@@ -194,6 +195,25 @@ Namespace DevExpress.XtraGrid.Views.Base
                     For Each d As DataGridViewColumn In Grid.Columns
                         If d.Visible Then CType(d.Tag, GridColumn).VisibleIndex = d.DisplayIndex
                     Next
+                End Sub
+            ' Mono's DataGridView moves no column by its header (and misplaces a DisplayIndex set in code): a header
+            ' dropped on another takes that one's place in VisibleIndex, and the columns are rebuilt in that order.
+            AddHandler Grid.MouseDown,
+                Sub(s, e)
+                    Dim h = Grid.HitTest(e.X, e.Y)
+                    DragColumn = If(Grid.AllowUserToOrderColumns AndAlso h.Type = DataGridViewHitTestType.ColumnHeader AndAlso
+                        Grid.GetColumnDisplayRectangle(h.ColumnIndex, False).Right - e.X > 4, Grid.Columns(h.ColumnIndex).Tag, Nothing)
+                End Sub
+            AddHandler Grid.MouseUp,
+                Sub(s, e)
+                    Dim h = Grid.HitTest(e.X, e.Y), moved = DragColumn
+                    DragColumn = Nothing
+                    If moved Is Nothing OrElse h.Type <> DataGridViewHitTestType.ColumnHeader OrElse Grid.Columns(h.ColumnIndex).Tag Is moved Then Return
+                    Dim order = Columns.Where(Function(x) x.Visible).OrderBy(Function(x) x.VisibleIndex).ToList()
+                    Dim place = order.IndexOf(Grid.Columns(h.ColumnIndex).Tag)
+                    order.Remove(moved) : order.Insert(place, moved)
+                    For i = 0 To order.Count - 1 : order(i).VisibleIndex = i : Next
+                    Bind()
                 End Sub
             AddHandler Grid.SelectionChanged, Sub(s, e) If Not Holding Then Selection = GridSelection()
             AddHandler Grid.RowsAdded, Sub(s, e) UpdateTotalSummary()

@@ -297,4 +297,40 @@ Public Class StartTests
         End Using
     End Sub
 
+    Private Shared Function FirstHeader(ByVal list As Form) As String
+        Return All(list).OfType(Of DataGridView)().First().Columns.Cast(Of DataGridViewColumn)().Where(Function(c) c.Visible).OrderBy(Function(c) c.DisplayIndex).First().HeaderText
+    End Function
+
+    ''' <summary>Presses or releases the left button on a column's header, as the user drags it.</summary>
+    Private Shared Sub OnHeader(ByVal grid As DataGridView, ByVal handler As String, ByVal column As DataGridViewColumn)
+        Dim x As Integer = grid.GetColumnDisplayRectangle(column.Index, False).Left + 10
+        GetType(DataGridView).GetMethod(handler, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {New MouseEventArgs(MouseButtons.Left, 1, x, grid.ColumnHeadersHeight \ 2, 0)})
+    End Sub
+
+    ''' <summary>B12: a contact list's column whose header is dropped on the first header takes its place, and the saved layout puts it there again in the list opened next.</summary>
+    <Fact>
+    Public Sub ColumnMovedByItsHeaderKeepsItsPlaceInTheSavedLayout()
+        NewDatabase()
+        CurrentUser.GetCurrentUser().LogIn("Admin", "RealEstateSystem")
+        Dim layout As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData), "AlneLio", "BirdogList.xml")
+        If File.Exists(layout) Then File.Delete(layout)
+        Dim moved As String
+        Using list As New frmBirdogList()
+            list.Show()
+            Application.DoEvents()
+            Dim grid As DataGridView = All(list).OfType(Of DataGridView)().First()
+            Dim shown As DataGridViewColumn() = grid.Columns.Cast(Of DataGridViewColumn)().Where(Function(c) c.Visible).OrderBy(Function(c) c.DisplayIndex).ToArray()
+            moved = shown(2).HeaderText
+            OnHeader(grid, "OnMouseDown", shown(2))
+            OnHeader(grid, "OnMouseUp", shown(0))
+            Assert.Equal(moved, FirstHeader(list))
+            list.SaveLayout()
+        End Using
+        Using again As New frmBirdogList()
+            again.Show()
+            Application.DoEvents()
+            Assert.Equal(moved, FirstHeader(again))
+        End Using
+    End Sub
+
 End Class
