@@ -86,8 +86,8 @@ Public Class uiCalls
         If CardView1.SelectedRowsCount = 0 Then Return
         Dim SelectedNote As CalllogEntity = CardView1.GetRow(CardView1.FocusedRowHandle)
 
-        ' Copies the pad text back to the focused card before printing, so popup edits are kept.
-        SelectedNote.Call = UiNotePad1.NoteText()
+        ' Loads the pad with the focused card before printing (popup edits are already in the card).
+        UiNotePad1.NoteText = SelectedNote.Call
         UiNotePad1.Print()
 
 
@@ -97,7 +97,7 @@ Public Class uiCalls
 
         Dim SelectedNote As CalllogEntity = CardView1.GetRow(CardView1.FocusedRowHandle)
 
-        SelectedNote.Call = UiNotePad1.NoteText()
+        UiNotePad1.NoteText = SelectedNote.Call
         UiNotePad1.PrintPreview()
 
     End Sub

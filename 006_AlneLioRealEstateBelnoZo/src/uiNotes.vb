@@ -76,15 +76,15 @@ Public Class uiNotes
         If Me.CardView1.SelectedRowsCount = 0 Then Exit Sub
         Dim CurrentROw As NoteEntity
         CurrentROw = Me.CardView1.GetRow(Me.CardView1.FocusedRowHandle)
-        ' The pad text is written into the focused note before printing.
-        CurrentROw.Note = Me.UiNotePad1.NoteText
+        ' The pad is loaded with the focused note before printing (popup edits are already in the note).
+        Me.UiNotePad1.NoteText = CurrentROw.Note
         Me.UiNotePad1.Print()
     End Sub
     Public Sub PrintPreviewNote()
         If Me.CardView1.SelectedRowsCount = 0 Then Exit Sub
         Dim CurrentROw As NoteEntity
         CurrentROw = Me.CardView1.GetRow(Me.CardView1.FocusedRowHandle)
-        CurrentROw.Note = Me.UiNotePad1.NoteText
+        Me.UiNotePad1.NoteText = CurrentROw.Note
         Me.UiNotePad1.PrintPreview()
     End Sub
     Private Sub frmNote_Delete_Clicked(ByVal Document As NoteEntity) Handles frmNote.Delete_Clicked

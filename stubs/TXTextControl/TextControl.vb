@@ -56,6 +56,13 @@ Namespace TXTextControl
 
 #Region "Events"
 
+        ''' <summary>Mono's RichTextBox drops the formatting of a document loaded before its handle exists: it is put back.</summary>
+        Protected Overrides Sub CreateHandle()
+            Dim keep As XElement = If(TextLength > 0, New XElement("State", New XAttribute("at", SelectionStart), EditorXml("Body", Me, Tracker)), Nothing)
+            MyBase.CreateHandle()
+            If keep IsNot Nothing Then Restore(keep)
+        End Sub
+
         Protected Overrides Sub OnTextChanged(ByVal e As EventArgs)
             MyBase.OnTextChanged(e)
             ' The state is taken once the edit is done, so an edit of several steps is undone at once.

@@ -353,6 +353,16 @@ Public Class ContactsTests
     End Sub
 
     <Fact>
+    Public Sub D4_NoteReopensBoldAndPreviewFromItsPageKeepsIt()
+        Dim again As frmDetail = SellerWithPageEntry(Of frmNote)("UiNotes1", "NewNote", "Bolded", "\b Gate code\b0")
+        Dim notes As Object = Part(again, "UiNotes1")
+        Dim reopened As frmNote = Opened(Of frmNote)(Sub() notes.OpenNote())
+        Assert.Contains("\b Gate code", CStr(Part(reopened, "UiTextControl1").RTFControlText))
+        notes.PrintPreviewNote()
+        Assert.Contains("Gate code", CStr(notes.Notes(0).Note))
+    End Sub
+
+    <Fact>
     Public Sub D1_RowEditedInTheGridKeepsItsValueAfterSaveAndRefresh()
         Dim item As New TeamMemberItem
         Dim form As frmDetail = NewDetail(item)
