@@ -351,7 +351,7 @@ Public Class Database
             End If
         Next
         If backupSelected = False Then
-            XtraMessageBox.Show("Please select a valid backup archive.", "Backup File Error")
+            e.Result = "Please select a valid backup archive."
             Exit Sub
         End If
 
@@ -359,7 +359,7 @@ Public Class Database
         ' current data in place.
         For Each entry As C1.C1Zip.C1ZipEntry In archive.Entries
             If Not IsInsideDataDirectory(entry.FileName) Then
-                XtraMessageBox.Show("Please select a valid backup archive.", "Backup File Error")
+                e.Result = "Please select a valid backup archive."
                 Exit Sub
             End If
         Next
@@ -383,6 +383,8 @@ Public Class Database
 
     Private Sub RestoreWorker_RunWorkerCompleted(ByVal sender As System.Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles RestoreWorker.RunWorkerCompleted
         Progress.Close()
+        ' A refusal is told here, on the form's thread, once the progress dialog is gone.
+        If e.Error Is Nothing AndAlso TypeOf e.Result Is String Then XtraMessageBox.Show(CStr(e.Result), "Backup File Error")
     End Sub
 
     ''' <summary>

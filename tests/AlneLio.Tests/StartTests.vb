@@ -223,7 +223,9 @@ Public Class StartTests
     Private Shared Sub Restore(ByVal zip As String)
         Dim db As New Database(Database.DatabaseType.Local)
         GetType(Database).GetField("Path", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(db, zip)
-        GetType(Database).GetMethod("RestoreWorker_DoWork", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(db, {Nothing, Nothing})
+        Dim work As New System.ComponentModel.DoWorkEventArgs(Nothing)
+        GetType(Database).GetMethod("RestoreWorker_DoWork", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(db, {Nothing, work})
+        GetType(Database).GetMethod("RestoreWorker_RunWorkerCompleted", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(db, {Nothing, New System.ComponentModel.RunWorkerCompletedEventArgs(work.Result, Nothing, False)})
     End Sub
 
     ''' <summary>K1/K2: a backup holds the data file; restoring it drops records saved after it; a zip without the data file is refused.</summary>
