@@ -26,7 +26,7 @@ Public Class dlgAreaEstimate
         Me.txtAmount.EditValue = Estimate.Amount
         txtEstimateName.Text = Estimate.Estimatename
         txtEstimateType.SelectedText = Estimate.Estimatetype
-        txtAction.SelectedText = Estimate.Action
+        txtAction.EditValue = Estimate.Action
 
 
     End Sub

@@ -168,6 +168,9 @@ Partial Public Class frmForeclosureProperty
             .Beds = Me.PropertyLead.Beds
             .Baths = Me.PropertyLead.Baths
             .TotalRooms = Me.PropertyLead.Totalrooms
+            .WindowQuantity = Me.PropertyLead.Windowqty
+            .InteriorDoors = Me.PropertyLead.Doorqty
+            .GarageDoorQuantity = Me.PropertyLead.Garagedoorqty
             .SquareFeet = PropertyLead.Squarefeet
 
             .LotSize = PropertyLead.Lotsize

@@ -359,14 +359,14 @@ Partial Public Class frmForeclosureProperty
 #Region "Lien Event Handlers"
     Private Sub UiLienList1_ShowForm(ByVal frm As System.Windows.Forms.Form) Handles UiLienList1.ShowForm
         Dim fmclose As frmLienForeclose
-        ' The cast throws InvalidCastException if the control raises this event with any form
-        ' other than frmLienForeclose.
-        fmclose = CType(frm, frmLienForeclose)
+        ' The property's lien list opens the plain lien form; only a foreclosure lien form has a
+        ' property part to hide.
+        fmclose = TryCast(frm, frmLienForeclose)
         'make the new lien form MDI of this one
-        fmclose.MdiParent = Me.MdiParent
-        fmclose.Text = "Lien"
+        frm.MdiParent = Me.MdiParent
+        frm.Text = "Lien"
         ' The lien is opened from its property, so the property part of the lien form is hidden.
-        fmclose.SetPropertyInvisible()
+        If fmclose IsNot Nothing Then fmclose.SetPropertyInvisible()
     End Sub
 #End Region
 

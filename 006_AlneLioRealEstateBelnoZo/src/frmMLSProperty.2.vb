@@ -61,6 +61,9 @@ Inherits BelnoZo.frmDetail
             .Beds = CStr(Me.PropertyLead.Beds)
             .Baths = CStr(Me.PropertyLead.Baths)
             .TotalRooms = CStr(Me.PropertyLead.Totalrooms)
+            .WindowQuantity = Me.PropertyLead.Windowqty
+            .InteriorDoors = Me.PropertyLead.Doorqty
+            .GarageDoorQuantity = Me.PropertyLead.Garagedoorqty
             .SquareFeet = CStr(Me.PropertyLead.Squarefeet)
             .LotSize = Me.PropertyLead.Lotsize
             .Heating = Me.PropertyLead.Heating

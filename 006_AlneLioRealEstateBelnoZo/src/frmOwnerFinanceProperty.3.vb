@@ -29,6 +29,9 @@ Partial Class frmOwnerFinanceProperty
             .Beds = PropertyLead.Beds
             .Baths = PropertyLead.Baths
             .TotalRooms = PropertyLead.Totalrooms
+            .WindowQuantity = PropertyLead.Windowqty
+            .InteriorDoors = PropertyLead.Doorqty
+            .GarageDoorQuantity = PropertyLead.Garagedoorqty
             .SquareFeet = PropertyLead.Squarefeet
             .LotSize = PropertyLead.Lotsize
 

@@ -120,6 +120,9 @@ Partial Public Class frmPropertyLead
             .Beds = PropertyLead.Beds
             .Baths = PropertyLead.Baths
             .TotalRooms = PropertyLead.Totalrooms
+            .WindowQuantity = PropertyLead.Windowqty
+            .InteriorDoors = PropertyLead.Doorqty
+            .GarageDoorQuantity = PropertyLead.Garagedoorqty
             .SquareFeet = PropertyLead.Squarefeet
             .LotSize = PropertyLead.Lotsize
             .Heating = PropertyLead.Heating

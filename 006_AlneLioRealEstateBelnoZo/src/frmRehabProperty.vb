@@ -168,6 +168,9 @@ Public Class frmRehabProperty
             .Beds = Me.PropertyLead.Beds
             .Baths = Me.PropertyLead.Baths
             .TotalRooms = Me.PropertyLead.Totalrooms
+            .WindowQuantity = Me.PropertyLead.Windowqty
+            .InteriorDoors = Me.PropertyLead.Doorqty
+            .GarageDoorQuantity = Me.PropertyLead.Garagedoorqty
             .SquareFeet = Me.PropertyLead.Squarefeet
             .LotSize = Me.PropertyLead.Lotsize
             .Heating = Me.PropertyLead.Heating

@@ -168,6 +168,9 @@ Partial Public Class frmWholesaleProperty
             .Beds = CStr(PropertyLead.Beds)
             .Baths = CStr(PropertyLead.Baths)
             .TotalRooms = CStr(PropertyLead.Totalrooms)
+            .WindowQuantity = PropertyLead.Windowqty
+            .InteriorDoors = PropertyLead.Doorqty
+            .GarageDoorQuantity = PropertyLead.Garagedoorqty
             .SquareFeet = CStr(PropertyLead.Squarefeet)
             .LotSize = PropertyLead.Lotsize
             .Heating = PropertyLead.Heating

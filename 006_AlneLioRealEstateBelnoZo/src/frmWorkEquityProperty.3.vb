@@ -35,6 +35,9 @@ Partial Public Class frmWorkEquityProperty
             .Beds = PropertyLead.Beds
             .Baths = PropertyLead.Baths
             .TotalRooms = PropertyLead.Totalrooms
+            .WindowQuantity = PropertyLead.Windowqty
+            .InteriorDoors = PropertyLead.Doorqty
+            .GarageDoorQuantity = PropertyLead.Garagedoorqty
             .SquareFeet = PropertyLead.Squarefeet
             .LotSize = PropertyLead.Lotsize
             .Heating = PropertyLead.Heating

@@ -46,6 +46,14 @@ Partial Public Class uiPropertyOwnerList : Inherits uiListBase
         child.Show()
     End Sub
 
+    ''' <summary>
+    ''' A seller saved from the owner list's New is linked to the property like a chosen one.
+    ''' </summary>
+    Public Overrides Sub AddEntity(ByVal Entity As SD.LLBLGen.Pro.ORMSupportClasses.IEntity2)
+        If Entity IsNot Nothing AndAlso Not Entities.Contains(Entity) Then RaiseEvent Owner_Added(CType(Entity, SellerEntity))
+        MyBase.AddEntity(Entity)
+    End Sub
+
     Public Sub AddOwner()
         Dim frm As New dlgSellerSelection
         If frm.ShowDialog() = Windows.Forms.DialogResult.OK Then

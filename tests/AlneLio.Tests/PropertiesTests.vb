@@ -372,6 +372,34 @@ Public Class PropertiesTests
     End Sub
 
     <Fact>
+    Public Sub P11_OwnerMadeWithNewOnTheOwnersPageIsLinkedToIt()
+        Dim address As String = "New owner " & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim form As frmDetail = NewLead(address)
+        Dim owner As frmDetail = Opened(Sub() Part(form, "itmSellerNew").PerformClick())
+        CObj(owner).Save()
+        CObj(form).Save()
+        Assert.Single(Reloaded(address).Propertyowner)
+        Assert.Empty(Answer.Captions)
+    End Sub
+
+    <Fact>
+    Public Sub P3_LienNewOnAForeclosureLeadOpensTheLienAndIsSaved()
+        Dim address As String = "FC lien " & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim item As New ForeclosureLeadItem
+        item.ListForm.Show()
+        Dim form As frmDetail = Opened(AddressOf item.NewDetail)
+        Part(form, "UiPropertyInformation1").Address = address
+        Dim lien As frmDetail = Opened(Sub() Part(form, "itmLienNew").PerformClick())
+        Part(lien, "UiLienDetail1").LoanAmount = 50000D
+        CObj(lien).Save()
+        CObj(form).Save()
+        Dim lead As PropertyleadEntity = PropertyLeadBuilder.GetPropertyLeads(PropertyModuleTypes.Modules.ForeclosureProperty).Cast(Of PropertyleadEntity)().Single(Function(l) l.Address = address)
+        PropertyLeadBuilder.GetPropertyLeadData(lead)
+        Assert.Equal(50000D, lead.Lien.Cast(Of LienEntity)().Single().Lienamount)
+        Assert.Empty(Answer.Captions)
+    End Sub
+
+    <Fact>
     Public Sub P12_ComparablesChosenInTheSearchAreLinkedToTheProperty()
         Dim ids As New List(Of String)
         For Each size As Integer In {900, 1000}
