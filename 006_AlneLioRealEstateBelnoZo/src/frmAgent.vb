@@ -450,14 +450,14 @@ Public Class frmAgent
     End Sub
 
     ''' <summary>
-    ''' Removes the first link whose Area equals the area's name, deleting it in the database at
+    ''' Removes the first link whose Area equals the area's key, deleting it in the database at
     ''' once rather than waiting for Save. The link leaves Agent.Contactlocations even if that
     ''' delete fails, and the removal is recorded in ContactLocationTracker, so the next Save queues
     ''' a delete for it too.
     ''' </summary>
     Private Sub UiAgentDetail1_AreaRemoved_Click(ByVal Area As EntityClasses.AreaEntity) Handles UiAgentDetail1.AreaRemoved_Click
         For Each x As ContactlocationsEntity In Agent.Contactlocations
-            If x.Area = Area.Areaname Then
+            If x.Area = Area.Areaid Then
                 Try
                     Database.DeleteEntity(x)
                 Catch ex As Exception

@@ -370,9 +370,9 @@ Public Class frmBirdog
         ' Track the Location that was removed
         ' It will be set for delete when Save() is invoked
         For Each Location As ContactlocationsEntity In Birdog.Contactlocations
-            ' Only the first link whose Area equals the area's name is removed. Exit For is needed
+            ' Only the first link whose Area equals the area's key is removed. Exit For is needed
             ' because the collection is changed inside its own For Each.
-            If Location.Area = Area.Areaname Then
+            If Location.Area = Area.Areaid Then
                 Try
                     ' The link row is deleted from the database straight away, not at Save. The
                     ' Remove below runs even when this delete fails.

@@ -220,9 +220,9 @@ Public Class frmBuyerCriteria
     End Sub
 
     Private Sub UiCriteriaArea1_RemoveArea_Click(ByVal Area As AreaEntity) Handles UiCriteriaArea1.RemoveArea_Click
-        ' Matches on the area name, not a key, so only the first link with that name is removed.
+        ' Matches on the area key, and only the first link with that key is removed.
         For Each ba As BuyerareaEntity In Criteria.Buyerarea
-            If ba.Area = Area.Areaname Then
+            If ba.Area = Area.Areaid Then
                 ' Removal puts the link into AreaTracker through the tracker set in SetTrackers.
                 Criteria.Buyerarea.Remove(ba)
                 ' Leaving right after Remove means the loop never steps on over a collection that

@@ -144,6 +144,7 @@ Partial Class frmChart
         'Export
         '
         Me.Export.ActAsDropDown = True
+        Me.Export.ButtonStyle = DevExpress.XtraBars.BarButtonStyle.DropDown
         Me.Export.Caption = "Export"
         Me.Export.Description = "Exports chart to various formats"
         Me.Export.DropDownControl = Me.PopupMenu1

@@ -153,6 +153,13 @@ Public Class frmContractor
                 Next
             End If
 
+            If Contractor.Contactlocations.DirtyEntities.Count > 0 Then
+                For Each Detail As ContactlocationsEntity In Contractor.Contactlocations
+                    If Detail.IsDirty = True Then
+                        uow.AddForSave(Detail, Nothing, True, True)
+                    End If
+                Next
+            End If
             If Contractor.Repair.DirtyEntities.Count > 0 Then
                 For Each Detail As RepairEntity In Contractor.Repair
                     If Detail.IsDirty = True Then
@@ -489,11 +496,11 @@ Public Class frmContractor
     End Sub
 
     ''' <summary>
-    ''' The match is by area name against ac.Area, and only the first match is handled.
+    ''' The match is by area key against ac.Area, and only the first match is handled.
     ''' </summary>
     Private Sub UiContractorDetail1_AreaRemoved_Click(ByVal Area As Data.EntityClasses.AreaEntity) Handles UiContractorDetail1.AreaRemoved_Click
         For Each ac As ContactlocationsEntity In Contractor.Contactlocations
-            If ac.Area = Area.Areaname Then
+            If ac.Area = Area.Areaid Then
                 Try
                     ' The delete goes to the database at once, outside the unit of work. The
                     ' entity is removed from the collection below even if the delete fails.

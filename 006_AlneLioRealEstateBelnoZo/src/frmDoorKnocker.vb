@@ -157,6 +157,11 @@ Public Class frmDoorKnocker
                     If entity.IsDirty Then uow.AddForSave(entity, Nothing, True, True)
                 Next
             End If
+            If Knocker.Contactlocations.DirtyEntities.Count > 0 Then
+                For Each entity As ContactlocationsEntity In Knocker.Contactlocations
+                    If entity.IsDirty Then uow.AddForSave(entity, Nothing, True, True)
+                Next
+            End If
             If ReminderTracker.Count > 0 Then uow.AddCollectionForDelete(ReminderTracker)
             If NoteTracker.Count > 0 Then uow.AddCollectionForDelete(NoteTracker)
             If CallTracker.Count > 0 Then uow.AddCollectionForDelete(CallTracker)
@@ -182,8 +187,6 @@ Public Class frmDoorKnocker
                 Knocker.Email = .Email
             End With
 
-            ' Work areas added through the detail panel are reached only through this recursive
-            ' save of Knocker; no loop above queues them.
             If Knocker.IsDirty Then uow.AddForSave(Knocker, Nothing, True, True)
             ' The optional host callback runs before the commit, so it sees the entity before any
             ' saved values are refetched.
@@ -455,11 +458,11 @@ Public Class frmDoorKnocker
     End Sub
     ''' <summary>
     ''' Unlike other removals, the matching work area is deleted from the database at once instead
-    ''' of in the Save batch. It is matched by comparing Area with Areaname.
+    ''' of in the Save batch. It is matched by comparing Area with Areaid.
     ''' </summary>
     Private Sub UiDoorKnockerDetail1_AreaRemoved_Click(ByVal Area As AreaEntity) Handles UiDoorKnockerDetail1.AreaRemoved_Click
         For Each entity As ContactlocationsEntity In Knocker.Contactlocations
-            If entity.Area = Area.Areaname Then
+            If entity.Area = Area.Areaid Then
                 Try
                     Database.DeleteEntity(entity)
                 Catch ex As Exception

@@ -166,6 +166,7 @@ Partial Class frmRepair
         'itmNotePrintDrop
         '
         Me.itmNotePrintDrop.ActAsDropDown = True
+        Me.itmNotePrintDrop.ButtonStyle = DevExpress.XtraBars.BarButtonStyle.DropDown
         Me.itmNotePrintDrop.Caption = "Print"
         Me.itmNotePrintDrop.DropDownControl = Me.popPrint
         Me.itmNotePrintDrop.Id = 10

@@ -524,14 +524,14 @@ Public Class frmSupplier
     End Sub
 
     ''' <summary>
-    ''' Matches on Location.Area = Area.Areaname and handles only the first match. The row is
+    ''' Matches on Location.Area = Area.Areaid and handles only the first match. The row is
     ''' deleted from the database immediately, and it is removed from the collection even when that
     ''' delete fails.
     ''' </summary>
     Private Sub UiSupplierDetail1_AreaRemoved_Click(ByVal Area As AreaEntity) Handles UiSupplierDetail1.AreaRemoved_Click
         Dim Location As ContactlocationsEntity
         For Each Location In Supplier.Contactlocations
-            If Location.Area = Area.Areaname Then
+            If Location.Area = Area.Areaid Then
                 Try
                     Database.DeleteEntity(Location)
                 Catch ex As Exception

@@ -416,9 +416,9 @@ Public Class frmTeam
 
     Private Sub UiTeamDetail1_AreaRemoved_Click(ByVal Area As AreaEntity) Handles UiTeamDetail1.AreaRemoved_Click
         For Each contactlocation As ContactlocationsEntity In Team.Contactlocations
-            ' Links are matched by area name, and only the first match is removed. Exit For is
+            ' Links are matched by area key, and only the first match is removed. Exit For is
             ' needed because the loop cannot go on after the collection has changed.
-            If contactlocation.Area = Area.Areaname Then
+            If contactlocation.Area = Area.Areaid Then
                 Try
                     ' This deletes the row at once, outside the unit of work. If it fails, the
                     ' error is shown and the link is still removed from the collection below.

@@ -78,6 +78,11 @@ Namespace DevExpress.XtraGrid
             MyBase.OnHandleCreated(e)
             fMainView?.Bind()
         End Sub
+        ''' <summary>A closed grid lets go of its list, whose later changes would otherwise reach its emptied rows.</summary>
+        Protected Overrides Sub Dispose(disposing As Boolean)
+            If disposing Then Grid.DataSource = Nothing
+            MyBase.Dispose(disposing)
+        End Sub
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub

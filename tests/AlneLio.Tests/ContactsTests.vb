@@ -443,6 +443,33 @@ Public Class ContactsTests
     End Sub
 
     <Fact>
+    Public Sub D31_AreaAddedToASavedContractorOrDoorknockerIsKept()
+        Dim area As New AreaEntity
+        area.Areaname = "Hillside " & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Assert.True(Database.SaveEntity(area))
+        For Each kind In {New Object() {New ContractorItem, "UiContractorDetail1"}, New Object() {New DoorknockerItem, "UiDoorKnockerDetail1"}}
+            Dim item As AlneLio.RealEstate.Builder.MenuItem = kind(0)
+            Dim form As frmDetail = NewDetail(item)
+            Part(form, kind(1)).FirstName = "Worker"
+            CallByName(form, "Save", CallType.Method)
+            Answer.Dispose()
+            Using New PickAnswer("Areaname", area.Areaname)
+                Part(form, kind(1)).AddArea()
+            End Using
+            Answer = New DialogAnswer(DialogResult.Yes)
+            CallByName(form, "Save", CallType.Method)
+            CType(form.TopLevelControl, Form).Close()
+            Application.DoEvents()
+            Dim again As frmDetail = OpenDetail(item, Rows(item, "Firstname", "Worker").Single())
+            Dim areas As IList = Part(again, kind(1)).Area
+            Assert.Equal({area.Areaname}, areas.Cast(Of AreaEntity)().Select(Function(a) a.Areaname).ToArray())
+            ClickFirstRow(Part(Part(again, kind(1)), If(kind(1) = "UiContractorDetail1", "UiContractorArea1", "UiDoorKnockerArea1")))
+            Part(again, kind(1)).RemoveArea()
+            Assert.Empty(Part(OpenDetail(item, Rows(item, "Firstname", "Worker").Single()), kind(1)).Area)
+        Next
+    End Sub
+
+    <Fact>
     Public Sub D6_FieldHiddenByCustomizeStaysHiddenOnTheNextForm()
         Dim appData As String = Environment.GetEnvironmentVariable("XDG_DATA_HOME")
         Environment.SetEnvironmentVariable("XDG_DATA_HOME", Folder)
@@ -691,6 +718,25 @@ Public Class ContactsTests
         SelectRow(materials, link)
         Dim reopened As frmDetail = Opened(Of frmDetail)(Sub() Part(again, "itmMaterialOpen").PerformClick())
         Assert.Equal("Pine board", Part(reopened, "UiMaterialDetail1").MaterialName)
+    End Sub
+
+    <Fact>
+    Public Sub D24_PriceTypedOnANewMaterialLinkIsSavedWithTheSupplier()
+        Dim item As New SupplierItem
+        Dim form As frmDetail = NewDetail(item)
+        Part(form, "UiSupplierDetail1").FirstName = "Priced"
+        Dim material As frmDetail = Opened(Of frmDetail)(Sub() Part(form, "itmMaterialNew").PerformClick())
+        Part(material, "UiMaterialDetail1").MaterialName = "Oak board"
+        CallByName(material, "Save", CallType.Method)
+        Dim link As SuppliermaterialEntity = CType(Part(form, "UiSupplierMaterialList1"), uiListBase).Entities.Cast(Of SuppliermaterialEntity)().Single()
+        link.Sku = "SKU-9"
+        link.Costperunit = 2.99D
+        CallByName(form, "Save", CallType.Method)
+
+        Dim again As frmDetail = OpenDetail(item, Rows(item, "Firstname", "Priced").Single())
+        Dim stored As SuppliermaterialEntity = CType(Part(again, "UiSupplierMaterialList1"), uiListBase).Entities.Cast(Of SuppliermaterialEntity)().Single()
+        Assert.Equal("SKU-9", stored.Sku)
+        Assert.Equal(2.99D, stored.Costperunit)
     End Sub
 
     <Fact>

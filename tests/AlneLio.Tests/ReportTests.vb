@@ -325,6 +325,8 @@ Public Class ReportTests
         Assert.Contains("<title>" & title & "</title>", File.ReadAllText(name & ".html"))
         Assert.Contains("data:image/png;base64,", File.ReadAllText(name & ".html"))
         Assert.Contains("Content-Type: image/png", File.ReadAllText(name & ".mht"))
+        ' The application menu's Export item drops down the export list.
+        Assert.Equal(DevExpress.XtraBars.BarButtonStyle.DropDown, CType(Part(form, "Export"), DevExpress.XtraBars.BarButtonItem).ButtonStyle)
     End Sub
 
 End Class

@@ -347,6 +347,7 @@ Public Class TemplatesTests
         Database.GetCollection(stored)
         Dim again As New frmNote
         again.NoteDetail = stored.Single()
+        again.Show()
         Assert.Equal("Called twice", Editor(again).Text)
         Editor(again).Selection.Start = 1
         Assert.True(Editor(again).Selection.Bold)

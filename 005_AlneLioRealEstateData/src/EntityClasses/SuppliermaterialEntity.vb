@@ -507,10 +507,13 @@ Namespace EntityClasses
 			' Every new instance gets a fresh GUID string as its primary key. The constructors
 			' that take a key assign it only after InitClassEmpty, so the supplied value replaces
 			' this GUID. Reversing that order would silently discard the caller's key.
-			Me.Suppliermaterial = System.Guid.NewGuid().ToString()
-			' DateTime.Now is local time, taken when the object is built, not when it is saved. A
-			' constructor that loads existing data should not rely on this value.
-			Me.Createtimestamp = System.DateTime.Now
+			' Fetched fields keep their stored key and creation time.
+			If Me.Fields.State = SD.LLBLGen.Pro.ORMSupportClasses.EntityState.[New] Then
+				Me.Suppliermaterial = System.Guid.NewGuid().ToString()
+				' DateTime.Now is local time, taken when the object is built, not when it is saved. A
+				' constructor that loads existing data should not rely on this value.
+				Me.Createtimestamp = System.DateTime.Now
+			End If
 
 			OnInitialized()
 		End Sub
