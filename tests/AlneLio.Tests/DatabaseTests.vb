@@ -13,6 +13,20 @@ Friend Module DatabaseTestHelper
     Friend ConfiguredDirectory As String
     Friend ConfiguredDataPath As String
 
+    ''' <summary>A member (field or property, any access) of the object or its base classes, by name.</summary>
+    Friend Function Part(ByVal owner As Object, ByVal name As String) As Object
+        Dim t As Type = owner.GetType()
+        Const flags As Reflection.BindingFlags = Reflection.BindingFlags.Instance Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.DeclaredOnly
+        While t IsNot Nothing
+            Dim p As Reflection.PropertyInfo = t.GetProperty(name, flags)
+            If p IsNot Nothing Then Return p.GetValue(owner, Nothing)
+            Dim f As Reflection.FieldInfo = t.GetField(name, flags)
+            If f IsNot Nothing Then Return f.GetValue(owner)
+            t = t.BaseType
+        End While
+        Throw New MissingMemberException(owner.GetType().Name, name)
+    End Function
+
     ''' <summary>Points Database at a new, not yet existing folder under the temporary folder.</summary>
     Friend Function UseTempFolder() As String
         If ConfiguredDirectory Is Nothing Then

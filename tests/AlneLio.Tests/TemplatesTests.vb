@@ -59,20 +59,6 @@ Public Class TemplatesTests
         Next
     End Sub
 
-    ''' <summary>A member (field or property, any access) of the object or its base classes, by name.</summary>
-    Private Shared Function Part(ByVal owner As Object, ByVal name As String) As Object
-        Dim t As Type = owner.GetType()
-        Const flags As Reflection.BindingFlags = Reflection.BindingFlags.Instance Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.DeclaredOnly
-        While t IsNot Nothing
-            Dim p As Reflection.PropertyInfo = t.GetProperty(name, flags)
-            If p IsNot Nothing Then Return p.GetValue(owner, Nothing)
-            Dim f As Reflection.FieldInfo = t.GetField(name, flags)
-            If f IsNot Nothing Then Return f.GetValue(owner)
-            t = t.BaseType
-        End While
-        Throw New MissingMemberException(owner.GetType().Name, name)
-    End Function
-
     ''' <summary>Runs a parameterless member of the object (any access), as a click handler would.</summary>
     Private Shared Sub Run(ByVal owner As Object, ByVal name As String, ByVal ParamArray args As Object())
         owner.GetType().GetMethod(name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic).Invoke(owner, args)
