@@ -22,21 +22,11 @@ Public Class ContactsTests
     Private Shared Folder As String
 
     Public Sub New()
-        If Folder Is Nothing Then
-            Folder = UseTempFolder()
-            Assert.True(New Database(Database.DatabaseType.Local).SetupDatabase(), String.Join(" | ", Answer.Captions))
-            Assert.True(CurrentUser.GetCurrentUser.LogIn("Admin", "RealEstateSystem"))
-        Else
-            Database.DirectoryPath = Folder
-            Database.DataPath = Folder & "PRIVAROREALESTATE.tgr"
-            Database.ConnectionType = Database.DatabaseType.Local
-        End If
+        Folder = UseSetupDatabase(Folder, Answer.Captions)
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        For Each form As Form In Application.OpenForms.Cast(Of Form)().ToList()
-            form.Dispose()
-        Next
+        DisposeOpenForms()
         Answer.Dispose()
     End Sub
 

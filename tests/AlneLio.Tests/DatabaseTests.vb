@@ -1,6 +1,7 @@
 Imports System.IO
 Imports System.Windows.Forms
 Imports FirebirdSql.Data.FirebirdClient
+Imports AlneLio.RealEstate.BelnoZo
 Imports AlneLio.RealEstate.Data
 Imports AlneLio.RealEstate.Data.EntityClasses
 
@@ -39,6 +40,30 @@ Friend Module DatabaseTestHelper
         Database.ConnectionType = Database.DatabaseType.Local
         Return folder
     End Function
+
+    ''' <summary>
+    ''' A test class's first call makes the database in a new temporary folder and logs Admin in; each later
+    ''' call points Database at that folder again. Returns the folder.
+    ''' </summary>
+    Friend Function UseSetupDatabase(ByVal folder As String, ByVal captions As IEnumerable(Of String)) As String
+        If folder Is Nothing Then
+            folder = UseTempFolder()
+            Assert.True(New Database(Database.DatabaseType.Local).SetupDatabase(), String.Join(" | ", captions))
+            Assert.True(CurrentUser.GetCurrentUser.LogIn("Admin", "RealEstateSystem"))
+        Else
+            Database.DirectoryPath = folder
+            Database.DataPath = folder & "PRIVAROREALESTATE.tgr"
+            Database.ConnectionType = Database.DatabaseType.Local
+        End If
+        Return folder
+    End Function
+
+    ''' <summary>Disposes every form still open.</summary>
+    Friend Sub DisposeOpenForms()
+        For Each form As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            form.Dispose()
+        Next
+    End Sub
 
     ''' <summary>
     ''' Until disposed, closes every modal window shown on this thread with the given answer and

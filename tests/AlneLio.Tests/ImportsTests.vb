@@ -20,23 +20,13 @@ Public Class ImportsTests
     Private Shared Folder As String
 
     Public Sub New()
-        If Folder Is Nothing Then
-            Folder = UseTempFolder()
-            Using New DialogAnswer(DialogResult.OK)
-                Assert.True(New Database(Database.DatabaseType.Local).SetupDatabase())
-            End Using
-            Assert.True(CurrentUser.GetCurrentUser.LogIn("Admin", "RealEstateSystem"))
-        Else
-            Database.DirectoryPath = Folder
-            Database.DataPath = Folder & "PRIVAROREALESTATE.tgr"
-            Database.ConnectionType = Database.DatabaseType.Local
-        End If
+        Using answer As New DialogAnswer(DialogResult.OK)
+            Folder = UseSetupDatabase(Folder, answer.Captions)
+        End Using
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        For Each form As Form In Application.OpenForms.Cast(Of Form)().ToList()
-            form.Dispose()
-        Next
+        DisposeOpenForms()
     End Sub
 
 #Region " Helpers "

@@ -25,23 +25,13 @@ Public Class ReportTests
     Private Shared ReadOnly ChartFolder As String = Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData) & "\AlneLio\"
 
     Public Sub New()
-        If Folder Is Nothing Then
-            Folder = UseTempFolder()
-            Assert.True(New Database(Database.DatabaseType.Local).SetupDatabase(), String.Join(" | ", Answer.Captions))
-            Assert.True(CurrentUser.GetCurrentUser.LogIn("Admin", "RealEstateSystem"))
-        Else
-            Database.DirectoryPath = Folder
-            Database.DataPath = Folder & "PRIVAROREALESTATE.tgr"
-            Database.ConnectionType = Database.DatabaseType.Local
-        End If
+        Folder = UseSetupDatabase(Folder, Answer.Captions)
         Answer.Captions.Clear()
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
         Answer.Dispose()
-        For Each form As Form In Application.OpenForms.Cast(Of Form)().ToList()
-            form.Dispose()
-        Next
+        DisposeOpenForms()
     End Sub
 
     Private Shared Sub Click(ByVal form As Object, ByVal item As String)

@@ -28,21 +28,11 @@ Public Class TemplatesTests
 
     Public Sub New()
         Timer.Start()
-        If Folder Is Nothing Then
-            Folder = UseTempFolder()
-            Assert.True(New Database(Database.DatabaseType.Local).SetupDatabase(), String.Join(" | ", Captions))
-            Assert.True(CurrentUser.GetCurrentUser.LogIn("Admin", "RealEstateSystem"))
-        Else
-            Database.DirectoryPath = Folder
-            Database.DataPath = Folder & "PRIVAROREALESTATE.tgr"
-            Database.ConnectionType = Database.DatabaseType.Local
-        End If
+        Folder = UseSetupDatabase(Folder, Captions)
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        For Each form As Form In Application.OpenForms.Cast(Of Form)().ToList()
-            form.Dispose()
-        Next
+        DisposeOpenForms()
         Timer.Dispose()
     End Sub
 
