@@ -56,6 +56,17 @@ Public Class frmContactList
         Me.Hide()
     End Sub
 
+    ''' <summary>
+    ''' Closing the window or its tab hides the form as CloseForm does, so the menu can show it
+    ''' again; closing the program still closes it.
+    ''' </summary>
+    Private Sub frmContactList_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        If e.CloseReason = CloseReason.UserClosing Then
+            e.Cancel = True
+            Me.Hide()
+        End If
+    End Sub
+
     Protected Sub DeleteItems()
         uiList.DeleteEntities()
     End Sub

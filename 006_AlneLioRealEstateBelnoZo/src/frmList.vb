@@ -89,6 +89,17 @@ Partial Public Class frmList
         Me.Hide()
     End Sub
 
+    ''' <summary>
+    ''' Closing the window or its tab hides the form as Close does, so the menu can show it again;
+    ''' closing the program still closes it.
+    ''' </summary>
+    Private Sub frmList_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        If e.CloseReason = CloseReason.UserClosing Then
+            e.Cancel = True
+            Me.Hide()
+        End If
+    End Sub
+
     Private Sub itmDelete_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles itmDelete.ItemClick
         uiList.DeleteEntities()
     End Sub

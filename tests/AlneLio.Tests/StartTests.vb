@@ -299,6 +299,34 @@ Public Class StartTests
         End Using
     End Sub
 
+    ''' <summary>B2/B4/B5/M1-M6: a contact, template or script list whose window is closed opens again from frmMain's menu, in the shell, with its rows.</summary>
+    <Fact>
+    Public Sub ListOpenedAgainAfterItsWindowIsClosedShowsItsRows()
+        UseTempFolder()
+        Using New DialogAnswer(DialogResult.Ignore)
+            Dim shell As New AlneLio.RealEstate.JalraTra.frmContainer()
+            shell.Show()
+            Application.DoEvents()
+            For Each row In {New SellerEntity With {.Firstname = "Owner", .Module = "Seller Lead"}, New LettertemplateEntity With {.Name = "Letter"}, New SellerScriptEntity With {.Scriptname = "Call"}}
+                Assert.True(Database.SaveEntity(row))
+            Next
+            Dim menu As dlgMainMenu = Part(Assert.Single(shell.MdiChildren), "OpenMenu")
+            For Each list As Form In {menu.ContactMenuItem("Property Owner").ListForm, menu.TemplateMenuItem("Letter Template").ListForm, menu.ScriptItemCollection("Seller Scripts").ListForm}
+                For i As Integer = 1 To 2
+                    list.MdiParent = shell
+                    list.Show()
+                    Application.DoEvents()
+                    Assert.Same(list, shell.ActiveMdiChild)
+                    Assert.NotEqual(0, All(list).OfType(Of DataGridView)().First().Rows.Count)
+                    list.Close()
+                    Application.DoEvents()
+                Next
+            Next
+            shell.Close()
+            Assert.True(shell.IsDisposed)
+        End Using
+    End Sub
+
     Private Shared Function FirstHeader(ByVal list As Form) As String
         Return All(list).OfType(Of DataGridView)().First().Columns.Cast(Of DataGridViewColumn)().Where(Function(c) c.Visible).OrderBy(Function(c) c.DisplayIndex).First().HeaderText
     End Function
