@@ -193,7 +193,7 @@ Public Class AgentImport
         Entitycollection = New EntityCollection(Of AgentEntity)
 
         With Fields
-            .Add(SupplierFieldIndex.CompanyName, "Company Name")
+            .Add(AgentFieldIndex.Companyname, "Company Name")
         End With
 
         MapComboItem()

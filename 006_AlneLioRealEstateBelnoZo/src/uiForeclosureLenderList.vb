@@ -25,4 +25,12 @@ Public Class uiForeclosureLenderList
         f.Show()
     End Sub
 
+    Public Overrides Sub Importing()
+        Dim imp As New BankImportBuilder
+        imp.Importing()
+        For Each entity As LenderEntity In imp.ImportedEntities
+            Me.AddEntity(entity)
+        Next
+    End Sub
+
 End Class

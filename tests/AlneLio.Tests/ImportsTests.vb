@@ -261,6 +261,20 @@ Public Class ImportsTests
     End Sub
 
     <Fact>
+    Public Sub I7_BanksImportedOnTheBankListAreListed()
+        Dim list As frmContactList = New AlneLio.RealEstate.Builder.ForeclosureBankItem().ListForm
+        Import(list, {"Lender"}, "Last Name", "Bank I7 1", "Bank I7 2")
+        Assert.Equal({"Bank I7 1", "Bank I7 2"}, Listed(list, "Lastname").Where(Function(n) n IsNot Nothing AndAlso n.StartsWith("Bank I7")))
+    End Sub
+
+    <Fact>
+    Public Sub I8_AgentsComeWithTheirCompanyNames()
+        Dim list As New frmAgentList
+        Import(list, {"Agent"}, "Last Name,Company Name", "Agent I8 1,Co 1", "Agent I8 2,Co 2")
+        Assert.Equal({"Co 1", "Co 2"}, Listed(list, "Companyname").Where(Function(n) n IsNot Nothing AndAlso n.StartsWith("Co ")))
+    End Sub
+
+    <Fact>
     Public Sub I8_OtherContactsAreListed()
         Dim kinds As frmContactList() = {New frmAgentList, New frmBirdogList, New frmContractorList, New frmDoorknockerList, New frmSupplierList, New frmTeamList}
         For Each list In kinds
