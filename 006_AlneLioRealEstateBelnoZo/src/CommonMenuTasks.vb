@@ -303,7 +303,7 @@ Public Class PrintItem
     Public Shared Sub PrintShortSaleForm(ByVal Lien As LienEntity)
         If Lien Is Nothing Then Exit Sub
 
-        dlg = New dlgTemplateSelection(New EntityCollection(Of EntityClasses.ShortsaleformEntity))
+        dlg = New dlgTemplateSelection(New EntityCollection(Of EntityClasses.ShortsaletemplateEntity))
 
         If dlg.ShowDialog() = Windows.Forms.DialogResult.OK Then
             If dlg.SelectedTemplate Is Nothing Then Exit Sub

@@ -422,6 +422,10 @@ Public Class SellerScript
         Garage.Text = ""
         LockBoxCode.Text = ""
 
+        FMV.EditValue = 0
+        SalesPrice.EditValue = 0
+        SalesDate.Text = ""
+
         LienLoanType1.Text = ""
         ' Nothing here is what makes the lender part of the lien test, Bank IsNot Nothing, false.
         LienLender1.Bank = Nothing

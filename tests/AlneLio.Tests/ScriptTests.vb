@@ -199,15 +199,22 @@ Public Class ScriptTests
         Dim stamp As String = TwoCallers(New SellerScriptItem, Sub(f, s)
                                                                    Type(f, "PropertyAddress", "1 Main " & s)
                                                                    Type(f, "LienLoanType1", "First")
+                                                                   Type(f, "FMV", "150000")
+                                                                   Type(f, "SalesPrice", 140000D)
+                                                                   Type(f, "SalesDate", #1/2/2020#)
                                                                End Sub)
         Dim first As SellerEntity = Listed(New PropertyOwnerItem().ListForm, "Firstname", "A" & stamp).Single()
         Dim second As SellerEntity = Listed(New PropertyOwnerItem().ListForm, "Firstname", "B" & stamp).Single()
         Dim lead As PropertyleadEntity = Listed(New PropertyLeadItem().ListForm, "Address", "1 Main " & stamp).Single()
         Assert.Equal(first.Sellerid, Saved(Of PropertyownerEntity)("Propertyid", lead.Propertyleadid).Single().Seller)
         Assert.Single(Saved(Of LienEntity)("Propertylead", lead.Propertyleadid))
-        ' Refresh blanks every lien slot, lender included: the next caller's property has no lien.
+        ' Refresh blanks every lien slot, lender included, and the value, price and date: the next
+        ' caller's property has no lien and none of the first caller's sale values.
         Dim nextLead As String = Saved(Of PropertyownerEntity)("Seller", second.Sellerid).Single().Propertyid
         Assert.Empty(Saved(Of LienEntity)("Propertylead", nextLead))
+        Dim values As PropertyleadEntity = Saved(Of PropertyleadEntity)("Propertyleadid", nextLead).Single()
+        Assert.Equal({0D, 0D}, {values.Fmv, values.Salesprice})
+        Assert.Equal(Date.MinValue, values.Salesdate)
     End Sub
 
     <Fact>

@@ -309,6 +309,20 @@ Public Class TemplatesTests
     End Sub
 
     <Fact>
+    Public Sub T11_ShortSaleFormMergesTheLienIntoAShortSaleTemplate()
+        Dim template As TemplateEntity = SaveTemplate(New ShortSaleTemplateItem, "Payoff request", "<<Lien Amount>>", " case ", "<<Attorney CaseNumber>>")
+        Dim lien As New LienEntity
+        lien.Lienamount = 95000D
+        lien.Attorneycasenumber = "CV-17"
+        Assert.True(Database.SaveEntity(lien))
+        Answer = Choose("Payoff request")
+        PrintItem.PrintShortSaleForm(lien)
+        Assert.All(Offered, Sub(t) Assert.IsType(Of ShortsaletemplateEntity)(t))
+        Assert.True(Pages = 1, String.Join(" | ", Captions))
+        Assert.Equal("95,000 case CV-17", Merged(New ShortSaleMailMerge(template, lien)).Single().Trim())
+    End Sub
+
+    <Fact>
     Public Sub T12_NoteKeepsItsFormattedText()
         Dim notes As New uiNotes
         notes.NewNote()
