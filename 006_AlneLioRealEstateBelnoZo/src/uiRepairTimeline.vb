@@ -73,9 +73,9 @@ Public Class uiRepairTimeline
         Repair = Nothing
     End Sub
     Public Sub SaveRepair(ByVal Repair As SD.LLBLGen.Pro.ORMSupportClasses.IEntity2)
-        ' Existing repairs are already in Repairs and were edited in place, so only new entities
-        ' are added before the timeline is redrawn.
-        If Repair.IsNew Then
+        ' Existing repairs are already in Repairs and were edited in place, so only repairs not yet
+        ' in it are added (a new material's save may have written a new one already).
+        If Not Repairs.Contains(Repair) Then
             Repairs.Add(Repair)
         End If
         SchedulerControl1.RefreshData()

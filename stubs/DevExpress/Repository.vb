@@ -249,6 +249,8 @@ Namespace DevExpress.XtraEditors.Repository
         Public Overrides Function GetDisplayText(value As Object) As String
             If value Is Nothing OrElse TypeOf value Is DBNull Then Return ""
             If Mask.MaskType <> MaskType.None AndAlso (Mask.UseMaskAsDisplayFormat OrElse DisplayFormat.FormatString = "") AndAlso TypeOf value Is IFormattable Then
+                ' A "d" numeric mask shows whole numbers, also for a Decimal or Double value.
+                If Mask.MaskType = MaskType.Numeric AndAlso Mask.EditMask.StartsWith("d", StringComparison.OrdinalIgnoreCase) Then value = Convert.ToInt64(value)
                 Return DirectCast(value, IFormattable).ToString(Mask.EditMask, Nothing)
             End If
             Return MyBase.GetDisplayText(value)

@@ -399,6 +399,35 @@ Public Class PropertiesTests
     End Sub
 
     <Fact>
+    Public Sub P12_SearchInTheComparablesDialogListsTheComparablesOfTheBedsAndPriceTyped()
+        Dim ids As New List(Of String)
+        For Each beds As Integer In {3, 2}
+            Dim comp As New ComparablepropertyEntity
+            comp.Address = "Beds " & beds
+            comp.Beds = beds
+            comp.Salesprice = 777000
+            comp.Salesdate = Now.AddDays(-10)
+            Assert.True(Database.SaveEntity(comp))
+            ids.Add(comp.Comparablepropertyid)
+        Next
+        ' The dialog the Comparables page's Add opens; its Search opens the search dialog.
+        Dim dlg As New dlgPropertyComparableSearch
+        dlg.Show()
+        Answer.Dispose()
+        Using New ModalDo(GetType(dlgComparableSearch), Sub(search)
+                                                            Part(search, "txtBeds").Text = "3"
+                                                            Part(search, "txtFromSalesPrice").Text = "777000"
+                                                            Part(search, "txtToSalesPrice").Text = "777000"
+                                                            Part(search, "btnOK").PerformClick()
+                                                        End Sub)
+            Part(dlg, "itmSearch").PerformClick()
+        End Using
+        Answer = New DialogAnswer(DialogResult.Yes)
+        Assert.Equal({ids(0)}, CType(Part(Part(dlg, "UiComparableList1"), "Entities"), IEnumerable).Cast(Of ComparablepropertyEntity)().Select(Function(c) c.Comparablepropertyid))
+        Assert.Empty(Answer.Captions)
+    End Sub
+
+    <Fact>
     Public Sub P17_RepairTypedOnTheRehabPropertyIsSavedWithIt()
         Dim item As New RehabInventoryItem
         item.ListForm.Show()
@@ -409,7 +438,14 @@ Public Class PropertiesTests
         Part(repair, "UiRepairDetail1").RepairName = "Roof"
         Part(repair, "UiRepairDetail1").StartDate = New DateTime(2026, 3, 2)
         Part(repair, "UiRepairDetail1").EndDate = New DateTime(2026, 3, 6)
+        ' Each new material's Save already writes the repair before the repair's own first Save.
+        For Each name As String In {"Shingles", "Nails"}
+            Dim mat As frmDetail = Opened(Sub() Part(repair, "itmMaterialNew").PerformClick())
+            Part(mat, "UiMaterialDetail1").MaterialName = name
+            CObj(mat).Save()
+        Next
         Raise(repair, "Save")
+        Assert.Single(Part(Part(form, "UiRepairTimeline1"), "PropertyRepairs"))
         CObj(form).Save()
         Dim lead As PropertyleadEntity = PropertyLeadBuilder.GetPropertyLeads(PropertyModuleTypes.Modules.Rehab).Cast(Of PropertyleadEntity)().Single(Function(l) l.Address = address)
         PropertyLeadBuilder.GetRehabData(lead)
