@@ -305,6 +305,13 @@ Public Class frmRepair
         UiNotes1.PrintNote()
     End Sub
 
+    Private Sub itmNotePrint_Disposed(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles itmNotePrint.Disposed
+        ' The item goes with the window; the Print drop-down lets go of its link to it.
+        For Each link As DevExpress.XtraBars.BarItemLink In popPrint.ItemLinks.Where(Function(l) l.Item Is itmNotePrint).ToArray()
+            popPrint.ItemLinks.Remove(link)
+        Next
+    End Sub
+
     Private Sub itmNotePrintPreview_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles itmNotePrintPreview.ItemClick
         UiNotes1.PrintPreviewNote()
     End Sub

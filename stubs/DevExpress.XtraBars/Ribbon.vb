@@ -240,6 +240,12 @@ Namespace DevExpress.XtraBars.Ribbon
             Build()
         End Sub
 
+        ''' <summary>The ribbon owns its items: they are disposed with it.</summary>
+        Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+            If disposing Then Items.ForEach(Sub(i) i.Dispose())
+            MyBase.Dispose(disposing)
+        End Sub
+
         Private Shared Sub Clear(ByVal strip As ToolStrip)
             For Each old As ToolStripItem In strip.Items.Cast(Of ToolStripItem).ToArray()
                 old.Dispose()

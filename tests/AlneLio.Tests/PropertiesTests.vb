@@ -446,6 +446,10 @@ Public Class PropertiesTests
         Next
         Raise(repair, "Save")
         Assert.Single(Part(Part(form, "UiRepairTimeline1"), "PropertyRepairs"))
+        ' Closing the window disposes its items; the note Print drop-down keeps only Print Preview.
+        Dim printLinks As IEnumerable = Part(repair, "popPrint").ItemLinks
+        repair.Close()
+        Assert.Equal({"Print Preview"}, printLinks.Cast(Of Object)().Select(Function(l) CStr(l.Item.Caption)))
         CObj(form).Save()
         Dim lead As PropertyleadEntity = PropertyLeadBuilder.GetPropertyLeads(PropertyModuleTypes.Modules.Rehab).Cast(Of PropertyleadEntity)().Single(Function(l) l.Address = address)
         PropertyLeadBuilder.GetRehabData(lead)
