@@ -97,6 +97,18 @@ Public Class DataLayerTests
     End Sub
 
     <Fact>
+    Public Sub SupplierSearchFiltersOnTheSuppliersCityAndState()
+        ' D30: the Supplier list's Search, by city and state.
+        For Each place In {"Austin TX", "Boston MA"}
+            Dim supplier As New SupplierEntity
+            supplier.City = place.Split(" "c)(0)
+            supplier.State = place.Split(" "c)(1)
+            Assert.True(Database.SaveEntity(supplier))
+        Next
+        Assert.Equal("Boston", Assert.Single(SupplierBuilder.FilterCollection("", "", "Boston", "MA")).City)
+    End Sub
+
+    <Fact>
     Public Sub PrefetchFillsTheSellersCollections()
         Dim fetched As New SellerEntity(Seller.Sellerid)
         SellerBuilder.GetSellerLeadData(fetched)

@@ -95,6 +95,18 @@ Public Class StartTests
         Assert.True(File.Exists(layout))
     End Sub
 
+    ''' <summary>A6: Cancel on the activation dialog closes the shell in its Load; showing it then ends quietly, as Application.Run shows it.</summary>
+    <Fact>
+    Public Sub ShellClosedByCancelInItsLoadEndsQuietly()
+        UseTempFolder()
+        Using answer As New DialogAnswer(DialogResult.Cancel)
+            Dim shell As New AlneLio.RealEstate.JalraTra.frmContainer()
+            shell.Show()
+            Assert.True(shell.IsDisposed)
+            Assert.Contains("Activation", answer.Captions)
+        End Using
+    End Sub
+
     ''' <summary>B1: a skin picked in the main window's gallery is stored on the user and applied when the main window loads again.</summary>
     <Fact>
     Public Sub SkinPickedInTheGalleryIsStoredAndAppliedAgain()

@@ -34,10 +34,10 @@ Namespace Builder
                     filter.Add(New FieldLikePredicate(MaterialFields.Name, Nothing, MaterialName))
                 End If
                 If City <> "" Then
-                    filter.Add(New FieldCompareValuePredicate(TeamFields.City, Nothing, ComparisonOperator.Equal, City))
+                    filter.Add(New FieldCompareValuePredicate(SupplierFields.City, Nothing, ComparisonOperator.Equal, City))
                 End If
                 If State <> "" Then
-                    filter.Add(New FieldCompareValuePredicate(TeamFields.State, Nothing, ComparisonOperator.Equal, State))
+                    filter.Add(New FieldCompareValuePredicate(SupplierFields.State, Nothing, ComparisonOperator.Equal, State))
                 End If
 
                 supps = New EntityCollection(Of SupplierEntity)
