@@ -311,14 +311,17 @@ Public Class StartTests
                 Assert.True(Database.SaveEntity(row))
             Next
             Dim menu As dlgMainMenu = Part(Assert.Single(shell.MdiChildren), "OpenMenu")
-            For Each list As Form In {menu.ContactMenuItem("Property Owner").ListForm, menu.TemplateMenuItem("Letter Template").ListForm, menu.ScriptItemCollection("Seller Scripts").ListForm}
+            Dim first As Form = menu.ContactMenuItem("Property Owner").ListForm
+            For Each list As Form In {first, menu.TemplateMenuItem("Letter Template").ListForm, menu.ScriptItemCollection("Seller Scripts").ListForm}
                 For i As Integer = 1 To 2
                     list.MdiParent = shell
                     list.Show()
                     Application.DoEvents()
                     Assert.Same(list, shell.ActiveMdiChild)
+                    Assert.True(DrawnInFront(list))
                     Assert.NotEqual(0, All(list).OfType(Of DataGridView)().First().Rows.Count)
-                    list.Close()
+                    ' The first list stays open behind the others while they are shown again.
+                    If list IsNot first OrElse i = 1 Then list.Close()
                     Application.DoEvents()
                 Next
             Next
@@ -326,6 +329,19 @@ Public Class StartTests
             Assert.True(shell.IsDisposed)
         End Using
     End Sub
+
+    <Runtime.InteropServices.DllImport("libX11")>
+    Private Shared Function XQueryTree(ByVal display As IntPtr, ByVal window As IntPtr, ByRef root As IntPtr, ByRef parent As IntPtr, ByRef children As IntPtr, ByRef count As Integer) As Integer
+    End Function
+
+    ''' <summary>Whether an MDI child's X window is drawn topmost in its MDI client (under Mono each child is an X window).</summary>
+    Private Shared Function DrawnInFront(ByVal child As Form) As Boolean
+        Dim display As IntPtr = Type.GetType("System.Windows.Forms.XplatUIX11, System.Windows.Forms").GetField("DisplayHandle", BindingFlags.Static Or BindingFlags.NonPublic).GetValue(Nothing)
+        Dim root, frame, children As IntPtr, count As Integer
+        XQueryTree(display, child.Handle, root, frame, children, count)
+        XQueryTree(display, child.Parent.Handle, root, IntPtr.Zero, children, count)
+        Return Runtime.InteropServices.Marshal.ReadIntPtr(children, (count - 1) * IntPtr.Size) = frame
+    End Function
 
     Private Shared Function FirstHeader(ByVal list As Form) As String
         Return All(list).OfType(Of DataGridView)().First().Columns.Cast(Of DataGridViewColumn)().Where(Function(c) c.Visible).OrderBy(Function(c) c.DisplayIndex).First().HeaderText
