@@ -132,8 +132,8 @@ Public Class dlgMainMenu
 
     End Function
     ''' <summary>
-    ''' Returns Nothing when no category is selected. Otherwise SelectedItems(0) throws if the
-    ''' visible list has no selected item, which the Select button does not check.
+    ''' Returns Nothing when no category is selected, or when the visible list has no selected
+    ''' item.
     ''' </summary>
     Public Function SelectedItem() As ListViewItem
 
@@ -144,27 +144,33 @@ Public Class dlgMainMenu
         Select Case Category
 
             Case "Contacts"
-                Return uiContactMenu.Listview.SelectedItems(0)
+                Return FirstSelected(uiContactMenu.Listview)
 
             Case "Properties"
 
-                Return uiPropertyMenu.Listview.SelectedItems(0)
+                Return FirstSelected(uiPropertyMenu.Listview)
 
             Case "Templates"
-                Return uiTemplateMenu.Listview.SelectedItems(0)
+                Return FirstSelected(uiTemplateMenu.Listview)
 
             Case "Charts"
-                Return uiChartMenu.Listview.SelectedItems(0)
+                Return FirstSelected(uiChartMenu.Listview)
 
             Case "Reports"
-                Return uiReportMenu.Listview.SelectedItems(0)
+                Return FirstSelected(uiReportMenu.Listview)
 
             Case "Scripts"
-                Return uiScriptMenu.Listview.SelectedItems(0)
+                Return FirstSelected(uiScriptMenu.Listview)
 
         End Select
 
         Return Nothing
+
+    End Function
+    Private Function FirstSelected(ByVal list As ListView) As ListViewItem
+
+        If list.SelectedItems.Count = 0 Then Return Nothing
+        Return list.SelectedItems(0)
 
     End Function
     Private Sub ListBoxControl1_SelectedValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ListBoxControl1.SelectedValueChanged
