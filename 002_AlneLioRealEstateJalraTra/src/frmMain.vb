@@ -21,6 +21,10 @@ Public Class frmMain
     ''' </summary>
     Private WithEvents UpdatUserWorker As System.ComponentModel.BackgroundWorker = New System.ComponentModel.BackgroundWorker
     ''' <summary>
+    ''' The skin last picked while UpdatUserWorker was busy; stored when that save ends.
+    ''' </summary>
+    Private PendingSkin As String
+    ''' <summary>
     ''' The form has no border or control box, so closing goes through this event to whoever
     ''' subscribes.
     ''' </summary>
@@ -240,10 +244,12 @@ Public Class frmMain
         ' A new Bitmap is built from the list image, so each gallery item gets its own bitmap; a key
         ' with no image in the list gets a blank bitmap of the gallery size.
         Dim image As Bitmap = If(Item.ImageList Is Nothing OrElse Not Item.ImageList.Images.ContainsKey(Item.ImageKey), New Bitmap(width, height), New Bitmap(Item.ImageList.Images(Item.ImageKey)))
-        Dim info As New StyleObjectInfoArgs(New GraphicsCache(System.Drawing.Graphics.FromImage(image)))
+        Using gr As Graphics = System.Drawing.Graphics.FromImage(image), cache As New GraphicsCache(gr)
+            Dim info As New StyleObjectInfoArgs(cache)
 
-        info.Bounds = New System.Drawing.Rectangle(0, 0, width, height)
-        info.Bounds = New System.Drawing.Rectangle(indent, indent, width - indent * 2, height - indent * 2)
+            info.Bounds = New System.Drawing.Rectangle(0, 0, width, height)
+            info.Bounds = New System.Drawing.Rectangle(indent, indent, width - indent * 2, height - indent * 2)
+        End Using
 
         Return image
 
@@ -326,8 +332,8 @@ Public Class frmMain
     ''' </summary>
     Private Function GetSkinImage(ByVal button As SimpleButton, ByVal width As Integer, ByVal height As Integer, ByVal indent As Integer) As Bitmap
         Dim image As New Bitmap(width, height)
-        Using gr As Graphics = Graphics.FromImage(image)
-            Dim info As New StyleObjectInfoArgs(New GraphicsCache(gr))
+        Using gr As Graphics = Graphics.FromImage(image), cache As New GraphicsCache(gr)
+            Dim info As New StyleObjectInfoArgs(cache)
             info.Bounds = New System.Drawing.Rectangle(0, 0, width, height)
             button.LookAndFeel.Painter.GroupPanel.DrawObject(info)
             button.LookAndFeel.Painter.Border.DrawObject(info)
@@ -370,12 +376,18 @@ Public Class frmMain
         Try
 
             ' Clicking the skin already in use neither saves nor repaints.
-            If CurrentUser.GetCurrentUser.UserSkin <> value Then
+            If UpdatUserWorker.IsBusy Then
+                ' While an earlier save still runs, the skin is applied now and stored when that
+                ' save ends (UpdatUserWorker_RunWorkerCompleted).
+                PendingSkin = value
+                DefaultLookAndFeel1.LookAndFeel.SetSkinStyle(value)
+
+            ElseIf CurrentUser.GetCurrentUser.UserSkin <> value Then
                 ' Set before the worker starts, because the worker saves the user entity that
                 ' carries this value.
                 CurrentUser.GetCurrentUser.UserSkin = value
 
-                ' RunWorkerAsync throws when the worker is still busy with an earlier save; that
+                ' The worker is not busy here, so RunWorkerAsync starts a new save; any other
                 ' exception lands in the catch below.
                 UpdatUserWorker.RunWorkerAsync()
 
@@ -502,6 +514,14 @@ Public Class frmMain
         Catch ex As Exception
             XtraMessageBox.Show(ex.ToString, "User Save Error")
         End Try
+    End Sub
+
+    Private Sub UpdatUserWorker_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles UpdatUserWorker.RunWorkerCompleted
+        If PendingSkin IsNot Nothing Then
+            Dim value As String = PendingSkin
+            PendingSkin = Nothing
+            UpdateSkin(value)
+        End If
     End Sub
 
     Private Sub ClientPanel_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles ClientPanel.Paint
