@@ -101,6 +101,10 @@ Public Class BankBuilder
                 LenderFilter.Add(New FieldLikePredicate(LenderFields.Lienpositions, LienPosition))
             End If
 
+            If PaymentType <> "" And PaymentType <> "<Null>" Then
+                LenderFilter.Add(New FieldCompareValuePredicate(LenderFields.Paymenttype, Nothing, ComparisonOperator.Equal, PaymentType))
+            End If
+
             If CreditTypes <> "" Then
                 CreditTypes = "%" & CreditTypes & "%"
                 LenderFilter.Add(New FieldLikePredicate(LenderFields.Credittypes, CreditTypes))
