@@ -51,12 +51,12 @@ Namespace Builder
 
         ''' <summary>
         ''' Works like LenderBuilder.FilterLenderCollection, but only hard-money lenders are
-        ''' searched and an interest rate criterion is added. Zero or an empty string means the
-        ''' criterion is not applied.
+        ''' searched and an interest rate criterion is added. Zero, an empty string or the payment
+        ''' type "<Null>" (None) means the criterion is not applied.
         ''' </summary>
         Public Shared Function FilterLenderCollection(ByVal LoanAmount As Decimal, ByVal ApprovalTime As String, ByVal FundingTime As String, ByVal Points As Decimal, ByVal MinFico As Integer, ByVal MaxLTV As Decimal, ByVal DocType As String, ByVal PropertyType As String, ByVal LendingArea As String, ByVal LienPosition As String, ByVal InterestRate As Decimal, ByVal PaymentType As String) As EntityCollection(Of EntityClasses.LenderEntity)
             ' If none of these criteria is set, no query runs and an empty collection is returned.
-            If LoanAmount <> 0 Or ApprovalTime <> "" Or FundingTime <> "" Or Points <> 0 Or MinFico <> 0 Or MaxLTV <> 0 Or DocType <> "" Or PropertyType <> "" Or LendingArea <> "" Or LienPosition <> "" Then
+            If LoanAmount <> 0 Or ApprovalTime <> "" Or FundingTime <> "" Or Points <> 0 Or MinFico <> 0 Or MaxLTV <> 0 Or DocType <> "" Or PropertyType <> "" Or LendingArea <> "" Or LienPosition <> "" Or InterestRate <> 0 Or (PaymentType <> "" And PaymentType <> "<Null>") Then
                 Dim filter As PredicateExpression = New PredicateExpression
                 ' This condition is always present, so results only ever contain hard-money
                 ' lenders whatever other criteria are given.
@@ -102,8 +102,8 @@ Namespace Builder
                     ' argument of 12 matches 12 and 14 but not 10.
                     filter.Add(New FieldCompareValuePredicate(LenderFields.Interestrate, Nothing, ComparisonOperator.GreaterEqual, InterestRate))
                 End If
-                If PaymentType <> "" Then
-                    filter.Add(New FieldCompareValuePredicate(LenderFields.Paymenttype, Nothing, ComparisonOperator.GreaterEqual, PaymentType))
+                If PaymentType <> "" And PaymentType <> "<Null>" Then
+                    filter.Add(New FieldCompareValuePredicate(LenderFields.Paymenttype, Nothing, ComparisonOperator.Equal, PaymentType))
                 End If
 
                 Dim lenders As EntityCollection(Of EntityClasses.LenderEntity) = New EntityCollection(Of EntityClasses.LenderEntity)

@@ -34,7 +34,7 @@ Namespace Builder
         Public Shared Function FilterLenderCollection(ByVal LoanAmount As Decimal, ByVal ApprovalTime As String, ByVal FundingTime As String, ByVal Points As Decimal, ByVal MinFico As Integer, ByVal MaxLTV As Decimal, ByVal DocType As String, ByVal PropertyType As String, ByVal LendingArea As String, ByVal LienPosition As String, ByVal LoanTerms As String, ByVal PaymentType As String, ByVal CreditTypes As String) As EntityCollection(Of EntityClasses.LenderEntity)
             ' If none of these criteria is set, no query runs and an empty collection is returned
             ' rather than all lenders.
-            If LoanAmount <> 0 Or ApprovalTime <> "" Or FundingTime <> "" Or Points <> 0 Or MinFico <> 0 Or MaxLTV <> 0 Or DocType <> "" Or PropertyType <> "" Or LendingArea <> "" Or LienPosition <> "" Or LoanTerms <> "" Or CreditTypes <> "" Then
+            If LoanAmount <> 0 Or ApprovalTime <> "" Or FundingTime <> "" Or Points <> 0 Or MinFico <> 0 Or MaxLTV <> 0 Or DocType <> "" Or PropertyType <> "" Or LendingArea <> "" Or LienPosition <> "" Or LoanTerms <> "" Or (PaymentType <> "" And PaymentType <> "<Null>") Or CreditTypes <> "" Then
                 Dim filter As PredicateExpression = New PredicateExpression
                 If LoanAmount <> 0 Then
                     ' The lender's loan range must include the amount, with both ends inclusive.
