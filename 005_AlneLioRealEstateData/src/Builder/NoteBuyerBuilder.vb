@@ -106,8 +106,8 @@ Public Class NoteBuyerBuilder
                 myFilter.Add(New FieldLikePredicate(LenderFields.Lienpositions, LienPosition))
             End If
             If CreditType <> Nothing Then
-                LienPosition = "%" + LienPosition + "%"
-                myFilter.Add(New FieldLikePredicate(LenderFields.Lienpositions, LienPosition))
+                CreditType = "%" + CreditType + "%"
+                myFilter.Add(New FieldLikePredicate(LenderFields.Credittypes, CreditType))
             End If
             If NoteTypes <> Nothing Then
                 NoteTypes = "%" + NoteTypes + "%"
