@@ -96,7 +96,7 @@ Public Class PrivateLenderBuilder
 
             If PrivateType <> "" Then
                 If PrivateType = "Both" Then
-                    filter.Add(LenderFields.Privatetype = "Cash").AddWithOr(LenderFields.Privatetype = "Credit").AddWithOr(LenderFields.Privatetype = "Both")
+                    filter.Add(New PredicateExpression(LenderFields.Privatetype = "Cash").AddWithOr(LenderFields.Privatetype = "Credit").AddWithOr(LenderFields.Privatetype = "Both"))
                 Else
                     filter.Add(LenderFields.Privatetype = PrivateType)
                 End If
