@@ -177,7 +177,7 @@ Namespace Builder
 
                     'Get collections via M:N relations
                     adapter.FetchEntityCollection(PropertyLead.ComparablepropertyCollectionViaPropertycomparable, PropertyLead.GetRelationInfoComparablepropertyCollectionViaPropertycomparable)
-                    adapter.FetchEntityCollection(PropertyLead.ContactCollectionViaBuyeroffer, PropertyLead.GetRelationInfoBuyerCollectionViaPropertybuyer)
+                    adapter.FetchEntityCollection(PropertyLead.ContactCollectionViaBuyeroffer, PropertyLead.GetRelationInfoContactCollectionViaBuyeroffer)
                     adapter.FetchEntityCollection(PropertyLead.ReminderCollectionViaPropertyreminder, PropertyLead.GetRelationInfoReminderCollectionViaPropertyreminder)
                     adapter.CloseConnection()
                 End Using
@@ -214,7 +214,7 @@ Namespace Builder
 
                     'Get collections via M:N relations
                     adapter.FetchEntityCollection(PropertyLead.ComparablepropertyCollectionViaPropertycomparable, PropertyLead.GetRelationInfoComparablepropertyCollectionViaPropertycomparable)
-                    adapter.FetchEntityCollection(PropertyLead.ContactCollectionViaBuyeroffer, PropertyLead.GetRelationInfoBuyerCollectionViaPropertybuyer)
+                    adapter.FetchEntityCollection(PropertyLead.ContactCollectionViaBuyeroffer, PropertyLead.GetRelationInfoContactCollectionViaBuyeroffer)
                     adapter.FetchEntityCollection(PropertyLead.ReminderCollectionViaPropertyreminder, PropertyLead.GetRelationInfoReminderCollectionViaPropertyreminder)
                     adapter.CloseConnection()
                 End Using
@@ -250,7 +250,7 @@ Namespace Builder
 
                     'Get collections via M:N relations
                     adapter.FetchEntityCollection(PropertyLead.ComparablepropertyCollectionViaPropertycomparable, PropertyLead.GetRelationInfoComparablepropertyCollectionViaPropertycomparable)
-                    adapter.FetchEntityCollection(PropertyLead.ContactCollectionViaBuyeroffer, PropertyLead.GetRelationInfoBuyerCollectionViaPropertybuyer)
+                    adapter.FetchEntityCollection(PropertyLead.ContactCollectionViaBuyeroffer, PropertyLead.GetRelationInfoContactCollectionViaBuyeroffer)
                     adapter.FetchEntityCollection(PropertyLead.ReminderCollectionViaPropertyreminder, PropertyLead.GetRelationInfoReminderCollectionViaPropertyreminder)
                     adapter.CloseConnection()
                 End Using
@@ -286,7 +286,7 @@ Namespace Builder
                     adapter.FetchEntity(PropertyLead, toReturn)
 
                     adapter.FetchEntityCollection(PropertyLead.ComparablepropertyCollectionViaPropertycomparable, PropertyLead.GetRelationInfoComparablepropertyCollectionViaPropertycomparable)
-                    adapter.FetchEntityCollection(PropertyLead.ContactCollectionViaBuyeroffer, PropertyLead.GetRelationInfoBuyerCollectionViaPropertybuyer)
+                    adapter.FetchEntityCollection(PropertyLead.ContactCollectionViaBuyeroffer, PropertyLead.GetRelationInfoContactCollectionViaBuyeroffer)
                     adapter.FetchEntityCollection(PropertyLead.ReminderCollectionViaPropertyreminder, PropertyLead.GetRelationInfoReminderCollectionViaPropertyreminder)
                     adapter.CloseConnection()
                 End Using
