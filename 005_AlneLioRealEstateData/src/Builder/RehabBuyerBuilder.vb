@@ -87,6 +87,7 @@ Public Class RehabBuyerBuilder
         myPath.Add(ContactEntity.PrefetchPathEmployment)
         myPath.Add(BuyerEntity.PrefetchPathBuyercriteria)
         myPath.Add(ContactEntity.PrefetchPathContactreminder)
+        myPath.Add(BuyerEntity.PrefetchPathLoanpacket)
         Try
             Using adapter As New Data.Firebird.DataAccessAdapter
                 adapter.ConnectionString = Database.Connection
