@@ -159,7 +159,7 @@ Public Class BuyerReportBuilder
             Using adapter As New DataAccessAdapter
                 adapter.ConnectionString = Database.Connection
 
-                adapter.FetchTypedList(listBuyers.GetFieldsInfo(), listBuyers, bid, (NumRecords <> 0))
+                adapter.FetchTypedList(listBuyers.GetFieldsInfo(), listBuyers, bid, NumRecords, Nothing, True)
 
 
                 ' The child filters are built from the fetched buyer rows, so the buyer fetch must
