@@ -371,13 +371,15 @@ Namespace EntityClasses
 		''' <summary>setups the sync logic for member _area__</summary>
 		Private Sub SetupSyncArea__(ByVal relatedEntity As IEntity2)
 			' Detaches the previous area first, removing its handler and resetting Area_, so two
-			' areas never hold this entity at once. It also runs when the same area is set again.
+			' areas never hold this entity at once. Nothing is done when the same area is set again.
+			If Not (_area__ Is relatedEntity) Then
 			DesetupSyncArea__(True, True)
 
 			Me._area__ = CType(relatedEntity, AreaEntity)
 			' The empty array names no fields to sync, and OnArea__PropertyChanged handles no
 			' property.
 			Me.PerformSetupSyncRelatedEntity(_area__, New System.ComponentModel.PropertyChangedEventHandler(AddressOf OnArea__PropertyChanged), "Area__", ArearepairestimateEntity.Relations.AreaEntityUsingArea_, True, New String() {  } )
+			End If
 			
 		End Sub
 
