@@ -123,6 +123,10 @@ Namespace SD.LLBLGen.Pro.ORMSupportClasses
             [Operator] = comparisonOperator
             Me.Value = value
         End Sub
+        Public Sub New(field As IEntityField2, persistenceInfo As IFieldPersistenceInfo, comparisonOperator As ComparisonOperator, value As Object, objectAlias As String)
+            Me.New(DirectCast(field.Clone(), IEntityField2), persistenceInfo, comparisonOperator, value)
+            FieldCore.ObjectAlias = If(objectAlias, "")
+        End Sub
         Public Overrides ReadOnly Property InstanceType As Integer
             Get
                 Return PredicateType.FieldCompareValuePredicate

@@ -312,7 +312,7 @@ Namespace EntityClasses
 			' The filter is on the Birdog side of the join. For example, Birdogid "B1" returns
 			' every agent on any lead whose Birdog field is "B1", once per matching lead row the
 			' join produces.
-			bucket.PredicateExpression.Add(New FieldCompareValuePredicate(BirdogFields.Birdogid, Nothing, ComparisonOperator.Equal, Me.Birdogid))
+			bucket.PredicateExpression.Add(New FieldCompareValuePredicate(BirdogFields.Birdogid, Nothing, ComparisonOperator.Equal, Me.Birdogid, "__BirdogEntity__"))
 			Return bucket
 		End Function
 
