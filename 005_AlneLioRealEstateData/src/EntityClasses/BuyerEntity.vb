@@ -981,7 +981,7 @@ Namespace EntityClasses
             Get
                 ' Together with LLBLGenProIsSubType returning True, this places BuyerEntity as a
                 ' subtype in its inheritance hierarchy, in line with Inherits ContactEntity.
-                Return SD.LLBLGen.Pro.ORMSupportClasses.InheritanceHierarchyType.TargetPerEntityHierarchy
+                Return SD.LLBLGen.Pro.ORMSupportClasses.InheritanceHierarchyType.TargetPerEntity
             End Get
         End Property
         
