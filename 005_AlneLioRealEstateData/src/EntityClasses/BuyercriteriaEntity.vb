@@ -268,7 +268,7 @@ Namespace EntityClasses
 			toReturn.Relations.Add(BuyercriteriaEntity.Relations.BuyerareaEntityUsingBuyercriteria, "__BuyercriteriaEntity__", "Buyerarea_", JoinHint.None)
 			toReturn.Relations.Add(BuyerareaEntity.Relations.AreaEntityUsingArea, "Buyerarea_", String.Empty, JoinHint.None)
 
-			toReturn.PredicateExpression.Add(New FieldCompareValuePredicate(BuyercriteriaFields.Buyercriteriaid, Nothing, ComparisonOperator.Equal, Me.Buyercriteriaid))
+			toReturn.PredicateExpression.Add(New FieldCompareValuePredicate(BuyercriteriaFields.Buyercriteriaid, Nothing, ComparisonOperator.Equal, Me.Buyercriteriaid, "__BuyercriteriaEntity__"))
 
 			Return toReturn
 		End Function
