@@ -437,9 +437,9 @@ Namespace EntityClasses
 		<XmlIgnore(), Browsable(False)> _
 		Protected Overrides ReadOnly Property LLBLGenProIsInHierarchyOfType() As InheritanceHierarchyType
 			Get
-				' The ComparableReport data comes from its own table joined to the parent report
-				' table, so the mapper fetches and saves both tables for one entity.
-				Return InheritanceHierarchyType.TargetPerEntity
+				' The ComparableReport data shares the parent report table and is told apart by
+				' the discriminator column, so the mapper filters on that column.
+				Return InheritanceHierarchyType.TargetPerEntityHierarchy
 			End Get
 		End Property
 		<Browsable(False), XmlIgnore()> _
