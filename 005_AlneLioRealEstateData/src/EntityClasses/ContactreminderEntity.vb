@@ -458,14 +458,16 @@ Namespace EntityClasses
         ''' <param name="relatedEntity">Instance to set as the related entity of type entityType</param>
         Private Sub SetupSyncContact_(ByVal relatedEntity As IEntity2)
             ' The old entity is detached first, with a signal to it and a reset of the FK field,
-            ' so this entity never stays registered with two contacts. This also holds when the
-            ' same instance is set again.
-            DesetupSyncContact_(True, True)
-            _contact_ = CType(relatedEntity, ContactEntity)
-            ' Sync is registered under the name "Contact_". That name must match the case labels
-            ' in SetRelatedEntity, UnsetRelatedEntity and SetRelatedEntityProperty, and
-            ' MemberNames.Contact_.
-            MyBase.PerformSetupSyncRelatedEntity(_contact_, AddressOf OnContact_PropertyChanged, "Contact_", ContactreminderEntity.Relations.ContactEntityUsingContact, True, New String() {})
+            ' so this entity never stays registered with two contacts. Setting the same instance
+            ' again leaves the existing sync in place.
+            If Not _contact_ Is relatedEntity Then
+                DesetupSyncContact_(True, True)
+                _contact_ = CType(relatedEntity, ContactEntity)
+                ' Sync is registered under the name "Contact_". That name must match the case labels
+                ' in SetRelatedEntity, UnsetRelatedEntity and SetRelatedEntityProperty, and
+                ' MemberNames.Contact_.
+                MyBase.PerformSetupSyncRelatedEntity(_contact_, AddressOf OnContact_PropertyChanged, "Contact_", ContactreminderEntity.Relations.ContactEntityUsingContact, True, New String() {})
+            End If
         End Sub
 
         ''' <summary>Handles property change events of properties in a related entity.</summary>
@@ -492,9 +494,11 @@ Namespace EntityClasses
         Private Sub SetupSyncReminder_(ByVal relatedEntity As IEntity2)
             ' The old reminder is detached and the FK field reset before the new one is stored,
             ' the same way as for the contact.
-            DesetupSyncReminder_(True, True)
-            _reminder_ = CType(relatedEntity, ReminderEntity)
-            MyBase.PerformSetupSyncRelatedEntity(_reminder_, AddressOf OnReminder_PropertyChanged, "Reminder_", ContactreminderEntity.Relations.ReminderEntityUsingReminder, True, New String() {})
+            If Not _reminder_ Is relatedEntity Then
+                DesetupSyncReminder_(True, True)
+                _reminder_ = CType(relatedEntity, ReminderEntity)
+                MyBase.PerformSetupSyncRelatedEntity(_reminder_, AddressOf OnReminder_PropertyChanged, "Reminder_", ContactreminderEntity.Relations.ReminderEntityUsingReminder, True, New String() {})
+            End If
         End Sub
 
         ''' <summary>Handles property change events of properties in a related entity.</summary>
