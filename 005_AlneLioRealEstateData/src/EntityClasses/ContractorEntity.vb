@@ -327,12 +327,12 @@ Namespace EntityClasses
 			' Both relations use the alias "Repair_" for the Repair side, so the second join
 			' starts from the same Repair rows as the first. Changing one alias without the other
 			' breaks the join.
-			bucketToReturn.Relations.Add(ContractorEntity.Relations.RepairEntityUsingContractor, "__ContractorEntity__", "Repair_")
-			bucketToReturn.Relations.Add(RepairEntity.Relations.PropertyEntityUsingPropertylead, "Repair_")
+			bucketToReturn.Relations.Add(ContractorEntity.Relations.RepairEntityUsingContractor, "__ContractorEntity__", "Repair_", SD.LLBLGen.Pro.ORMSupportClasses.JoinHint.None)
+			bucketToReturn.Relations.Add(RepairEntity.Relations.PropertyEntityUsingPropertylead, "Repair_", String.Empty, SD.LLBLGen.Pro.ORMSupportClasses.JoinHint.None)
 
 			' The filter is on this entity's Contractorid, so only properties reached through this
 			' contractor's repairs match.
-			bucketToReturn.PredicateExpression.Add(New SD.LLBLGen.Pro.ORMSupportClasses.FieldCompareValuePredicate(ContractorFields.Contractorid, Nothing, SD.LLBLGen.Pro.ORMSupportClasses.ComparisonOperator.Equal, Me.Contractorid))
+			bucketToReturn.PredicateExpression.Add(New SD.LLBLGen.Pro.ORMSupportClasses.FieldCompareValuePredicate(ContractorFields.Contractorid, Nothing, SD.LLBLGen.Pro.ORMSupportClasses.ComparisonOperator.Equal, Me.Contractorid, "__ContractorEntity__"))
 			Return bucketToReturn
 		End Function
 
