@@ -356,7 +356,7 @@ Namespace EntityClasses
 
 			' The filter targets the doorknocker side of the join, so only leads reached through
 			' this entity's schedules are returned.
-			toReturn.PredicateExpression.Add(New FieldCompareValuePredicate(DoorknockerFields.Doorknockerid, Nothing, ComparisonOperator.Equal, Me.Doorknockerid))
+			toReturn.PredicateExpression.Add(New FieldCompareValuePredicate(DoorknockerFields.Doorknockerid, Nothing, ComparisonOperator.Equal, Me.Doorknockerid, "__DoorknockerEntity__"))
 
 			Return toReturn
 		End Function
