@@ -381,11 +381,13 @@ Namespace EntityClasses
 		''' <summary> setups the sync logic for member _user_ </summary>
 		''' <param name="relatedEntity">Instance to set as the related entity of type entityType</param>
 		Private Sub SetupSyncUser_(ByVal relatedEntity As IEntity2)
-			' Any previous user is fully detached first, with both the signal and the FK reset.
+			' A different previous user is fully detached first, with both the signal and the FK reset.
 			' Reassigning therefore never leaves handlers on the old user.
-			DesetupSyncUser_(True, True)
-			Me._user_ = CType(relatedEntity, UserEntity)
-			Me.PerformSetupSyncRelatedEntity( Me._user_, New PropertyChangedEventHandler( AddressOf OnUser_PropertyChanged), "User_", EmailaccountEntity.Relations.UserEntityUsingUser, True, New String() {} )
+			If Not Me._user_ Is relatedEntity Then
+				DesetupSyncUser_(True, True)
+				Me._user_ = CType(relatedEntity, UserEntity)
+				Me.PerformSetupSyncRelatedEntity( Me._user_, New PropertyChangedEventHandler( AddressOf OnUser_PropertyChanged), "User_", EmailaccountEntity.Relations.UserEntityUsingUser, True, New String() {} )
+			End If
 		End Sub
 
 		''' <summary>Handles property changed events of related entity.</summary>
