@@ -358,9 +358,11 @@ Namespace EntityClasses
 			' The old user is unhooked first, so its PropertyChanged handler is removed and the FK
 			' field reset before the new user is attached. Reversing the order would leave the
 			' previous user still wired to this layout.
-			DesetupSyncUser_(True, True)
-			_user_ = CType(relatedEntity, UserEntity)
-			Me.PerformSetupSyncRelatedEntity(_user_, New PropertyChangedEventHandler(AddressOf OnUser_PropertyChanged), "User_", Relations.UserEntityUsingUser, True, New String() {})
+			If Not _user_ Is relatedEntity Then
+				DesetupSyncUser_(True, True)
+				_user_ = CType(relatedEntity, UserEntity)
+				Me.PerformSetupSyncRelatedEntity(_user_, New PropertyChangedEventHandler(AddressOf OnUser_PropertyChanged), "User_", Relations.UserEntityUsingUser, True, New String() {})
+			End If
 		End Sub
 	
 		''' <summary>Handles property changed notifications from related entity _user_</summary>
