@@ -357,7 +357,7 @@ Namespace EntityClasses
 		bucket.Relations.Add(LienEntity.Relations.PropertyleadEntityUsingPropertylead, "Lien_", String.Empty, JoinHint.None)
 		' The filter applies to the Lender end of the join. The result is the property leads that
 		' have a lien linked to this lender.
-		bucket.PredicateExpression.Add(New FieldCompareValuePredicate(LenderFields.Lenderid, Nothing, ComparisonOperator.Equal, Me.Lenderid))
+		bucket.PredicateExpression.Add(New FieldCompareValuePredicate(LenderFields.Lenderid, Nothing, ComparisonOperator.Equal, Me.Lenderid, "__LenderEntity__"))
 		Return bucket
 	End Function
 
