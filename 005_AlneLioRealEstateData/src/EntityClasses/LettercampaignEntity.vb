@@ -271,11 +271,11 @@ Namespace EntityClasses
 			Dim toReturn As IRelationPredicateBucket = New RelationPredicateBucket()
 			' The schedule table is aliased "Letterschedule_", and the second relation starts from
 			' that alias. Both relations and the predicate must agree on it.
-			toReturn.Relations.Add(LettercampaignEntity.Relations.LetterscheduleEntityUsingLettercampaign, "__LettercampaignEntity__", "Letterschedule_")
-			toReturn.Relations.Add(LetterscheduleEntity.Relations.TemplateEntityUsingLettertemplate, "Letterschedule_", String.Empty)
+			toReturn.Relations.Add(LettercampaignEntity.Relations.LetterscheduleEntityUsingLettercampaign, "__LettercampaignEntity__", "Letterschedule_", JoinHint.None)
+			toReturn.Relations.Add(LetterscheduleEntity.Relations.TemplateEntityUsingLettertemplate, "Letterschedule_", String.Empty, JoinHint.None)
 			' The filter is on the campaign's own key, not on the schedule's foreign key, because
 			' the campaign table is part of this join.
-			toReturn.PredicateExpression.Add(New FieldCompareValuePredicate(LettercampaignFields.Lettercampaignid, nothing, ComparisonOperator.Equal, Me.Lettercampaignid))
+			toReturn.PredicateExpression.Add(New FieldCompareValuePredicate(LettercampaignFields.Lettercampaignid, nothing, ComparisonOperator.Equal, Me.Lettercampaignid, "__LettercampaignEntity__"))
 			Return toReturn
 		End Function
 
