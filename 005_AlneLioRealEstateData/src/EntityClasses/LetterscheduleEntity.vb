@@ -286,7 +286,7 @@ Namespace EntityClasses
             ' each. The prefetch path for contacts uses the same aliases.
             toReturn.Relations.Add(Relations.LetterrecipientEntityUsingLetterschedule, "__LetterscheduleEntity__", "Letterrecipient_", JoinHint.None)
             toReturn.Relations.Add(LetterrecipientEntity.Relations.ContactEntityUsingContact, "Letterrecipient_", String.Empty, JoinHint.None)
-            toReturn.PredicateExpression.Add(New FieldCompareValuePredicate(LetterscheduleFields.Letterscheduleid, Nothing, ComparisonOperator.Equal, Me.Letterscheduleid))
+            toReturn.PredicateExpression.Add(New FieldCompareValuePredicate(LetterscheduleFields.Letterscheduleid, Nothing, ComparisonOperator.Equal, Me.Letterscheduleid, "__LetterscheduleEntity__"))
             Return toReturn
         End Function
 
@@ -446,6 +446,9 @@ Namespace EntityClasses
         Private Sub SetupSyncLettercampaign_(ByVal relatedEntity As IEntity2)
             ' The old campaign is unhooked and the FK field reset before the new one is stored.
             ' Without this, the previous entity would still be subscribed to property changes.
+            If (_lettercampaign_ Is relatedEntity) Then
+                Return
+            End If
             DesetupSyncLettercampaign_(True, True)
             _lettercampaign_ = CType(relatedEntity, LettercampaignEntity)
             Me.PerformSetupSyncRelatedEntity(_lettercampaign_, New PropertyChangedEventHandler(AddressOf OnLettercampaign_PropertyChanged), "Lettercampaign_", Relations.LettercampaignEntityUsingLettercampaign, True, New String() {})
