@@ -462,7 +462,7 @@ Namespace EntityClasses
 
 			' The filter is on this lien's key, so only contacts reached through this lien's call
 			' logs are matched.
-			toReturn.PredicateExpression.Add(New FieldCompareValuePredicate(LienFields.Lienid, Nothing, ComparisonOperator.Equal, Me.Lienid))
+			toReturn.PredicateExpression.Add(New FieldCompareValuePredicate(LienFields.Lienid, Nothing, ComparisonOperator.Equal, Me.Lienid, "__LienEntity__"))
 			Return toReturn
 		End Function
 
