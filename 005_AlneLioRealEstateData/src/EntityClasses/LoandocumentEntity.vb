@@ -421,10 +421,12 @@ Namespace EntityClasses
 		''' <summary>Setup the sync logic for member _document</summary>
 		''' <param name="relatedEntity">Instance to set as the related entity of type entityType</param>
 		Private Sub SetupSyncDocument(relatedEntity As IEntity2)
-			' The previous document is detached and signalled before the new one is stored.
-			DesetupSyncDocument(True, True)
-			_document = CType(relatedEntity, DocumentEntity)
-			MyBase.PerformSetupSyncRelatedEntity(_document, New PropertyChangedEventHandler(AddressOf OnDocumentPropertyChanged), "Document", Relations.DocumentEntityUsingDocumentid, False, New String() {})
+			' When a different document is given, the previous one is detached and signalled before the new one is stored.
+			If Not _document Is relatedEntity Then
+				DesetupSyncDocument(True, True)
+				_document = CType(relatedEntity, DocumentEntity)
+				MyBase.PerformSetupSyncRelatedEntity(_document, New PropertyChangedEventHandler(AddressOf OnDocumentPropertyChanged), "Document", Relations.DocumentEntityUsingDocumentid, False, New String() {})
+			End If
 		End Sub
 
 		''' <summary>Handles property change events of properties in a related entity.</summary>
