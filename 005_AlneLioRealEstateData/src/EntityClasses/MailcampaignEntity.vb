@@ -327,7 +327,7 @@ Namespace EntityClasses
 
             ' Compares against this entity's key as it is at call time. A later change to
             ' Mailcampaignid does not affect a bucket that has already been returned.
-            filter.PredicateExpression.Add(New FieldCompareValuePredicate(MailcampaignFields.Mailcampaignid, Nothing, ComparisonOperator.Equal, Mailcampaignid))
+            filter.PredicateExpression.Add(New FieldCompareValuePredicate(MailcampaignFields.Mailcampaignid, Nothing, ComparisonOperator.Equal, Mailcampaignid, "__MailcampaignEntity__"))
 
             Return filter
         End Function
