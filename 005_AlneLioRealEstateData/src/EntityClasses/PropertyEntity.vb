@@ -708,15 +708,16 @@ Namespace EntityClasses
 			' reset, before the new one is attached. Passing Nothing therefore leaves the entity
 			' with no area and a reset Area FK.
 			DesetupSyncArea_(True, True)
+			If Not relatedEntity is Nothing Then
+				' The FK field is copied from the new area's key before the area is attached, which
+				' keeps Area and Area_ in agreement. Example: attaching an area whose Areaid is "A1"
+				' sets Area to "A1".
+				Me.Area = DirectCast(relatedEntity, AreaEntity).Areaid
+			End If
 			_area_ = DirectCast(relatedEntity, AreaEntity)
 			' "Areaname" is the only property listed for sync. Its change notifications reach
 			' OnArea_PropertyChanged and are re-raised on this entity.
 			MyBase.PerformSetupSyncRelatedEntity( _area_, New PropertyChangedEventHandler(AddressOf OnArea_PropertyChanged), "Area_", Relations.AreaEntityUsingArea, true, new String() { "Areaname" } )
-			If Not _area_ is Nothing Then
-				' The FK field is copied from the new area's key, which keeps Area and Area_ in
-				' agreement. Example: attaching an area whose Areaid is "A1" sets Area to "A1".
-				Me.Area = _area_.Areaid
-			End If
 		End Sub
 
 		Private Sub OnArea_PropertyChanged(ByVal sender As Object, ByVal e As Global.System.ComponentModel.PropertyChangedEventArgs)
