@@ -400,11 +400,13 @@ Namespace EntityClasses
 		''' <summary>setups the sync logic for member _comparableproperty</summary>
 		''' <param name="relatedEntity">Instance to set as the related entity of type entityType</param>
 		Private Sub SetupSyncComparableproperty(ByVal relatedEntity As IEntity2)
-			' Any current related entity is detached first, with signalling and FK reset both on.
+			' A different current related entity is detached first, with signalling and FK reset both on.
 			' The old entity is told about the change before the new one takes its place.
-			DesetupSyncComparableproperty(True, True)
-			Me._comparableproperty = CType(relatedEntity, ComparablepropertyEntity)
-			Me.PerformSetupSyncRelatedEntity( _comparableproperty, New PropertyChangedEventHandler(AddressOf OnComparablepropertyPropertyChanged), "Comparableproperty", PropertycomparableEntity.Relations.ComparablepropertyEntityUsingComparableid, True, New String() { } )
+			If Not _comparableproperty Is relatedEntity Then
+				DesetupSyncComparableproperty(True, True)
+				Me._comparableproperty = CType(relatedEntity, ComparablepropertyEntity)
+				Me.PerformSetupSyncRelatedEntity( _comparableproperty, New PropertyChangedEventHandler(AddressOf OnComparablepropertyPropertyChanged), "Comparableproperty", PropertycomparableEntity.Relations.ComparablepropertyEntityUsingComparableid, True, New String() { } )
+			End If
 		End Sub
 
 		''' <summary>Handles property changed events of related entity of type 'ComparablepropertyEntity'. These events are always forwarded by the entity that's set in _comparableproperty</summary>
@@ -425,9 +427,11 @@ Namespace EntityClasses
 		''' <summary>setups the sync logic for member _propertylead</summary>
 		''' <param name="relatedEntity">Instance to set as the related entity of type entityType</param>
 		Private Sub SetupSyncPropertylead(ByVal relatedEntity As IEntity2)
-			DesetupSyncPropertylead(True, True)
-			Me._propertylead = CType(relatedEntity, PropertyleadEntity)
-			Me.PerformSetupSyncRelatedEntity( _propertylead, New PropertyChangedEventHandler(AddressOf OnPropertyleadPropertyChanged), "Propertylead", PropertycomparableEntity.Relations.PropertyleadEntityUsingPropertyid, True, New String() { } )
+			If Not _propertylead Is relatedEntity Then
+				DesetupSyncPropertylead(True, True)
+				Me._propertylead = CType(relatedEntity, PropertyleadEntity)
+				Me.PerformSetupSyncRelatedEntity( _propertylead, New PropertyChangedEventHandler(AddressOf OnPropertyleadPropertyChanged), "Propertylead", PropertycomparableEntity.Relations.PropertyleadEntityUsingPropertyid, True, New String() { } )
+			End If
 		End Sub
 
 		''' <summary>Handles property changed events of related entity of type 'PropertyleadEntity'. These events are always forwarded by the entity that's set in _propertylead</summary>
