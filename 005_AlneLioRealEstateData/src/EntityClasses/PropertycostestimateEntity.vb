@@ -391,10 +391,12 @@ Namespace EntityClasses
 			' The old lead is desynced first, which detaches its change handler, signals it and
 			' resets the FK field. Only then is the new reference stored and synced. Reversing the
 			' order would leave the handler on the old lead.
-			Me.DesetupSyncPropertylead_(True, True)
-			Me._propertylead_ = CType(relatedEntity, PropertyleadEntity)
+			If Not Me._propertylead_ Is relatedEntity Then
+				Me.DesetupSyncPropertylead_(True, True)
+				Me._propertylead_ = CType(relatedEntity, PropertyleadEntity)
 
-			Me.PerformSetupSyncRelatedEntity(Me._propertylead_, New PropertyChangedEventHandler(AddressOf OnPropertylead_PropertyChanged), "Propertylead_", PropertycostestimateEntity.Relations.PropertyleadEntityUsingPropertylead, True, New String() {})
+				Me.PerformSetupSyncRelatedEntity(Me._propertylead_, New PropertyChangedEventHandler(AddressOf OnPropertylead_PropertyChanged), "Propertylead_", PropertycostestimateEntity.Relations.PropertyleadEntityUsingPropertylead, True, New String() {})
+			End If
 		End Sub
 
 		''' <summary>Handles property change notifications which are forwarded from related entities.</summary>
