@@ -346,9 +346,11 @@ Namespace EntityClasses
 		Private Sub SetupSyncProperty_(ByVal relatedEntity As IEntity2)
 			' The previous listing is unlinked first, with its side signalled and the FK fields
 			' reset, so a picture is never synced to two listings at once.
-			DesetupSyncProperty_(True, True)
-			_property_ = CType(relatedEntity, PropertyEntity)
-			MyBase.PerformSetupSyncRelatedEntity(_property_, New PropertyChangedEventHandler(AddressOf OnProperty_PropertyChanged), "Property_", PropertypictureEntity.Relations.PropertyEntityUsingPropertyid, True, New String() { })
+			If Not _property_ Is relatedEntity Then
+				DesetupSyncProperty_(True, True)
+				_property_ = CType(relatedEntity, PropertyEntity)
+				MyBase.PerformSetupSyncRelatedEntity(_property_, New PropertyChangedEventHandler(AddressOf OnProperty_PropertyChanged), "Property_", PropertypictureEntity.Relations.PropertyEntityUsingPropertyid, True, New String() { })
+			End If
 		End Sub
 
 		''' <summary>Handles property change events of properties in a related entity.</summary>
