@@ -699,10 +699,12 @@ Namespace EntityClasses
 			Me.Validator = validator
 
 			InitClassMembers()
-			' Every constructor except the deserialization one stamps Createtimestamp with local
-			' DateTime.Now. This includes the one taking existing fields. The stamp is applied
-			' after InitClassMembers, so the fields already exist.
-			Me.Createtimestamp = DateTime.Now
+			' Fields in the New state get Createtimestamp stamped with local DateTime.Now; fields
+			' handed in another state (a fetched row) keep their stored value. The stamp is
+			' applied after InitClassMembers, so the fields already exist.
+			If Me.Fields.State = EntityState.New Then
+				Me.Createtimestamp = DateTime.Now
+			End If
 
 			OnInitialized()
 		End Sub

@@ -476,9 +476,11 @@ Namespace EntityClasses
 			' through a fully set-up instance.
 			InitClassMembers()
 
-			' Now() is local machine time, not UTC. Every constructor except the deserialization
-			' one reaches this line, including the one that receives ready-made fields.
-			Createtimestamp = Now()
+			' Now() is local machine time, not UTC. Only fields in the New state are stamped;
+			' fields handed in another state (a fetched row) keep their stored value.
+			If Me.Fields.State = EntityState.New Then
+				Createtimestamp = Now()
+			End If
 
 			' OnInitialized runs last, after the creation timestamp is set.
 			OnInitialized()

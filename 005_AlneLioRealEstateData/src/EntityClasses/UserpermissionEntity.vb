@@ -423,9 +423,11 @@ Namespace EntityClasses
 			InitClassMembers()
 
 			' Every constructor except the deserializing one passes through here. Createtimestamp
-			' is therefore set to local time, DateTime.Now, even when a fields object was
-			' supplied.
-			Me.Createtimestamp = DateTime.Now
+			' is set to local time, DateTime.Now, only for fields in the New state; a fetched row
+			' keeps its stored value.
+			If Me.Fields.State = EntityState.New Then
+				Me.Createtimestamp = DateTime.Now
+			End If
 			
 
 			OnInitialized()
