@@ -299,7 +299,7 @@ Namespace EntityClasses
 			' same alias so they refer to the same joined rows.
 			toReturn.Relations.Add(Relations.ContactreminderEntityUsingReminder, "__ReminderEntity__", "Contactreminder_", JoinHint.None)
 			toReturn.Relations.Add(ContactreminderEntity.Relations.ContactEntityUsingContact, "Contactreminder_", String.Empty, JoinHint.None)
-			toReturn.PredicateExpression.Add(New FieldCompareValuePredicate(AlneLio.RealEstate.Data.HelperClasses.ReminderFields.Reminderid, Nothing, ComparisonOperator.Equal, Me.Reminderid))
+			toReturn.PredicateExpression.Add(New FieldCompareValuePredicate(AlneLio.RealEstate.Data.HelperClasses.ReminderFields.Reminderid, Nothing, ComparisonOperator.Equal, Me.Reminderid, "__ReminderEntity__"))
 
 			Return toReturn
 		End Function
@@ -310,7 +310,7 @@ Namespace EntityClasses
 			' "Propertyreminder_" link rows to the property leads.
 			toReturn.Relations.Add(Relations.PropertyreminderEntityUsingReminder, "__ReminderEntity__", "Propertyreminder_", JoinHint.None)
 			toReturn.Relations.Add(PropertyreminderEntity.Relations.PropertyleadEntityUsingPropertylead, "Propertyreminder_", String.Empty, JoinHint.None)
-			toReturn.PredicateExpression.Add(New FieldCompareValuePredicate(AlneLio.RealEstate.Data.HelperClasses.ReminderFields.Reminderid, Nothing, ComparisonOperator.Equal, Me.Reminderid))
+			toReturn.PredicateExpression.Add(New FieldCompareValuePredicate(AlneLio.RealEstate.Data.HelperClasses.ReminderFields.Reminderid, Nothing, ComparisonOperator.Equal, Me.Reminderid, "__ReminderEntity__"))
 
 			Return toReturn
 		End Function
