@@ -54,7 +54,7 @@ Partial Public Class RepairEntity
 			' own key through the join.
 			bucket.Relations.Add(Relations.RepairbidEntityUsingRepair, "__RepairEntity__", "Repairbid_", JoinHint.None)
 			bucket.Relations.Add(RepairbidEntity.Relations.ContactEntityUsingContact, "Repairbid_", String.Empty, JoinHint.None)
-			bucket.PredicateExpression.Add(RepairFields.Repairid = Repairid)
+			bucket.PredicateExpression.Add(New FieldCompareValuePredicate(RepairFields.Repairid, Nothing, ComparisonOperator.Equal, Me.Repairid, "__RepairEntity__"))
 
 			Return bucket
 		End Function
@@ -68,7 +68,7 @@ Partial Public Class RepairEntity
 			' predicate filters on this repair's own key.
 			bucket.Relations.Add(Relations.NoteEntityUsingRepair, "__RepairEntity__", "Note_", JoinHint.None)
 			bucket.Relations.Add(NoteEntity.Relations.LienEntityUsingLien, "Note_", String.Empty, JoinHint.None)
-			bucket.PredicateExpression.Add(RepairFields.Repairid = Repairid)
+			bucket.PredicateExpression.Add(New FieldCompareValuePredicate(RepairFields.Repairid, Nothing, ComparisonOperator.Equal, Me.Repairid, "__RepairEntity__"))
 
 			Return bucket
 		End Function
@@ -83,7 +83,7 @@ Partial Public Class RepairEntity
 			' repair's own key.
 			bucket.Relations.Add(Relations.RepairmaterialEntityUsingRepair, "__RepairEntity__", "Repairmaterial_", JoinHint.None)
 			bucket.Relations.Add(RepairmaterialEntity.Relations.MaterialEntityUsingMaterial, "Repairmaterial_", String.Empty, JoinHint.None)
-			bucket.PredicateExpression.Add(RepairFields.Repairid = Repairid)
+			bucket.PredicateExpression.Add(New FieldCompareValuePredicate(RepairFields.Repairid, Nothing, ComparisonOperator.Equal, Me.Repairid, "__RepairEntity__"))
 
 			Return bucket
 		End Function
