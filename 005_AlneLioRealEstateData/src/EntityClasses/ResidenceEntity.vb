@@ -402,11 +402,13 @@ Namespace EntityClasses
 		Private Sub SetupSyncContact_(  ByVal relatedEntity As IEntity2)
 			' The previous contact is unhooked, signalled and its key field reset before the new
 			' one is stored, so a residence never stays registered with two contacts.
+			If Not _contact_ Is relatedEntity Then
 			DesetupSyncContact_(True, True)
 			_contact_ = CType(relatedEntity, ContactEntity)
 			' No contact property names are passed, so no contact change is copied into this
 			' entity.
 			PerformSetupSyncRelatedEntity( _contact_, New PropertyChangedEventHandler( AddressOf OnContact_PropertyChanged ), "Contact_", ResidenceEntity.Relations.ContactEntityUsingContact, True, New String() { } )
+			End If
 		End Sub
 		
 		
