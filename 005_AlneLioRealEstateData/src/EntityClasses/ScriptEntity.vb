@@ -536,8 +536,8 @@ Namespace EntityClasses
 		''' <param name="signalRelatedEntity">If set to true, it will call the related entity's UnsetRelatedEntity method</param>
 		''' <param name="resetFKFields">if set to true it will reset the FK fields to the default value</param>
 		Private Sub DesetupSyncDocument(ByVal signalRelatedEntity As Boolean, ByVal resetFKFields As Boolean)
-			' The index array names the fields that are reset when resetFKFields is true. The flag
-			' after "Script" is passed through to the base logic unchanged.
+			' The flag after "Script" is False whatever resetFKFields says: field 0 is Scriptid, this
+			' script's own key, which the document shares; clearing it would wipe the script's key.
 			Me.PerformDesetupSyncRelatedEntity( _
 					_document, New PropertyChangedEventHandler(AddressOf OnDocumentPropertyChanged), "Document", _
 					Relations.DocumentEntityUsingDocumentid, False, signalRelatedEntity, "Script", False, New Integer() {0})
@@ -549,12 +549,14 @@ Namespace EntityClasses
 		Private Sub SetupSyncDocument(ByVal relatedEntity As IEntity2)
 			' Any previous document is unhooked first, so its change handler and back-reference do
 			' not stay attached when a new one is set.
-			DesetupSyncDocument(True, True)
+			If Not _document Is relatedEntity Then
+				DesetupSyncDocument(True, True)
 
-			_document = CType(relatedEntity, DocumentEntity)
-			Me.PerformSetupSyncRelatedEntity( _
-				_document, New PropertyChangedEventHandler(AddressOf OnDocumentPropertyChanged), "Document", _
-				Relations.DocumentEntityUsingDocumentid, False, New String() {})
+				_document = CType(relatedEntity, DocumentEntity)
+				Me.PerformSetupSyncRelatedEntity( _
+					_document, New PropertyChangedEventHandler(AddressOf OnDocumentPropertyChanged), "Document", _
+					Relations.DocumentEntityUsingDocumentid, False, New String() {})
+			End If
 		End Sub
 
 		''' <summary>Handles property change notifications which are forwarded from the related entity of type Document</summary>
