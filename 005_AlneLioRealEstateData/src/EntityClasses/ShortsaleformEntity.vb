@@ -337,7 +337,7 @@ Namespace EntityClasses
         Public Shared ReadOnly Property PrefetchPathLien() As IPrefetchPathElement2
             Get
                 ' The lien is prefetched as one-to-one over Shortsale. The document below is
-                ' prefetched as many-to-one.
+                ' prefetched as one-to-one too.
                 Return New PrefetchPathElement2(New EntityCollection(EntityFactoryCache2.GetEntityFactory(GetType(LienEntityFactory))), Relations.LienEntityUsingShortsale, CInt(EntityType.ShortsaleformEntity), CInt(EntityType.LienEntity), 0, Nothing, Nothing, Nothing, Nothing, "Lien", SD.LLBLGen.Pro.ORMSupportClasses.RelationType.OneToOne)
             End Get
         End Property
@@ -346,7 +346,7 @@ Namespace EntityClasses
         ''' <returns>IPrefetchPathElement instance to be used in a prefetch path</returns>
         Public Shared ReadOnly Property PrefetchPathDocument() As IPrefetchPathElement2
             Get
-                Return New PrefetchPathElement2(New EntityCollection(EntityFactoryCache2.GetEntityFactory(GetType(DocumentEntityFactory))), Relations.DocumentEntityUsingDocumentid, CInt(EntityType.ShortsaleformEntity), CInt(EntityType.DocumentEntity), 0, Nothing, Nothing, Nothing, Nothing, "Document", SD.LLBLGen.Pro.ORMSupportClasses.RelationType.ManyToOne)
+                Return New PrefetchPathElement2(New EntityCollection(EntityFactoryCache2.GetEntityFactory(GetType(DocumentEntityFactory))), Relations.DocumentEntityUsingDocumentid, CInt(EntityType.ShortsaleformEntity), CInt(EntityType.DocumentEntity), 0, Nothing, Nothing, Nothing, Nothing, "Document", SD.LLBLGen.Pro.ORMSupportClasses.RelationType.OneToOne)
             End Get
         End Property
 
