@@ -398,12 +398,14 @@ Namespace EntityClasses
 		''' <summary>setups the sync logic for member _lender_ </summary>
 		Private Sub SetupSyncLender_(ByVal relatedEntity As IEntity2)
             ' Any previously linked lender is detached first, signalling it and clearing the
-            ' Lender field, before the new one is stored. Passing the same lender again still runs
-            ' that detach.
+            ' Lender field, before the new one is stored. Passing the same lender again leaves
+            ' the link as it is.
+            If Not Me._lender_ Is relatedEntity Then
             DesetupSyncLender_(true, True)
             Me._lender_ = CType(relatedEntity, LenderEntity)
 
 			Me.PerformSetupSyncRelatedEntity( _lender_, new System.ComponentModel.PropertyChangedEventHandler(AddressOf OnLender_PropertyChanged), "Lender_", Relations.LenderEntityUsingLender, True, New String() {})
+            End If
 		End Sub
 
 		''' <summary>Handles property changed events of _lender_</summary>
@@ -440,10 +442,12 @@ Namespace EntityClasses
 		Private Sub SetupSyncDocument(ByVal relatedEntity As IEntity2)
             ' Detaches any current document before storing the new one. Because of the fixed False
             ' above, the key is not cleared by this step.
+            If Not Me._document Is relatedEntity Then
             DesetupSyncDocument(true, True)
             Me._document = CType(relatedEntity, DocumentEntity)
 
 			Me.PerformSetupSyncRelatedEntity( _document, new System.ComponentModel.PropertyChangedEventHandler(AddressOf OnDocumentPropertyChanged), "Document", Relations.DocumentEntityUsingDocumentid, False, New String() {})
+            End If
 		End Sub
 
 		''' <summary>Handles property changed events of _document</summary>
