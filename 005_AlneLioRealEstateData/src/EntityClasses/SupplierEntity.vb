@@ -300,7 +300,7 @@ Namespace EntityClasses
 			' Add breaks the join to Material.
 			bucket.Relations.Add(SupplierEntity.Relations.SuppliermaterialEntityUsingSupplier, "__SupplierEntity__", "Suppliermaterial_", JoinHint.None)
 			bucket.Relations.Add(SuppliermaterialEntity.Relations.MaterialEntityUsingMaterial, "Suppliermaterial_", string.Empty, JoinHint.None)
-			bucket.PredicateExpression.Add(new FieldCompareValuePredicate(SupplierFields.Supplierid, Nothing, ComparisonOperator.Equal, Supplierid))
+			bucket.PredicateExpression.Add(new FieldCompareValuePredicate(SupplierFields.Supplierid, Nothing, ComparisonOperator.Equal, Supplierid, "__SupplierEntity__"))
 
 			Return bucket
 		End Function
