@@ -612,11 +612,13 @@ Namespace EntityClasses
         ''' <param name="relatedEntity">The DocumentEntity to relate to this TemplateEntity</param>
         Private Sub SetupSyncDocument(ByVal relatedEntity As IEntity2)
             ' Any previous document is released first, with its back reference signalled, so its
-            ' property-changed handler is removed before the new one is attached. This also runs
+            ' property-changed handler is removed before the new one is attached. Nothing happens
             ' when the same document is set again.
-            Me.DesetupSyncDocument(True, True)
-            _document = CType(relatedEntity, DocumentEntity)
-            Me.PerformSetupSyncRelatedEntity(_document, New PropertyChangedEventHandler(AddressOf OnDocumentPropertyChanged), "Document", Relations.DocumentEntityUsingDocumentid, False, New String() {})
+            If Not _document Is relatedEntity Then
+                Me.DesetupSyncDocument(True, True)
+                _document = CType(relatedEntity, DocumentEntity)
+                Me.PerformSetupSyncRelatedEntity(_document, New PropertyChangedEventHandler(AddressOf OnDocumentPropertyChanged), "Document", Relations.DocumentEntityUsingDocumentid, False, New String() {})
+            End If
         End Sub
 
         ''' <summary>Handles property changed events of related entity of type 'DocumentEntity'</summary>
