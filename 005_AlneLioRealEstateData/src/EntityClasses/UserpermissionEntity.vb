@@ -393,9 +393,11 @@ Namespace EntityClasses
 			' The old user is desynced first, with signal and FK reset, so its PropertyChanged
 			' handler is removed before _user_ is replaced. Skipping this would leave the old user
 			' still raising into this entity.
-			DesetupSyncUser_(True, True)
-			_user_ = CType(relatedEntity, UserEntity)
-			PerformSetupSyncRelatedEntity( _user_, New PropertyChangedEventHandler(AddressOf OnUser_PropertyChanged), "User_", UserpermissionEntity.Relations.UserEntityUsingUser, True, New String() { }) 
+			If Not _user_ Is relatedEntity Then
+				DesetupSyncUser_(True, True)
+				_user_ = CType(relatedEntity, UserEntity)
+				PerformSetupSyncRelatedEntity( _user_, New PropertyChangedEventHandler(AddressOf OnUser_PropertyChanged), "User_", UserpermissionEntity.Relations.UserEntityUsingUser, True, New String() { }) 
+			End If
 		End Sub
 
 		
