@@ -160,13 +160,18 @@ Namespace Firebird
 			End If
 			command.CommandType = CommandType.StoredProcedure
 			Dim dataAdapter As FbDataAdapter = DirectCast(Me.CreateNewPhysicalDataAdapter(), FbDataAdapter)
-			dataAdapter.SelectCommand = command
-			For i As Integer = 0 To parameters.Length - 1
-				If parameters(i) IsNot Nothing Then
-					command.Parameters.Add(parameters(i))
-				End If
-			Next
-			dataAdapter.Fill(dataSetToFill)
+			Try
+				dataAdapter.SelectCommand = command
+				For i As Integer = 0 To parameters.Length - 1
+					If parameters(i) IsNot Nothing Then
+						command.Parameters.Add(parameters(i))
+					End If
+				Next
+				dataAdapter.Fill(dataSetToFill)
+			Finally
+				dataAdapter.Dispose()
+				command.Dispose()
+			End Try
 			' Always True, because failures throw.
 			Return True
 		End Function
