@@ -55,7 +55,7 @@ Public Class PropertyReportBuilder
         Try
             Using adapter As New DataAccessAdapter
                 adapter.ConnectionString = Database.Connection
-                adapter.FetchTypedList(PropertyReport.GetFieldsInfo, PropertyReport, PropertyReportFilter)
+                adapter.FetchTypedList(PropertyReport.GetFieldsInfo, PropertyReport, PropertyReportFilter, 0, False)
                 adapter.FetchTypedList(SellerReport.GetFieldsInfo, SellerReport, SellerReportFilter)
                 adapter.FetchTypedList(ComparableReport.GetFieldsInfo, ComparableReport, ComparableFilter)
                 adapter.FetchTypedList(LienReport.GetFieldsInfo, LienReport, LienFilter)
