@@ -252,7 +252,7 @@ Namespace RelationClasses
 			Get
 				' No mapped field name is given, because this relation joins Buyer to its Contact
 				' supertype rather than exposing a related object.
-				Dim relation As IEntityRelation = New EntityRelation(SD.LLBLGen.Pro.ORMSupportClasses.RelationType.OneToMany, False)
+				Dim relation As IEntityRelation = New EntityRelation(SD.LLBLGen.Pro.ORMSupportClasses.RelationType.OneToOne, False)
 				' Contact.Contactid pairs with Buyer.Buyerid, so a buyer's Buyerid must equal the
 				' Contactid of its contact row. For example, buyer 42 reads its contact columns
 				' from contact 42.
