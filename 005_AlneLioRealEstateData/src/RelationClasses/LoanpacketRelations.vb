@@ -23,7 +23,7 @@ Namespace RelationClasses
 
 		Public Overridable ReadOnly Property LoandocumentEntityUsingLoanpacket() As IEntityRelation
 			Get
-				Dim relation As IEntityRelation = New EntityRelation(RelationType.OneToOne, "Loandocument", True)
+				Dim relation As IEntityRelation = New EntityRelation(RelationType.OneToMany, "Loandocument", True)
 
 				' Same field pair as LoandocumentRelations.LoanpacketEntityUsingLoanpacket, seen
 				' from the other end. Changing one side's fields without the other leaves the two
