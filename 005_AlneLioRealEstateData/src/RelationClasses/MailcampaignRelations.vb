@@ -24,7 +24,7 @@ Namespace RelationClasses
 			Get
 				' True because Mailcampaign is the start entity and holds the primary key
 				' Mailcampaignid.
-				Dim relation As IEntityRelation = New EntityRelation(RelationType.OneToOne, "Mailcampaignletter", True)
+				Dim relation As IEntityRelation = New EntityRelation(RelationType.OneToMany, "Mailcampaignletter", True)
 
 				relation.AddEntityFieldPair(MailcampaignFields.Mailcampaignid, MailcampaignletterFields.Mailcampaign)
 				relation.InheritanceInfoPkSideEntity = InheritanceInfoProviderSingleton.GetInstance().GetInheritanceInfo("MailcampaignEntity", True)
