@@ -50,7 +50,9 @@ Public Class SellerReportBuilder
             Using adapter As New DataAccessAdapter
                 adapter.ConnectionString = Database.Connection
 
-                adapter.FetchTypedList(listSeller.GetFieldsInfo(), listSeller, sid)
+                If items.Count > 0 Then
+                    adapter.FetchTypedList(listSeller.GetFieldsInfo(), listSeller, sid)
+                End If
 
                 ' The property filter is built from the fetched seller rows, so it must come after
                 ' the seller fetch.
@@ -59,7 +61,9 @@ Public Class SellerReportBuilder
                 Next
 
                 ' Fetch data FROM the database directly into the table filtered by the predicate bucket.
-                adapter.FetchTypedList(listProperty.GetFieldsInfo(), listProperty, pid)
+                If listSeller.Rows.Count > 0 Then
+                    adapter.FetchTypedList(listProperty.GetFieldsInfo(), listProperty, pid)
+                End If
 
 
                 adapter.CloseConnection()
