@@ -20,7 +20,7 @@ Public Class dlgProgress
     End Property
     Public Property LabelPosition() As HorzAlignment
         Get
-            Return lblMessage.Appearance.HAlignment
+            Return lblMessage.Appearance.TextOptions.HAlignment
         End Get
         Set(ByVal value As HorzAlignment)
             lblMessage.Appearance.TextOptions.HAlignment = value
