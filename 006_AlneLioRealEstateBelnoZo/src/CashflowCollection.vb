@@ -172,8 +172,19 @@ Public Class CashflowCollection
     '3) Base List get's reset to Original
     Protected Overrides Sub RemoveSortCore()
 
-        'reset our sorted ArrayList with the original
-        ResetList(m_OriginalList)
+        'reset our sorted ArrayList with the original, keeping only items still present
+        'and appending any added since the snapshot
+        If m_OriginalList IsNot Nothing Then
+            Dim Restored As New ArrayList()
+            For Each Item As CashflowYear In m_OriginalList
+                If Me.Items.Contains(Item) Then Restored.Add(Item)
+            Next
+            For Each Item As CashflowYear In Me.Items
+                If Not Restored.Contains(Item) Then Restored.Add(Item)
+            Next
+            ResetList(Restored)
+            m_OriginalList = Nothing
+        End If
 
         'reset everything to previous state
         m_SortDirection = ListSortDirection.Ascending
