@@ -212,8 +212,8 @@ Public Class InterfaceLayout
     End Sub
 
     Public Shared Sub DeleteLayout(ByVal LayoutName As String, ByVal path As String)
-        If System.IO.File.Exists(Database.DirectoryPath & LayoutName) Then
-            System.IO.File.Delete(Database.DirectoryPath & LayoutName)
+        If System.IO.File.Exists(path & LayoutName) Then
+            System.IO.File.Delete(path & LayoutName)
         End If
     End Sub
 #End Region
@@ -262,6 +262,7 @@ Public Class PrintItem
     Public Shared Sub PrintLetter(ByVal Contacts As IEntityCollection2)
 
         dlg = New dlgTemplateSelection(New EntityCollection(Of EntityClasses.LettertemplateEntity))
+        Try
 
         If dlg.ShowDialog() = Windows.Forms.DialogResult.OK Then
             If dlg.SelectedTemplates Is Nothing Then Exit Sub
@@ -273,6 +274,9 @@ Public Class PrintItem
                 DevExpress.XtraEditors.XtraMessageBox.Show(ex.ToString, "Letter Merge Error")
             End Try
         End If
+        Finally
+            dlg.Dispose()
+        End Try
 
     End Sub
 
@@ -283,6 +287,7 @@ Public Class PrintItem
 
         dlg = New dlgTemplateSelection(New EntityCollection(Of EntityClasses.EnvelopeEntity))
 
+        Try
         If dlg.ShowDialog() = Windows.Forms.DialogResult.OK Then
             If dlg.SelectedTemplate Is Nothing Then Exit Sub
             ' Template loading and merge errors are shown to the user and not rethrown, so callers
@@ -294,6 +299,9 @@ Public Class PrintItem
                 DevExpress.XtraEditors.XtraMessageBox.Show(ex.ToString, "Envelope Merge Error")
             End Try
         End If
+        Finally
+            dlg.Dispose()
+        End Try
     End Sub
 
     ''' <summary>
@@ -305,6 +313,7 @@ Public Class PrintItem
 
         dlg = New dlgTemplateSelection(New EntityCollection(Of EntityClasses.ShortsaletemplateEntity))
 
+        Try
         If dlg.ShowDialog() = Windows.Forms.DialogResult.OK Then
             If dlg.SelectedTemplate Is Nothing Then Exit Sub
             Try
@@ -314,6 +323,9 @@ Public Class PrintItem
                 DevExpress.XtraEditors.XtraMessageBox.Show(ex.ToString, "Form Merge Error")
             End Try
         End If
+        Finally
+            dlg.Dispose()
+        End Try
     End Sub
 
     Public Shared Sub PrintPurchaseForm(ByVal Propertylead As PropertyleadEntity)
@@ -321,6 +333,7 @@ Public Class PrintItem
 
         dlg = New dlgTemplateSelection(New EntityCollection(Of EntityClasses.PurchasetemplateEntity))
 
+        Try
         If dlg.ShowDialog() = Windows.Forms.DialogResult.OK Then
             If dlg.SelectedTemplate Is Nothing Then Exit Sub
             Try
@@ -330,6 +343,9 @@ Public Class PrintItem
                 DevExpress.XtraEditors.XtraMessageBox.Show(ex.ToString, "Form Merge Error")
             End Try
         End If
+        Finally
+            dlg.Dispose()
+        End Try
     End Sub
 
     ''' <summary>
@@ -341,6 +357,7 @@ Public Class PrintItem
 
         dlg = New dlgTemplateSelection(New EntityCollection(Of EntityClasses.PurchasetemplateEntity))
 
+        Try
         If dlg.ShowDialog() = Windows.Forms.DialogResult.OK Then
             If dlg.SelectedTemplate Is Nothing Then Exit Sub
             Try
@@ -350,6 +367,9 @@ Public Class PrintItem
                 DevExpress.XtraEditors.XtraMessageBox.Show(ex.ToString, "Offer Merge Error")
             End Try
         End If
+        Finally
+            dlg.Dispose()
+        End Try
     End Sub
 
     Public Shared Sub PrintSellingForm(ByVal Propertylead As PropertyleadEntity)
@@ -357,6 +377,7 @@ Public Class PrintItem
 
         dlg = New dlgTemplateSelection(New EntityCollection(Of EntityClasses.SellingtemplateEntity))
 
+        Try
         If dlg.ShowDialog() = Windows.Forms.DialogResult.OK Then
             If dlg.SelectedTemplate Is Nothing Then Exit Sub
             Try
@@ -366,6 +387,9 @@ Public Class PrintItem
                 DevExpress.XtraEditors.XtraMessageBox.Show(ex.ToString, "Form Merge Error")
             End Try
         End If
+        Finally
+            dlg.Dispose()
+        End Try
     End Sub
 
     ''' <summary>
@@ -376,6 +400,7 @@ Public Class PrintItem
 
         dlg = New dlgTemplateSelection(New EntityCollection(Of EntityClasses.SellingtemplateEntity))
 
+        Try
         If dlg.ShowDialog() = Windows.Forms.DialogResult.OK Then
             If dlg.SelectedTemplate Is Nothing Then Exit Sub
             Try
@@ -385,6 +410,9 @@ Public Class PrintItem
                 DevExpress.XtraEditors.XtraMessageBox.Show(ex.ToString, "Offer Merge Error")
             End Try
         End If
+        Finally
+            dlg.Dispose()
+        End Try
     End Sub
 
 #Region "Print Charts"
@@ -410,6 +438,7 @@ Public Class PrintItem
                 chartDlg = New dlgChartSelection(New EntityCollection(Of EntityClasses.ComparableChartEntity))
         End Select
 
+        Try
         If chartDlg.ShowDialog() = Windows.Forms.DialogResult.OK Then
             If chartDlg.SelectedChart Is Nothing Then Exit Sub
             ' The chart form is modeless, so this method returns at once. Clearing the local
@@ -418,6 +447,9 @@ Public Class PrintItem
             frm.Show()
             frm = Nothing
         End If
+        Finally
+            chartDlg.Dispose()
+        End Try
         chartDlg = Nothing
 
     End Sub
@@ -448,6 +480,7 @@ Public Class PrintItem
                 reportDlg = New dlgReportSelection(New EntityCollection(Of EntityClasses.ComparableReportEntity))
         End Select
 
+        Try
         If reportDlg.ShowDialog() = Windows.Forms.DialogResult.OK Then
             If reportDlg.SelectedReport Is Nothing Then Exit Sub
             Try
@@ -459,6 +492,9 @@ Public Class PrintItem
                 XtraMessageBox.Show(ex.ToString, "Error Loading Report")
             End Try
         End If
+        Finally
+            reportDlg.Dispose()
+        End Try
         reportDlg = Nothing
     End Sub
 #End Region
