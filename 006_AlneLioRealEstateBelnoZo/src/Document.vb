@@ -2,7 +2,7 @@ Public Class Document
     Public Shared Function ConvertToByte(ByVal Filename As String) As Byte()
         Try
             ' Create an instance of the FileStream object to read file to stream
-            Dim objStream As New System.IO.FileStream(Filename, System.IO.FileMode.OpenOrCreate, System.IO.FileAccess.Read)
+            Dim objStream As New System.IO.FileStream(Filename, System.IO.FileMode.Open, System.IO.FileAccess.Read)
             
             'set book size to value of stream
             Dim imageSize As Long = objStream.Length
@@ -28,12 +28,13 @@ Public Class Document
     Public Shared Function OpenFile(ByVal FileName As String, ByVal document As Data.EntityClasses.DocumentEntity) As Boolean
         Try
             ' Write the document's contents to the file.
-            Dim fsmOutputFile As New System.IO.FileStream( _
+            Using fsmOutputFile As New System.IO.FileStream( _
                 FileName, System.IO.FileMode.Create)
 
             fsmOutputFile.Write(document.File, 0, Convert.ToInt32(document.File.Length))
             fsmOutputFile.Seek(0, System.IO.SeekOrigin.Begin)
             fsmOutputFile.Close()
+            End Using
 
             Return True
         Catch excArgument As System.Exception
