@@ -46,6 +46,8 @@ Public Class Encrypt
 
         ' Always close the stream to free memory
         encryptStream.Close()
+        objEncryptor.Dispose()
+        desProvider.Dispose()
         Return returnValue
     End Function
 
@@ -80,6 +82,7 @@ Public Class Encrypt
                 System.Security.Cryptography. _
                     CryptoStreamMode.Write)
 
+        Try
         ' Write the inputInBytes to the encrypt stream
         decryptStream.Write(inputInBytes, 0, inputInBytes.Length)
         decryptStream.FlushFinalBlock()
@@ -97,5 +100,13 @@ Public Class Encrypt
         decryptStream.Close()
 
         Return New System.Text.UTF8Encoding().GetString(returnValue)
+        Finally
+            Try
+                decryptStream.Dispose()
+            Finally
+                objTransform.Dispose()
+                desProvider.Dispose()
+            End Try
+        End Try
     End Function
 End Class
