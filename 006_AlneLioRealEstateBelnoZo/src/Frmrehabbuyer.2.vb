@@ -158,6 +158,7 @@ Partial Public Class frmRehabBuyer
     Public Sub Save()
 
         Try
+            uow = New SD.LLBLGen.Pro.ORMSupportClasses.UnitOfWork2
 
             ' DirtyEntities is checked first so an unchanged collection is never walked. The
             ' per-item IsDirty test still matters because the loop visits every member.
