@@ -57,6 +57,7 @@ Public MustInherit Class Import
             _File = value
             ' Setting File reopens the parser at the start of the file. Set it before
             ' SetFileFields, which consumes the header line, and before LoadCollection.
+            If Parser IsNot Nothing Then Parser.Close()
             Parser = New Microsoft.VisualBasic.FileIO.TextFieldParser(_File)
         End Set
     End Property
@@ -132,21 +133,20 @@ Public MustInherit Class Import
                     ' and "7.5%" becomes "7.5".
                     S = S.TrimStart("$"c, "%"c)
                     S = S.TrimEnd("$"c, "%"c)
-                    If Not Item.MappedField = Nothing Then
+                    If Item.MappedField IsNot Nothing Then
                         Try
-                            ' Conversion follows the target field's .NET type. Int16 and Int64
-                            ' also go through CInt, so text outside the Int32 range raises
-                            ' OverflowException and reaches the general Catch below, not the
-                            ' retry prompt.
+                            ' Conversion follows the target field's .NET type. Text outside the
+                            ' target integer range raises OverflowException and reaches the
+                            ' general Catch below, not the retry prompt.
                             Select Case Type.GetTypeCode(Entity.Fields(CInt(Item.MappedField)).DataType)
                                 Case TypeCode.Decimal
                                     Entity.Fields(CInt(Item.MappedField)).CurrentValue = CDec(S)
                                 Case TypeCode.Int32
                                     Entity.Fields(CInt(Item.MappedField)).CurrentValue = CInt(S)
                                 Case TypeCode.Int16
-                                    Entity.Fields(CInt(Item.MappedField)).CurrentValue = CInt(S)
+                                    Entity.Fields(CInt(Item.MappedField)).CurrentValue = CShort(S)
                                 Case TypeCode.Int64
-                                    Entity.Fields(CInt(Item.MappedField)).CurrentValue = CInt(S)
+                                    Entity.Fields(CInt(Item.MappedField)).CurrentValue = CLng(S)
                                 Case TypeCode.Boolean
                                     Entity.Fields(CInt(Item.MappedField)).CurrentValue = CBool(S)
                                 Case TypeCode.DateTime
@@ -184,6 +184,7 @@ Public MustInherit Class Import
                 Next
                 Entities.Add(Entity)
             End While
+            Parser.Close()
             XtraMessageBox.Show("Information was imported successfully ", "Import", MessageBoxButtons.OK, MessageBoxIcon.Information)
         Catch ex As Exception
             XtraMessageBox.Show(ex.ToString, "Mapping Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
