@@ -60,6 +60,7 @@ Public MustInherit Class ImportBuilder
         File = value
         ' A new parser is opened on every file change, so reading restarts at the first line
         ' of the newly chosen file.
+        If Parser IsNot Nothing Then Parser.Close()
         Parser = New Microsoft.VisualBasic.FileIO.TextFieldParser(File)
     End Sub
 
