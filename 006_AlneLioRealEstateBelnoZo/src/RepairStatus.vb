@@ -73,6 +73,7 @@ Public Class RepairStatus
 
         Control.Appointments.Mappings.Label = "Repairtype"
         Control.Appointments.Mappings.Start = "Startdate"
+        Control.Appointments.Mappings.End = "Enddate"
         Control.Appointments.Mappings.Status = "Status"
         Control.Appointments.Mappings.Subject = "Repairname"
 
