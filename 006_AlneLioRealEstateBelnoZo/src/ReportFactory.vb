@@ -160,6 +160,7 @@ Public Class ReportFactory
 
         ' Also reached when ReportItem is a plain ReportEntity that matches no case, even though
         ' its layout loaded.
+        rptTmp.Dispose()
         Return Nothing
 
     End Function
