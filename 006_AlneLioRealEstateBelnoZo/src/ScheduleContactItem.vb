@@ -25,7 +25,7 @@ Public Class ScheduleContactItem
 
     End Sub
     Public Sub SetLetterSchedule()
-        Dim uForm As New dlgLetterSelection
+        Using uForm As New dlgLetterSelection
         If uForm.ShowDialog = Windows.Forms.DialogResult.OK Then
             Try
 
@@ -60,9 +60,10 @@ Public Class ScheduleContactItem
             End Try
 
         End If
+        End Using
     End Sub
     Public Sub SetMailCampaign()
-        Dim uForm As New dlgMailCampaignSelection
+        Using uForm As New dlgMailCampaignSelection
         If uForm.ShowDialog = Windows.Forms.DialogResult.OK Then
 
             Dim formtemp As AlneLio.RealEstate.Data.EntityClasses.MailcampaignEntity = uForm.SelectedCampaign
@@ -120,6 +121,7 @@ Public Class ScheduleContactItem
                 lmContact = Nothing
             End Try
         End If
+        End Using
 
     End Sub
     Public Sub SetReminders()
