@@ -59,7 +59,8 @@ Public MustInherit Class TigerCollectionBase
             ' The property named by keymember must exist on each item's runtime type. SortedList
             ' throws on a duplicate or Nothing key.
             key = item.GetType().GetProperty(keymember).GetValue(item, Nothing)
-            keys.Add(key, List.Add(item))
+            keys.Add(key, List.Count)
+            List.Add(item)
             idxs.Add(keys.Item(key))
         Next
         Return CType(idxs.ToArray(GetType(Integer)), Integer())
@@ -70,7 +71,8 @@ Public MustInherit Class TigerCollectionBase
         Dim item, key As Object
         For Each item In Items
             key = item.GetType().GetProperty(keymember).GetValue(item, Nothing)
-            keys.Add(key, List.Add(item))
+            keys.Add(key, List.Count)
+            List.Add(item)
             idxs.Add(keys.Item(key))
         Next
         Return CType(idxs.ToArray(GetType(Integer)), Integer())
@@ -79,12 +81,14 @@ Public MustInherit Class TigerCollectionBase
     Protected Function Add(ByVal Item As Object) As Integer
         Dim key As Object
         key = Item.GetType().GetProperty(keymember).GetValue(Item, Nothing)
-        keys.Add(key, List.Add(Item))
+        keys.Add(key, List.Count)
+        List.Add(Item)
         Return CInt(keys.Item(key))
     End Function
 
     Protected Function Add(ByVal Item As Object, ByVal Key As Object) As Integer
-        keys.Add(Key, List.Add(Item))
+        keys.Add(Key, List.Count)
+        List.Add(Item)
         Return CInt(keys.Item(Key))
     End Function
 
@@ -101,8 +105,8 @@ Public MustInherit Class TigerCollectionBase
     End Property
 
     Protected Sub Remove(ByVal Item As Object)
-        Dim index As Integer = keys.IndexOfValue(Me.IndexOf(Item))
-        keys.RemoveAt(keys.IndexOfValue(Me.IndexOf(Item)))
+        Dim index As Integer = List.IndexOf(Item)
+        keys.RemoveAt(keys.IndexOfValue(index))
         List.Remove(Item)
         DecreaseIndexes(index)
     End Sub
@@ -139,12 +143,14 @@ Public MustInherit Class TigerCollectionBase
         ' Shifting has to run before keys.Add, or the new key's index would be shifted too.
         ' Example: with stored indexes 0,1,2,3, inserting at 2 gives 0,1,3,4, and the new key gets
         ' 2.
+        If keys.Contains(key) Then Throw New ArgumentException("An item with the same key has already been added.")
         Me.IncreaseIndexes(Index)
         keys.Add(key, Index)
         List.Insert(Index, Item)
     End Sub
 
     Protected Sub Insert(ByVal Index As Integer, ByVal Item As Object, ByVal Key As Object)
+        If keys.Contains(Key) Then Throw New ArgumentException("An item with the same key has already been added.")
         Me.IncreaseIndexes(Index)
         keys.Add(Key, Index)
         List.Insert(Index, Item)
@@ -169,6 +175,7 @@ Public MustInherit Class TigerCollectionBase
 
     Protected Overrides Sub OnClearComplete()
         MyBase.OnClearComplete()
+        keys.Clear()
         If Not boundgrid Is Nothing Then RefreshGrid()
         RaiseEvent CountChange(Me, New CountEventArgs(CountEventArgs.ChangeTypes.Cleared))
     End Sub
