@@ -10,6 +10,7 @@ Public Class UIImportMapper
         End Get
         Set(ByVal value As ImportItemCollection)
             _ImportList = value
+            If Me.Created AndAlso _ImportList IsNot Nothing Then _ImportList.BoundDataGrid(Me.GridControl1)
         End Set
     End Property
 
@@ -19,8 +20,8 @@ Public Class UIImportMapper
     End Sub
 
     Private Sub UIImportMapper_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' The grid is bound only here, so a list assigned to ImportList after the control loads is
-        ' not shown.
+        ' The grid is bound here when the control loads; a list assigned to ImportList later is
+        ' bound by the property setter.
         ImportList.BoundDataGrid(Me.GridControl1)
     End Sub
 
