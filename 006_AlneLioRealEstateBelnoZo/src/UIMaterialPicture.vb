@@ -53,7 +53,9 @@ Public Class UIMaterialPicture
             Dim newpic As New MaterialpictureEntity
             newpic.Picture = CType(PictureEdit1.EditValue, Byte())
             Pictures.Add(newpic)
+            Index = Pictures.Count - 1
             newpic = Nothing
+            NewImage.Dispose()
             NewImage = Nothing
         End If
     End Sub
@@ -68,7 +70,7 @@ Public Class UIMaterialPicture
 
         ms = New IO.MemoryStream()
         NewImage.Save(ms, System.Drawing.Imaging.ImageFormat.Bmp)
-        ByteValues = ms.GetBuffer()
+        ByteValues = ms.ToArray()
         ms.Close()
         ms.Dispose()
 
@@ -88,6 +90,7 @@ Public Class UIMaterialPicture
                 Database.DeleteEntity(del)
                 PictureEdit1.Image = Nothing
                 PictureEdit1.EditValue = Nothing
+                Index = Index - 1
                 Me.NextPict()
             Catch Ex As Exception
                 XtraMessageBox.Show(Ex.ToString, "Delete Failed")

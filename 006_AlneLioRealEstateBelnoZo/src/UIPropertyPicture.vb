@@ -68,9 +68,9 @@ Public Class UIPropertyPicture
                 _Pictures.Remove(Pict)
                 PictureEdit1.Image = Nothing
                 PictureEdit1.EditValue = Nothing
-                ' Deleting the last item pulls Index back to the new last one, or 0 when none are
-                ' left; NextPict then moves on from there, or leaves the editor blank.
-                If Index >= _Pictures.Count Then Index = Math.Max(_Pictures.Count - 1, 0)
+                ' Index steps back one, so NextPict shows the picture that followed the deleted one
+                ' (the first after the last), or leaves the editor blank when none are left.
+                Index -= 1
                 NextPict()
             Catch ex As Exception
                 XtraMessageBox.Show(ex.ToString, "Delete Failed")
