@@ -46,8 +46,9 @@ Public Class UIPropertyPicture
             NewPicture.Picture = PictureEdit1.EditValue
             ' The new picture is only appended to the collection, not saved here.
             _Pictures.Add(NewPicture)
+            Index = _Pictures.Count - 1
             NewPicture = Nothing
-            NewImage = Nothing
+            NewImage.Dispose()
         End If
     End Sub
     Private Function ConvertImage(ByVal NewImage As Bitmap) As Byte()
@@ -55,7 +56,7 @@ Public Class UIPropertyPicture
         Dim stream As New IO.MemoryStream
         ' Every file is stored as BMP bytes, whatever format it was loaded from.
         NewImage.Save(stream, ImageFormat.Bmp)
-        buf = stream.GetBuffer()
+        buf = stream.ToArray()
         stream.Close()
         stream.Dispose()
         Return buf
