@@ -25,9 +25,10 @@ Public Class dlgAgentContact
             Return Contact
         End Get
         Set(ByVal value As AgentEntity)
-            ' The editors are not refreshed when Agent is replaced; OK then overwrites the new
-            ' entity with whatever the editors still show.
+            ' The editors are refreshed when Agent is replaced, so OK writes back the values
+            ' shown for the new entity.
             Contact = value
+            If Contact IsNot Nothing Then Me.SetFields()
         End Set
     End Property
 
