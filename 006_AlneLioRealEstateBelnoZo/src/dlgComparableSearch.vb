@@ -136,7 +136,7 @@ Public Class dlgComparableSearch
     ''' dialog stays open and the agent can correct the marked field.
     ''' </summary>
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
-        If txtFromSqFt.EditValue > txtToSqFt.EditValue Then
+        If txtToSqFt.EditValue IsNot Nothing AndAlso txtFromSqFt.EditValue > txtToSqFt.EditValue Then
             DevExpress.XtraEditors.XtraMessageBox.Show(Me, "SQ Feet From cannot be greater than SQ Feet To.", "Error", MessageBoxButtons.OK)
             ErrorProvider.SetError(txtFromSqFt, "SQ Feet Error.")
             Exit Sub
@@ -146,7 +146,7 @@ Public Class dlgComparableSearch
             ErrorProvider.SetError(txtFromSqFt, "")
         End If
 
-        If txtFromSalesDate.EditValue > txtToSalesDate.EditValue Then
+        If txtToSalesDate.EditValue IsNot Nothing AndAlso txtFromSalesDate.EditValue > txtToSalesDate.EditValue Then
             DevExpress.XtraEditors.XtraMessageBox.Show(Me, "Sales Date From cannot be greater than Sales Date To.", "Error", MessageBoxButtons.OK)
             ErrorProvider.SetError(txtFromSalesDate, "Sales Date Error.")
             Exit Sub
@@ -154,7 +154,7 @@ Public Class dlgComparableSearch
             ErrorProvider.SetError(txtFromSalesDate, "")
         End If
 
-        If txtFromSalesPrice.EditValue > txtToSalesPrice.EditValue Then
+        If txtToSalesPrice.EditValue IsNot Nothing AndAlso txtFromSalesPrice.EditValue > txtToSalesPrice.EditValue Then
             DevExpress.XtraEditors.XtraMessageBox.Show(Me, "Sales Price From cannot be greater than Sales Price To.", "Error", MessageBoxButtons.OK)
             ErrorProvider.SetError(txtFromSalesPrice, "Sales Price Error.")
             Exit Sub

@@ -135,7 +135,7 @@ Public Class dlgPropertyLeadSearch
         ' Only a strictly greater lower bound is rejected: 1500 to 1500 passes, 2000 to 1500 does
         ' not. Square feet is checked first, so an FMV error is not reported until this range
         ' passes.
-        If (txtFromSqFt.EditValue > txtToSqFt.EditValue) Then
+        If (txtToSqFt.EditValue IsNot Nothing AndAlso txtFromSqFt.EditValue > txtToSqFt.EditValue) Then
             DevExpress.XtraEditors.XtraMessageBox.Show(Me, "SQ Feet From cannot be greater than SQ Feet To.", "Error", MessageBoxButtons.OK)
             ErrorProvider.SetError(txtFromSqFt, "SQ Feet Error.")
             ' Returning here leaves DialogResult unset, which keeps the modal dialog open for
@@ -146,7 +146,7 @@ Public Class dlgPropertyLeadSearch
             ErrorProvider.SetError(txtFromSqFt, "")
         End If
 
-        If (txtFromFMV.EditValue > txtToFMV.EditValue) Then
+        If (txtToFMV.EditValue IsNot Nothing AndAlso txtFromFMV.EditValue > txtToFMV.EditValue) Then
             DevExpress.XtraEditors.XtraMessageBox.Show(Me, "FMV From cannot be greater than FMV To.", "Error", MessageBoxButtons.OK)
             ErrorProvider.SetError(txtFromFMV, "FMV Error.")
             Exit Sub

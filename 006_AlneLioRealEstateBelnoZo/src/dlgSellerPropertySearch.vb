@@ -195,7 +195,7 @@ Public Class dlgSellerPropertySearch
 
         ' EditValue is compared late-bound as Object, so both editors should hold numbers for the
         ' comparison to be numeric.
-        If txtFromSqFt.EditValue > txtToSqFt.EditValue Then
+        If txtToSqFt.EditValue IsNot Nothing AndAlso txtFromSqFt.EditValue > txtToSqFt.EditValue Then
             XtraMessageBox.Show(Me, "SQ Feet From cannot be greater than SQ Feet To.", "Error", MessageBoxButtons.OK)
             ErrorProvider.SetError(txtFromSqFt, "SQ Feet Error.")
             Exit Sub
@@ -204,7 +204,7 @@ Public Class dlgSellerPropertySearch
         ' unmarked.
         ErrorProvider.SetError(txtFromSqFt, "")
 
-        If txtFromFMV.EditValue > txtToFMV.EditValue Then
+        If txtToFMV.EditValue IsNot Nothing AndAlso txtFromFMV.EditValue > txtToFMV.EditValue Then
             XtraMessageBox.Show(Me, "FMV From cannot be greater than FMV To.", "Error", MessageBoxButtons.OK)
             ErrorProvider.SetError(txtFromFMV, "FMV Error.")
             Exit Sub
