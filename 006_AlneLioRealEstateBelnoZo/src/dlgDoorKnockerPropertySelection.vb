@@ -15,9 +15,17 @@ Public Class dlgDoorKnockerPropertySelection
             Entities = GetPropertyLeads(Data.Builder.PropertyModuleTypes.Modules.ForeclosureProperty)
         Catch ex As Exception
             XtraMessageBox.Show(ex.ToString, "Error Retrieving Data")
-            Me.Close()
+            loadFailed = True
         End Try
 
+    End Sub
+
+    Private loadFailed As Boolean
+
+    Protected Overrides Sub OnLoad(ByVal e As EventArgs)
+        MyBase.OnLoad(e)
+        ' The form cannot close itself while it is being constructed, so a failed load closes it here.
+        If loadFailed Then Me.Close()
     End Sub
 
 
