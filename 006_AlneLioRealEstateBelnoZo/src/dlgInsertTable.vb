@@ -13,6 +13,8 @@ Public Class dlgInsertTable
             ' overflow.
             tx.Tables.Add(Convert.ToInt32(updownRows.Value), Convert.ToInt32(updownColumns.Value))
         Catch ex As Exception
+            DevExpress.XtraEditors.XtraMessageBox.Show(Me, ex.Message, "Error", MessageBoxButtons.OK)
+            Exit Sub
         End Try
 
         Me.Close()
