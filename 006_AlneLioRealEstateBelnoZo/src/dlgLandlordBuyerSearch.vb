@@ -18,11 +18,16 @@ Imports AlneLio.RealEstate.LL.RelationClasses
 
 Public Class dlgLandlordBuyerSearch
 
+    Private Shared Function ToAmount(ByVal value As Object) As Decimal
+        If value Is Nothing OrElse IsDBNull(value) OrElse value.ToString().Trim() = "" Then Return 0D
+        Return CDec(value)
+    End Function
+
     Public Property Cashflow() As Decimal
         Get
             ' EditValue is an Object and is converted to Decimal on return. The editor's NullText
             ' of "0" only changes what is shown, not the value read here.
-            Return txtCashflow.EditValue
+            Return ToAmount(txtCashflow.EditValue)
         End Get
         Set(ByVal value As Decimal)
             txtCashflow.EditValue = value
@@ -32,7 +37,7 @@ Public Class dlgLandlordBuyerSearch
 
     Public Property MonthlyIncome() As Decimal
         Get
-            Return txtMonthlyIncome.EditValue
+            Return ToAmount(txtMonthlyIncome.EditValue)
         End Get
         Set(ByVal value As Decimal)
             txtMonthlyIncome.EditValue = value
@@ -42,7 +47,7 @@ Public Class dlgLandlordBuyerSearch
 
     Public Property MonthlyPayment() As Decimal
         Get
-            Return txtMonthlyPayment.EditValue
+            Return ToAmount(txtMonthlyPayment.EditValue)
         End Get
         Set(ByVal value As Decimal)
             txtMonthlyPayment.EditValue = value
@@ -52,7 +57,7 @@ Public Class dlgLandlordBuyerSearch
 
     Public Property SalesPrice() As Decimal
         Get
-            Return txtSalesPrice.EditValue
+            Return ToAmount(txtSalesPrice.EditValue)
         End Get
         Set(ByVal value As Decimal)
             txtSalesPrice.EditValue = value
@@ -62,7 +67,7 @@ Public Class dlgLandlordBuyerSearch
 
     Public Property DownPayment() As Decimal
         Get
-            Return txtDownPayment.EditValue
+            Return ToAmount(txtDownPayment.EditValue)
         End Get
         Set(ByVal value As Decimal)
             txtDownPayment.EditValue = value

@@ -13,6 +13,7 @@ Public Class dlgOwnerFinanceBuyerSearch
 
   Public Property MonthlyIncome() As Decimal
     Get
+      If "" & txtMonthlyIncome.EditValue = "" Then Return 0
       Return CType(txtMonthlyIncome.EditValue, Decimal)
     End Get
     Set(ByVal value As Decimal)
@@ -22,6 +23,7 @@ Public Class dlgOwnerFinanceBuyerSearch
 
   Public Property MonthlyPayment() As Decimal
     Get
+      If "" & txtMonthlyPayment.EditValue = "" Then Return 0
       Return CType(txtMonthlyPayment.EditValue, Decimal)
     End Get
     Set(ByVal value As Decimal)
@@ -31,6 +33,7 @@ Public Class dlgOwnerFinanceBuyerSearch
 
   Public Property SalesPrice() As Decimal
     Get
+      If "" & txtSalesPrice.EditValue = "" Then Return 0
       Return CType(txtSalesPrice.EditValue, Decimal)
     End Get
     Set(ByVal value As Decimal)
@@ -40,6 +43,7 @@ Public Class dlgOwnerFinanceBuyerSearch
 
   Public Property DownPayment() As Decimal
     Get
+      If "" & txtDownPayment.EditValue = "" Then Return 0
       Return CType(txtDownPayment.EditValue, Decimal)
     End Get
     Set(ByVal value As Decimal)

@@ -6,6 +6,7 @@ Public Class dlgRehabBuyerSearch
 
     Public Property Profit() As Decimal
         Get
+            If "" & txtProfit.EditValue = "" Then Return 0
             Return txtProfit.EditValue
         End Get
         Set(ByVal Value As Decimal)
@@ -16,6 +17,7 @@ Public Class dlgRehabBuyerSearch
 
     Public Property MonthlyIncome() As Decimal
         Get
+            If "" & txtMonthlyIncome.EditValue = "" Then Return 0
             Return txtMonthlyIncome.EditValue
         End Get
         Set(ByVal Value As Decimal)
@@ -25,6 +27,7 @@ Public Class dlgRehabBuyerSearch
 
     Public Property MonthlyPayment() As Decimal
         Get
+            If "" & txtMonthlyPayment.EditValue = "" Then Return 0
             Return txtMonthlyPayment.EditValue
         End Get
         Set(ByVal Value As Decimal)
@@ -35,6 +38,7 @@ Public Class dlgRehabBuyerSearch
 
     Public Property SalesPrice() As Decimal
         Get
+            If "" & txtSalesPrice.EditValue = "" Then Return 0
             Return txtSalesPrice.EditValue
         End Get
         Set(ByVal Value As Decimal)
@@ -45,6 +49,7 @@ Public Class dlgRehabBuyerSearch
 
     Public Property DownPayment() As Decimal
         Get
+            If "" & txtDownPayment.EditValue = "" Then Return 0
             Return txtDownPayment.EditValue
         End Get
         Set(ByVal Value As Decimal)

@@ -16,6 +16,7 @@ Public Class dlgRetailBuyerSearch
 
     Public Property MonthlyIncome() As Decimal
         Get
+            If "" & txtMonthlyIncome.EditValue = "" Then Return 0
             Return txtMonthlyIncome.EditValue
         End Get
         Set(ByVal Value As Decimal)
@@ -24,6 +25,7 @@ Public Class dlgRetailBuyerSearch
     End Property
     Public Property MonthlyPayment() As Decimal
         Get
+            If "" & txtMonthlyPayment.EditValue = "" Then Return 0
             Return txtMonthlyPayment.EditValue
         End Get
         Set(ByVal Value As Decimal)
@@ -32,6 +34,7 @@ Public Class dlgRetailBuyerSearch
     End Property
     Public Property SalesPrice() As Decimal
         Get
+            If "" & txtSalesPrice.EditValue = "" Then Return 0
             Return txtSalesPrice.EditValue
         End Get
         Set(ByVal Value As Decimal)
@@ -40,6 +43,7 @@ Public Class dlgRetailBuyerSearch
     End Property
     Public Property DownPayment() As Decimal
         Get
+            If "" & txtDownPayment.EditValue = "" Then Return 0
             Return txtDownPayment.EditValue
         End Get
         Set(ByVal Value As Decimal)

@@ -15,6 +15,7 @@ Public Class dlgWorkEquityBuyerSearch
         Get
             ' NullText "0" only changes what is displayed; the value converted here is whatever
             ' EditValue holds.
+            If "" & txtMonthlyIncome.EditValue = "" Then Return 0
             Return txtMonthlyIncome.EditValue
         End Get
         Set(ByVal value As Decimal)
@@ -24,6 +25,7 @@ Public Class dlgWorkEquityBuyerSearch
 
     Public Property MonthlyPayment() As Decimal
         Get
+            If "" & txtMonthlyPayment.EditValue = "" Then Return 0
             Return txtMonthlyPayment.EditValue
         End Get
         Set(ByVal value As Decimal)
@@ -33,6 +35,7 @@ Public Class dlgWorkEquityBuyerSearch
 
     Public Property SalesPrice() As Decimal
         Get
+            If "" & txtSalesPrice.EditValue = "" Then Return 0
             Return txtSalesPrice.EditValue
         End Get
         Set(ByVal value As Decimal)
@@ -42,6 +45,7 @@ Public Class dlgWorkEquityBuyerSearch
 
     Public Property DownPayment() As Decimal
         Get
+            If "" & txtDownPayment.EditValue = "" Then Return 0
             Return txtDownPayment.EditValue
         End Get
         Set(ByVal value As Decimal)
