@@ -399,9 +399,10 @@ Public Class frmForeclosureSeller
     End Sub
 
     Private Sub itmRefresh_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles itmRefresh.ItemClick
-        ' Refresh only re-reads and rebinds. The unit of work and removal trackers built since the
-        ' last save are left as they are.
+        ' Refresh re-reads and rebinds, then drops the unit of work and removal trackers built
+        ' since the last save.
         SetFields()
+        Clear()
     End Sub
 
     Private Sub itmSave_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles itmSave.ItemClick

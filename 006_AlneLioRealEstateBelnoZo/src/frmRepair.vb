@@ -320,6 +320,7 @@ Public Class frmRepair
         ' Reloads through SetFields, so unsaved edits in the detail panel are replaced by the
         ' entity's values.
         Me.SetFields()
+        Clear()
     End Sub
 
     Private Sub itmSave_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles itmSave.ItemClick
