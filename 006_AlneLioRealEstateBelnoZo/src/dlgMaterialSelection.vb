@@ -7,7 +7,8 @@ Public Class dlgMaterialSelection
 
     Public ReadOnly Property MaterialName() As String
         Get
-            Return Material.Name
+            If SelectedMaterial Is Nothing Then Return Material.Name
+            Return SelectedMaterial.Name
         End Get
     End Property
 
