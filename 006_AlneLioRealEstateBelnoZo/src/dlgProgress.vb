@@ -23,7 +23,7 @@ Public Class dlgProgress
 
     Property LabelPosition() As HorzAlignment
         Get
-            Return Me.lblMessage.Appearance.HAlignment
+            Return Me.lblMessage.Appearance.TextOptions.HAlignment
         End Get
         Set(ByVal Value As HorzAlignment)
             Me.lblMessage.Appearance.TextOptions.HAlignment = Value
