@@ -10,6 +10,7 @@ Imports DevExpress.XtraBars
 Public Class dlgPropertyComparableSearch
     Private Comparables As EntityCollection(Of ComparablepropertyEntity) = New EntityCollection(Of ComparablepropertyEntity)
     Private PropertyLead As PropertyleadEntity
+    Private LoadFailed As Boolean
     Public Sub New()
 
         InitializeComponent()
@@ -20,8 +21,13 @@ Public Class dlgPropertyComparableSearch
             Database.GetCollection(Comparables)
         Catch ex As Exception
             DevExpress.XtraEditors.XtraMessageBox.Show(ex.ToString, "Load Error")
-            Me.Close()
+            LoadFailed = True
         End Try
+    End Sub
+    Private Sub dlgPropertyComparableSearch_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+        If LoadFailed Then
+            Me.Close()
+        End If
     End Sub
     Public Property PropertyType As String
     Public Property City As String
@@ -45,6 +51,7 @@ Public Class dlgPropertyComparableSearch
         frm.PropertyType = PropertyType
         frm.Area = Area
         frm.City = City
+        frm.County = County
         frm.Zip = ZipCode
         frm.Beds = Beds
         frm.Baths = Baths
