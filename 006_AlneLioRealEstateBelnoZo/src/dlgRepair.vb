@@ -16,6 +16,7 @@ Public Class dlgRepair
         ' The caller's entity is edited in place, so the OK handler's writes show up in the
         ' caller's object.
         Repair = item
+        SetFields()
         'Add any initialization after the InitializeComponent() call.
 
     End Sub
