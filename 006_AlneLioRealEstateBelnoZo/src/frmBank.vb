@@ -421,6 +421,7 @@ Public Class frmBank
     Private Sub itmContact_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles itmContact.ItemClick
         Dim dlg As New dlgContact(Me.Bank)
         dlg.ShowDialog()
+        dlg.Dispose()
         dlg = Nothing
     End Sub
 

@@ -523,6 +523,7 @@ Public Class frmForeclosureLender
     Private Sub itmContact_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles itmContact.ItemClick
         Dim Contact As New dlgContact(Bank)
         Contact.ShowDialog()
+        Contact.Dispose()
         Contact = Nothing
     End Sub
 

@@ -524,6 +524,7 @@ Public Class frmPrivateLender
     Private Sub itmContact_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles itmContact.ItemClick
         Dim contact As New dlgContact(PrivateLender)
         contact.ShowDialog()
+        contact.Dispose()
         contact = Nothing
     End Sub
 
