@@ -20,6 +20,7 @@ Public Class frmComparable
         Me.InitializeComponent()
         ' SetFields is not called here, so the detail control keeps its designer defaults.
         Comparable = New ComparablepropertyEntity
+        UiPropertyPicture1.Pictures = Comparable.Propertypicture
         SetLayout()
         SetTracker()
         ' Add any initialization after the InitializeComponent() call.
@@ -210,6 +211,10 @@ Public Class frmComparable
             ' whether it succeeded.
             DevExpress.XtraEditors.XtraMessageBox.Show(ex.ToString, "Property Was Not Saved")
         End Try
+    End Sub
+
+    Private Sub UiPropertyInformation1_Area_Changed(ByVal value As AreaEntity) Handles UiPropertyInformation1.Area_Changed
+        Comparable.Area_ = value
     End Sub
 
 #Region "Pictures"
