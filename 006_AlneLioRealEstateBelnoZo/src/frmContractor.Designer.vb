@@ -769,9 +769,9 @@ Partial Class frmContractor
         '
         'PopupMenu4
         '
-        Me.PopupMenu4.ItemLinks.Add(Me.itmCallNew)
-        Me.PopupMenu4.ItemLinks.Add(Me.itmCallOpen)
-        Me.PopupMenu4.ItemLinks.Add(Me.itmCallDelete)
+        Me.PopupMenu4.ItemLinks.Add(Me.itmNoteNew)
+        Me.PopupMenu4.ItemLinks.Add(Me.itmNoteOpen)
+        Me.PopupMenu4.ItemLinks.Add(Me.itmNoteDelete)
         Me.PopupMenu4.ItemLinks.Add(Me.itmNotePrint)
         Me.PopupMenu4.ItemLinks.Add(Me.itmNotePrintPreview)
         Me.PopupMenu4.Name = "PopupMenu4"
@@ -803,7 +803,7 @@ Partial Class frmContractor
         Me.itmWorkBids.ButtonStyle = DevExpress.XtraBars.BarButtonStyle.DropDown
         Me.itmWorkBids.Caption = "Work Bids"
         Me.itmWorkBids.Description = "Manage work bids for items"
-        Me.itmWorkBids.DropDownControl = Me.PopupMenu4
+        Me.itmWorkBids.DropDownControl = Me.PopupMenu5
         Me.itmWorkBids.Id = 65
         Me.itmWorkBids.LargeGlyph = My.Resources.Resources.Workbid32
         Me.itmWorkBids.Name = "itmWorkBids"
