@@ -123,7 +123,7 @@ Public Class frmDetail
     Private WithEvents LoadWorker As New System.ComponentModel.BackgroundWorker
 
     Private Sub LoadWorker_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles LoadWorker.DoWork
-        ' An exception thrown here is caught by the worker, and SetFields still runs.
+        ' An exception thrown here is caught by the worker and shown when the load completes; SetFields then does not run.
         LoadData()
     End Sub
 
@@ -132,7 +132,17 @@ Public Class frmDetail
     End Sub
 
     Private Sub LoadWorker_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles LoadWorker.RunWorkerCompleted
+        If e.Error IsNot Nothing Then
+            DevExpress.XtraEditors.XtraMessageBox.Show(e.Error.Message)
+            Return
+        End If
         SetFields()
+    End Sub
+
+    Private Sub SaveWorker_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles SaveWorker.RunWorkerCompleted
+        If e.Error IsNot Nothing Then
+            DevExpress.XtraEditors.XtraMessageBox.Show(e.Error.Message)
+        End If
     End Sub
 
 #End Region
