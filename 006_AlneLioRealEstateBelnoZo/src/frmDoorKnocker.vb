@@ -422,10 +422,10 @@ Public Class frmDoorKnocker
         Dim entity As DoorknockerscheduleEntity
         For Each entity In Knocker.Doorknockerschedule
             If entity.Property = prop.Propertyid Then
-                ' Returning right after Remove avoids continuing the For Each over a collection
+                ' Leaving the loop right after Remove avoids continuing the For Each over a collection
                 ' that has just changed.
                 Knocker.Doorknockerschedule.Remove(entity)
-                Return
+                Exit For
             End If
         Next
         Me.UiDoorKnockerSchedule1.PropertySchedule = Knocker.Doorknockerschedule
