@@ -21,11 +21,11 @@ Partial Class frmEnvelopeTemplateList
     Private Sub InitializeComponent()
         Me.SuspendLayout()
         '
-        'frmLetterTemplateList
+        'frmEnvelopeTemplateList
         '
         Me.ClientSize = New System.Drawing.Size(742, 537)
-        Me.Name = "frmLetterTemplateList"
-        Me.Text = "Letter Templates"
+        Me.Name = "frmEnvelopeTemplateList"
+        Me.Text = "Envelope Templates"
         Me.ResumeLayout(False)
 
     End Sub
