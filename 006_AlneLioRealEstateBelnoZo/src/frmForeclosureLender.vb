@@ -97,6 +97,8 @@ Public Class frmForeclosureLender
         Bank.ReminderCollectionViaContactreminder.RemovedEntitiesTracker = ReminderTracker
         'add reminder contact collection tracker to the lender
         Bank.Contactreminder.RemovedEntitiesTracker = ReminderContactTracker
+        'add short sale requirement collection tracker to the lender
+        Bank.Shortsalerequirement.RemovedEntitiesTracker = ShortSaleTracker
     End Sub
 
     Private Sub SetLayout()
