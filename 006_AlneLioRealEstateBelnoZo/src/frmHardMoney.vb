@@ -31,9 +31,9 @@ Public Class frmHardMoney
 
         ' Add any initialization after the InitializeComponent() call.
         hardmoney = New LenderEntity
-        ' This constructor never calls SetFields, so the panels stay unbound to the new lender's
-        ' collections.
+        ' SetFields binds the panels to the new lender's collections.
         SetLayout()
+        SetFields()
         SetTrackers()
     End Sub
     'Constructor
@@ -433,6 +433,7 @@ Public Class frmHardMoney
     Private Sub itmContact_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles itmContact.ItemClick
         Dim cont As New dlgContact(hardmoney)
         cont.ShowDialog()
+        cont.Dispose()
         cont = Nothing
     End Sub
 
