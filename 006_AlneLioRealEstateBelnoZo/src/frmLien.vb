@@ -33,6 +33,9 @@ Public Class frmLien
 
         ' Add any initialization after the InitializeComponent() call.
         Lien = New Data.EntityClasses.LienEntity
+        UiNotes1.Notes = Lien.Note
+        UiCalls1.Calls = Lien.Calllog
+        UiFiles1.DocumentList = Lien.File
         SetTrackers()
     End Sub
 
