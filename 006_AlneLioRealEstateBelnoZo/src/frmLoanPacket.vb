@@ -57,6 +57,7 @@ Public Class frmLoanPacket
     End Sub
     Private Sub Save()
         Try
+            uow = New UnitOfWork2
             If Packet.Loandocument.DirtyEntities.Count > 0 Then
                 For Each value As LoandocumentEntity In Packet.Loandocument
                     If value.IsDirty Then
