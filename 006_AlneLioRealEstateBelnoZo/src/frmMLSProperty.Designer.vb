@@ -940,6 +940,7 @@ Partial Public Class frmMLSProperty
         '
         'itmCostEstimates
         '
+        Me.itmCostEstimates.ActAsDropDown = True
         Me.itmCostEstimates.AllowAllUp = True
         Me.itmCostEstimates.ButtonStyle = DevExpress.XtraBars.BarButtonStyle.DropDown
         Me.itmCostEstimates.Caption = "Cost Estimates"
