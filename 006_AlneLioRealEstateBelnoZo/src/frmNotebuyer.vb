@@ -43,6 +43,7 @@ Public Class frmNotebuyer
         InitializeComponent()
         Notebuyer = value
         SetFields()
+        SetTrackers()
     End Sub
 
     ''' <summary>
@@ -60,6 +61,10 @@ Public Class frmNotebuyer
 
     Private Sub SetLayout()
         UiNoteBuyerDetail1.RestoreLayout()
+    End Sub
+
+    Private Sub frmNotebuyer_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+        SetLayout()
     End Sub
 
     Private Sub Clear()
@@ -411,8 +416,9 @@ Public Class frmNotebuyer
 
     Private Sub itmContact_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles itmContact.ItemClick
 
-        Dim dlg As New dlgContact(Notebuyer)
-        dlg.ShowDialog()
+        Using dlg As New dlgContact(Notebuyer)
+            dlg.ShowDialog()
+        End Using
     End Sub
 
 #Region "UiLiens Events"
