@@ -25,6 +25,7 @@ Partial Public Class frmOwnerFinance
         InitializeComponent()
         Buyer = New BuyerEntity
         SetLayouts()
+        SetFields()
         SetTrackers()
         'Add any initialization after the InitializeComponent() call.
     End Sub
