@@ -74,9 +74,9 @@ Partial Public Class frmForeclosureProperty
     Private Sub UiPropertyInformation1_BathroomQTY_Changed(ByVal value As String) Handles UiPropertyInformation1.BathroomQTY_Changed
         If Not PropertyLead Is Nothing Then
             If Not PropertyLead Is Nothing Then
-                If Not PropertyLead Is Nothing Then
-                    ' CDec throws on empty or non-numeric text, so the control must only raise
-                    ' this event with a numeric value.
+                If Not PropertyLead Is Nothing AndAlso Not String.IsNullOrEmpty(value) Then
+                    ' CDec throws on non-numeric text, so the control must only raise this event
+                    ' with a numeric value; empty text is skipped.
                     PropertyLead.Baths = CDec(value)
                 End If
             End If

@@ -64,7 +64,7 @@ Partial Public Class frmMLSProperty
     Private Sub UiPropertyInformation1_BathroomQTY_Changed(ByVal value As String) Handles UiPropertyInformation1.BathroomQTY_Changed
         If PropertyLead IsNot Nothing Then
             If PropertyLead IsNot Nothing Then
-                If PropertyLead IsNot Nothing Then
+                If PropertyLead IsNot Nothing AndAlso Not String.IsNullOrEmpty(value) Then
                     PropertyLead.Baths = CDec(value)
                 End If
             End If

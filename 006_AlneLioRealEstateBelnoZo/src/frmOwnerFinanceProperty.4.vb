@@ -92,7 +92,7 @@ Partial Public Class frmOwnerFinanceProperty
 
     Private Sub UiPropertyInformation1_BathroomQTY_Changed(ByVal value As String) Handles UiPropertyInformation1.BathroomQTY_Changed
         If Not Me.PropertyLead Is Nothing Then
-            If Not PropertyLead Is Nothing Then
+            If Not PropertyLead Is Nothing AndAlso Not String.IsNullOrEmpty(value) Then
                 Me.PropertyLead.Baths = CDec(value)
             End If
         End If

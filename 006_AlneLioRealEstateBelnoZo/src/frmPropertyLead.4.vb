@@ -110,7 +110,7 @@ Partial Public Class frmPropertyLead
 
         If PropertyLead IsNot Nothing Then
             If PropertyLead IsNot Nothing Then
-                If PropertyLead IsNot Nothing Then
+                If PropertyLead IsNot Nothing AndAlso Not String.IsNullOrEmpty(value) Then
                     ' CDec raises an exception when the text is not numeric.
                     PropertyLead.Baths = CDec(value)
                 End If

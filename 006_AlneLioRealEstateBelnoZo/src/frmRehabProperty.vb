@@ -532,7 +532,7 @@ Public Class frmRehabProperty
     Private Sub UiPropertyInformation1_BathroomQTY_Changed(ByVal value As String) Handles UiPropertyInformation1.BathroomQTY_Changed
         If Me.PropertyLead IsNot Nothing Then
             If Me.PropertyLead IsNot Nothing Then
-                If Me.PropertyLead IsNot Nothing Then
+                If Me.PropertyLead IsNot Nothing AndAlso Not String.IsNullOrEmpty(value) Then
                     Me.PropertyLead.Baths = value
                 End If
             End If

@@ -139,9 +139,9 @@ Partial Public Class frmRetailProperty
 
     Private Sub UiPropertyInformation1_BathroomQTY_Changed(ByVal value As String) Handles UiPropertyInformation1.BathroomQTY_Changed
 
-        If Not Me.PropertyLead Is Nothing AndAlso Not Me.PropertyLead Is Nothing AndAlso Not Me.PropertyLead Is Nothing Then
-            ' The string is converted to Decimal; empty or non-numeric text makes the conversion
-            ' throw.
+        If Not Me.PropertyLead Is Nothing AndAlso Not Me.PropertyLead Is Nothing AndAlso Not Me.PropertyLead Is Nothing AndAlso Not String.IsNullOrEmpty(value) Then
+            ' The string is converted to Decimal; empty text is skipped, and non-numeric text
+            ' makes the conversion throw.
             CType(Me.PropertyLead, PropertyEntity).Baths = CType(value, Decimal)
         End If
 

@@ -394,8 +394,9 @@ Partial Public Class frmWholesaleProperty
    Private Sub UiPropertyInformation1_BathroomQTY_Changed(ByVal value As String) Handles UiPropertyInformation1.BathroomQTY_Changed
       If PropertyLead IsNot Nothing Then
          If PropertyLead IsNot Nothing Then
-            ' CDec throws on an empty or non-numeric string. This handler does not catch that.
-            If PropertyLead IsNot Nothing Then PropertyLead.Baths = CDec(value)
+            ' CDec throws on a non-numeric string. This handler does not catch that; empty text is
+            ' skipped.
+            If PropertyLead IsNot Nothing AndAlso Not String.IsNullOrEmpty(value) Then PropertyLead.Baths = CDec(value)
          End If
       End If
    End Sub

@@ -108,9 +108,9 @@ Partial Public Class frmWorkEquityProperty
 
 #Region " Property Information "
     Private Sub UiPropertyInformation1_BathroomQTY_Changed(ByVal value As String) Handles UiPropertyInformation1.BathroomQTY_Changed
-        ' CDec throws InvalidCastException when the text is empty or not a number, and nothing
-        ' here catches it.
-        If Not PropertyLead Is Nothing AndAlso Not CType(PropertyLead, PropertyEntity) Is Nothing AndAlso Not CType(PropertyLead, PropertyEntity) Is Nothing Then
+        ' CDec throws InvalidCastException when the text is not a number, and nothing here
+        ' catches it; empty text is skipped.
+        If Not PropertyLead Is Nothing AndAlso Not CType(PropertyLead, PropertyEntity) Is Nothing AndAlso Not CType(PropertyLead, PropertyEntity) Is Nothing AndAlso Not String.IsNullOrEmpty(value) Then
             PropertyLead.Baths = CDec(value)
         End If
     End Sub
