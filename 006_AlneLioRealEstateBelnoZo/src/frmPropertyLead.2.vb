@@ -58,8 +58,8 @@ Partial Public Class frmPropertyLead
 #End Region
 
     ''' <summary>
-    ''' Starts a new, unsaved lead. SetFields is not called, so the controls keep their designer
-    ''' defaults.
+    ''' Starts a new, unsaved lead. SetFields is called so the controls are bound to the new
+    ''' lead.
     ''' </summary>
     Public Sub New()
         InitializeComponent()
@@ -67,6 +67,7 @@ Partial Public Class frmPropertyLead
         ' path.
         PropertyLead = New PropertyleadEntity()
         SetLayout()
+        SetFields()
     End Sub
 
     ''' <summary>
