@@ -37,6 +37,7 @@ Public Class frmProspect
         Seller = New SellerEntity
 
         SetLayout()
+        SetFields()
         SetTrackers()
     End Sub
 
@@ -193,6 +194,7 @@ Public Class frmProspect
                 Next
             End If
 
+            If PropertyOwnerTracker.Count > 0 Then uow.AddCollectionForDelete(PropertyOwnerTracker)
             If ReminderTracker.Count > 0 Then uow.AddCollectionForDelete(ReminderTracker)
             If NoteTracker.Count > 0 Then uow.AddCollectionForDelete(NoteTracker)
             If CallTracker.Count > 0 Then uow.AddCollectionForDelete(CallTracker)
