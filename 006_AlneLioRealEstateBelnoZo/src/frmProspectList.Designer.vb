@@ -260,7 +260,7 @@ Partial Class frmProspectList
         Me.itmMailCampaign.Caption = "Mail Campaign"
         Me.itmMailCampaign.Description = "Schedule letter campaign for selected item(s)"
         Me.itmMailCampaign.Id = 29
-        Me.itmMailCampaign.LargeGlyphDisabled = My.Resources.Resources.MailCampaign32
+        Me.itmMailCampaign.LargeGlyph = My.Resources.Resources.MailCampaign32
         Me.itmMailCampaign.Name = "itmMailCampaign"
         '
         'itmReminder
