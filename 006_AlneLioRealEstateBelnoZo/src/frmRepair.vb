@@ -60,7 +60,7 @@ Public Class frmRepair
     Private FileTracker As New EntityCollection(Of FileEntity)
     Private MaterialTracker As New EntityCollection(Of RepairmaterialEntity)
     ''' <summary>
-    ''' This one unit of work is shared by every Save call made from this form.
+    ''' The unit of work used by Save; a new one is created at the start of each Save call.
     ''' </summary>
     Private uow As New UnitOfWork2()
 
@@ -146,6 +146,7 @@ Public Class frmRepair
     ''' <remarks>Adds the changed notes, files, bids and material and the removed items to the unit of work and saves them all at once.</remarks>
     Private Sub Save()
         Try
+            uow = New UnitOfWork2()
 
             If Me.Repair.Note.DirtyEntities.Count > 0 Then
                 Dim newnote As NoteEntity
