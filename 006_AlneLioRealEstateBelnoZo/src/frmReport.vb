@@ -68,7 +68,7 @@ Partial Public Class frmReport
 
         Catch ex As Exception
             DevExpress.XtraEditors.XtraMessageBox.Show(ex.ToString, "Error Loading Report")
-            Me.Close()
+            AddHandler Me.Shown, Sub(s As Object, a As EventArgs) Me.Close()
         End Try
     End Sub
 
