@@ -190,6 +190,9 @@ Partial Public Class frmRehabBuyer
                 Next
             End If
 
+            For Each r As Data.EntityClasses.ReminderEntity In Buyer.ReminderCollectionViaContactreminder.DirtyEntities
+                If Not r.IsNew Then uow.AddForSave(r, True)
+            Next
             If Buyer.Contactreminder.DirtyEntities.Count > 0 Then
                 For Each item As Data.EntityClasses.ContactreminderEntity In Buyer.Contactreminder
 

@@ -148,6 +148,9 @@ Public Class frmAgent
                     If fe.IsDirty Then uow.AddForSave(fe, True)
                 Next
             End If
+            For Each r As ReminderEntity In Agent.ReminderCollectionViaContactreminder.DirtyEntities
+                If Not r.IsNew Then uow.AddForSave(r, True)
+            Next
             ' New reminders reach the database through these Contactreminder links, while reminder
             ' deletions come from ReminderTracker, which follows
             ' ReminderCollectionViaContactreminder.

@@ -167,6 +167,9 @@ Public Class frmBank
                     End If
                 Next
             End If
+            For Each r As ReminderEntity In Me.Bank.ReminderCollectionViaContactreminder.DirtyEntities
+                If Not r.IsNew Then uow.AddForSave(r, True)
+            Next
             If Me.Bank.Contactreminder.DirtyEntities.Count > 0 Then
                 For Each ContactReminder As ContactreminderEntity In Me.Bank.Contactreminder
                     If ContactReminder.IsDirty Then

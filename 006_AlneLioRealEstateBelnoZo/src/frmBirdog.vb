@@ -134,6 +134,9 @@ Public Class frmBirdog
                 Next
             End If
             'Reminders
+            For Each r As ReminderEntity In Birdog.ReminderCollectionViaContactreminder.DirtyEntities
+                If Not r.IsNew Then uow.AddForSave(r, True)
+            Next
             If Birdog.Contactreminder.DirtyEntities.Count > 0 Then
                 For Each d As ContactreminderEntity In Birdog.Contactreminder
                     If d.IsDirty Then

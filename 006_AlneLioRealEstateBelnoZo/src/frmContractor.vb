@@ -143,6 +143,9 @@ Public Class frmContractor
                     End If
                 Next
             End If
+            For Each r As ReminderEntity In Contractor.ReminderCollectionViaContactreminder.DirtyEntities
+                If Not r.IsNew Then uow.AddForSave(r, True)
+            Next
             ' The four-argument overload saves recursively. The Reminder_ set on each new link in
             ' UiReminder1_NewReminder_Click is saved along with its link.
             If Contractor.Contactreminder.DirtyEntities.Count > 0 Then

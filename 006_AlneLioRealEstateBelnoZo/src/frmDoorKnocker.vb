@@ -142,6 +142,9 @@ Public Class frmDoorKnocker
                 Next
             End If
             ' Recursion here also saves the Reminder each link entity wraps.
+            For Each r As ReminderEntity In Knocker.ReminderCollectionViaContactreminder.DirtyEntities
+                If Not r.IsNew Then uow.AddForSave(r, True)
+            Next
             If Knocker.Contactreminder.DirtyEntities.Count > 0 Then
                 For Each entity As ContactreminderEntity In Knocker.Contactreminder
                     If entity.IsDirty Then uow.AddForSave(entity, Nothing, True, True)

@@ -201,6 +201,9 @@ Public Class frmForeclosureLender
                 fl = Nothing
             End If
 
+            For Each r As ReminderEntity In Bank.ReminderCollectionViaContactreminder.DirtyEntities
+                If Not r.IsNew Then uow.AddForSave(r, True)
+            Next
             If Bank.Contactreminder.DirtyEntities.Count > 0 Then
                 Dim clm As ContactreminderEntity
                 For Each clm In Bank.Contactreminder

@@ -100,6 +100,9 @@ Partial Public Class frmForeclosureProperty
                 offerItem = Nothing
             End If
 
+            For Each r As ReminderEntity In Me.PropertyLead.ReminderCollectionViaPropertyreminder.DirtyEntities
+                If Not r.IsNew Then Me.uow.AddForSave(r, True)
+            Next
             If Me.PropertyLead.Propertyreminder.DirtyEntities.Count > 0 Then
                 For Each reminderItem In Me.PropertyLead.Propertyreminder
                     If reminderItem.IsDirty Then uow.AddForSave(reminderItem, Nothing, True, True)

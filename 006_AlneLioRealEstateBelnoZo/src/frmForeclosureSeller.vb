@@ -166,6 +166,9 @@ Public Class frmForeclosureSeller
                 ownerItem = Nothing
             End If
 
+            For Each r As ReminderEntity In Seller.ReminderCollectionViaContactreminder.DirtyEntities
+                If Not r.IsNew Then uow.AddForSave(r, True)
+            Next
             If Seller.Contactreminder.DirtyEntities.Count > 0 Then
                 For Each reminderItem In Seller.Contactreminder
                     If reminderItem.IsDirty = True Then

@@ -162,6 +162,9 @@ Public Class frmHardMoney
                 x = Nothing
             End If
 
+            For Each r As ReminderEntity In hardmoney.ReminderCollectionViaContactreminder.DirtyEntities
+                If Not r.IsNew Then uow.AddForSave(r, True)
+            Next
             If hardmoney.Contactreminder.DirtyEntities.Count > 0 Then
                 Dim x As ContactreminderEntity
                 For Each x In hardmoney.Contactreminder

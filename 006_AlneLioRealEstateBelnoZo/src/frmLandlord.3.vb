@@ -176,6 +176,9 @@ Partial Public Class frmLandlord
                 Next
             End If
 
+            For Each r As ReminderEntity In Buyer.ReminderCollectionViaContactreminder.DirtyEntities
+                If Not r.IsNew Then uow.AddForSave(r, True)
+            Next
             If Buyer.Contactreminder.DirtyEntities.Count > 0 Then
                 For Each Entity As ContactreminderEntity In Buyer.Contactreminder
                     If Entity.IsDirty Then

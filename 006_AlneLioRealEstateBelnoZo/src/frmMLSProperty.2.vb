@@ -223,6 +223,9 @@ Inherits BelnoZo.frmDetail
             
 
             'reminder 
+            For Each r As ReminderEntity In Me.PropertyLead.ReminderCollectionViaPropertyreminder.DirtyEntities
+                If Not r.IsNew Then Me.uow.AddForSave(r, True)
+            Next
             If Me.PropertyLead.Propertyreminder.DirtyEntities.Count > 0 Then
                 Dim E As PropertyreminderEntity
                 ' Reminders are saved through the link rows, matching the Via collection bound in

@@ -144,6 +144,9 @@ Public Class frmNotebuyer
                     End If
                 Next
             End If
+            For Each r As ReminderEntity In Notebuyer.ReminderCollectionViaContactreminder.DirtyEntities
+                If Not r.IsNew Then uow.AddForSave(r, True)
+            Next
             ' The link rows are saved with recursion, so a new reminder attached through Reminder_
             ' is saved with its link row.
             If Notebuyer.Contactreminder.DirtyEntities.Count > 0 Then

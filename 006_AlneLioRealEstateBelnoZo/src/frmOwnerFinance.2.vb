@@ -176,6 +176,9 @@ Partial Public Class frmOwnerFinance
                 fileEntity = Nothing
             End If
 
+            For Each r As ReminderEntity In Buyer.ReminderCollectionViaContactreminder.DirtyEntities
+                If Not r.IsNew Then uow.AddForSave(r, True)
+            Next
             If Buyer.Contactreminder.DirtyEntities.Count > 0 Then
                 For Each contactReminder In Buyer.Contactreminder
                     If contactReminder.IsDirty = True Then

@@ -128,6 +128,9 @@ Partial Class frmOwnerFinanceProperty
                 Next
             End If
 
+            For Each r As Data.EntityClasses.ReminderEntity In Me.PropertyLead.ReminderCollectionViaPropertyreminder.DirtyEntities
+                If Not r.IsNew Then Me.uow.AddForSave(r, True)
+            Next
             If Me.PropertyLead.Propertyreminder.DirtyEntities.Count > 0 Then
                 For Each e As Data.EntityClasses.PropertyreminderEntity In Me.PropertyLead.Propertyreminder
                     If e.IsDirty Then Me.uow.AddForSave(e, Nothing, True, True)

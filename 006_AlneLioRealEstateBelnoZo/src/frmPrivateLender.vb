@@ -202,6 +202,9 @@ Public Class frmPrivateLender
             End If
 
             Dim _contactreminder As ContactreminderEntity
+            For Each r As ReminderEntity In PrivateLender.ReminderCollectionViaContactreminder.DirtyEntities
+                If Not r.IsNew Then uow.AddForSave(r, True)
+            Next
             If PrivateLender.Contactreminder.DirtyEntities.Count > 0 Then
                 For Each _contactreminder In PrivateLender.Contactreminder
                     If _contactreminder.IsDirty = True Then

@@ -78,6 +78,9 @@ Partial Public Class frmPropertyLead
                 Next
             End If
 
+            For Each r As ReminderEntity In Me.PropertyLead.ReminderCollectionViaPropertyreminder.DirtyEntities
+                If Not r.IsNew Then Me.uow.AddForSave(r, True)
+            Next
             If Me.PropertyLead.Propertyreminder.DirtyEntities.Count > 0 Then
                 For Each r As PropertyreminderEntity In Me.PropertyLead.Propertyreminder
                     If r.IsDirty Then uow.AddForSave(r, Nothing, True, True)

@@ -152,8 +152,11 @@ Public Class frmProspect
             End If
 
 
-            ' Reminders are saved through their Contactreminder link rows rather than the reminder
-            ' collection itself.
+            For Each r As ReminderEntity In Seller.ReminderCollectionViaContactreminder.DirtyEntities
+                If Not r.IsNew Then uow.AddForSave(r, True)
+            Next
+            ' New reminders are saved through their Contactreminder link rows, edited ones through the
+            ' reminder collection above.
             If (Seller.Contactreminder.DirtyEntities.Count > 0) Then
                 Dim cr As ContactreminderEntity
                 For Each cr In Seller.Contactreminder

@@ -27,10 +27,11 @@ Public Partial Class frmRetailBuyer
 
         ' This call is required by the Windows Form Designer.
         InitializeComponent()
-        ' SetFields is not called here, so the detail panel keeps its initial values, and the list
-        ' panels are not bound to the new buyer's collections.
+        ' SetFields fills the detail panel from the new buyer and binds the list panels to the new
+        ' buyer's collections.
         Buyer = New BuyerEntity
         SetLayouts()
+        SetFields()
         SetTrackers()
 
     End Sub
@@ -170,6 +171,15 @@ Public Partial Class frmRetailBuyer
                         ' Uses no update restriction, refetches after the save, and also saves
                         ' related entities.
                         uow.AddForSave(a, Nothing, True, True)
+                    End If
+                Next
+                a = Nothing
+            End If
+            If Buyer.ReminderCollectionViaContactreminder.DirtyEntities.Count > 0 Then
+                Dim a As ReminderEntity
+                For Each a In Buyer.ReminderCollectionViaContactreminder
+                    If a.IsDirty AndAlso Not a.IsNew Then
+                        uow.AddForSave(a, True)
                     End If
                 Next
                 a = Nothing

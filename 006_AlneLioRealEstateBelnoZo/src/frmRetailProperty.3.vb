@@ -179,6 +179,9 @@ Partial Public Class frmRetailProperty
                 offer = Nothing
             End If
             'reminders
+            For Each r As ReminderEntity In PropertyLead.ReminderCollectionViaPropertyreminder.DirtyEntities
+                If Not r.IsNew Then uow.AddForSave(r, True)
+            Next
             If PropertyLead.Propertyreminder.DirtyEntities.Count > 0 Then
                 For Each reminder In PropertyLead.Propertyreminder
                     If reminder.IsDirty Then

@@ -180,6 +180,9 @@ Public Class frmSeller
                     End If
                 Next
             End If
+            For Each r As ReminderEntity In Seller.ReminderCollectionViaContactreminder.DirtyEntities
+                If Not r.IsNew Then uow.AddForSave(r, True)
+            Next
             If Seller.Contactreminder.DirtyEntities.Count > 0 Then
                 Dim reminder As ContactreminderEntity
                 For Each reminder In Seller.Contactreminder

@@ -174,6 +174,9 @@ Public Class frmSupplier
                 Next
             End If
 
+            For Each r As ReminderEntity In Supplier.ReminderCollectionViaContactreminder.DirtyEntities
+                If Not r.IsNew Then uow.AddForSave(r, True)
+            Next
             If Supplier.Contactreminder.DirtyEntities.Count > 0 Then
                 For Each Reminder As ContactreminderEntity In Supplier.Contactreminder
                     If Reminder.IsDirty Then

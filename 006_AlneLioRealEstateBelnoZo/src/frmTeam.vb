@@ -123,6 +123,9 @@ Public Class frmTeam
                     End If
                 Next
             End If
+            For Each r As ReminderEntity In Team.ReminderCollectionViaContactreminder.DirtyEntities
+                If Not r.IsNew Then uow.AddForSave(r, True)
+            Next
             If Team.Contactreminder.DirtyEntities.Count > 0 Then
                 For Each contactreminder As ContactreminderEntity In Team.Contactreminder
                     If contactreminder.IsDirty Then

@@ -91,6 +91,9 @@ Partial Public Class frmWholesaleProperty
             Next
          End If
          'PropertyReminder
+         For Each r As ReminderEntity In PropertyLead.ReminderCollectionViaPropertyreminder.DirtyEntities
+            If Not r.IsNew Then uow.AddForSave(r, True)
+         Next
          If PropertyLead.Propertyreminder.DirtyEntities.Count > 0 Then
             For Each item As PropertyreminderEntity In PropertyLead.Propertyreminder
                If item.IsDirty Then

@@ -185,6 +185,9 @@ Partial Public Class frmWorkEquity : Inherits frmDetail
                 entity = Nothing
             End If
 
+            For Each r As ReminderEntity In Buyer.ReminderCollectionViaContactreminder.DirtyEntities
+                If Not r.IsNew Then uow.AddForSave(r, True)
+            Next
             If Buyer.Contactreminder.DirtyEntities.Count > 0 Then
                 Dim entity As ContactreminderEntity
                 For Each entity In Buyer.Contactreminder

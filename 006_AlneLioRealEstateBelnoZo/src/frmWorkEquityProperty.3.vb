@@ -164,6 +164,9 @@ Partial Public Class frmWorkEquityProperty
                 Next
             End If
 
+            For Each r As ReminderEntity In PropertyLead.ReminderCollectionViaPropertyreminder.DirtyEntities
+                If Not r.IsNew Then uow.AddForSave(r, True)
+            Next
             ' The schedule control is bound to ReminderCollectionViaPropertyreminder, but this
             ' loop saves the dirty entities of Propertyreminder.
             If PropertyLead.Propertyreminder.DirtyEntities.Count > 0 Then
