@@ -265,6 +265,7 @@ Partial Public Class frmRetailProperty
             CType(Me.PropertyLead, PropertyEntity).Legal = LegalDescription.Description
 
         End If
+        LegalDescription.Dispose()
         LegalDescription = Nothing
 
     End Sub
@@ -280,6 +281,7 @@ Partial Public Class frmRetailProperty
             CType(Me.PropertyLead, PropertyEntity).Directions = Directions.Description
 
         End If
+        Directions.Dispose()
         Directions = Nothing
 
 
