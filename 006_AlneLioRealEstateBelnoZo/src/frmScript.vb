@@ -145,9 +145,9 @@ Public Class frmScript
     End Sub
 
     Private Sub ShowScriptDetails()
-        Dim dialog As New dlgScriptDetail(Script)
-        dialog.ShowDialog()
-        dialog = Nothing
+        Using dialog As New dlgScriptDetail(Script)
+            dialog.ShowDialog()
+        End Using
 
 
     End Sub
