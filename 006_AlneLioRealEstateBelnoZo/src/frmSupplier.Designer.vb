@@ -632,6 +632,7 @@ Partial Class frmSupplier
         Me.itmMaterial.ButtonStyle = DevExpress.XtraBars.BarButtonStyle.DropDown
         Me.itmMaterial.Caption = "Material"
         Me.itmMaterial.Description = "Manage item construction material"
+        Me.itmMaterial.DropDownControl = Me.PopupMenu4
         Me.itmMaterial.Id = 42
         Me.itmMaterial.LargeGlyph = My.Resources.Resources.Repair32
         Me.itmMaterial.Name = "itmMaterial"
