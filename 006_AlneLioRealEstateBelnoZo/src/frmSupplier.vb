@@ -217,12 +217,12 @@ Public Class frmSupplier
                 uow.AddCollectionForDelete(FileTracker)
             End If
 
-            If MaterialTracker.Count > 0 Then
-                uow.AddCollectionForDelete(MaterialTracker)
-            End If
-
             If SupplierMaterialTracker.Count > 0 Then
                 uow.AddCollectionForDelete(SupplierMaterialTracker)
+            End If
+
+            If MaterialTracker.Count > 0 Then
+                uow.AddCollectionForDelete(MaterialTracker)
             End If
 
             If ContactLocationTracker.Count > 0 Then
@@ -261,12 +261,14 @@ Public Class frmSupplier
 
             Database.SaveUnitOfWork(uow)
 
-            ' Reached only after a successful save. On an exception the queued actions and the
-            ' tracker contents are kept.
+            ' SaveUnitOfWork shows its own errors and does not throw, so this also runs after a
+            ' failed commit. On an exception above, the tracker contents are kept and the queued
+            ' actions are dropped, so the next Save queues them once.
             Clear()
 
 
         Catch ex As Exception
+            uow = New UnitOfWork2
             XtraMessageBox.Show(ex.ToString, "Supplier Was Not Saved")
         End Try
     End Sub
