@@ -909,7 +909,7 @@ Partial Class frmWholesaleProperty
         '
         'itmCostEstimates
         '
-        Me.itmCostEstimates.AllowAllUp = true
+        Me.itmCostEstimates.ActAsDropDown = true
         Me.itmCostEstimates.ButtonStyle = DevExpress.XtraBars.BarButtonStyle.DropDown
         Me.itmCostEstimates.Caption = "Cost Estimates"
         Me.itmCostEstimates.Description = "Manage item cost estimates"
