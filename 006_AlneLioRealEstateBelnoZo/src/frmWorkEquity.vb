@@ -932,9 +932,9 @@ Partial Public Class frmWorkEquity
       '
       'PopupMenu8
       '
-      Me.PopupMenu8.ItemLinks.Add(Me.itmResidenceNew)
-      Me.PopupMenu8.ItemLinks.Add(Me.itmResidenceOpen)
-      Me.PopupMenu8.ItemLinks.Add(Me.itmResidenceDelete)
+      Me.PopupMenu8.ItemLinks.Add(Me.itmReminderNew)
+      Me.PopupMenu8.ItemLinks.Add(Me.itmReminderOpen)
+      Me.PopupMenu8.ItemLinks.Add(Me.itmReminderDelete)
       Me.PopupMenu8.ItemLinks.Add(Me.itmReminderDay, True)
       Me.PopupMenu8.ItemLinks.Add(Me.itmReminderWeek)
       Me.PopupMenu8.ItemLinks.Add(Me.itmReminderWorkWeek)
