@@ -107,6 +107,10 @@ Partial Public Class frmWorkEquityProperty
 #End Region
 
 #Region " Property Information "
+    Private Sub UiPropertyInformation1_Area_Changed(ByVal value As AreaEntity) Handles UiPropertyInformation1.Area_Changed
+        PropertyLead.Area_ = value
+    End Sub
+
     Private Sub UiPropertyInformation1_BathroomQTY_Changed(ByVal value As String) Handles UiPropertyInformation1.BathroomQTY_Changed
         ' CDec throws InvalidCastException when the text is not a number, and nothing here
         ' catches it; empty text is skipped.
