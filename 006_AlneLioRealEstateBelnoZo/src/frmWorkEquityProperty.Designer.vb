@@ -970,7 +970,7 @@ Partial Class frmWorkEquityProperty
         '
         'itmCostEstimates
         '
-        Me.itmCostEstimates.AllowAllUp = True
+        Me.itmCostEstimates.ActAsDropDown = True
         Me.itmCostEstimates.ButtonStyle = DevExpress.XtraBars.BarButtonStyle.DropDown
         Me.itmCostEstimates.Caption = "Cost Estimates"
         Me.itmCostEstimates.Description = "Manage item cost estimates"
