@@ -16,12 +16,13 @@ Public Class uiAreaEstimateList
 
     Protected Overrides Sub ShowDetail(ByVal value As SD.LLBLGen.Pro.ORMSupportClasses.IEntity2)
 
-        Dim dlgAreaEstimate As New dlgAreaEstimate(value)
+        Using dlgAreaEstimate As New dlgAreaEstimate(value)
 
         If dlgAreaEstimate.ShowDialog() = Windows.Forms.DialogResult.OK Then
             ' Only an OK result adds the entity; cancelling leaves the list unchanged.
             Call AddEntity(value)
         End If
+        End Using
 
 
     End Sub

@@ -24,6 +24,7 @@ Partial Public Class uiBuyerOfferList
             ' The entity is added only when the dialog returns OK.
             AddEntity(value)
         End If
+        _frm.Dispose()
         _frm = Nothing
     End Sub
     Public Sub OpenBuyer()

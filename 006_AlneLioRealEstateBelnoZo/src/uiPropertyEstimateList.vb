@@ -75,6 +75,7 @@ Public Class uiPropertyEstimateList
       ' The chart is redrawn so a newly added estimate shows as a slice.
       ChartControl1.Invalidate()
     End If
+    dlg.Dispose()
     dlg = Nothing
 
   End Sub

@@ -33,6 +33,7 @@ Public Class uiPurchaseOfferList
         If editor.ShowDialog() = DialogResult.OK Then
             AddEntity(value) 'Add entity to list
         End If
+        editor.Dispose()
         editor = Nothing
     End Sub
 
