@@ -83,6 +83,7 @@ Public Class uiBids
 
         Try
             Dim Location As String = SaveLocation(File)
+            If Location = "" Then Return ""
             Cursor.Current = Cursors.WaitCursor
             Document.OpenFile(Location, File.Document)
             Return Location

@@ -112,9 +112,9 @@ Public Class uiRepairBid
                 DocumentBuilder.GetDocument(l_RepairbidEntity)
             End If
             Dim l_File As String = SaveLocation(l_RepairbidEntity)
+            ' SaveLocation returns an empty string when the dialog is cancelled; nothing is written then.
+            If l_File = "" Then Return ""
             Cursor.Current = Cursors.WaitCursor
-            ' SaveLocation returns an empty string when the dialog is cancelled, and that value is
-            ' passed to OpenFile unchanged.
             Document.OpenFile(l_File, l_RepairbidEntity.Document)
             Return l_File
         Catch ex As Exception
