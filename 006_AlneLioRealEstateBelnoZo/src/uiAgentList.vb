@@ -36,6 +36,7 @@ Public Class uiAgentList
         If dlg.ShowDialog = DialogResult.OK Then
             Me.Entities = Builder.AgentBuilder.FilterCollection(dlg.Area, dlg.City, dlg.State)
         End If
+        dlg.Dispose()
         dlg = Nothing
     End Sub
 

@@ -36,6 +36,7 @@ Public Class uiBirdogList
         If dlg.ShowDialog = DialogResult.OK Then
             Me.Entities = Builder.BirdogBuilder.FilterCollection(dlg.Area, dlg.City, dlg.State)
         End If
+        dlg.Dispose()
         dlg = Nothing
     End Sub
 

@@ -42,6 +42,7 @@ Public Class uiBuyerSearchList
             End With
         End If
 
+        dialog.Dispose()
         dialog = Nothing
 
     End Sub

@@ -36,6 +36,7 @@ Public Class uiContractorList
         If dlg.ShowDialog = DialogResult.OK Then
             Me.Entities = Builder.ContractorBuilder.FilterCollection(dlg.ContractorType, dlg.Area, dlg.City, dlg.State)
         End If
+        dlg.Dispose()
         dlg = Nothing
     End Sub
 

@@ -36,6 +36,7 @@ Public Class uiDoorknockerList
         If dlg.ShowDialog = DialogResult.OK Then
             Me.Entities = Builder.DoorknockerBuilder.FilterCollection(dlg.Area, dlg.City, dlg.State)
         End If
+        dlg.Dispose()
         dlg = Nothing
     End Sub
 

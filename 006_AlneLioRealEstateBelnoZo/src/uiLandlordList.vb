@@ -43,6 +43,7 @@ Public Class uiLandlordList
       ' Replaces the whole grid source; cancelling the dialog leaves the current list untouched.
       Me.Entities = LandlordBuilder.FilterLandlordCollection(dlg.Cashflow, dlg.MonthlyIncome, dlg.MonthlyPayment, dlg.SalesPrice, dlg.DownPayment, dlg.FundingType, dlg.FICO)
     End If
+    dlg.Dispose()
     dlg = Nothing
   End Sub
 #End Region

@@ -39,6 +39,7 @@ Public Class uiOwnerFinanceBuyersList
             Me.Entities = OwnerFinanceBuilder.FilterOwnerFinanceCollection(dlg.MoveInDate, dlg.MonthlyIncome, dlg.MonthlyPayment, dlg.SalesPrice, dlg.DownPayment, dlg.FundingType, dlg.FICO)
 
         End If
+        dlg.Dispose()
         dlg = Nothing
     End Sub
 

@@ -19,6 +19,7 @@ Public Class uiPropertyLeadList
             Entities = PropertyLeadBuilder.FilterCollection(dialog.City, dialog.County, dialog.Zip, dialog.Area, dialog.PropertyType, dialog.Status, Convert.ToInt32(dialog.Beds), Convert.ToInt32(dialog.Baths), dialog.FromSquareFeet, dialog.ToSquareFeet, dialog.ToFMV, dialog.FromFMV, PropertyModuleTypes.GetModuleName(PropertyModuleTypes.Modules.PropertyLead))
 
         End If
+        dialog.Dispose()
         dialog = Nothing
     End Sub
 

@@ -63,6 +63,7 @@ Public Class uiPropertySearchList
             ' parameters, including FMV passed To before From.
             Me.Entities = Data.Builder.PropertyLeadBuilder.FilterCollection(dlg.City, dlg.County, dlg.Zip, dlg.Area, dlg.PropertyType, dlg.Status, Convert.ToInt32(dlg.Beds), Convert.ToInt32(dlg.Baths), dlg.FromSquareFeet, dlg.ToSquareFeet, dlg.ToFMV, dlg.FromFMV, strProperty, strForclose, strMLS, strRehab, strOwnerFinance, strWorkEquity, strRetail, strWholeSale)
         End If
+        dlg.Dispose()
         dlg = Nothing
     End Sub
 

@@ -50,6 +50,7 @@ Partial Public Class uiRehabBuyersList
             Me.Entities = RehabBuyerBuilder.FilterRehabCollection(frm.Profit, frm.MonthlyIncome, frm.MonthlyPayment, frm.SalesPrice, frm.DownPayment, frm.FundingType, frm.FICO)
             Me.SearchWorker.CancelAsync()
         End If
+        frm.Dispose()
         frm = Nothing
     End Sub
 

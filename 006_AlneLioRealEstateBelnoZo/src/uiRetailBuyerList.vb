@@ -40,6 +40,7 @@ Public Class uiRetailBuyerList
             ' Replaces the whole list; cancelling keeps the current rows.
             Me.Entities = Builder.RetailBuyerBuilder.FilterRetailCollection(dlg.MoveInDate, dlg.MonthlyIncome, dlg.MonthlyPayment, dlg.SalesPrice, dlg.DownPayment, dlg.FundingType, dlg.FICO)
         End If
+        dlg.Dispose()
         dlg = Nothing
     End Sub
 

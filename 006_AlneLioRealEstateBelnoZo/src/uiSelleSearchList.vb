@@ -57,6 +57,7 @@ Public Class uiSelleSearchList
                 Entities = SellerBuilder.FilterCollection(.City, .County, .Zip, .Area, .PropertyType, .PropertyStatus, Convert.ToInt32(.Beds), Convert.ToInt32(.Baths), .FromSquareFeet, .ToSquareFeet, .ToFMV, .FromFMV, .FirstName, .LastName, .LeadType, .Status)
             End With
         End If
+        dlock.Dispose()
         dlock = Nothing
     End Sub
 #End Region

@@ -47,6 +47,7 @@ Public Class uiSellerList
         If dlg.ShowDialog = DialogResult.OK Then
             Entities = SellerBuilder.FilterCollection(dlg.UiLeadTypeTextButton1.SelectedText, dlg.UiSellerStatusTextButton1.SelectedText, dlg.City, dlg.State, SellerModuleTypes.GetModuleName(SellerModuleTypes.SellerModules.SellerLead))
         End If
+        dlg.Dispose()
         dlg = Nothing
     End Sub
     Private Sub ImportSellers(ByVal value As SellerModuleTypes.SellerModules)

@@ -36,6 +36,7 @@ Public Class uiSupplierList
         If dlg.ShowDialog = DialogResult.OK Then
             Me.Entities = Builder.SupplierBuilder.FilterCollection(dlg.MaterialName, dlg.Area, dlg.City, dlg.State)
         End If
+        dlg.Dispose()
         dlg = Nothing
     End Sub
 

@@ -54,6 +54,7 @@ Public Class uiWorkEquityBuyersList
                                                                       dlg.FundingType, _
                                                                       dlg.FICO, dlg.WorkType)
         End If
+        dlg.Dispose()
         dlg = Nothing
     End Sub
 
