@@ -29,16 +29,21 @@ Public Class uiCampaignLetterList
 
         If GridView1.SelectedRowsCount = 0 Then Exit Sub
 
-        For i = 0 To GridView1.SelectedRowsCount - 1
+        Dim selectedHandles() As Integer = GridView1.GetSelectedRows()
+        Dim selectedLetters(selectedHandles.Length - 1) As Object
+        For i = 0 To selectedHandles.Length - 1
             ' Row handles are turned into entities through the view, so sorting in the grid does
             ' not change which letters are removed.
-            Letters.Remove(GridView1.GetRow(GridView1.GetSelectedRows(i)))
+            selectedLetters(i) = GridView1.GetRow(selectedHandles(i))
         Next i
+        For Each selectedLetter In selectedLetters
+            Letters.Remove(selectedLetter)
+        Next
     End Sub
 
     Public Sub Add()
 
-        Dim dlg As New dlgTemplateSelection(New EntityCollection(Of LettertemplateEntity))
+        Using dlg As New dlgTemplateSelection(New EntityCollection(Of LettertemplateEntity))
         If dlg.ShowDialog() = Windows.Forms.DialogResult.OK Then
             Dim alltemplates As EntityCollection = dlg.SelectedTemplates
             Dim lt As LettertemplateEntity
@@ -55,6 +60,7 @@ Public Class uiCampaignLetterList
                 Letters.Add(newcampaignletter)
             Next
         End If
+        End Using
 
     End Sub
 
