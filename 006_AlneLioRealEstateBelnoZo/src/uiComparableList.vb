@@ -62,6 +62,7 @@ Public Class uiComparableList
                                                           frm.FromSalesPrice, frm.ToSalesPrice, _
                                                           frm.FromSalesDate, frm.ToSalesDate)
         End If
+        frm.Dispose()
         frm = Nothing
     End Sub
 
