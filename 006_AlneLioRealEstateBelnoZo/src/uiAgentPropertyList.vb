@@ -35,7 +35,7 @@ Public Class uiAgentPropertyList
     End Sub
 
     Public Sub AddProperty(ByVal value As Data.Builder.PropertyModuleTypes.Modules)
-        Dim dlg As New dlgPropertySelection(value)
+        Using dlg As New dlgPropertySelection(value)
         If dlg.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
             If dlg.SelectedProperties Is Nothing Then Exit Sub
             For Each NewItem As PropertyleadEntity In dlg.SelectedProperties
@@ -49,7 +49,7 @@ Public Class uiAgentPropertyList
 NextItem:
             Next
         End If
-        dlg = Nothing
+        End Using
     End Sub
 
     Public Overrides Sub AddEntity(ByVal Entity As SD.LLBLGen.Pro.ORMSupportClasses.IEntity2)

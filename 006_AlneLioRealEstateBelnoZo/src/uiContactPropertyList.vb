@@ -53,7 +53,7 @@ Public Class uiContactPropertyList
 #Region " Public subroutines "
 
     Public Sub AddProperty(ByVal value As Builder.PropertyModuleTypes.Modules)
-        Dim Form_ As New dlgPropertySelection(value)
+        Using Form_ As New dlgPropertySelection(value)
 
         If Form_.ShowDialog = DialogResult.OK Then
 
@@ -80,7 +80,7 @@ Public Class uiContactPropertyList
 
             Next
         End If
-        Form_ = Nothing
+        End Using
     End Sub
 
     Public Overrides Sub AddEntity(ByVal Entity As IEntity2)

@@ -32,7 +32,7 @@ Public Class uiMLSPropertyList
     End Sub
 
     Public Sub AddProperty(ByVal Value As AlneLio.RealEstate.Data.Builder.PropertyModuleTypes.Modules)
-        Dim objdlgSearch As New dlgPropertySelection(Value)
+        Using objdlgSearch As New dlgPropertySelection(Value)
         Dim objproperty As PropertyleadEntity
         If objdlgSearch.ShowDialog() = DialogResult.OK Then
             Dim colProperty As EntityCollection(Of PropertyleadEntity) = objdlgSearch.SelectedProperties
@@ -54,7 +54,7 @@ Public Class uiMLSPropertyList
 ExitLoop:
             Next
         End If
-        objdlgSearch = Nothing
+        End Using
     End Sub
 
     Public Overrides Sub AddEntity(ByVal Entity As SD.LLBLGen.Pro.ORMSupportClasses.IEntity2)
