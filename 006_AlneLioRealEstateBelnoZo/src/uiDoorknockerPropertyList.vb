@@ -29,6 +29,7 @@ Public Class uiDoorknockerPropertyList
 
             Entities = PropertyLeadBuilder.FilterCollection(dlg.City, dlg.County, dlg.Zip, dlg.Area, dlg.PropertyType, dlg.Status, Convert.ToInt32(dlg.Beds), Convert.ToInt32((dlg.Baths)), dlg.FromSquareFeet, dlg.ToSquareFeet, dlg.ToFMV, dlg.FromFMV, GetModuleName(PropertyModuleTypes.Modules.PropertyLead))
         End If
+        dlg.Dispose()
         dlg = Nothing
     End Sub
 #End Region
