@@ -52,11 +52,17 @@ Public Class uiEstimateGrid
         ' Nothing is raised or removed unless the user answers Yes.
         If DevExpress.XtraEditors.XtraMessageBox.Show("Are you sure you want to delete the selected row(s)?", "Delete Confirmation", MessageBoxButtons.YesNo) = DialogResult.Yes Then
             Dim Row As Integer
-            For Row = 0 To Me.GridView1.SelectedRowsCount - 1
-                ' Listeners see each estimate before it leaves the collection.
-                RaiseEvent DeleteEstimate_Clicked(CType(Me.GridView1.GetRow(Me.GridView1.GetSelectedRows()(Row)), IEntity2))
-                Me.Estimates.Remove(CType(Me.GridView1.GetRow(Me.GridView1.GetSelectedRows()(Row)), IEntity2))
+            Dim selectedRows() As Integer = Me.GridView1.GetSelectedRows()
+            Dim selectedItems As New System.Collections.Generic.List(Of IEntity2)
+            For Row = 0 To selectedRows.Length - 1
+                selectedItems.Add(CType(Me.GridView1.GetRow(selectedRows(Row)), IEntity2))
             Next
+            For Each item As IEntity2 In selectedItems
+                ' Listeners see each estimate before it leaves the collection.
+                RaiseEvent DeleteEstimate_Clicked(item)
+                Me.Estimates.Remove(item)
+            Next
+            Me.GridView1.ClearSelection()
             Me.GridView1.DeleteSelectedRows()
         End If
     End Sub

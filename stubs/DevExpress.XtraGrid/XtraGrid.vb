@@ -370,6 +370,11 @@ Namespace DevExpress.XtraGrid.Views.Base
             End Get
         End Property
 
+        Public Sub ClearSelection()
+            Selection.Clear()
+            Grid?.ClearSelection()
+        End Sub
+
         ''' <summary>Removes the selected rows from the bound list.</summary>
         Public Sub DeleteSelectedRows()
             Dim l = GridControl?.List(), rows = GetSelectedRows()
