@@ -42,6 +42,7 @@ Public Class uiLenderSearchList
 
             End With
         End If
+        f.Dispose()
         f = Nothing
 
     End Sub
