@@ -43,6 +43,13 @@ Public Class uiAreaTextButton
         End With
     End Sub
 
+    Private Sub uiAreaTextButton_Disposed(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Disposed
+        If dlgArea IsNot Nothing Then
+            dlgArea.Dispose()
+            dlgArea = Nothing
+        End If
+    End Sub
+
 #End Region
 
 End Class

@@ -41,4 +41,10 @@ Public Class uiLenderTextButton
         ' conversion fails.
         Bank = Item
     End Sub
+    Private Sub uiLenderTextButton_Disposed(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Disposed
+        If dlg IsNot Nothing Then
+            dlg.Dispose()
+            dlg = Nothing
+        End If
+    End Sub
 End Class

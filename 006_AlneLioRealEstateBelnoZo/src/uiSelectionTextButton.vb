@@ -40,4 +40,10 @@ Public Class uiSelectionTextButton
         ' Modal; the text is set by the Item_Selected handler, not the dialog result.
         dlg.ShowDialog()
     End Sub
+    Private Sub uiSelectionTextButton_Disposed(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Disposed
+        If dlg IsNot Nothing Then
+            dlg.Dispose()
+            dlg = Nothing
+        End If
+    End Sub
 End Class
