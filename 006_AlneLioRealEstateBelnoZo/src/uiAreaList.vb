@@ -58,6 +58,7 @@ Public Class uiAreaList
                 Me.Locations.Remove(DataCollection(i))
                 RaiseEvent RemoveArea_Click(DataCollection(i))
             Next
+            GridView1.ClearSelection()
             GridView1.DeleteSelectedRows()
         End If
 

@@ -155,6 +155,7 @@ Partial Public Class uiListBase
                     RemoveEntity(SelectedRows.Item(i))
                     RaiseEvent Delete_Click(SelectedRows.Item(i))
                 Next
+                GridView1.ClearSelection()
                 GridView1.DeleteSelectedRows()
                 SelectedRows = Nothing
             Catch e As Exception

@@ -203,6 +203,7 @@ nextRecord:
                     Me.Comparables.Remove(entities(i))
                 Next
 
+                Me.GridView1.ClearSelection()
                 Me.GridView1.DeleteSelectedRows()
             Catch ex As Exception
 
