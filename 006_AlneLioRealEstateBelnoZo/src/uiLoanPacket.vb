@@ -19,10 +19,12 @@ Public Class uiLoanPacket
             Return txtDateCollected.EditValue
         End Get
         Set(ByVal value As Date)
-            ' Date.MinValue means no date. The editor keeps whatever it already showed, so a date
-            ' left from an earlier record is not cleared.
+            ' Date.MinValue means no date, so the editor is cleared and no date from an earlier
+            ' record is left behind.
             If value <> Date.MinValue Then
                 txtDateCollected.EditValue = value
+            Else
+                txtDateCollected.EditValue = Nothing
             End If
         End Set
     End Property
@@ -33,6 +35,8 @@ Public Class uiLoanPacket
         Set(ByVal value As Date)
             If value <> Date.MinValue Then
                 txtDateSubmitted.EditValue = value
+            Else
+                txtDateSubmitted.EditValue = Nothing
             End If
         End Set
     End Property
@@ -54,6 +58,8 @@ Public Class uiLoanPacket
         Set(ByVal value As Date)
             If value <> Date.MinValue Then
                 txtPurchaseDate.EditValue = value
+            Else
+                txtPurchaseDate.EditValue = Nothing
             End If
         End Set
     End Property
@@ -81,6 +87,8 @@ Public Class uiLoanPacket
         Set(ByVal value As Date)
             If value <> Date.MinValue Then
                 txtAppraisalDate.EditValue = value
+            Else
+                txtAppraisalDate.EditValue = Nothing
             End If
         End Set
     End Property
