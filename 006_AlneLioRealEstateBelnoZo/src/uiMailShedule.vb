@@ -112,12 +112,12 @@ Public Class uiMailShedule
         Dim CurrentObject As LetterscheduleEntity = apt.Appointment.GetRow(SchedulerStorage1)
         Dim Description As String = ""
 
-        If Not CurrentObject Is Nothing And Not CurrentObject.Lettercampaign_ Is Nothing Then
+        If Not CurrentObject Is Nothing AndAlso Not CurrentObject.Lettercampaign_ Is Nothing Then
             Description = String.Format("Campaign Name: {0}", CurrentObject.Lettercampaign_.Campaignname)
         End If
 
         ' Date.MinValue means the letter is not printed, so the line is left out.
-        If Not CurrentObject.Printdate.Equals(Date.MinValue) Then
+        If Not CurrentObject Is Nothing AndAlso Not CurrentObject.Printdate.Equals(Date.MinValue) Then
             If Description <> "" Then Description &= vbCrLf 'Add a line break if not the first item added
             Description &= String.Format("Letter Printed: {0}", CurrentObject.Printdate)
         End If
