@@ -100,6 +100,7 @@ Partial Class uiMateriaList
         '
         Me.colDescription.Caption = "Description"
         Me.colDescription.ColumnEdit = Me.RepositoryItemPopupContainerEdit1
+        Me.colDescription.FieldName = "Description"
         Me.colDescription.Name = "colDescription"
         Me.colDescription.Visible = True
         Me.colDescription.VisibleIndex = 6
