@@ -9,6 +9,7 @@ Public Class uiMaterialDeliverySchedule
 
     Dim Repairs As New EntityCollection(Of RepairEntity)
     Dim SelectedAppointment As Appointment
+    Dim ConfirmedDeletes As New List(Of Appointment)
     Public Sub New()
 
         ' This call is required by the Windows Form Designer.
@@ -44,9 +45,15 @@ Public Class uiMaterialDeliverySchedule
         f.Show()
     End Sub
     Private Sub DeleteRepair(ByVal Repair As IEntity2)
-        ' Deletes the scheduler's current selection rather than the passed entity, so it goes
+        ' Deletes the appointment bound to the passed entity, so it goes
         ' through the confirmation prompt.
-        SchedulerControl1.DeleteSelectedAppointments()
+        For Each apt As Appointment In SchedulerStorage1.Appointments.Items
+            If apt.GetRow(SchedulerStorage1) Is Repair Then
+                apt.Delete()
+                ConfirmedDeletes.Clear()
+                Exit For
+            End If
+        Next
     End Sub
     Public Sub NewRepair(ByVal sender As Object)
         Dim en As New RepairEntity()
@@ -69,16 +76,21 @@ Public Class uiMaterialDeliverySchedule
     End Sub
     Private Sub SchedulerStorage1_AppointmentDeleting(ByVal sender As System.Object, ByVal e As DevExpress.XtraScheduler.PersistentObjectCancelEventArgs) Handles SchedulerStorage1.AppointmentDeleting
         ' On No the delete is cancelled and the appointment stays; on Yes the host gets
-        ' RepairDelete_Click for every currently selected repair.
-        If DevExpress.XtraEditors.XtraMessageBox.Show("Are you sure you want to delete the selected Repairs?", "Delete Confirmation", Windows.Forms.MessageBoxButtons.YesNo) = Windows.Forms.DialogResult.Yes Then
-            Dim apt As Appointment
-            For i As Integer = 0 To Me.SchedulerControl1.SelectedAppointments.Count - 1
-                apt = Me.SchedulerControl1.SelectedAppointments(i)
-                RaiseEvent RepairDelete_Click(apt.GetRow(SchedulerStorage1))
-            Next
-        Else
-            e.Cancel = True
+        ' RepairDelete_Click for the repair being deleted. One answer covers the whole selection.
+        Dim apt As Appointment = CType(e.Object, Appointment)
+        If Not ConfirmedDeletes.Remove(apt) Then
+            If DevExpress.XtraEditors.XtraMessageBox.Show("Are you sure you want to delete the selected Repairs?", "Delete Confirmation", Windows.Forms.MessageBoxButtons.YesNo) = Windows.Forms.DialogResult.Yes Then
+                If Me.SchedulerControl1.SelectedAppointments.Contains(apt) Then
+                    For Each sel As Appointment In Me.SchedulerControl1.SelectedAppointments
+                        If sel IsNot apt Then ConfirmedDeletes.Add(sel)
+                    Next
+                End If
+            Else
+                e.Cancel = True
+                Return
+            End If
         End If
+        RaiseEvent RepairDelete_Click(apt.GetRow(SchedulerStorage1))
     End Sub
 
     Private Sub SchedulerControl1_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles SchedulerControl1.DoubleClick

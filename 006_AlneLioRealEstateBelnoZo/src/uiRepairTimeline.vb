@@ -63,7 +63,7 @@ Public Class uiRepairTimeline
         frmNewRepair.Show()
     End Sub
     Private Sub DeleteRepair(ByVal Repair As SD.LLBLGen.Pro.ORMSupportClasses.IEntity2)
-        SchedulerControl1.DeleteSelectedAppointments()
+        Repairs.Remove(Repair)
     End Sub
 
 

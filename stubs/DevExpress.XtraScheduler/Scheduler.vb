@@ -114,6 +114,7 @@ Namespace DevExpress.XtraScheduler
     ''' <summary>One appointment: the values read from its row of the bound list.</summary>
     Public Class Appointment
         Friend Row As Object
+        Friend Storage As AppointmentStorage
         Public Property Start As Date
         Public Property [End] As Date
         Public Property Subject As String = ""
@@ -124,6 +125,10 @@ Namespace DevExpress.XtraScheduler
         Public Function GetRow(storage As SchedulerStorage) As Object
             Return Row
         End Function
+        ''' <summary>Deletes this appointment from its storage, as the storage's Remove does.</summary>
+        Public Sub Delete()
+            Storage?.Remove(Me)
+        End Sub
         ''' <summary>Recurrence is never expanded here, so an appointment stands for its own series.</summary>
         Public ReadOnly Property IsRecurring As Boolean
             Get
@@ -143,6 +148,11 @@ Namespace DevExpress.XtraScheduler
 
     Public Class PersistentObjectCancelEventArgs
         Inherits CancelEventArgs
+        ''' <summary>The appointment that is about to be deleted.</summary>
+        Public ReadOnly Property [Object] As Object
+        Public Sub New(obj As Object)
+            [Object] = obj
+        End Sub
     End Class
     Public Delegate Sub PersistentObjectCancelEventHandler(sender As Object, e As PersistentObjectCancelEventArgs)
 
@@ -163,7 +173,7 @@ Namespace DevExpress.XtraScheduler
     ''' <summary>The appointments of a storage, read from DataSource (a list, list source or binding source) through Mappings.</summary>
     Public Class AppointmentStorage
         Private ReadOnly owner As SchedulerStorage
-        Private ReadOnly items As New List(Of Appointment)
+        Public ReadOnly Items As New List(Of Appointment)
         Private source As Object
         Private bound As IBindingList
         Public ReadOnly Property Mappings As New AppointmentMappingInfo
@@ -204,7 +214,7 @@ Namespace DevExpress.XtraScheduler
             Dim l = List
             If l IsNot Nothing Then
                 For Each row In l
-                    Dim a As New Appointment With {.Row = row}
+                    Dim a As New Appointment With {.Row = row, .Storage = Me}
                     a.Start = CDate(If(Read(row, Mappings.Start), Date.MinValue))
                     a.End = CDate(If(Read(row, Mappings.End), a.Start))
                     If a.End < a.Start Then a.End = a.Start
@@ -226,7 +236,7 @@ Namespace DevExpress.XtraScheduler
         End Function
         ''' <summary>Deletes an appointment: raises the cancelable AppointmentDeleting, then removes its row from the list.</summary>
         Public Sub Remove(apt As Appointment)
-            If owner.RaiseDeleting() Then Exit Sub
+            If owner.RaiseDeleting(apt) Then Exit Sub
             Dim l = List
             If l IsNot Nothing AndAlso l.Contains(apt.Row) Then l.Remove(apt.Row)
             If bound Is Nothing Then Reload()
@@ -256,8 +266,8 @@ Namespace DevExpress.XtraScheduler
             Return r
         End Function
         ''' <summary>Returns True when a handler cancelled the deletion.</summary>
-        Friend Function RaiseDeleting() As Boolean
-            Dim e As New PersistentObjectCancelEventArgs
+        Friend Function RaiseDeleting(apt As Appointment) As Boolean
+            Dim e As New PersistentObjectCancelEventArgs(apt)
             RaiseEvent AppointmentDeleting(Me, e)
             Return e.Cancel
         End Function
