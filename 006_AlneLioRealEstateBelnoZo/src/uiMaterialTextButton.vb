@@ -21,6 +21,7 @@ Public Class uiMaterialTextButton
         If dlg.ShowDialog() = Windows.Forms.DialogResult.OK Then
             Me.MaterialName = dlg.MaterialName
         End If
+        dlg.Dispose()
         dlg = Nothing
     End Sub
 End Class
