@@ -151,6 +151,24 @@ Public Class ContactsTests
     End Sub
 
     <Fact>
+    Public Sub D19_NoteDeletedOnASavedNoteBuyerIsGoneAfterSave()
+        Dim item As New NoteBuyerItem
+        Dim name As String = "Notes " & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim form As frmDetail = NewDetail(item)
+        Part(form, "UiNoteBuyerDetail1").Company = name
+        Dim entry As frmNote = Opened(Of frmNote)(Sub() Part(form, "UiNotes1").NewNote())
+        Part(entry, "UiTextControl1").RTFControlText = "{\rtf1\ansi Call in May\par}"
+        entry.Save()
+        CallByName(form, "Save", CallType.Method)
+        Dim again As frmDetail = OpenDetail(item, Rows(item, "Companyname", name).Single())
+        Assert.Equal(1, Part(again, "UiNotes1").Notes.Count)
+        Part(again, "UiNotes1").Delete()
+        CallByName(again, "Save", CallType.Method)
+        Assert.Empty(Part(OpenDetail(item, Rows(item, "Companyname", name).Single()), "UiNotes1").Notes)
+        Assert.Empty(Answer.Captions.Where(Function(c) c <> "Delete Confirm"))
+    End Sub
+
+    <Fact>
     Public Sub D20_HardMoneyLenderRoundTrip()
         RoundTrip(New HardmoneyItem, "UiHardMoneyDetail1", "Company", "Companyname", Function(e) CType(e, LenderEntity).Discriminator = 1)
     End Sub
@@ -662,6 +680,29 @@ Public Class ContactsTests
     End Sub
 
     <Fact>
+    Public Sub D21_ShortSaleDocumentRemovedFromABankIsDeletedOnSave()
+        Dim item As New ForeclosureBankItem
+        Dim form As frmDetail = NewDetail(item)
+        Part(form, "UiBankDetail1").Company = "Drop Bank"
+        Dim source As String = Path.Combine(Folder, "payoff.txt")
+        File.WriteAllText(source, "payoff letter")
+        Answer.Dispose()
+        Using New FileAnswer(source)
+            Part(form, "itmShortSaleNew").PerformClick()
+        End Using
+        Answer = New DialogAnswer(DialogResult.Yes)
+        CallByName(form, "Save", CallType.Method)
+
+        Dim again As frmDetail = OpenDetail(item, Rows(item, "Companyname", "Drop Bank").Single())
+        ClickFirstRow(Part(Part(again, "UiShortSaleBankRequirements1"), "UiShortSaleDocuments1"))
+        Part(again, "itmShortSaleDelete").PerformClick()
+        CallByName(again, "Save", CallType.Method)
+        Dim stored As New EntityCollection(Of ShortsalerequirementEntity)
+        Database.GetCollection(stored)
+        Assert.DoesNotContain(stored.Cast(Of ShortsalerequirementEntity)(), Function(r) r.Requirementname = "payoff")
+    End Sub
+
+    <Fact>
     Public Sub D27_LeadsBroughtByABirdogAreListedOnItsPropertiesPage()
         Dim item As New BirdogItem
         Dim form As frmDetail = NewDetail(item)
@@ -746,6 +787,33 @@ Public Class ContactsTests
     End Sub
 
     <Fact>
+    Public Sub D25_DeleteOnARepairWindowRemovesThatRepairNotTheOnePickedInTheCalendar()
+        Dim item As New ContractorItem
+        Dim form As frmDetail = NewDetail(item)
+        Part(form, "UiContractorDetail1").FirstName = "Fixer"
+        CallByName(form, "Save", CallType.Method)
+        Dim contractor As ContractorEntity = Rows(item, "Firstname", "Fixer").Single()
+        For Each name As String In {"Roof", "Porch"}
+            Assert.True(Database.SaveEntity(New RepairEntity With {.Contractor = contractor.Contactid, .Repairname = name, .Startdate = Date.Today, .Enddate = Date.Today}))
+        Next
+        Dim again As frmDetail = OpenDetail(item, contractor)
+        Dim calendar As DevExpress.XtraScheduler.SchedulerControl = Part(Part(again, "UiRepairTimeline1"), "SchedulerControl1")
+        Dim pick As Action(Of String) = Sub(name)
+                                            calendar.SelectedAppointments.Clear()
+                                            calendar.SelectedAppointments.Add(calendar.Storage.GetAppointments(Date.MinValue, Date.MaxValue).Cast(Of DevExpress.XtraScheduler.Appointment)().Single(Function(a) CType(a.GetRow(calendar.Storage), RepairEntity).Repairname = name))
+                                        End Sub
+        ' Roof is opened, then Porch is picked in the calendar, then Delete is clicked on Roof's window.
+        pick("Roof")
+        Dim roof As frmDetail = Opened(Of frmDetail)(Sub() Part(again, "itmScheduleOpen").PerformClick())
+        pick("Porch")
+        Part(roof, "itmDelete").PerformClick()
+        CallByName(again, "Save", CallType.Method)
+        Dim stored As New ContractorEntity(contractor.Contactid)
+        ContractorBuilder.GetContractorData(stored)
+        Assert.Equal({"Porch"}, stored.Repair.Select(Function(r) r.Repairname).ToArray())
+    End Sub
+
+    <Fact>
     Public Sub D17_LoanPacketWithADocumentIsSavedAndTheDocumentComesBackIdentical()
         Dim item As New RetailBuyerItem
         Dim form As frmDetail = NewDetail(item)
@@ -776,6 +844,22 @@ Public Class ContactsTests
         End Using
         Answer = New DialogAnswer(DialogResult.Yes)
         Assert.Equal(New Byte() {3, 1, 4, 1, 5, 9}, File.ReadAllBytes(copy))
+    End Sub
+
+    <Fact>
+    Public Sub D17_RehabBuyerLoanPacketComesBackWhenTheBuyerIsOpenedAgain()
+        Dim item As New RehabBuyerItem
+        Dim name As String = "Rehab" & Guid.NewGuid().ToString("N").Substring(0, 8)
+        Dim form As frmDetail = NewDetail(item)
+        Part(form, "UiRehabBuyerDetail1").FirstName = name
+        Dim packet As frmDetail = Opened(Of frmDetail)(Sub() Part(form, "itmPacketNew").PerformClick())
+        Part(packet, "UiLoanPacket1").PurchaseAmount = 98000D
+        Part(packet, "itmPacketSave").PerformClick()
+        CallByName(form, "Save", CallType.Method)
+
+        Dim again As frmDetail = OpenDetail(item, Rows(item, "Firstname", name).Single())
+        Dim packets As uiListBase = Part(again, "UiLoanPackets1")
+        Assert.Equal(98000D, packets.Entities.Cast(Of LoanpacketEntity)().Single().Purchaseamount)
     End Sub
 
     <Fact>

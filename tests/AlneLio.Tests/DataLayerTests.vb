@@ -118,6 +118,14 @@ Public Class DataLayerTests
     End Sub
 
     <Fact>
+    Public Sub FetchedRowsKeepTheirCreationTime()
+        ' A fetched owner row keeps its stored Createtimestamp, so saving the seller again does not overwrite it.
+        Dim fetched As New SellerEntity(Seller.Sellerid)
+        SellerBuilder.GetSellerLeadData(fetched)
+        Assert.False(Assert.Single(fetched.Propertyowner).IsDirty)
+    End Sub
+
+    <Fact>
     Public Sub TypedListsFillTheReportDataset()
         Dim ds As New System.Data.DataSet
         SellerReportBuilder.GetReportDataset(10, ds)

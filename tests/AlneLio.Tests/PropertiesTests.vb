@@ -502,6 +502,58 @@ Public Class PropertiesTests
         RoundTrip(New PropertyComparableItem, GetType(frmComparable), Function(e) TypeOf e Is ComparablepropertyEntity)
     End Sub
 
+    ''' <summary>Two new areas, saved; returns them.</summary>
+    Private Shared Function TwoAreas() As AreaEntity()
+        Dim stamp As String = Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim areas As AreaEntity() = {New AreaEntity With {.Areaname = "First " & stamp}, New AreaEntity With {.Areaname = "Second " & stamp}}
+        For Each area As AreaEntity In areas
+            Assert.True(Database.SaveEntity(area))
+        Next
+        Return areas
+    End Function
+
+    ''' <summary>Picks the area in the property panel's area dialog, as the user does.</summary>
+    Private Shared Sub PickArea(ByVal form As frmDetail, ByVal area As AreaEntity)
+        Raise(Part(Part(form, "UiPropertyInformation1"), "UiAreaTextButton1"), "dlgArea_Item_Selected", area)
+    End Sub
+
+    <Fact>
+    Public Sub P8_AreaPickedOnASavedWorkEquityPropertyReplacesItsAreaAndRenamesNone()
+        Dim areas As AreaEntity() = TwoAreas()
+        Dim lead As New PropertyleadEntity With {.Address = "Area " & areas(0).Areaname, .Area = areas(0).Areaid,
+                                                 .Module = PropertyModuleTypes.GetModuleName(PropertyModuleTypes.Modules.WorkEquityProperty)}
+        Assert.True(Database.SaveEntity(lead))
+        Dim item As New WorkEquityInventoryItem
+        item.ListForm.Show()
+        SelectRow(ListOf(item.ListForm), Rows(item, lead.Address).Single())
+        Dim form As frmDetail = Opened(AddressOf CType(item.ListForm, frmContactList).OpenItem)
+        Assert.Equal(areas(0).Areaname, Part(form, "UiPropertyInformation1").Area)
+        PickArea(form, areas(1))
+        CObj(form).Save()
+        Dim saved As New PropertyleadEntity(lead.Propertyleadid)
+        Database.GetEntity(saved)
+        Assert.Equal(areas(1).Areaid, saved.Area)
+        Dim first As New AreaEntity(areas(0).Areaid)
+        Database.GetEntity(first)
+        Assert.Equal(areas(0).Areaname, first.Areaname)
+        Assert.Empty(Answer.Captions)
+    End Sub
+
+    <Fact>
+    Public Sub P9_AreaPickedOnANewComparableIsSavedWithIt()
+        Dim area As AreaEntity = TwoAreas()(0)
+        Dim item As New PropertyComparableItem
+        item.ListForm.Show()
+        Dim form As frmDetail = Opened(AddressOf item.NewDetail)
+        Part(form, "UiPropertyInformation1").Address = "Comp " & area.Areaname
+        PickArea(form, area)
+        CObj(form).Save()
+        Dim saved As New ComparablepropertyEntity(CType(Rows(item, "Comp " & area.Areaname).Single(), ComparablepropertyEntity).Comparablepropertyid)
+        Database.GetEntity(saved)
+        Assert.Equal(area.Areaid, saved.Area)
+        Assert.Empty(Answer.Captions)
+    End Sub
+
     ''' <summary>Until disposed, answers each file dialog this thread shows with the path.</summary>
     Private Class FileAnswer
         Implements IDisposable
@@ -604,6 +656,29 @@ Public Class PropertiesTests
         Part(again, "itmImageNext").PerformClick()
         Assert.Equal(shown(1).Picture, CType(Part(Part(again, "UiPropertyPicture1"), "PictureEdit1").EditValue, Byte()))
         Assert.Empty(Answer.Captions)
+    End Sub
+
+    <Fact>
+    Public Sub P14_DeleteRemovesThePictureOnDisplay()
+        Dim address As String = "Picture delete " & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim form As frmDetail = NewLead(address)
+        Answer.Dispose()
+        For Each size As Integer In {3, 5}
+            Dim file As String = IO.Path.Combine(Folder, "pict" & size & ".bmp")
+            Using bmp As New Drawing.Bitmap(size, size)
+                bmp.Save(file, Drawing.Imaging.ImageFormat.Bmp)
+            End Using
+            Using New FileAnswer(file)
+                Part(form, "itmImageLoad").PerformClick()
+            End Using
+        Next
+        ' The picture loaded last is on display, and Delete removes that one.
+        Answer = New DialogAnswer(DialogResult.Yes)
+        Part(form, "itmImageDelete").PerformClick()
+        CObj(form).Save()
+        Dim widths As Integer() = Reloaded(address).Propertypicture.Cast(Of PropertypictureEntity)().Select(Function(p) New Drawing.Bitmap(New IO.MemoryStream(p.Picture)).Width).ToArray()
+        Assert.Equal({3}, widths)
+        Assert.Equal({"Delete Confirm"}, Answer.Captions)
     End Sub
 
     <Fact>

@@ -213,6 +213,31 @@ Public Class ReminderTests
 
 
     <Fact>
+    Public Sub C6_RemoveWithTwoLettersSelectedRemovesJustThoseTwo()
+        Dim names As New List(Of String)
+        For i As Integer = 1 To 3
+            Dim template As New LettertemplateEntity With {.Name = "Letter" & i & " " & Guid.NewGuid().ToString("N")}
+            Assert.True(Database.SaveEntity(template))
+            names.Add(template.Name)
+        Next
+        Dim list As uiListBase = Part(New frmMailCampaignList, "uiList")
+        list.NewEntity()
+        Dim window As dlgMailCampaign = Application.OpenForms.OfType(Of dlgMailCampaign)().Single()
+        Dim campaign As MailcampaignEntity = Part(window, "Campaign")
+        Answer.Fill(Of dlgTemplateSelection)(Sub(d)
+                                                 Dim rows As IEnumerable = CType(Part(Part(d, "GridControl1"), "DataSource"), IEnumerable)
+                                                 SelectRows(Part(d, "GridControl1"), rows.Cast(Of TemplateEntity)().Where(Function(t) names.Contains(t.Name)).Cast(Of Object)().ToList())
+                                                 Click(d, "itmSelect")
+                                             End Sub)
+        Click(window, "itmLetterAdd")
+        Dim letters As List(Of Object) = campaign.Mailcampaignletter.Cast(Of Object)().ToList()
+        Assert.Equal(3, letters.Count)
+        SelectRows(Part(Part(window, "UiCampaignLetterList1"), "GridControl1"), {letters(0), letters(1)})
+        Click(window, "itmLetterRemove")
+        Assert.Equal({letters(2)}, campaign.Mailcampaignletter.Cast(Of Object)())
+    End Sub
+
+    <Fact>
     Public Sub C5_C8_LetterForTwoSellersIsPrintedMergedAndARemovedRecipientStaysRemoved()
         Dim letter As New LettertemplateEntity With {.Name = "Letter " & Guid.NewGuid().ToString("N")}
         Assert.True(Database.SaveEntity(letter))
@@ -269,6 +294,30 @@ Public Class ReminderTests
         Assert.NotEqual(Date.MinValue, reread.Printdate)
     End Sub
 
+
+    <Fact>
+    Public Sub C6_LetterRemovedAndBroughtBackByRefreshIsKeptOnSave()
+        Dim campaign As New MailcampaignEntity With {.Name = "Refresh " & Guid.NewGuid().ToString("N").Substring(0, 6)}
+        For Each days As Integer In {0, 14}
+            Dim template As New LettertemplateEntity With {.Name = "Day " & days & " " & Guid.NewGuid().ToString("N")}
+            Assert.True(Database.SaveEntity(template))
+            campaign.Mailcampaignletter.Add(New MailcampaignletterEntity With {.Lettertemplate = template.Templateid, .Maildays = days})
+        Next
+        Assert.True(Database.SaveEntity(campaign))
+
+        ' Letter Remove on one letter, then Refresh shows both again, then Save.
+        Dim window As New dlgMailCampaign(campaign)
+        window.Show()
+        Dim letters As uiCampaignLetterList = Part(window, "UiCampaignLetterList1")
+        SelectRows(Part(letters, "GridControl1"), {letters.CampaignLetters(0)})
+        Click(window, "itmLetterRemove")
+        Assert.Equal(1, letters.CampaignLetters.Count)
+        Click(window, "itmRefresh")
+        Click(window, "itmSave")
+        Dim reread As New MailcampaignEntity(campaign.Mailcampaignid)
+        LetterBuilder.GetMailCampaign(reread)
+        Assert.Equal({0, 14}, reread.Mailcampaignletter.Select(Function(l) l.Maildays).OrderBy(Function(x) x))
+    End Sub
 
     ''' <summary>Runs the search window's Search with the dialog of type T filled in, and returns what it lists.</summary>
     Private Function Search(Of T As Form)(ByVal window As frmSearchList, ByVal fill As Action(Of T)) As List(Of IEntity2)
@@ -335,6 +384,22 @@ Public Class ReminderTests
     End Sub
 
     <Fact>
+    Public Sub B7_LandlordSearchByFundingTypeAloneListsTheMatch()
+        Dim funding As String = "Fund" & Guid.NewGuid().ToString("N").Substring(0, 8)
+        Dim landlord As New BuyerEntity With {.Firstname = "Landlord", .Fundingtype = funding, .Discriminator = 2}
+        Assert.True(Database.SaveEntity(landlord))
+        Assert.True(Database.SaveEntity(New BuyerEntity With {.Firstname = "Other", .Fundingtype = "Cash", .Discriminator = 2}))
+        ' The amount fields are left empty.
+        Dim window As New frmLandlordList
+        Answer.Fill(Of dlgLandlordBuyerSearch)(Sub(d)
+                                                   d.FundingType = funding
+                                                   CType(Part(d, "btnOK"), DevExpress.XtraEditors.SimpleButton).PerformClick()
+                                               End Sub)
+        window.Search()
+        Assert.Equal({landlord.Contactid}, CType(Part(window, "uiList"), uiListBase).Entities.Cast(Of BuyerEntity)().Select(Function(b) b.Contactid))
+    End Sub
+
+    <Fact>
     Public Sub B8_LenderSearchByLoanAmountAndPaymentTypeListsTheTwoMatches()
         Dim expected As New List(Of String)
         For Each range As Decimal() In {({1D, 10D}), ({5D, 777777D}), ({777777D, 900000D}), ({800000D, 900000D}), ({1D, 900000D})}
@@ -348,6 +413,15 @@ Public Class ReminderTests
                                                                                              d.PaymentType = "Amoritized"
                                                                                          End Sub)
         Assert.Equal(expected.OrderBy(Function(x) x), found.Cast(Of LenderEntity)().Select(Function(s) s.Contactid).OrderBy(Function(x) x))
+    End Sub
+
+    <Fact>
+    Public Sub B8_LenderSearchByPaymentTypeAloneListsTheLendersOfThatType()
+        Dim lender As New LenderEntity With {.Firstname = "LP", .Paymenttype = "Amoritized", .Discriminator = 0}
+        Assert.True(Database.SaveEntity(lender))
+        Dim found As List(Of IEntity2) = Search(Of dlgLenderSearch)(New frmLenderSearch, Sub(d) d.PaymentType = "Amoritized")
+        Assert.Contains(lender.Contactid, found.Cast(Of LenderEntity)().Select(Function(s) s.Contactid))
+        Assert.All(found.Cast(Of LenderEntity)(), Sub(s) Assert.Equal("Amoritized", s.Paymenttype))
     End Sub
 
     <Fact>
@@ -438,6 +512,29 @@ Public Class ReminderTests
         Assert.Equal("Page reminder", ReminderBuilder.GetContactReminders(seller).Single().Subject)
         Assert.Contains(ReminderBuilder.GetAllReminder(CurrentUser.GetCurrentUser.User), Function(r) r.Subject = "Page reminder")
         Assert.True(Answer.Shown.Any(Function(t) t.Name.Contains("Preview")), String.Join(",", Answer.Shown.Select(Function(t) t.Name)))
+    End Sub
+
+    <Fact>
+    Public Sub C4_ReminderEditedOnARetailBuyersPageIsSavedWithTheBuyer()
+        Dim buyer As New BuyerEntity With {.Firstname = "Rita", .Lastname = "Page", .Discriminator = 0}
+        Assert.True(Database.SaveEntity(buyer))
+        Dim form As Form = ContactFactory.GetDetailForm(buyer)
+        Answer.Fill(Of dlgReminder)(Sub(d)
+                                       CType(Part(d, "txtSubject"), Control).Text = "Viewing"
+                                       CType(Part(d, "btnOK"), Button).PerformClick()
+                                   End Sub)
+        Click(form, "itmReminderNew")
+        Click(form, "itmSave")
+        Dim again As Form = ContactFactory.GetDetailForm(buyer)
+        Dim calendar As uiSchedule = Part(again, "UiReminder1")
+        SelectAppointment(calendar, calendar.ReminderList.Single())
+        Answer.Fill(Of dlgReminder)(Sub(d)
+                                       CType(Part(d, "txtSubject"), Control).Text = "Viewing moved"
+                                       CType(Part(d, "btnOK"), Button).PerformClick()
+                                   End Sub)
+        Click(again, "itmReminderOpen")
+        Click(again, "itmSave")
+        Assert.Equal("Viewing moved", ReminderBuilder.GetContactReminders(buyer).Single().Subject)
     End Sub
 
 End Class

@@ -212,6 +212,21 @@ Public Class ReportTests
     End Sub
 
     <Fact>
+    Public Sub R2_ReportOnASelectedPropertyWithTwoOwnersListsItOnce()
+        Dim lead As New PropertyleadEntity With {.Address = "9 Oak St", .Module = PropertyModuleTypes.GetModuleName(PropertyModuleTypes.Modules.PropertyLead)}
+        Assert.True(Database.SaveEntity(lead))
+        For Each seller As SellerEntity In NewSellers(2)
+            Assert.True(Database.SaveEntity(New PropertyownerEntity With {.Seller = seller.Sellerid, .Propertyid = lead.Propertyid}))
+        Next
+        Dim report As ReportEntity = Part(DesignReport(New PropertyReportItem, "Status", "Askingprice"), "ReportItem")
+        Dim ui As uiListBase = ListWith(New PropertyLeadItem().ListForm, lead)
+
+        Dim rpt As DevExpress.XtraReports.UI.XtraReport = ReportFactory.SetReportData(report, ui.GetSelectedRows())
+        Dim rows As DataTable = CType(rpt.DataSource, DataSet).Tables(rpt.DataMember)
+        Assert.Equal({lead.Propertyleadid}, rows.Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("Propertyleadid"))))
+    End Sub
+
+    <Fact>
     Public Sub R2_ReportWithoutItsLayoutFileShowsTheErrorAndNoPreview()
         Dim seller As SellerEntity = NewSellers(1)(0)
         Dim report As New SellerReportEntity With {.Name = "No file"}

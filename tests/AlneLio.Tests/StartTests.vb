@@ -132,6 +132,43 @@ Public Class StartTests
         Assert.Equal(skin, DevExpress.LookAndFeel.UserLookAndFeel.Default.SkinName)
     End Sub
 
+    ''' <summary>B1: a skin picked while the save of the one before still runs is applied at once and is the one stored.</summary>
+    <Fact>
+    Public Sub SkinPickedWhileTheLastOneIsSavingIsAppliedAndStored()
+        NewDatabase()
+        CurrentUser.GetCurrentUser().LogIn("Admin", "RealEstateSystem")
+        Dim skin As String = DevExpress.Skins.SkinManager.Default.Skins.Cast(Of DevExpress.Skins.SkinContainer)().Where(Function(c) c.SkinName.IndexOf("Office") = -1).ElementAt(1).SkinName
+        Using answer As New DialogAnswer(DialogResult.OK), main As New AlneLio.RealEstate.JalraTra.frmMain()
+            main.Show()
+            Application.DoEvents()
+            Dim buttons As Button() = All(main).OfType(Of FlowLayoutPanel)().First().Controls.OfType(Of Button)().ToArray()
+            buttons(0).PerformClick()
+            buttons(1).PerformClick()
+            Assert.Equal(skin, DevExpress.LookAndFeel.UserLookAndFeel.Default.SkinName)
+            WaitWorker(main, "_UpdatUserWorker")
+            Assert.Empty(answer.Captions)
+        End Using
+        Dim stored As New UserEntity("Admin")
+        Database.GetEntity(stored)
+        Assert.Equal(skin, stored.Skin)
+    End Sub
+
+    ''' <summary>B2: Open's menu closed with Select on the Contacts page while no list is picked opens nothing.</summary>
+    <Fact>
+    Public Sub OpenMenuSelectedWithNoListPickedOpensNothing()
+        NewDatabase()
+        CurrentUser.GetCurrentUser().LogIn("Admin", "RealEstateSystem")
+        Using answer As New DialogAnswer(DialogResult.OK), main As New AlneLio.RealEstate.JalraTra.frmMain()
+            main.Show()
+            Application.DoEvents()
+            CType(Part(Part(main, "OpenMenu"), "ListBoxControl1"), ListBox).SelectedItem = "Contacts"
+            Dim before As Form() = Application.OpenForms.Cast(Of Form)().ToArray()
+            CType(Part(main, "itmOpen"), DevExpress.XtraBars.BarItem).PerformClick()
+            Application.DoEvents()
+            Assert.Empty(Application.OpenForms.Cast(Of Form)().Except(before))
+        End Using
+    End Sub
+
     ''' <summary>B11: the profile dialog that Users opens saves what is typed into it on the current user.</summary>
     <Fact>
     Public Sub ProfileDialogSavesTheCurrentUser()
