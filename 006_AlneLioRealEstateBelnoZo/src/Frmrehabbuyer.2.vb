@@ -158,6 +158,7 @@ Partial Public Class frmRehabBuyer
     Public Sub Save()
 
         Try
+            uow = New SD.LLBLGen.Pro.ORMSupportClasses.UnitOfWork2
 
             ' DirtyEntities is checked first so an unchanged collection is never walked. The
             ' per-item IsDirty test still matters because the loop visits every member.
@@ -189,6 +190,9 @@ Partial Public Class frmRehabBuyer
                 Next
             End If
 
+            For Each r As Data.EntityClasses.ReminderEntity In Buyer.ReminderCollectionViaContactreminder.DirtyEntities
+                If Not r.IsNew Then uow.AddForSave(r, True)
+            Next
             If Buyer.Contactreminder.DirtyEntities.Count > 0 Then
                 For Each item As Data.EntityClasses.ContactreminderEntity In Buyer.Contactreminder
 

@@ -46,8 +46,9 @@ Public Class UIPropertyPicture
             NewPicture.Picture = PictureEdit1.EditValue
             ' The new picture is only appended to the collection, not saved here.
             _Pictures.Add(NewPicture)
+            Index = _Pictures.Count - 1
             NewPicture = Nothing
-            NewImage = Nothing
+            NewImage.Dispose()
         End If
     End Sub
     Private Function ConvertImage(ByVal NewImage As Bitmap) As Byte()
@@ -55,7 +56,7 @@ Public Class UIPropertyPicture
         Dim stream As New IO.MemoryStream
         ' Every file is stored as BMP bytes, whatever format it was loaded from.
         NewImage.Save(stream, ImageFormat.Bmp)
-        buf = stream.GetBuffer()
+        buf = stream.ToArray()
         stream.Close()
         stream.Dispose()
         Return buf
@@ -68,9 +69,9 @@ Public Class UIPropertyPicture
                 _Pictures.Remove(Pict)
                 PictureEdit1.Image = Nothing
                 PictureEdit1.EditValue = Nothing
-                ' Deleting the last item pulls Index back to the new last one, or 0 when none are
-                ' left; NextPict then moves on from there, or leaves the editor blank.
-                If Index >= _Pictures.Count Then Index = Math.Max(_Pictures.Count - 1, 0)
+                ' Index steps back one, so NextPict shows the picture that followed the deleted one
+                ' (the first after the last), or leaves the editor blank when none are left.
+                Index -= 1
                 NextPict()
             Catch ex As Exception
                 XtraMessageBox.Show(ex.ToString, "Delete Failed")

@@ -167,6 +167,9 @@ Public Class frmBank
                     End If
                 Next
             End If
+            For Each r As ReminderEntity In Me.Bank.ReminderCollectionViaContactreminder.DirtyEntities
+                If Not r.IsNew Then uow.AddForSave(r, True)
+            Next
             If Me.Bank.Contactreminder.DirtyEntities.Count > 0 Then
                 For Each ContactReminder As ContactreminderEntity In Me.Bank.Contactreminder
                     If ContactReminder.IsDirty Then
@@ -352,6 +355,7 @@ Public Class frmBank
     ''' </summary>
     Private Sub itmRefresh_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles itmRefresh.ItemClick
         Me.SetFields()
+        Clear()
     End Sub
 
     Private Sub itmSave_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles itmSave.ItemClick
@@ -420,6 +424,7 @@ Public Class frmBank
     Private Sub itmContact_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles itmContact.ItemClick
         Dim dlg As New dlgContact(Me.Bank)
         dlg.ShowDialog()
+        dlg.Dispose()
         dlg = Nothing
     End Sub
 

@@ -142,6 +142,9 @@ Public Class frmDoorKnocker
                 Next
             End If
             ' Recursion here also saves the Reminder each link entity wraps.
+            For Each r As ReminderEntity In Knocker.ReminderCollectionViaContactreminder.DirtyEntities
+                If Not r.IsNew Then uow.AddForSave(r, True)
+            Next
             If Knocker.Contactreminder.DirtyEntities.Count > 0 Then
                 For Each entity As ContactreminderEntity In Knocker.Contactreminder
                     If entity.IsDirty Then uow.AddForSave(entity, Nothing, True, True)
@@ -422,10 +425,10 @@ Public Class frmDoorKnocker
         Dim entity As DoorknockerscheduleEntity
         For Each entity In Knocker.Doorknockerschedule
             If entity.Property = prop.Propertyid Then
-                ' Returning right after Remove avoids continuing the For Each over a collection
+                ' Leaving the loop right after Remove avoids continuing the For Each over a collection
                 ' that has just changed.
                 Knocker.Doorknockerschedule.Remove(entity)
-                Return
+                Exit For
             End If
         Next
         Me.UiDoorKnockerSchedule1.PropertySchedule = Knocker.Doorknockerschedule

@@ -97,6 +97,8 @@ Public Class frmForeclosureLender
         Bank.ReminderCollectionViaContactreminder.RemovedEntitiesTracker = ReminderTracker
         'add reminder contact collection tracker to the lender
         Bank.Contactreminder.RemovedEntitiesTracker = ReminderContactTracker
+        'add short sale requirement collection tracker to the lender
+        Bank.Shortsalerequirement.RemovedEntitiesTracker = ShortSaleTracker
     End Sub
 
     Private Sub SetLayout()
@@ -199,6 +201,9 @@ Public Class frmForeclosureLender
                 fl = Nothing
             End If
 
+            For Each r As ReminderEntity In Bank.ReminderCollectionViaContactreminder.DirtyEntities
+                If Not r.IsNew Then uow.AddForSave(r, True)
+            Next
             If Bank.Contactreminder.DirtyEntities.Count > 0 Then
                 Dim clm As ContactreminderEntity
                 For Each clm In Bank.Contactreminder
@@ -523,6 +528,7 @@ Public Class frmForeclosureLender
     Private Sub itmContact_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles itmContact.ItemClick
         Dim Contact As New dlgContact(Bank)
         Contact.ShowDialog()
+        Contact.Dispose()
         Contact = Nothing
     End Sub
 

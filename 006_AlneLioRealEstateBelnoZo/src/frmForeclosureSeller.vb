@@ -166,6 +166,9 @@ Public Class frmForeclosureSeller
                 ownerItem = Nothing
             End If
 
+            For Each r As ReminderEntity In Seller.ReminderCollectionViaContactreminder.DirtyEntities
+                If Not r.IsNew Then uow.AddForSave(r, True)
+            Next
             If Seller.Contactreminder.DirtyEntities.Count > 0 Then
                 For Each reminderItem In Seller.Contactreminder
                     If reminderItem.IsDirty = True Then
@@ -399,9 +402,10 @@ Public Class frmForeclosureSeller
     End Sub
 
     Private Sub itmRefresh_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles itmRefresh.ItemClick
-        ' Refresh only re-reads and rebinds. The unit of work and removal trackers built since the
-        ' last save are left as they are.
+        ' Refresh re-reads and rebinds, then drops the unit of work and removal trackers built
+        ' since the last save.
         SetFields()
+        Clear()
     End Sub
 
     Private Sub itmSave_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles itmSave.ItemClick

@@ -31,9 +31,9 @@ Public Class frmHardMoney
 
         ' Add any initialization after the InitializeComponent() call.
         hardmoney = New LenderEntity
-        ' This constructor never calls SetFields, so the panels stay unbound to the new lender's
-        ' collections.
+        ' SetFields binds the panels to the new lender's collections.
         SetLayout()
+        SetFields()
         SetTrackers()
     End Sub
     'Constructor
@@ -162,6 +162,9 @@ Public Class frmHardMoney
                 x = Nothing
             End If
 
+            For Each r As ReminderEntity In hardmoney.ReminderCollectionViaContactreminder.DirtyEntities
+                If Not r.IsNew Then uow.AddForSave(r, True)
+            Next
             If hardmoney.Contactreminder.DirtyEntities.Count > 0 Then
                 Dim x As ContactreminderEntity
                 For Each x In hardmoney.Contactreminder
@@ -433,6 +436,7 @@ Public Class frmHardMoney
     Private Sub itmContact_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles itmContact.ItemClick
         Dim cont As New dlgContact(hardmoney)
         cont.ShowDialog()
+        cont.Dispose()
         cont = Nothing
     End Sub
 

@@ -43,6 +43,7 @@ Public Class frmNotebuyer
         InitializeComponent()
         Notebuyer = value
         SetFields()
+        SetTrackers()
     End Sub
 
     ''' <summary>
@@ -60,6 +61,10 @@ Public Class frmNotebuyer
 
     Private Sub SetLayout()
         UiNoteBuyerDetail1.RestoreLayout()
+    End Sub
+
+    Private Sub frmNotebuyer_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+        SetLayout()
     End Sub
 
     Private Sub Clear()
@@ -139,6 +144,9 @@ Public Class frmNotebuyer
                     End If
                 Next
             End If
+            For Each r As ReminderEntity In Notebuyer.ReminderCollectionViaContactreminder.DirtyEntities
+                If Not r.IsNew Then uow.AddForSave(r, True)
+            Next
             ' The link rows are saved with recursion, so a new reminder attached through Reminder_
             ' is saved with its link row.
             If Notebuyer.Contactreminder.DirtyEntities.Count > 0 Then
@@ -411,8 +419,9 @@ Public Class frmNotebuyer
 
     Private Sub itmContact_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles itmContact.ItemClick
 
-        Dim dlg As New dlgContact(Notebuyer)
-        dlg.ShowDialog()
+        Using dlg As New dlgContact(Notebuyer)
+            dlg.ShowDialog()
+        End Using
     End Sub
 
 #Region "UiLiens Events"

@@ -202,6 +202,9 @@ Public Class frmPrivateLender
             End If
 
             Dim _contactreminder As ContactreminderEntity
+            For Each r As ReminderEntity In PrivateLender.ReminderCollectionViaContactreminder.DirtyEntities
+                If Not r.IsNew Then uow.AddForSave(r, True)
+            Next
             If PrivateLender.Contactreminder.DirtyEntities.Count > 0 Then
                 For Each _contactreminder In PrivateLender.Contactreminder
                     If _contactreminder.IsDirty = True Then
@@ -524,6 +527,7 @@ Public Class frmPrivateLender
     Private Sub itmContact_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles itmContact.ItemClick
         Dim contact As New dlgContact(PrivateLender)
         contact.ShowDialog()
+        contact.Dispose()
         contact = Nothing
     End Sub
 

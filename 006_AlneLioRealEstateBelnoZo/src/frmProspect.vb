@@ -37,6 +37,7 @@ Public Class frmProspect
         Seller = New SellerEntity
 
         SetLayout()
+        SetFields()
         SetTrackers()
     End Sub
 
@@ -151,8 +152,11 @@ Public Class frmProspect
             End If
 
 
-            ' Reminders are saved through their Contactreminder link rows rather than the reminder
-            ' collection itself.
+            For Each r As ReminderEntity In Seller.ReminderCollectionViaContactreminder.DirtyEntities
+                If Not r.IsNew Then uow.AddForSave(r, True)
+            Next
+            ' New reminders are saved through their Contactreminder link rows, edited ones through the
+            ' reminder collection above.
             If (Seller.Contactreminder.DirtyEntities.Count > 0) Then
                 Dim cr As ContactreminderEntity
                 For Each cr In Seller.Contactreminder
@@ -193,6 +197,7 @@ Public Class frmProspect
                 Next
             End If
 
+            If PropertyOwnerTracker.Count > 0 Then uow.AddCollectionForDelete(PropertyOwnerTracker)
             If ReminderTracker.Count > 0 Then uow.AddCollectionForDelete(ReminderTracker)
             If NoteTracker.Count > 0 Then uow.AddCollectionForDelete(NoteTracker)
             If CallTracker.Count > 0 Then uow.AddCollectionForDelete(CallTracker)

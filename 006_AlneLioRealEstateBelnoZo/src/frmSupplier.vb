@@ -174,6 +174,9 @@ Public Class frmSupplier
                 Next
             End If
 
+            For Each r As ReminderEntity In Supplier.ReminderCollectionViaContactreminder.DirtyEntities
+                If Not r.IsNew Then uow.AddForSave(r, True)
+            Next
             If Supplier.Contactreminder.DirtyEntities.Count > 0 Then
                 For Each Reminder As ContactreminderEntity In Supplier.Contactreminder
                     If Reminder.IsDirty Then
@@ -214,12 +217,12 @@ Public Class frmSupplier
                 uow.AddCollectionForDelete(FileTracker)
             End If
 
-            If MaterialTracker.Count > 0 Then
-                uow.AddCollectionForDelete(MaterialTracker)
-            End If
-
             If SupplierMaterialTracker.Count > 0 Then
                 uow.AddCollectionForDelete(SupplierMaterialTracker)
+            End If
+
+            If MaterialTracker.Count > 0 Then
+                uow.AddCollectionForDelete(MaterialTracker)
             End If
 
             If ContactLocationTracker.Count > 0 Then
@@ -258,12 +261,14 @@ Public Class frmSupplier
 
             Database.SaveUnitOfWork(uow)
 
-            ' Reached only after a successful save. On an exception the queued actions and the
-            ' tracker contents are kept.
+            ' SaveUnitOfWork shows its own errors and does not throw, so this also runs after a
+            ' failed commit. On an exception above, the tracker contents are kept and the queued
+            ' actions are dropped, so the next Save queues them once.
             Clear()
 
 
         Catch ex As Exception
+            uow = New UnitOfWork2
             XtraMessageBox.Show(ex.ToString, "Supplier Was Not Saved")
         End Try
     End Sub

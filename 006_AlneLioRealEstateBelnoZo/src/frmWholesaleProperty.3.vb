@@ -91,6 +91,9 @@ Partial Public Class frmWholesaleProperty
             Next
          End If
          'PropertyReminder
+         For Each r As ReminderEntity In PropertyLead.ReminderCollectionViaPropertyreminder.DirtyEntities
+            If Not r.IsNew Then uow.AddForSave(r, True)
+         Next
          If PropertyLead.Propertyreminder.DirtyEntities.Count > 0 Then
             For Each item As PropertyreminderEntity In PropertyLead.Propertyreminder
                If item.IsDirty Then
@@ -394,8 +397,9 @@ Partial Public Class frmWholesaleProperty
    Private Sub UiPropertyInformation1_BathroomQTY_Changed(ByVal value As String) Handles UiPropertyInformation1.BathroomQTY_Changed
       If PropertyLead IsNot Nothing Then
          If PropertyLead IsNot Nothing Then
-            ' CDec throws on an empty or non-numeric string. This handler does not catch that.
-            If PropertyLead IsNot Nothing Then PropertyLead.Baths = CDec(value)
+            ' CDec throws on a non-numeric string. This handler does not catch that; empty text is
+            ' skipped.
+            If PropertyLead IsNot Nothing AndAlso Not String.IsNullOrEmpty(value) Then PropertyLead.Baths = CDec(value)
          End If
       End If
    End Sub

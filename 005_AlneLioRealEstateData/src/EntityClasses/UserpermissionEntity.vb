@@ -393,9 +393,11 @@ Namespace EntityClasses
 			' The old user is desynced first, with signal and FK reset, so its PropertyChanged
 			' handler is removed before _user_ is replaced. Skipping this would leave the old user
 			' still raising into this entity.
-			DesetupSyncUser_(True, True)
-			_user_ = CType(relatedEntity, UserEntity)
-			PerformSetupSyncRelatedEntity( _user_, New PropertyChangedEventHandler(AddressOf OnUser_PropertyChanged), "User_", UserpermissionEntity.Relations.UserEntityUsingUser, True, New String() { }) 
+			If Not _user_ Is relatedEntity Then
+				DesetupSyncUser_(True, True)
+				_user_ = CType(relatedEntity, UserEntity)
+				PerformSetupSyncRelatedEntity( _user_, New PropertyChangedEventHandler(AddressOf OnUser_PropertyChanged), "User_", UserpermissionEntity.Relations.UserEntityUsingUser, True, New String() { }) 
+			End If
 		End Sub
 
 		
@@ -423,9 +425,11 @@ Namespace EntityClasses
 			InitClassMembers()
 
 			' Every constructor except the deserializing one passes through here. Createtimestamp
-			' is therefore set to local time, DateTime.Now, even when a fields object was
-			' supplied.
-			Me.Createtimestamp = DateTime.Now
+			' is set to local time, DateTime.Now, only for fields in the New state; a fetched row
+			' keeps its stored value.
+			If Me.Fields.State = EntityState.New Then
+				Me.Createtimestamp = DateTime.Now
+			End If
 			
 
 			OnInitialized()
