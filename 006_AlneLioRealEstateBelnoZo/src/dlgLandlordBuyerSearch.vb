@@ -18,16 +18,12 @@ Imports AlneLio.RealEstate.LL.RelationClasses
 
 Public Class dlgLandlordBuyerSearch
 
-    Private Shared Function ToAmount(ByVal value As Object) As Decimal
-        If value Is Nothing OrElse IsDBNull(value) OrElse value.ToString().Trim() = "" Then Return 0D
-        Return CDec(value)
-    End Function
-
     Public Property Cashflow() As Decimal
         Get
             ' EditValue is an Object and is converted to Decimal on return. The editor's NullText
             ' of "0" only changes what is shown, not the value read here.
-            Return ToAmount(txtCashflow.EditValue)
+            If "" & txtCashflow.EditValue = "" Then Return 0
+            Return txtCashflow.EditValue
         End Get
         Set(ByVal value As Decimal)
             txtCashflow.EditValue = value
@@ -37,7 +33,8 @@ Public Class dlgLandlordBuyerSearch
 
     Public Property MonthlyIncome() As Decimal
         Get
-            Return ToAmount(txtMonthlyIncome.EditValue)
+            If "" & txtMonthlyIncome.EditValue = "" Then Return 0
+            Return txtMonthlyIncome.EditValue
         End Get
         Set(ByVal value As Decimal)
             txtMonthlyIncome.EditValue = value
@@ -47,7 +44,8 @@ Public Class dlgLandlordBuyerSearch
 
     Public Property MonthlyPayment() As Decimal
         Get
-            Return ToAmount(txtMonthlyPayment.EditValue)
+            If "" & txtMonthlyPayment.EditValue = "" Then Return 0
+            Return txtMonthlyPayment.EditValue
         End Get
         Set(ByVal value As Decimal)
             txtMonthlyPayment.EditValue = value
@@ -57,7 +55,8 @@ Public Class dlgLandlordBuyerSearch
 
     Public Property SalesPrice() As Decimal
         Get
-            Return ToAmount(txtSalesPrice.EditValue)
+            If "" & txtSalesPrice.EditValue = "" Then Return 0
+            Return txtSalesPrice.EditValue
         End Get
         Set(ByVal value As Decimal)
             txtSalesPrice.EditValue = value
@@ -67,7 +66,8 @@ Public Class dlgLandlordBuyerSearch
 
     Public Property DownPayment() As Decimal
         Get
-            Return ToAmount(txtDownPayment.EditValue)
+            If "" & txtDownPayment.EditValue = "" Then Return 0
+            Return txtDownPayment.EditValue
         End Get
         Set(ByVal value As Decimal)
             txtDownPayment.EditValue = value

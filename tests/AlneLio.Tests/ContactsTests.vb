@@ -653,19 +653,24 @@ Public Class ContactsTests
         Assert.IsType(Of frmLien)(Opened(Of frmDetail)(Sub() Part(again, "itmLienOpen").PerformClick()))
     End Sub
 
-    <Fact>
-    Public Sub D21_BankKeepsItsShortSaleDocumentsAndLiens()
-        Dim item As New ForeclosureBankItem
+    ''' <summary>Saves a new bank of that company with one short-sale document named document, loaded from a file.</summary>
+    Private Sub SaveBankWithDocument(ByVal item As ForeclosureBankItem, ByVal company As String, ByVal document As String)
         Dim form As frmDetail = NewDetail(item)
-        Part(form, "UiBankDetail1").Company = "Short Bank"
-        Dim source As String = Path.Combine(Folder, "hardship.txt")
-        File.WriteAllText(source, "hardship letter")
+        Part(form, "UiBankDetail1").Company = company
+        Dim source As String = Path.Combine(Folder, document & ".txt")
+        File.WriteAllText(source, document & " letter")
         Answer.Dispose()
         Using New FileAnswer(source)
             Part(form, "itmShortSaleNew").PerformClick()
         End Using
         Answer = New DialogAnswer(DialogResult.Yes)
         CallByName(form, "Save", CallType.Method)
+    End Sub
+
+    <Fact>
+    Public Sub D21_BankKeepsItsShortSaleDocumentsAndLiens()
+        Dim item As New ForeclosureBankItem
+        SaveBankWithDocument(item, "Short Bank", "hardship")
         Dim bank As LenderEntity = Rows(item, "Companyname", "Short Bank").Single()
         Dim lien As New LienEntity
         lien.Lender = bank.Contactid
@@ -682,16 +687,7 @@ Public Class ContactsTests
     <Fact>
     Public Sub D21_ShortSaleDocumentRemovedFromABankIsDeletedOnSave()
         Dim item As New ForeclosureBankItem
-        Dim form As frmDetail = NewDetail(item)
-        Part(form, "UiBankDetail1").Company = "Drop Bank"
-        Dim source As String = Path.Combine(Folder, "payoff.txt")
-        File.WriteAllText(source, "payoff letter")
-        Answer.Dispose()
-        Using New FileAnswer(source)
-            Part(form, "itmShortSaleNew").PerformClick()
-        End Using
-        Answer = New DialogAnswer(DialogResult.Yes)
-        CallByName(form, "Save", CallType.Method)
+        SaveBankWithDocument(item, "Drop Bank", "payoff")
 
         Dim again As frmDetail = OpenDetail(item, Rows(item, "Companyname", "Drop Bank").Single())
         ClickFirstRow(Part(Part(again, "UiShortSaleBankRequirements1"), "UiShortSaleDocuments1"))

@@ -628,12 +628,9 @@ Public Class PropertiesTests
         Assert.Equal(cell.Value.ToString(), cell.FormattedValue)
     End Sub
 
-    <Fact>
-    Public Sub P14_PicturesLoadedOnThePropertyAreSavedAndBrowsedAfterReopen()
-        Dim address As String = "Pictures " & Guid.NewGuid().ToString("N").Substring(0, 6)
-        Dim form As frmDetail = NewLead(address)
-        Answer.Dispose()
-        For Each size As Integer In {3, 5}
+    ''' <summary>Loads a square picture of each size on the form through Load's file dialog.</summary>
+    Private Shared Sub LoadPictures(ByVal form As frmDetail, ByVal ParamArray sizes As Integer())
+        For Each size As Integer In sizes
             Dim file As String = IO.Path.Combine(Folder, "pict" & size & ".bmp")
             Using bmp As New Drawing.Bitmap(size, size)
                 bmp.Save(file, Drawing.Imaging.ImageFormat.Bmp)
@@ -642,6 +639,14 @@ Public Class PropertiesTests
                 Part(form, "itmImageLoad").PerformClick()
             End Using
         Next
+    End Sub
+
+    <Fact>
+    Public Sub P14_PicturesLoadedOnThePropertyAreSavedAndBrowsedAfterReopen()
+        Dim address As String = "Pictures " & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim form As frmDetail = NewLead(address)
+        Answer.Dispose()
+        LoadPictures(form, 3, 5)
         Answer = New DialogAnswer(DialogResult.Yes)
         CObj(form).Save()
         Dim pictures As List(Of PropertypictureEntity) = Reloaded(address).Propertypicture.Cast(Of PropertypictureEntity)().ToList()
@@ -663,15 +668,7 @@ Public Class PropertiesTests
         Dim address As String = "Picture delete " & Guid.NewGuid().ToString("N").Substring(0, 6)
         Dim form As frmDetail = NewLead(address)
         Answer.Dispose()
-        For Each size As Integer In {3, 5}
-            Dim file As String = IO.Path.Combine(Folder, "pict" & size & ".bmp")
-            Using bmp As New Drawing.Bitmap(size, size)
-                bmp.Save(file, Drawing.Imaging.ImageFormat.Bmp)
-            End Using
-            Using New FileAnswer(file)
-                Part(form, "itmImageLoad").PerformClick()
-            End Using
-        Next
+        LoadPictures(form, 3, 5)
         ' The picture loaded last is on display, and Delete removes that one.
         Answer = New DialogAnswer(DialogResult.Yes)
         Part(form, "itmImageDelete").PerformClick()

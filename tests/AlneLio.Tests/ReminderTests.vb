@@ -113,10 +113,7 @@ Public Class ReminderTests
         Assert.Equal(due, reminder.Startdate)
         SelectAppointment(calendar, reminder)
         Assert.Equal({a.Contactid, b.Contactid}.OrderBy(Function(x) x), CType(Part(window, "UiContactList1"), uiListBase).Entities.Cast(Of ContactEntity)().Select(Function(c) c.Contactid).OrderBy(Function(x) x))
-        Answer.Fill(Of dlgReminder)(Sub(d)
-                                       CType(Part(d, "txtSubject"), Control).Text = "Call back soon"
-                                       CType(Part(d, "btnOK"), Button).PerformClick()
-                                   End Sub)
+        AnswerReminder("Call back soon")
         Click(window, "itmOpen")
         Click(window, "itmSave")
         Assert.Equal("Call back soon", ReminderBuilder.GetContactReminders(a).Single().Subject)
@@ -319,6 +316,14 @@ Public Class ReminderTests
         Assert.Equal({0, 14}, reread.Mailcampaignletter.Select(Function(l) l.Maildays).OrderBy(Function(x) x))
     End Sub
 
+    ''' <summary>Answers the next reminder dialog with the subject and OK.</summary>
+    Private Sub AnswerReminder(ByVal subject As String)
+        Answer.Fill(Of dlgReminder)(Sub(d)
+                                       CType(Part(d, "txtSubject"), Control).Text = subject
+                                       CType(Part(d, "btnOK"), Button).PerformClick()
+                                   End Sub)
+    End Sub
+
     ''' <summary>Runs the search window's Search with the dialog of type T filled in, and returns what it lists.</summary>
     Private Function Search(Of T As Form)(ByVal window As frmSearchList, ByVal fill As Action(Of T)) As List(Of IEntity2)
         Answer.Fill(Of T)(Sub(d)
@@ -355,10 +360,7 @@ Public Class ReminderTests
 
         ' Schedule > Reminder, Chart and Open act on the selected row only.
         SelectRows(Part(Part(window, "uiList"), "GridControl1"), {found(0)})
-        Answer.Fill(Of dlgReminder)(Sub(d)
-                                       CType(Part(d, "txtSubject"), Control).Text = "Searched"
-                                       CType(Part(d, "btnOK"), Button).PerformClick()
-                                   End Sub)
+        AnswerReminder("Searched")
         Click(window, "itmScheduleReminder")
         Assert.Single(ReminderBuilder.GetContactReminders(found(0)))
         Assert.Empty(ReminderBuilder.GetContactReminders(found(1)))
@@ -461,18 +463,12 @@ Public Class ReminderTests
         Dim one As PropertyleadEntity = Lead(1D, PropertyModuleTypes.Modules.Property), two As PropertyleadEntity = Lead(2D, PropertyModuleTypes.Modules.Property)
         Dim picked As New EntityCollection(New FactoryClasses.PropertyleadEntityFactory)
         picked.Add(one) : picked.Add(two)
-        Answer.Fill(Of dlgReminder)(Sub(d)
-                                       CType(Part(d, "txtSubject"), Control).Text = "Inspect"
-                                       CType(Part(d, "btnOK"), Button).PerformClick()
-                                   End Sub)
+        AnswerReminder("Inspect")
         Dim schedule As New SchedulePropertyItem(picked)
         schedule.SetReminders()
         Dim seller As New EntityCollection(New FactoryClasses.SellerEntityFactory)
         seller.Add(NewSeller("Sue", "Before"))
-        Answer.Fill(Of dlgReminder)(Sub(d)
-                                       CType(Part(d, "txtSubject"), Control).Text = "Call"
-                                       CType(Part(d, "btnOK"), Button).PerformClick()
-                                   End Sub)
+        AnswerReminder("Call")
         Call New ScheduleContactItem(seller).SetReminders()
 
         ' C1: selecting the reminder lists both properties and no contacts of the one selected
@@ -501,10 +497,7 @@ Public Class ReminderTests
     Public Sub C4_ReminderAddedOnASellersPageIsSavedWithTheSellerAndPreviewed()
         Dim seller As SellerEntity = NewSeller("Gus", "Page")
         Dim form As Form = ContactFactory.GetDetailForm(seller)
-        Answer.Fill(Of dlgReminder)(Sub(d)
-                                       CType(Part(d, "txtSubject"), Control).Text = "Page reminder"
-                                       CType(Part(d, "btnOK"), Button).PerformClick()
-                                   End Sub)
+        AnswerReminder("Page reminder")
         Click(form, "itmReminderNew")
         Click(form, "itmReminderMonth")
         Click(form, "itmReminderPrintPreview")
@@ -519,19 +512,13 @@ Public Class ReminderTests
         Dim buyer As New BuyerEntity With {.Firstname = "Rita", .Lastname = "Page", .Discriminator = 0}
         Assert.True(Database.SaveEntity(buyer))
         Dim form As Form = ContactFactory.GetDetailForm(buyer)
-        Answer.Fill(Of dlgReminder)(Sub(d)
-                                       CType(Part(d, "txtSubject"), Control).Text = "Viewing"
-                                       CType(Part(d, "btnOK"), Button).PerformClick()
-                                   End Sub)
+        AnswerReminder("Viewing")
         Click(form, "itmReminderNew")
         Click(form, "itmSave")
         Dim again As Form = ContactFactory.GetDetailForm(buyer)
         Dim calendar As uiSchedule = Part(again, "UiReminder1")
         SelectAppointment(calendar, calendar.ReminderList.Single())
-        Answer.Fill(Of dlgReminder)(Sub(d)
-                                       CType(Part(d, "txtSubject"), Control).Text = "Viewing moved"
-                                       CType(Part(d, "btnOK"), Button).PerformClick()
-                                   End Sub)
+        AnswerReminder("Viewing moved")
         Click(again, "itmReminderOpen")
         Click(again, "itmSave")
         Assert.Equal("Viewing moved", ReminderBuilder.GetContactReminders(buyer).Single().Subject)
