@@ -55,7 +55,7 @@ Partial Public Class uiPropertyOwnerList : Inherits uiListBase
     End Sub
 
     Public Sub AddOwner()
-        Dim frm As New dlgSellerSelection
+        Using frm As New dlgSellerSelection
         If frm.ShowDialog() = Windows.Forms.DialogResult.OK Then
             Dim col As EntityCollection(Of SellerEntity) = frm.SelectedSellers
             ' OK may still come back with no collection.
@@ -76,7 +76,7 @@ Partial Public Class uiPropertyOwnerList : Inherits uiListBase
 skip:
             Next
         End If
-        frm = Nothing
+        End Using
 
     End Sub
 
