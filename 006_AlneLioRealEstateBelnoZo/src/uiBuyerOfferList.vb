@@ -30,6 +30,7 @@ Partial Public Class uiBuyerOfferList
     Public Sub OpenBuyer()
         If GridView1.SelectedRowsCount = 0 Then Exit Sub
         Dim _customer As BuyerofferEntity = CType(GridView1.GetRow(GridView1.FocusedRowHandle), BuyerofferEntity)
+        If _customer Is Nothing Then Exit Sub
         Dim _frm As frmDetail = CType(ContactFactory.GetDetailForm(_customer.Contact_), frmDetail)
         ShowDetailForm(_frm)
         _frm = Nothing

@@ -107,6 +107,7 @@ Partial Public Class uiListBase
     Overridable Sub OpenEntity()
         If GridView1.SelectedRowsCount = 0 Then Return
         Dim Entity As SD.LLBLGen.Pro.ORMSupportClasses.IEntity2 = GridView1.GetRow(GridView1.FocusedRowHandle)
+        If Entity Is Nothing Then Return
         ShowDetail(Entity)
         RaiseEvent ShowEntity_Click(Entity)
     End Sub

@@ -12,7 +12,7 @@ Public Class uiRepairMateriaList
         ' This call is required by the Windows Form Designer.
         InitializeComponent()
         'always create the Entities
-        Entities = New Data.HelperClasses.EntityCollection(Of MaterialEntity)
+        Entities = New Data.HelperClasses.EntityCollection(Of RepairmaterialEntity)
         ' This overrides the False value set in the designer.
         GridView1.OptionsView.ColumnAutoWidth = True
     End Sub
@@ -35,6 +35,7 @@ Public Class uiRepairMateriaList
 skip:
             Next
         End If
+        sf.Dispose()
     End Sub
 
     Private Sub AddMaterial(ByVal item As SD.LLBLGen.Pro.ORMSupportClasses.IEntity2)
@@ -99,6 +100,7 @@ skip:
         Dim Repairmaterial As dlgRepairMaterial
         ' With multiselect on, the dialog opens only the focused row, not every selected row.
         Dim rm As RepairmaterialEntity = CType(GridView1.GetRow(GridView1.FocusedRowHandle), RepairmaterialEntity)
+        If rm Is Nothing Then Exit Sub
         Repairmaterial = New dlgRepairMaterial(rm)
         Repairmaterial.ShowDialog()
         ' The total is reported only when the cost now differs from its database value. An edit
@@ -106,6 +108,7 @@ skip:
         If rm.Fields("Materialcost").DbValue <> rm.Fields("Materialcost").CurrentValue Then
             RaiseEvent TotalMaterialCost_Changed(CDec(GridView1.Columns.ColumnByFieldName("Materialcost").SummaryItem.SummaryValue))
         End If
+        Repairmaterial.Dispose()
         Repairmaterial = Nothing
     End Sub
 
@@ -114,6 +117,7 @@ skip:
             Exit Sub
         End If
         Dim rm As RepairmaterialEntity = CType(GridView1.GetRow(GridView1.FocusedRowHandle), RepairmaterialEntity)
+        If rm Is Nothing Then Exit Sub
         ShowMaterial(rm.Material_)
     End Sub
 
