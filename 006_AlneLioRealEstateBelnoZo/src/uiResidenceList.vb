@@ -43,7 +43,7 @@ Public Class uiResidenceList
         If Residence Is Nothing Then
             Exit Sub
         End If
-        Dim dlg As New dlgResidence(Residence)
+        Using dlg As New dlgResidence(Residence)
         If dlg.ShowDialog = DialogResult.OK Then
             ' An edited residence is already in Entities, so only a new one, matched by Equals, is
             ' added after OK.
@@ -54,6 +54,7 @@ Public Class uiResidenceList
             Next
             Entities.Add(Residence)
         End If
+        End Using
     End Sub
 
     Public Sub SaveLayout()
