@@ -128,10 +128,11 @@ Partial Public Class uiTemplateTextControl
     End Sub
     Public Sub PDF()
         Try
-            Dim myDlg As New dlgPdfOptions(FileHandler1)
-            If myDlg.ShowDialog() = DialogResult.OK Then
-                FileHandler1.SavePDF()
-            End If
+            Using myDlg As New dlgPdfOptions(FileHandler1)
+                If myDlg.ShowDialog() = DialogResult.OK Then
+                    FileHandler1.SavePDF()
+                End If
+            End Using
         Catch ex As Exception
             XtraMessageBox.Show(ex.Message, "Save Error")
         End Try
@@ -524,9 +525,10 @@ Partial Public Class uiTemplateTextControl
         End If
 
         Try
-            Dim tmp As New dlgHeaderSettings
-            tmp.tx = TextControl
-            tmp.ShowDialog()
+            Using tmp As New dlgHeaderSettings
+                tmp.tx = TextControl
+                tmp.ShowDialog()
+            End Using
         Catch ex As Exception
 
         End Try
@@ -572,6 +574,7 @@ Partial Public Class uiTemplateTextControl
         Dim t As New dlgInsertTable
         t.tx = TextControl
         t.ShowDialog()
+        t.Dispose()
     End Sub
     Public Sub TableRowInsertAbove()
         TextControl.Tables.GetItem.Rows.Add(TableAddPosition.Before, 1)
@@ -647,7 +650,7 @@ Partial Public Class uiTemplateTextControl
             While position <> -1
                 TextControl.Selection.Text = C1Spell1.DialogChangedWord ' Replaces selected word with the word in the spell dialog. 
 
-                selstart += TextControl.Selection.Length
+                selstart = position + C1Spell1.DialogChangedWord.Length
                 position = TextControl.Find(C1Spell1.CheckWord, selstart, FindOptions.MatchCase)
             End While
 
