@@ -90,15 +90,16 @@ Partial Public Class uiTemplateTextControl
     End Property
     Public Sub Print(ByVal DocumentName As String)
         Try
-            ' Any print error is dropped without notice.
             TextControl.Print(DocumentName)
         Catch ex As Exception
+            XtraMessageBox.Show(ex.Message, "Print Error")
         End Try
     End Sub
     Public Sub PrintPreview(ByVal DocumentName As String)
         Try
             TextControl.PrintPreview(DocumentName)
         Catch ex As Exception
+            XtraMessageBox.Show(ex.Message, "Print Preview Error")
         End Try
     End Sub
     Public Sub SaveAs()
@@ -417,27 +418,27 @@ Partial Public Class uiTemplateTextControl
                 Case "SmallRoman"
                     PageNumberField1 = New PageNumberField(1, NumberFormat.SmallRoman)
                     ActiveHeaderFooter.Selection.Text = Dialog.FirstText & "   "
-                    ActiveHeaderFooter.PageNumberFields.Add(PageNumberField1)
                     ActiveHeaderFooter.Selection.Start = Dialog.FirstText.Length + 2
+                    ActiveHeaderFooter.PageNumberFields.Add(PageNumberField1)
 
 
                 Case "LargeRoman"
                     PageNumberField1 = New PageNumberField(1, NumberFormat.LargeRoman)
                     ActiveHeaderFooter.Selection.Text = Dialog.FirstText & "   "
-                    ActiveHeaderFooter.PageNumberFields.Add(PageNumberField1)
                     ActiveHeaderFooter.Selection.Start = Dialog.FirstText.Length + 2
+                    ActiveHeaderFooter.PageNumberFields.Add(PageNumberField1)
 
                 Case "Letters"
                     PageNumberField1 = New PageNumberField(1, NumberFormat.Letters)
                     ActiveHeaderFooter.Selection.Text = Dialog.FirstText & "   "
-                    ActiveHeaderFooter.PageNumberFields.Add(PageNumberField1)
                     ActiveHeaderFooter.Selection.Start = Dialog.FirstText.Length + 2
+                    ActiveHeaderFooter.PageNumberFields.Add(PageNumberField1)
 
                 Case "CapitalLetters"
                     PageNumberField1 = New PageNumberField(1, NumberFormat.CapitalLetters)
                     ActiveHeaderFooter.Selection.Text = Dialog.FirstText & "   "
-                    ActiveHeaderFooter.PageNumberFields.Add(PageNumberField1)
                     ActiveHeaderFooter.Selection.Start = Dialog.FirstText.Length + 2
+                    ActiveHeaderFooter.PageNumberFields.Add(PageNumberField1)
 
                 Case Else
 

@@ -92,6 +92,7 @@ Partial Public Class uiTextControl
         Try
             TextControl.Print(DocumentName)
         Catch ex As Exception
+            XtraMessageBox.Show(ex.Message, "Print Error")
         End Try
     End Sub
 
@@ -99,6 +100,7 @@ Partial Public Class uiTextControl
         Try
             TextControl.PrintPreview(DocumentName)
         Catch ex As Exception
+            XtraMessageBox.Show(ex.Message, "Print Preview Error")
         End Try
     End Sub
 
@@ -139,6 +141,7 @@ Partial Public Class uiTextControl
                 ' the dialog before the export.
                 Me.FileHandler1.SavePDF()
             End If
+            pdfDialog.Dispose()
         Catch ex As Exception
             XtraMessageBox.Show(ex.Message, "Save Error")
         End Try
@@ -449,23 +452,23 @@ Partial Public Class uiTextControl
                     ' The roman and letter formats use only FirstText plus three spaces. The page
                     ' number field is inserted at the current caret.
                     HeadFoot.Selection.Text = PageDialog.FirstText & "   "
-                    HeadFoot.PageNumberFields.Add(PageNumber)
                     HeadFoot.Selection.Start = PageDialog.FirstText.Length + 2
+                    HeadFoot.PageNumberFields.Add(PageNumber)
                 Case "LargeRoman"
                     PageNumber = New PageNumberField(1, NumberFormat.LargeRomanCharacters)
                     HeadFoot.Selection.Text = PageDialog.FirstText & "   "
-                    HeadFoot.PageNumberFields.Add(PageNumber)
                     HeadFoot.Selection.Start = PageDialog.FirstText.Length + 2
+                    HeadFoot.PageNumberFields.Add(PageNumber)
                 Case "Letters"
                     PageNumber = New PageNumberField(1, NumberFormat.SmallLetters)
                     HeadFoot.Selection.Text = PageDialog.FirstText & "   "
-                    HeadFoot.PageNumberFields.Add(PageNumber)
                     HeadFoot.Selection.Start = PageDialog.FirstText.Length + 2
+                    HeadFoot.PageNumberFields.Add(PageNumber)
                 Case "CapitalLetters"
                     PageNumber = New PageNumberField(1, NumberFormat.LargeLetters)
                     HeadFoot.Selection.Text = PageDialog.FirstText & "   "
-                    HeadFoot.PageNumberFields.Add(PageNumber)
                     HeadFoot.Selection.Start = PageDialog.FirstText.Length + 2
+                    HeadFoot.PageNumberFields.Add(PageNumber)
                 Case Else
                     PageNumber = New PageNumberField(1, NumberFormat.ArabicCharacters)
                     HeadFoot.Selection.Text = PageDialog.FirstText & " " & PageDialog.SecondText & " "
@@ -548,6 +551,7 @@ Partial Public Class uiTextControl
             Dim settings As New dlgHeaderSettings
             settings.tx = TextControl
             settings.ShowDialog()
+            settings.Dispose()
         Catch ex As Exception
         End Try
     End Sub
@@ -587,6 +591,7 @@ Partial Public Class uiTextControl
         Dim inserttable As New dlgInsertTable
         inserttable.tx = TextControl
         inserttable.ShowDialog()
+        inserttable.Dispose()
     End Sub
 
     Public Sub TableRowInsertAbove()
@@ -658,7 +663,7 @@ Partial Public Class uiTextControl
             lCheckStart = Me.TextControl.Find(Me.C1Spell1.CheckWord, nCurrentPos, FindOptions.WholeWord)
             Do Until lCheckStart = -1
                 Me.TextControl.Selection.Text = Me.C1Spell1.DialogChangedWord
-                nCurrentPos += Me.TextControl.Selection.Length
+                nCurrentPos = lCheckStart + Me.C1Spell1.DialogChangedWord.Length
                 lCheckStart = Me.TextControl.Find(Me.C1Spell1.CheckWord, nCurrentPos, FindOptions.WholeWord)
             Loop
 
