@@ -97,7 +97,7 @@ Public Class uiPropertyEstimateList
     ' PropertyLead must be set before this is called, because the area check reads it.
     If Not CheckArea() Then Exit Sub
 
-    Dim dlg As New dlgAreaEstimateSelection
+    Using dlg As New dlgAreaEstimateSelection
 
     dlg.AreaRepairEstimates = PropertyLead.Area_
     If dlg.ShowDialog = Windows.Forms.DialogResult.OK Then
@@ -136,6 +136,7 @@ Public Class uiPropertyEstimateList
       repairEstimate = Nothing
 
     End If
+    End Using
 
   End Sub
 
@@ -143,7 +144,7 @@ Public Class uiPropertyEstimateList
 
     If Not CheckArea() Then Exit Sub
 
-    Dim dlg As New dlgAreaEstimateSelection
+    Using dlg As New dlgAreaEstimateSelection
 
     dlg.AreaCostEstimates = PropertyLead.Area_
     If dlg.ShowDialog = Windows.Forms.DialogResult.OK Then
@@ -180,6 +181,7 @@ Public Class uiPropertyEstimateList
       costEstimate = Nothing
 
     End If
+    End Using
 
 
   End Sub
