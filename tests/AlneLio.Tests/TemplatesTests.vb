@@ -258,6 +258,20 @@ Public Class TemplatesTests
     End Sub
 
     <Fact>
+    Public Sub T6_ChangeAllToACaseOnlyCorrectionChangesEachCopyOnce()
+        Dim form As frmTemplate = NewTemplate(New LetterTemplateItem)
+        Editor(form).Selection.Text = "Ask about my iphone and your iphone"
+        Answer = Sub(dialog As Form)
+                     If dialog.Text <> "Spelling" Then Return
+                     Dim word As String = dialog.Controls.OfType(Of Label)().Single().Text
+                     dialog.Controls.OfType(Of TextBox)().Single().Text = "iPhone"
+                     dialog.Controls.OfType(Of Button)().Single(Function(b) b.Text = If(word.EndsWith("iphone"), "Change All", "Ignore All")).PerformClick()
+                 End Sub
+        CType(Part(form, "itmSpellCheck"), DevExpress.XtraBars.BarItem).PerformClick()
+        Assert.Equal("Ask about my iPhone and your iPhone", Editor(form).Text)
+    End Sub
+
+    <Fact>
     Public Sub T7_LettersArePrintedForTheSelectedSellers()
         Dim template As TemplateEntity = SaveTemplate(New LetterTemplateItem, "Offer letter", "Dear ", "<<Full Name>>", ", ", "<<Address>>")
         NewSeller("Ann", "Lee", "1 Elm St")
