@@ -90,15 +90,16 @@ Partial Public Class uiTemplateTextControl
     End Property
     Public Sub Print(ByVal DocumentName As String)
         Try
-            ' Any print error is dropped without notice.
             TextControl.Print(DocumentName)
         Catch ex As Exception
+            XtraMessageBox.Show(ex.Message, "Print Error")
         End Try
     End Sub
     Public Sub PrintPreview(ByVal DocumentName As String)
         Try
             TextControl.PrintPreview(DocumentName)
         Catch ex As Exception
+            XtraMessageBox.Show(ex.Message, "Print Preview Error")
         End Try
     End Sub
     Public Sub SaveAs()
@@ -128,10 +129,11 @@ Partial Public Class uiTemplateTextControl
     End Sub
     Public Sub PDF()
         Try
-            Dim myDlg As New dlgPdfOptions(FileHandler1)
-            If myDlg.ShowDialog() = DialogResult.OK Then
-                FileHandler1.SavePDF()
-            End If
+            Using myDlg As New dlgPdfOptions(FileHandler1)
+                If myDlg.ShowDialog() = DialogResult.OK Then
+                    FileHandler1.SavePDF()
+                End If
+            End Using
         Catch ex As Exception
             XtraMessageBox.Show(ex.Message, "Save Error")
         End Try
@@ -416,27 +418,27 @@ Partial Public Class uiTemplateTextControl
                 Case "SmallRoman"
                     PageNumberField1 = New PageNumberField(1, NumberFormat.SmallRoman)
                     ActiveHeaderFooter.Selection.Text = Dialog.FirstText & "   "
-                    ActiveHeaderFooter.PageNumberFields.Add(PageNumberField1)
                     ActiveHeaderFooter.Selection.Start = Dialog.FirstText.Length + 2
+                    ActiveHeaderFooter.PageNumberFields.Add(PageNumberField1)
 
 
                 Case "LargeRoman"
                     PageNumberField1 = New PageNumberField(1, NumberFormat.LargeRoman)
                     ActiveHeaderFooter.Selection.Text = Dialog.FirstText & "   "
-                    ActiveHeaderFooter.PageNumberFields.Add(PageNumberField1)
                     ActiveHeaderFooter.Selection.Start = Dialog.FirstText.Length + 2
+                    ActiveHeaderFooter.PageNumberFields.Add(PageNumberField1)
 
                 Case "Letters"
                     PageNumberField1 = New PageNumberField(1, NumberFormat.Letters)
                     ActiveHeaderFooter.Selection.Text = Dialog.FirstText & "   "
-                    ActiveHeaderFooter.PageNumberFields.Add(PageNumberField1)
                     ActiveHeaderFooter.Selection.Start = Dialog.FirstText.Length + 2
+                    ActiveHeaderFooter.PageNumberFields.Add(PageNumberField1)
 
                 Case "CapitalLetters"
                     PageNumberField1 = New PageNumberField(1, NumberFormat.CapitalLetters)
                     ActiveHeaderFooter.Selection.Text = Dialog.FirstText & "   "
-                    ActiveHeaderFooter.PageNumberFields.Add(PageNumberField1)
                     ActiveHeaderFooter.Selection.Start = Dialog.FirstText.Length + 2
+                    ActiveHeaderFooter.PageNumberFields.Add(PageNumberField1)
 
                 Case Else
 
@@ -524,9 +526,10 @@ Partial Public Class uiTemplateTextControl
         End If
 
         Try
-            Dim tmp As New dlgHeaderSettings
-            tmp.tx = TextControl
-            tmp.ShowDialog()
+            Using tmp As New dlgHeaderSettings
+                tmp.tx = TextControl
+                tmp.ShowDialog()
+            End Using
         Catch ex As Exception
 
         End Try
@@ -572,6 +575,7 @@ Partial Public Class uiTemplateTextControl
         Dim t As New dlgInsertTable
         t.tx = TextControl
         t.ShowDialog()
+        t.Dispose()
     End Sub
     Public Sub TableRowInsertAbove()
         TextControl.Tables.GetItem.Rows.Add(TableAddPosition.Before, 1)
@@ -647,7 +651,7 @@ Partial Public Class uiTemplateTextControl
             While position <> -1
                 TextControl.Selection.Text = C1Spell1.DialogChangedWord ' Replaces selected word with the word in the spell dialog. 
 
-                selstart += TextControl.Selection.Length
+                selstart = position + C1Spell1.DialogChangedWord.Length
                 position = TextControl.Find(C1Spell1.CheckWord, selstart, FindOptions.MatchCase)
             End While
 
