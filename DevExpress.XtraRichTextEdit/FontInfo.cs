@@ -213,8 +213,7 @@ namespace DevExpress.XtraRichTextEdit {
 			// height, using the size in the font's own unit.
 			if (font.Unit != GraphicsUnit.Point)
 				lf.lfHeight = (int)-font.Size;
-			IntPtr hFont = SafeNativeMethods.CreateFont(lf.lfHeight, lf.lfWidth, lf.lfEscapement, lf.lfOrientation, lf.lfWeight, lf.lfItalic, lf.lfUnderline, lf.lfStrikeOut, lf.lfCharSet, lf.lfOutPrecision, lf.lfClipPrecision, lf.lfQuality, lf.lfPitchAndFamily, lf.lfFaceName);
-			return hFont;
+			return SafeNativeMethods.CreateFont(lf.lfHeight, lf.lfWidth, lf.lfEscapement, lf.lfOrientation, lf.lfWeight, lf.lfItalic, lf.lfUnderline, lf.lfStrikeOut, lf.lfCharSet, lf.lfOutPrecision, lf.lfClipPrecision, lf.lfQuality, lf.lfPitchAndFamily, lf.lfFaceName);
 		}
 		protected internal virtual void CalculateUnderlineAndStrikeoutParameters(IntPtr hdc) {
 			// The first call with no buffer returns the size it needs. Zero means no outline
