@@ -236,8 +236,8 @@ namespace DevExpress.XtraRichTextEdit {
 		internal void CalculateUnderlineAndStrikeoutParametersCore(SafeNativeMethods.OUTLINETEXTMETRIC otm) {
 			// GDI gives the underscore position as negative below the baseline, so negating it
 			// makes a position below the baseline positive.
-			this.underlinePosition = -(int)otm.otmsUnderscorePosition;
-			this.underlineThickness = (int)otm.otmsUnderscoreSize;
+			this.underlinePosition = -otm.otmsUnderscorePosition;
+			this.underlineThickness = otm.otmsUnderscoreSize;
 			this.strikeoutPosition = otm.otmsStrikeoutPosition;
 			this.strikeoutThickness = (int)otm.otmsStrikeoutSize;
 		}
