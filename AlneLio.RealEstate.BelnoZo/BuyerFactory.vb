@@ -9,20 +9,15 @@ Public Class BuyerFactory
         ' on every imported buyer.
         Select Case item.Discriminator
             Case BuyerBuilder.BuyerTypes.Landlord
-                Dim f As New frmLandlord(item)
-                Return f
+                Return New frmLandlord(item)
             Case BuyerBuilder.BuyerTypes.OwnerFinance
-                Dim f As New frmOwnerFinance(item)
-                Return f
+                Return New frmOwnerFinance(item)
             Case BuyerBuilder.BuyerTypes.Rehabber
-                Dim f As New frmRehabBuyer(item)
-                Return f
+                Return New frmRehabBuyer(item)
             Case BuyerBuilder.BuyerTypes.Retail
-                Dim f As New frmRetailBuyer(item)
-                Return f
+                Return New frmRetailBuyer(item)
             Case BuyerBuilder.BuyerTypes.WorkEquity
-                Dim f As New frmWorkEquity(item)
-                Return f
+                Return New frmWorkEquity(item)
         End Select
         ' A discriminator outside the five listed types gets no form; callers must handle Nothing.
         Return Nothing

@@ -17,8 +17,7 @@ Public Class dlgChartSelection
         Return Nothing
       End If
       ' Takes the focused row; the check above only requires that some row is selected.
-      Dim Chart As IEntity2 = CType(Me.GridView1.GetRow(Me.GridView1.FocusedRowHandle()), IEntity2)
-      Return Chart
+      Return CType(Me.GridView1.GetRow(Me.GridView1.FocusedRowHandle()), IEntity2)
     End Get
   End Property
   Public ReadOnly Property SelectedCharts() As IEntityCollection2
@@ -30,13 +29,11 @@ Public Class dlgChartSelection
       Dim rows() As Integer = GridView1.GetSelectedRows()
 
       ' Uses the loaded collection's factory so the result holds the same entity type.
-      Dim compintf As New Data.HelperClasses.EntityCollection(Charts.EntityFactoryToUse)
+      Dim results As New Data.HelperClasses.EntityCollection(Charts.EntityFactoryToUse)
       For Each i As Integer In rows
-        Dim obj As EntityBase2
-        obj = CType(Me.GridView1.GetRow(i), EntityBase2)
-        compintf.Add(obj)
+        results.Add(CType(Me.GridView1.GetRow(i), EntityBase2))
       Next
-      Return compintf
+      Return results
     End Get
   End Property
 

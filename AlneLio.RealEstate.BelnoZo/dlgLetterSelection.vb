@@ -36,9 +36,7 @@ Public Class dlgLetterSelection
       If GridView1.SelectedRowsCount = 0 Then Return Nothing
       ' This returns the focused row, so the selection count only guards the case where nothing is
       ' selected.
-      Dim Letter As LettertemplateEntity = CType(GridView1.GetRow(GridView1.FocusedRowHandle), LettertemplateEntity)
-
-      Return Letter
+      Return CType(GridView1.GetRow(GridView1.FocusedRowHandle), LettertemplateEntity)
     End Get
   End Property
 

@@ -29,12 +29,8 @@ Public Class dlgReportSelection
 
             If Me.GridView1.SelectedRowsCount = 0 Then Return Nothing
 
-            Dim results As IEntity2
-
             ' With multi-select on, only the focused row is returned.
-            results = Me.GridView1.GetRow(Me.GridView1.FocusedRowHandle)
-
-            Return results
+            Return Me.GridView1.GetRow(Me.GridView1.FocusedRowHandle)
 
 
         End Get

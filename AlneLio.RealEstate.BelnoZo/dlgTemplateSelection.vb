@@ -40,9 +40,7 @@ Public Class dlgTemplateSelection
         Get
             If GridView1.SelectedRowsCount = 0 Then Return Nothing
 
-            Dim Doc As IEntity2 = GridView1.GetRow(GridView1.FocusedRowHandle)
-
-            Return Doc
+            Return GridView1.GetRow(GridView1.FocusedRowHandle)
         End Get
     End Property
 

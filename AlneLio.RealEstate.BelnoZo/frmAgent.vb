@@ -208,9 +208,7 @@ Public Class frmAgent
             ' sent again.
             Clear()
         Catch ex As Exception
-            Dim msg As String
-            msg = ex.ToString
-            XtraMessageBox.Show(msg, "Agent Was Not Saved")
+            XtraMessageBox.Show(ex.ToString, "Agent Was Not Saved")
         End Try
     End Sub
 
@@ -287,8 +285,7 @@ Public Class frmAgent
                 Database.DeleteEntity(Agent)
                 FormClose()
             Catch ex As Exception
-                Dim msg As String = ex.ToString
-                XtraMessageBox.Show(msg, "Deletion Error.")
+                XtraMessageBox.Show(ex.ToString, "Deletion Error.")
             End Try
         End If
     End Sub

@@ -223,10 +223,9 @@ Public Class frmDocument
             itemWeb.Hint = color.Name
 
             gddFontColor.Gallery.Groups(0).Items.Add(itemWeb)
-            ' itemColor refers to the same item, not a copy, so a check mark set on it appears in
-            ' both galleries.
-            Dim itemColor As GalleryItem = itemWeb
-            rgbiFontColor.Gallery.Groups(0).Items.Add(itemColor)
+            ' The same item, not a copy, goes into both galleries, so a check mark set on it appears
+            ' in both.
+            rgbiFontColor.Gallery.Groups(0).Items.Add(itemWeb)
         Next color
 
 
@@ -260,8 +259,7 @@ Public Class frmDocument
 
             gddFontBackground.Gallery.Groups(0).Items.Add(itemWeb)
 
-            Dim itemColor As GalleryItem = itemWeb
-            rgbiFontBackground.Gallery.Groups(0).Items.Add(itemColor)
+            rgbiFontBackground.Gallery.Groups(0).Items.Add(itemWeb)
 
         Next color
 
