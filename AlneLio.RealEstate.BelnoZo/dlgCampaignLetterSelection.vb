@@ -8,7 +8,7 @@ Public Class dlgCampaignLetterSelection
 
     Public Sub New()
         InitializeComponent()
-        Database.GetCollection(CType(Letters, IEntityCollection2))
+        Database.GetCollection(Letters)
         GridControl1.DataSource = Letters
     End Sub
 
