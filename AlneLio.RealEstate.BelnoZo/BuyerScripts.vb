@@ -20,7 +20,7 @@ Public Class OwnerFinanceBuyerScript
     ''' </summary>
     Public Sub New(ByVal Script As OwnerFinanceBuyerScriptEntity, ByVal layout As LayoutControl)
         MyBase.New(Script, layout)
-        Buyer.Discriminator = 3
+        Buyer.Discriminator = Data.Builder.BuyerBuilder.BuyerTypes.OwnerFinance
         SetFields()
     End Sub
     Protected Overrides Sub SetFields() Implements IScript.SetFields
@@ -37,7 +37,7 @@ Public Class OwnerFinanceBuyerScript
         MyBase.RefreshScript()
         MoveInDate.Text = String.Empty
         Buyer = New BuyerEntity
-        Buyer.Discriminator = 3
+        Buyer.Discriminator = Data.Builder.BuyerBuilder.BuyerTypes.OwnerFinance
     End Sub
 
     ''' <summary>
@@ -92,7 +92,7 @@ Public Class WorkEquityBuyerScript
     ''' </summary>
     Public Sub New(ByVal Script As WorkEquityScriptEntity, ByVal layout As LayoutControl)
         MyBase.New(Script, layout)
-        Buyer.Discriminator = 4
+        Buyer.Discriminator = Data.Builder.BuyerBuilder.BuyerTypes.WorkEquity
         SetFields()
     End Sub
     Protected Overrides Sub SetFields() Implements IScript.SetFields
@@ -107,7 +107,7 @@ Public Class WorkEquityBuyerScript
         MoveInDate.Text = String.Empty
         WorkType.Text = String.Empty
         Buyer = New BuyerEntity
-        Buyer.Discriminator = 4
+        Buyer.Discriminator = Data.Builder.BuyerBuilder.BuyerTypes.WorkEquity
     End Sub
 
     Public Overloads Sub Save() Implements IScript.Save
@@ -153,7 +153,7 @@ Public Class RehabBuyerScript
     ''' </summary>
     Public Sub New(ByVal Script As RehabBuyerScriptEntity, ByVal layout As LayoutControl)
         MyBase.New(Script, layout)
-        Buyer.Discriminator = 1
+        Buyer.Discriminator = Data.Builder.BuyerBuilder.BuyerTypes.Rehabber
         SetFields()
     End Sub
     Protected Overrides Sub SetFields() Implements IScript.SetFields
@@ -172,7 +172,7 @@ Public Class RehabBuyerScript
         MinimumProfit.Text = String.Empty
         PropertyQuantity.Text = String.Empty
         Buyer = New BuyerEntity
-        Buyer.Discriminator = 1
+        Buyer.Discriminator = Data.Builder.BuyerBuilder.BuyerTypes.Rehabber
     End Sub
 
     ''' <summary>

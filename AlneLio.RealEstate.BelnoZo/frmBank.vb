@@ -142,7 +142,7 @@ Public Class frmBank
     Public Sub Save()
         If Me.Bank.IsNew Then
             ' Set only for a new lender. An existing row keeps its stored value.
-            Bank.Discriminator = 0
+            Bank.Discriminator = LenderBuilder.LenderTypes.Bank
         End If
         Try
             ' The count test only skips the loop. Each entity is still checked with IsDirty.

@@ -172,7 +172,7 @@ Public Class frmForeclosureLender
     Public Sub Save()
         If Bank.IsNew Then
             ' Set only on a new lender. Existing lenders keep the stored value.
-            Bank.Discriminator = 0
+            Bank.Discriminator = LenderBuilder.LenderTypes.Bank
         End If
 
         Try

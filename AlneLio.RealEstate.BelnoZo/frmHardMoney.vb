@@ -130,7 +130,7 @@ Public Class frmHardMoney
     Public Sub Save()
         If hardmoney.IsNew Then
             ' Set only for new lenders. Existing records keep their stored value.
-            hardmoney.Discriminator = 1
+            hardmoney.Discriminator = Data.Builder.LenderBuilder.LenderTypes.HardMoney
         End If
         Try
             ' The DirtyEntities check skips the loop when nothing in the collection changed.
