@@ -328,10 +328,10 @@ Public Class frmTemplate
         Me.CurrentFontItem = item
     End Sub
     Private Sub gddFont_Gallery_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.Ribbon.GalleryItemClickEventArgs) Handles gddFont.GalleryItemClick
-        SetFont(CType(e, DevExpress.XtraBars.Ribbon.GalleryItemEventArgs).Item.Caption, CType(e, DevExpress.XtraBars.Ribbon.GalleryItemEventArgs).Item)
+        SetFont(e.Item.Caption, e.Item)
     End Sub
     Private Sub rgbiFont_Gallery_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.Ribbon.GalleryItemClickEventArgs) Handles rgbiFont.GalleryItemClick
-        SetFont(CType(e, DevExpress.XtraBars.Ribbon.GalleryItemEventArgs).Item.Caption, CType(e, DevExpress.XtraBars.Ribbon.GalleryItemEventArgs).Item)
+        SetFont(e.Item.Caption, e.Item)
     End Sub
     ''' <summary>
     ''' The description is drawn with the normal appearance, but the caption is drawn in the font
@@ -416,7 +416,7 @@ Public Class frmTemplate
     ''' carry a Color. The brush is released in Finally even if the fill throws.
     ''' </summary>
     Private Sub gddFontColor_Gallery_CustomDrawItemImage(ByVal sender As Object, ByVal e As DevExpress.XtraBars.Ribbon.GalleryItemCustomDrawEventArgs) Handles gddFontColor.GalleryCustomDrawItemImage, rgbiFontColor.GalleryCustomDrawItemImage
-        Dim color As Color = CType(CType(e, DevExpress.XtraBars.Ribbon.GalleryItemEventArgs).Item.Tag, Color)
+        Dim color As Color = CType(e.Item.Tag, Color)
         Dim brush As Brush = New SolidBrush(color)
         Try
             e.Cache.FillRectangle(brush, e.Bounds)
@@ -426,7 +426,7 @@ Public Class frmTemplate
         End Try
     End Sub
     Private Sub gddFontBackground_GalleryCustomDrawItemImage(ByVal sender As Object, ByVal e As DevExpress.XtraBars.Ribbon.GalleryItemCustomDrawEventArgs) Handles gddFontBackground.GalleryCustomDrawItemImage, rgbiFontBackground.GalleryCustomDrawItemImage
-        Dim color As Color = CType(CType(e, DevExpress.XtraBars.Ribbon.GalleryItemEventArgs).Item.Tag, Color)
+        Dim color As Color = CType(e.Item.Tag, Color)
         Dim brush As Brush = New SolidBrush(color)
         Try
             e.Cache.FillRectangle(brush, e.Bounds)
@@ -452,16 +452,16 @@ Public Class frmTemplate
         Me.UiTextControl1.FontBackgroundColor = cp.ResultColor
     End Sub
     Private Sub gddFontColor_Gallery_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.Ribbon.GalleryItemClickEventArgs) Handles gddFontColor.GalleryItemClick
-        SetFontColor(CType(CType(e, DevExpress.XtraBars.Ribbon.GalleryItemEventArgs).Item.Tag, Color), CType(e, DevExpress.XtraBars.Ribbon.GalleryItemEventArgs).Item)
+        SetFontColor(CType(e.Item.Tag, Color), e.Item)
     End Sub
     Private Sub gddFontBackground_GalleryItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.Ribbon.GalleryItemClickEventArgs) Handles gddFontBackground.GalleryItemClick
-        SetFontBackgroundColor(CType(CType(e, DevExpress.XtraBars.Ribbon.GalleryItemEventArgs).Item.Tag, Color), CType(e, DevExpress.XtraBars.Ribbon.GalleryItemEventArgs).Item)
+        SetFontBackgroundColor(CType(e.Item.Tag, Color), e.Item)
     End Sub
     Private Sub rgbiFontColor_Gallery_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.Ribbon.GalleryItemClickEventArgs) Handles rgbiFontColor.GalleryItemClick
-        SetFontColor(CType(CType(e, DevExpress.XtraBars.Ribbon.GalleryItemEventArgs).Item.Tag, Color), CType(e, DevExpress.XtraBars.Ribbon.GalleryItemEventArgs).Item)
+        SetFontColor(CType(e.Item.Tag, Color), e.Item)
     End Sub
     Private Sub rgbiFontBackground_GalleryItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.Ribbon.GalleryItemClickEventArgs) Handles rgbiFontBackground.GalleryItemClick
-        SetFontBackgroundColor(CType(CType(e, DevExpress.XtraBars.Ribbon.GalleryItemEventArgs).Item.Tag, Color), CType(e, DevExpress.XtraBars.Ribbon.GalleryItemEventArgs).Item)
+        SetFontBackgroundColor(CType(e.Item.Tag, Color), e.Item)
     End Sub
     ''' <summary>
     ''' Font color and text background both open the same color popup at the mouse position.

@@ -15,7 +15,7 @@ Public Class uiEstimateGrid
                 Return Nothing
             End If
             ' Returns the focused row, which need not be one of the selected rows.
-            Return CType(CType(Me.GridView1.GetRow(GridView1.FocusedRowHandle), Object), IEntity2)
+            Return CType(Me.GridView1.GetRow(GridView1.FocusedRowHandle), IEntity2)
         End Get
     End Property
     Public ReadOnly Property SelectedEstimates() As IEntityCollection2
@@ -27,7 +27,7 @@ Public Class uiEstimateGrid
             Dim Row As Integer
             Dim entities As New EntityCollection
             For Row = 0 To Me.GridView1.SelectedRowsCount - 1
-                entities.Add(CType(CType(Me.GridView1.GetRow(Me.GridView1.GetSelectedRows()(Row)), Object), EntityBase2))
+                entities.Add(CType(Me.GridView1.GetRow(Me.GridView1.GetSelectedRows()(Row)), EntityBase2))
             Next
             Return entities
         End Get
