@@ -119,7 +119,7 @@ Public Class frmNotebuyer
     Public Sub Save()
         ' Discriminator is stamped only on records not yet stored; an existing lender keeps the
         ' value it was loaded with.
-        If Notebuyer.IsNew Then Notebuyer.Discriminator = 2
+        If Notebuyer.IsNew Then Notebuyer.Discriminator = Data.Builder.LenderBuilder.LenderTypes.NoteBuyer
         Try
             ' The DirtyEntities count skips the loop when nothing changed; inside it, only dirty
             ' notes are queued, each refetched after save.

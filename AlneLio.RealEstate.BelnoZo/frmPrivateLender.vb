@@ -163,7 +163,7 @@ Public Class frmPrivateLender
         If PrivateLender.IsNew Then
             ' The discriminator is set only on first save. An existing lender keeps its stored
             ' value.
-            PrivateLender.Discriminator = 3
+            PrivateLender.Discriminator = LenderBuilder.LenderTypes.PrivateLender
         End If
 
         Try

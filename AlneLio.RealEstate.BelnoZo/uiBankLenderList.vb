@@ -5,7 +5,7 @@ Public Class uiBankLenderList
     Protected Overrides Sub ShowDetail(ByVal value As SD.LLBLGen.Pro.ORMSupportClasses.IEntity2)
         Dim value2 As LenderEntity = value
         ' Only a new lender gets discriminator 0; an existing lender keeps its loaded value.
-        If value2.IsNew Then value2.Discriminator = 0
+        If value2.IsNew Then value2.Discriminator = Data.Builder.LenderBuilder.LenderTypes.Bank
         Dim frmC As New frmContainer
         Dim frm As New frmBank(value2)
         frmC = New frmContainer(frm)

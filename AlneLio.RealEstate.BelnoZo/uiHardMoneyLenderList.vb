@@ -10,7 +10,7 @@ Public Class uiHardMoneyLenderList
         If entity.IsNew Then
             ' A new lender gets Discriminator 1 before the detail form receives it. Existing
             ' records keep their stored value.
-            entity.Discriminator = 1
+            entity.Discriminator = Data.Builder.LenderBuilder.LenderTypes.HardMoney
         End If
 
         Dim container As frmContainer

@@ -13,7 +13,7 @@ Public Class uiLandlordList
     If le.IsNew Then
       ' New buyers get discriminator 2 before the detail form opens; existing buyers keep their
       ' stored value.
-      le.Discriminator = 2
+      le.Discriminator = BuyerBuilder.BuyerTypes.Landlord
     End If
 
     Dim dtl As New frmLandlord(le)

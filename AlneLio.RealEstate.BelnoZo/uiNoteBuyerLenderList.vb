@@ -8,7 +8,7 @@ Public Class uiNoteBuyerLenderList
         If BuyersNotes.IsNew Then
             ' Marked before the form is built, so the detail window receives the marked entity;
             ' existing records keep theirs.
-            BuyersNotes.Discriminator = 2
+            BuyersNotes.Discriminator = Data.Builder.LenderBuilder.LenderTypes.NoteBuyer
         End If
 
         Dim detail As New frmNotebuyer(value)

@@ -10,7 +10,7 @@ Public Class uiOwnerFinanceBuyersList
         If obj.IsNew Then
             ' Only unsaved buyers get Discriminator 3; existing records keep the value they were
             ' loaded with.
-            obj.Discriminator = 3
+            obj.Discriminator = BuyerBuilder.BuyerTypes.OwnerFinance
         End If
         Dim frmCon As New frmContainer(New frmOwnerFinance(obj))
 

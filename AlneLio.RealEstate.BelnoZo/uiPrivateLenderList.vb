@@ -20,7 +20,7 @@ Public Class uiPrivateLenderList
         If lender.IsNew Then
             ' Only new lenders get Discriminator 3; existing records keep the value they were
             ' loaded with.
-            lender.Discriminator = 3
+            lender.Discriminator = Data.Builder.LenderBuilder.LenderTypes.PrivateLender
         End If
 
         Dim frmPrivateLenderObject As New frmPrivateLender(value)

@@ -15,7 +15,7 @@ Partial Public Class uiRehabBuyersList
         If buyer.IsNew Then
             ' Only new buyers get Discriminator 1, set before frmRehabBuyer receives the entity;
             ' existing buyers keep theirs.
-            buyer.Discriminator = 1
+            buyer.Discriminator = BuyerBuilder.BuyerTypes.Rehabber
         End If
 
         Dim containerForm As frmContainer

@@ -9,7 +9,7 @@ Public Class uiRetailBuyerList
         Dim Entity As BuyerEntity = CType(value, BuyerEntity)
 
         ' Only new buyers get Discriminator 0; existing buyers keep their stored value.
-        If Entity.IsNew Then Entity.Discriminator = 0
+        If Entity.IsNew Then Entity.Discriminator = Data.Builder.BuyerBuilder.BuyerTypes.Retail
 
         Dim Detail As New frmRetailBuyer(Entity)
         Dim Container As New frmContainer(Detail)

@@ -15,7 +15,7 @@ Public Class uiWorkEquityBuyersList
         If detail.IsNew Then
             ' Only a new buyer gets this discriminator; an existing one keeps the value it was
             ' saved with.
-            detail.Discriminator = 4
+            detail.Discriminator = Data.Builder.BuyerBuilder.BuyerTypes.WorkEquity
         End If
 
         Dim ctl As New frmWorkEquity(detail)
