@@ -86,8 +86,7 @@ Public Class uiMailShedule
         ' An occurrence of a recurring appointment has no row of its own, so the pattern supplies
         ' the entity.
         If apt.IsRecurring Then apt = apt.RecurrencePattern
-        Dim LetterScheduleEntity As LetterscheduleEntity = apt.GetRow(Me.SchedulerStorage1)
-        Return LetterScheduleEntity
+        Return apt.GetRow(Me.SchedulerStorage1)
     End Function
 
     Private Sub SchedulerControl1_SelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles SchedulerControl1.SelectionChanged
