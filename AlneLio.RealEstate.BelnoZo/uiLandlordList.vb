@@ -17,21 +17,21 @@ Public Class uiLandlordList
     End If
 
     Dim dtl As New frmLandlord(le)
-    Dim frmMain As New BelnoZo.frmContainer(dtl)
+    Dim container As New BelnoZo.frmContainer(dtl)
     dtl.SaveClick = AddressOf AddEntity
     dtl.DeleteClick = AddressOf RemoveEntity
     dtl.NewClick = AddressOf NewEntity
-    dtl.CloseClick = AddressOf frmMain.CloseForm
+    dtl.CloseClick = AddressOf container.CloseForm
     ' In VB a Nothing name also equals "", so unnamed buyers get the generic caption.
     If le.Name = "" Then
-      frmMain.Text = "Landlord Buyer"
+      container.Text = "Landlord Buyer"
     Else
-      frmMain.Text = le.Name
+      container.Text = le.Name
     End If
 
     ShowDetailForm(dtl)
 
-    frmMain.Show()
+    container.Show()
     dtl.Show()
 
   End Sub

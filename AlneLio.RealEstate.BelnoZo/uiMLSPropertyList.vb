@@ -17,8 +17,8 @@ Public Class uiMLSPropertyList
 #End Region
 
     Protected Overrides Sub ShowDetail(ByVal value As SD.LLBLGen.Pro.ORMSupportClasses.IEntity2)
-        Dim frmDetailPropertyVal As PropertyleadEntity = CType(value, PropertyleadEntity)
-        Dim objfrmMLSPropertylead As New frmMLSProperty(frmDetailPropertyVal)
+        Dim objPropertyLead As PropertyleadEntity = CType(value, PropertyleadEntity)
+        Dim objfrmMLSPropertylead As New frmMLSProperty(objPropertyLead)
         Dim objContainer As New frmContainer(objfrmMLSPropertylead)
         objfrmMLSPropertylead.NewClick = AddressOf Me.NewEntity
         ' Saving from the detail form adds through AddEntity, so saving a property already listed

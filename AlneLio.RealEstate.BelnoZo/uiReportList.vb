@@ -8,12 +8,12 @@ Public Class uiReportList
     ''' Opens a non-modal report form whose save, delete and new actions call back into this list.
     ''' </summary>
     Protected Overrides Sub ShowDetail(ByVal value As SD.LLBLGen.Pro.ORMSupportClasses.IEntity2)
-        Dim pti As New frmReport(value)
-        pti.SaveClick = AddressOf AddEntity
-        pti.DeleteClick = AddressOf RemoveEntity
-        pti.NewClick = AddressOf NewEntity
-        ShowDetailForm(pti)
-        pti.Show()
+        Dim frm As New frmReport(value)
+        frm.SaveClick = AddressOf AddEntity
+        frm.DeleteClick = AddressOf RemoveEntity
+        frm.NewClick = AddressOf NewEntity
+        ShowDetailForm(frm)
+        frm.Show()
     End Sub
 
     Public Overrides Sub DeleteEntities()
@@ -33,10 +33,10 @@ Public Class uiReportList
 
 
     Private Sub uiReportList_Delete_Click(ByVal item As SD.LLBLGen.Pro.ORMSupportClasses.IEntity2) Handles Me.Delete_Click
-        Dim pti As ReportEntity = DirectCast(item, ReportEntity)
+        Dim report As ReportEntity = DirectCast(item, ReportEntity)
         Try
             ' The layout file name is the trimmed report id plus .repx; a failure is only shown.
-            InterfaceLayout.DeleteLayout(Trim(pti.Reportid) & ".repx", Database.DirectoryPath)
+            InterfaceLayout.DeleteLayout(Trim(report.Reportid) & ".repx", Database.DirectoryPath)
 
         Catch ex As Exception
             XtraMessageBox.Show(ex.ToString, "Report Deletion Error")

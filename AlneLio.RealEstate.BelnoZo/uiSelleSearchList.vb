@@ -50,15 +50,15 @@ Public Class uiSelleSearchList
 
 #Region "Display Primary Keys"
     Public Overrides Sub Search()
-        Dim dlock As New dlgSellerPropertySearch()
+        Dim dlg As New dlgSellerPropertySearch()
         ' Entities is replaced only on OK; cancelling keeps the current results.
-        If dlock.ShowDialog() = DialogResult.OK Then
-            With dlock
+        If dlg.ShowDialog() = DialogResult.OK Then
+            With dlg
                 Entities = SellerBuilder.FilterCollection(.City, .County, .Zip, .Area, .PropertyType, .PropertyStatus, Convert.ToInt32(.Beds), Convert.ToInt32(.Baths), .FromSquareFeet, .ToSquareFeet, .ToFMV, .FromFMV, .FirstName, .LastName, .LeadType, .Status)
             End With
         End If
-        dlock.Dispose()
-        dlock = Nothing
+        dlg.Dispose()
+        dlg = Nothing
     End Sub
 #End Region
 

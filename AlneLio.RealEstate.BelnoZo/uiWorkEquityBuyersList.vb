@@ -10,15 +10,15 @@ Public Class uiWorkEquityBuyersList
 
 
     Protected Overrides Sub ShowDetail(ByVal value As IEntity2)
-        Dim detail As BuyerEntity = DirectCast(value, BuyerEntity)
+        Dim buyer As BuyerEntity = DirectCast(value, BuyerEntity)
 
-        If detail.IsNew Then
+        If buyer.IsNew Then
             ' Only a new buyer gets this discriminator; an existing one keeps the value it was
             ' saved with.
-            detail.Discriminator = Data.Builder.BuyerBuilder.BuyerTypes.WorkEquity
+            buyer.Discriminator = Data.Builder.BuyerBuilder.BuyerTypes.WorkEquity
         End If
 
-        Dim ctl As New frmWorkEquity(detail)
+        Dim ctl As New frmWorkEquity(buyer)
         Dim frm As New frmContainer(ctl)
 
         ' Save, delete and new on the detail form run this list's own handlers.
@@ -29,10 +29,10 @@ Public Class uiWorkEquityBuyersList
 
         ' In Visual Basic a Nothing name also equals "", so unnamed buyers get the generic title
         ' too.
-        If detail.Name = "" Then
+        If buyer.Name = "" Then
             frm.Text = "Work Equity Buyer"
         Else
-            frm.Text = detail.Name
+            frm.Text = buyer.Name
         End If
 
         ShowDetailForm(ctl)
