@@ -355,11 +355,11 @@ Partial Public Class uiTemplateTextControl
     End Sub
 
     Public Sub Underline()
-        ' 20992 is the decimal form of &H5200, so this switches between &H5200 and &H4210.
-        If CType(TextControl.Selection.Underline, Integer) = 20992 Then
-            TextControl.Selection.Underline = CType(&H4210, FontUnderlineStyle)
+        ' This switches between the Single and None underline styles.
+        If CType(TextControl.Selection.Underline, Integer) = FontUnderlineStyle.Single Then
+            TextControl.Selection.Underline = FontUnderlineStyle.None
         Else
-            TextControl.Selection.Underline = CType(&H5200, FontUnderlineStyle)
+            TextControl.Selection.Underline = FontUnderlineStyle.Single
         End If
     End Sub
 

@@ -385,13 +385,13 @@ Partial Public Class uiTextControl
     End Sub
 
     Public Sub Underline()
-        Dim underlineSingle As FontUnderlineStyle = 20992
+        Dim underlineSingle As FontUnderlineStyle = FontUnderlineStyle.Single
         ' The underline toggles between two values. Any state other than the first value,
         ' including a mixed selection, is switched to it.
         If CInt(TextControl.Selection.Underline) = underlineSingle Then
-            TextControl.Selection.Underline = 16912
+            TextControl.Selection.Underline = FontUnderlineStyle.None
         Else
-            TextControl.Selection.Underline = 20992
+            TextControl.Selection.Underline = FontUnderlineStyle.Single
         End If
     End Sub
 
