@@ -1,4 +1,0 @@
-Partial Class frmWorkEquity
-    Inherits AlneLio.RealEstate.BelnoZo.frmDetail
-
-End Class
