@@ -14,7 +14,7 @@ Public Class BankBuilder
         Lender.Lien.Clear()
         Lender.Shortsalerequirement.Clear()
 
-        Dim bb As IPrefetchPath2 = New PrefetchPath2(34)
+        Dim bb As IPrefetchPath2 = New PrefetchPath2(EntityType.LenderEntity)
         bb.Add(ContactEntity.PrefetchPathFile)
         bb.Add(ContactEntity.PrefetchPathNote)
         bb.Add(ContactEntity.PrefetchPathContactreminder)

@@ -3,7 +3,7 @@ Public Class ComparableBuilder
     Public Shared Sub GetComparablePropertyData(ByVal Comparable As Data.EntityClasses.ComparablepropertyEntity)
         ''Refresh Picture
         Comparable.Propertypicture.Clear()
-        Dim preFetchPicture As New SD.LLBLGen.Pro.ORMSupportClasses.PrefetchPath2(CInt(Data.EntityType.PropertyEntity))
+        Dim preFetchPicture As New SD.LLBLGen.Pro.ORMSupportClasses.PrefetchPath2(Data.EntityType.PropertyEntity)
         preFetchPicture.Add(Data.EntityClasses.PropertyEntity.PrefetchPathPropertypicture)
 
         Try

@@ -19,7 +19,7 @@ Namespace Builder
             Lender.Note.Clear()
             Lender.Lien.Clear()
             Lender.Contactreminder.Clear()
-            Dim prefetch As IPrefetchPath2 = New PrefetchPath2(34)
+            Dim prefetch As IPrefetchPath2 = New PrefetchPath2(EntityType.LenderEntity)
             prefetch.Add(Data.EntityClasses.ContactEntity.PrefetchPathFile)
             prefetch.Add(Data.EntityClasses.ContactEntity.PrefetchPathNote)
             prefetch.Add(Data.EntityClasses.LenderEntity.PrefetchPathLien)

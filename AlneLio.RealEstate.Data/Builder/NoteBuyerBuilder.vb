@@ -18,7 +18,7 @@ Public Class NoteBuyerBuilder
         Lender.Lien.Clear()
         Lender.Contactreminder.Clear()
         Dim myprefetch As IPrefetchPath2
-        myprefetch = New PrefetchPath2(34)
+        myprefetch = New PrefetchPath2(EntityType.LenderEntity)
         myprefetch.Add(ContactEntity.PrefetchPathFile)
         myprefetch.Add(ContactEntity.PrefetchPathNote)
         myprefetch.Add(LenderEntity.PrefetchPathLien)

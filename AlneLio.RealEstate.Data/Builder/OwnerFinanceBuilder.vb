@@ -77,7 +77,7 @@ Public Class OwnerFinanceBuilder
         Buyer.Calllog.Clear()
 
 
-        Dim myPath As New SD.LLBLGen.Pro.ORMSupportClasses.PrefetchPath2(7)
+        Dim myPath As New SD.LLBLGen.Pro.ORMSupportClasses.PrefetchPath2(EntityType.BuyerEntity)
         myPath.Add(ContactEntity.PrefetchPathFile)
         myPath.Add(ContactEntity.PrefetchPathNote)
         myPath.Add(ContactEntity.PrefetchPathCalllog)

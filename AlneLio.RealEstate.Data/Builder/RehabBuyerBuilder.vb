@@ -79,7 +79,7 @@ Public Class RehabBuyerBuilder
         Buyer.Calllog.Clear()
 
 
-        Dim myPath As New SD.LLBLGen.Pro.ORMSupportClasses.PrefetchPath2(7)
+        Dim myPath As New SD.LLBLGen.Pro.ORMSupportClasses.PrefetchPath2(EntityType.BuyerEntity)
         myPath.Add(ContactEntity.PrefetchPathFile)
         myPath.Add(ContactEntity.PrefetchPathNote)
         myPath.Add(ContactEntity.PrefetchPathCalllog)
