@@ -14,19 +14,19 @@ Public Class BankBuilder
         Lender.Lien.Clear()
         Lender.Shortsalerequirement.Clear()
 
-        Dim bb As IPrefetchPath2 = New PrefetchPath2(EntityType.LenderEntity)
-        bb.Add(ContactEntity.PrefetchPathFile)
-        bb.Add(ContactEntity.PrefetchPathNote)
-        bb.Add(ContactEntity.PrefetchPathContactreminder)
-        bb.Add(LenderEntity.PrefetchPathLien)
-        bb.Add(LenderEntity.PrefetchPathShortsalerequirement)
+        Dim prefetch As IPrefetchPath2 = New PrefetchPath2(EntityType.LenderEntity)
+        prefetch.Add(ContactEntity.PrefetchPathFile)
+        prefetch.Add(ContactEntity.PrefetchPathNote)
+        prefetch.Add(ContactEntity.PrefetchPathContactreminder)
+        prefetch.Add(LenderEntity.PrefetchPathLien)
+        prefetch.Add(LenderEntity.PrefetchPathShortsalerequirement)
 
         ' Errors are shown to the user and not rethrown, so the caller gets no signal and Lender
         ' may be only partly loaded.
         Try
             Using adapter As New AlneLio.RealEstate.Data.Firebird.DataAccessAdapter
                 adapter.ConnectionString = Database.Connection
-                adapter.FetchEntity(Lender, bb)
+                adapter.FetchEntity(Lender, prefetch)
                 ' These many-to-many collections are not in the prefetch path, so each is fetched
                 ' on its own.
                 adapter.FetchEntityCollection(Lender.AreaCollectionViaContactlocations, Lender.GetRelationInfoAreaCollectionViaContactlocations)
