@@ -160,12 +160,12 @@ Public Class Database
             entity.PropertyName = "Version"
             entity.Value = Application.ProductVersion.ToString()
             uow.AddForSave(entity)
-            Dim blah As UserEntity
-            blah = New UserEntity
-            blah.Userid = "Admin"
-            blah.Password = "RealEstateSystem"
-            blah.Skin = "Office 2007 Black"
-            uow.AddForSave(blah)
+            Dim admin As UserEntity
+            admin = New UserEntity
+            admin.Userid = "Admin"
+            admin.Password = "RealEstateSystem"
+            admin.Skin = "Office 2007 Black"
+            uow.AddForSave(admin)
             SaveUnitOfWork(uow)
 
             entity = Nothing
