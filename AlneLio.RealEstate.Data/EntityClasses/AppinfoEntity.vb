@@ -190,11 +190,11 @@ Namespace EntityClasses
 
 		<System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Never)> _
 		Protected Overrides Function CheckOneWayRelations(ByVal propertyName As String) As Boolean
-			Dim activationPoint As Integer = 0
+			Dim numberOfOneWayRelations As Integer = 0
 			Select Case propertyName
 				Case Nothing
-					' activationPoint stays 0, so the result is always the base's answer.
-					Return (activationPoint > 0) Or MyBase.CheckOneWayRelations(Nothing)
+					' numberOfOneWayRelations stays 0, so the result is always the base's answer.
+					Return (numberOfOneWayRelations > 0) Or MyBase.CheckOneWayRelations(Nothing)
 				Case Else
 					Return MyBase.CheckOneWayRelations(propertyName)
 			End Select

@@ -236,10 +236,10 @@ Namespace EntityClasses
 
 		<System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Never)> _
 		Protected Overrides Function CheckOneWayRelations(ByVal propertyName As String) As Boolean
-			Dim activationPoint As Integer = 0
+			Dim numberOfOneWayRelations As Integer = 0
 			Select Case propertyName
 				Case Nothing
-					Return (activationPoint > 0) Or MyBase.CheckOneWayRelations(Nothing)
+					Return (numberOfOneWayRelations > 0) Or MyBase.CheckOneWayRelations(Nothing)
 				Case Else
 					Return MyBase.CheckOneWayRelations(propertyName)
 			End Select

@@ -144,14 +144,14 @@ Namespace EntityClasses
 		''' <returns>True if there are unsaved entities, otherwise false</returns>
 		<EditorBrowsable(EditorBrowsableState.Never)> _
 		Protected Overrides Function CheckOneWayRelations(propertyName As String) As Boolean
-			Dim toReturn As Integer = 0
+			Dim numberOfOneWayRelations As Integer = 0
 			Select Case propertyName
 				' VB compares strings so that Nothing and String.Empty are equal, so this case
 				' matches both. That is how an empty name asks for all dependent entities.
 				Case Nothing
 					' This class adds no one-way relations of its own, so the answer for all
 					' relations comes from the base.
-					Return toReturn > 0 Or MyBase.CheckOneWayRelations(Nothing)
+					Return numberOfOneWayRelations > 0 Or MyBase.CheckOneWayRelations(Nothing)
 					
 				Case Else
 					Return MyBase.CheckOneWayRelations(propertyName)

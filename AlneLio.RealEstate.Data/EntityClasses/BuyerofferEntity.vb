@@ -138,12 +138,12 @@ Public Class BuyerofferEntity
 	''' <returns>True if another entity has to be saved before this entity, otherwise false.</returns>
 	<EditorBrowsableAttribute(EditorBrowsableState.Never)> _
 	Protected Overrides Function CheckOneWayRelations(ByVal propertyName As String) As Boolean
-		Dim toReturn As Integer = 0
+		Dim numberOfOneWayRelations As Integer = 0
 		Select Case propertyName
 			Case Nothing
 				' This type adds no one-way relations of its own, so the answer for every property
 				' name comes from the base.
-				Return toReturn > 0 Or MyBase.CheckOneWayRelations(Nothing)
+				Return numberOfOneWayRelations > 0 Or MyBase.CheckOneWayRelations(Nothing)
 			Case Else
 				Return MyBase.CheckOneWayRelations(propertyName)
 		End Select

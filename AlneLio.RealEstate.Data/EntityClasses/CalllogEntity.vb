@@ -140,10 +140,10 @@ Namespace EntityClasses
         Protected Overrides Function CheckOneWayRelations(ByVal propertyName As String) As Boolean
             ' No relation here has to be persisted first, so the result always comes from the base
             ' class.
-            Dim mustPersistNow As Integer = 0
+            Dim numberOfOneWayRelations As Integer = 0
             Select Case propertyName
                 Case Nothing
-                    Return (mustPersistNow > 0) Or MyBase.CheckOneWayRelations(Nothing)
+                    Return (numberOfOneWayRelations > 0) Or MyBase.CheckOneWayRelations(Nothing)
                 Case Else
                     Return MyBase.CheckOneWayRelations(propertyName)
             End Select

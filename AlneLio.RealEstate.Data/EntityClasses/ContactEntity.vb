@@ -299,10 +299,10 @@ Namespace EntityClasses
         Protected Overrides Function CheckOneWayRelations(ByVal propertyName As String) As Boolean
             ' This entity declares no one-way relations of its own. For Nothing, meaning all
             ' properties, and for any name, the result is the base class's.
-            Dim toReturn As Integer = 0
+            Dim numberOfOneWayRelations As Integer = 0
             Select Case propertyName
                 Case Nothing
-                    Return (toReturn > 0) Or MyBase.CheckOneWayRelations(Nothing)
+                    Return (numberOfOneWayRelations > 0) Or MyBase.CheckOneWayRelations(Nothing)
                 Case Else
                     Return MyBase.CheckOneWayRelations(propertyName)
             End Select

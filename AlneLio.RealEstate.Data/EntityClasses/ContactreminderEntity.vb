@@ -210,14 +210,14 @@ Namespace EntityClasses
         ''' <remarks>Propertyname can be obtained via the MemberName class which is nested in each entity class.</remarks>
         <EditorBrowsable(EditorBrowsableState.Never)> _
         Protected Overrides Function CheckOneWayRelations(ByVal propertyName As String) As Boolean
-            ' toReturn is never incremented, so both branches return exactly what the base class
+            ' numberOfOneWayRelations is never incremented, so both branches return exactly what the base class
             ' returns.
-            Dim toReturn As Integer = 0
+            Dim numberOfOneWayRelations As Integer = 0
             Select Case propertyName
                 Case Nothing
                     ' A Nothing property name means all one-way relations. This entity adds none
                     ' of its own.
-                    Return toReturn > 0 Or MyBase.CheckOneWayRelations(Nothing)
+                    Return numberOfOneWayRelations > 0 Or MyBase.CheckOneWayRelations(Nothing)
                 Case Else
                     Return MyBase.CheckOneWayRelations(propertyName)
             End Select

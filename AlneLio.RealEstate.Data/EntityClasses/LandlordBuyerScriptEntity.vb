@@ -111,10 +111,10 @@ Namespace EntityClasses
 		''' Therefore a set to the other side is skipped, to prevent an infinite recursive relation update.</summary>
 		<EditorBrowsable(EditorBrowsableState.Never)> _
 		Protected Overrides Function CheckOneWayRelations(ByVal propertyName As String) As Boolean
-			Dim relationsAreCircular As Integer = 0
+			Dim numberOfOneWayRelations As Integer = 0
 			Select Case propertyName
 				Case Nothing
-					Return (relationsAreCircular > 0) Or MyBase.CheckOneWayRelations(Nothing)
+					Return (numberOfOneWayRelations > 0) Or MyBase.CheckOneWayRelations(Nothing)
 				Case Else
 					Return MyBase.CheckOneWayRelations(propertyName)
 			End Select

@@ -144,12 +144,12 @@ Namespace EntityClasses
 
 		<System.ComponentModel.EditorBrowsable(System.ComponentModel.EditorBrowsableState.Never)> _
 		Protected Overrides Function CheckOneWayRelations(ByVal propertyName As String) As Boolean
-			Dim fieldsAffectedCount As Integer = 0
+			Dim numberOfOneWayRelations As Integer = 0
 			Select Case propertyName
 				Case Nothing
 					' This entity adds no one-way relations of its own, so the result here is
 					' always the base class's answer.
-					Return ((fieldsAffectedCount > 0) Or MyBase.CheckOneWayRelations(Nothing))
+					Return ((numberOfOneWayRelations > 0) Or MyBase.CheckOneWayRelations(Nothing))
 				Case Else
 					Return MyBase.CheckOneWayRelations(propertyName)
 			End Select

@@ -97,13 +97,13 @@ Namespace EntityClasses
 
 		<System.ComponentModel.EditorBrowsable(System.ComponentModel.EditorBrowsableState.Never)> _
 		Protected Overrides Function CheckOneWayRelations(ByVal propertyName As String) As Boolean
-			Dim toReturn As Integer = 0
+			Dim numberOfOneWayRelations As Integer = 0
 
 			Select Case propertyName
 				Case Nothing
 					' With no property name, the answer is the base class's answer, as this type
 					' adds no one-way relations.
-					Return toReturn > 0 Or MyBase.CheckOneWayRelations(Nothing)
+					Return numberOfOneWayRelations > 0 Or MyBase.CheckOneWayRelations(Nothing)
 				Case Else
 					Return MyBase.CheckOneWayRelations(propertyName)
 			End Select

@@ -199,10 +199,10 @@ Namespace EntityClasses
 		Protected Overrides Function CheckOneWayRelations(ByVal propertyName As String) As Boolean
 			' This entity has no one-way relations of its own, so both branches return the base's
 			' result.
-			Dim amount As Integer = 0
+			Dim numberOfOneWayRelations As Integer = 0
 			Select Case propertyName
 				Case Nothing
-					Return ((amount > 0) Or MyBase.CheckOneWayRelations(Nothing))
+					Return ((numberOfOneWayRelations > 0) Or MyBase.CheckOneWayRelations(Nothing))
 				Case Else
 					Return MyBase.CheckOneWayRelations(propertyName)
 			End Select

@@ -90,10 +90,10 @@ Namespace EntityClasses
 		''' <summary> Checks if the relation mapped by the property with the name specified has one or more 1:1 relations specified.</summary>
         <EditorBrowsable(EditorBrowsableState.Never)> _
 		Protected Overrides Function CheckOneWayRelations(ByVal propertyName As String) As Boolean
-			Dim toReturn As Integer = 0
+			Dim numberOfOneWayRelations As Integer = 0
 			Select Case propertyName
 				Case Nothing
-					Return (toReturn > 0) Or MyBase.CheckOneWayRelations(Nothing)
+					Return (numberOfOneWayRelations > 0) Or MyBase.CheckOneWayRelations(Nothing)
 				Case Else
 				Return MyBase.CheckOneWayRelations(propertyName)
 			End Select

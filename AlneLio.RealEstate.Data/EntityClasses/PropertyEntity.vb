@@ -262,12 +262,12 @@ Namespace EntityClasses
 		''' <returns> true if the relation is many-to-one or one-to-one, false otherwise</returns>
 		<EditorBrowsable(EditorBrowsableState.Never)> _
 		Protected Overrides Function CheckOneWayRelations(ByVal propertyName As String) As Boolean
-			' toReturn is never changed from 0, so both branches return the base result: this
+			' numberOfOneWayRelations is never changed from 0, so both branches return the base result: this
 			' entity adds no one-way relations of its own.
-			Dim toReturn As Integer = 0
+			Dim numberOfOneWayRelations As Integer = 0
 			Select Case propertyName
 				Case Nothing
-					Return toReturn > 0 Or MyBase.CheckOneWayRelations(Nothing)
+					Return numberOfOneWayRelations > 0 Or MyBase.CheckOneWayRelations(Nothing)
 				Case Else
 					Return MyBase.CheckOneWayRelations(propertyName)
 			End Select

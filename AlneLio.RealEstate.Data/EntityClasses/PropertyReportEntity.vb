@@ -105,12 +105,12 @@ Namespace EntityClasses
 		''' <summary> Checks one-way-manytoone relations for deletes. </summary>
 		<EditorBrowsable(EditorBrowsableState.Never)> _
 		Protected Overrides Function CheckOneWayRelations(ByVal propertyName As String) As Boolean
-			Dim numberOfEntitiesRefuadingDelete As Integer = 0
+			Dim numberOfOneWayRelations As Integer = 0
 			Select Case propertyName
 				Case Nothing
 					' This subtype adds no one-way relations, so the counter stays 0 and a Nothing
 					' name gets the base result unchanged.
-					Return numberOfEntitiesRefuadingDelete > 0 Or MyBase.CheckOneWayRelations(Nothing)
+					Return numberOfOneWayRelations > 0 Or MyBase.CheckOneWayRelations(Nothing)
 				Case Else
 					Return MyBase.CheckOneWayRelations(propertyName)
 			End Select

@@ -122,12 +122,12 @@ Namespace EntityClasses
 
 		<System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Never)>   _
 		Protected Overrides Function CheckOneWayRelations(ByVal propertyName As String) As Boolean
-			Dim toReturn As Integer = 0
+			Dim numberOfOneWayRelations As Integer = 0
 			Select Case propertyName
 				Case Nothing
-					' toReturn is always 0 here, so the result is the base class's answer. This
+					' numberOfOneWayRelations is always 0 here, so the result is the base class's answer. This
 					' entity adds no one-way relations of its own.
-					Return toReturn > 0 Or MyBase.CheckOneWayRelations(Nothing)
+					Return numberOfOneWayRelations > 0 Or MyBase.CheckOneWayRelations(Nothing)
 				Case Else
 					Return MyBase.CheckOneWayRelations(propertyName)
 			End Select

@@ -154,13 +154,13 @@ Namespace EntityClasses
 		''' <returns>true if the relation is single sided / one way (so the opposite relation isn&#39;t present), false otherwise</returns>
 		<EditorBrowsable(EditorBrowsableState.Never)> _
 		Protected Overrides Function CheckOneWayRelations(ByVal propertyName As String) As Boolean
-			Dim toReturn As Integer = 0
+			Dim numberOfOneWayRelations As Integer = 0
 
 			Select Case propertyName
 				Case Nothing
 					' This entity adds no one-way relations of its own, so the answer for Nothing
 					' comes entirely from the base.
-					Return toReturn > 0 Or MyBase.CheckOneWayRelations(Nothing)
+					Return numberOfOneWayRelations > 0 Or MyBase.CheckOneWayRelations(Nothing)
 				Case Else
 					Exit Select
 			End Select

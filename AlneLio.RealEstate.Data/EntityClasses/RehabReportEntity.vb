@@ -112,12 +112,12 @@ Namespace EntityClasses
 		''' specific relation. If true, the property name will contain the name of the property to set in the parent hierarchy</summary>
 		<EditorBrowsable(EditorBrowsableState.Never)>
 		Protected Overrides Function CheckOneWayRelations(ByVal propertyName As String) As Boolean
-			Dim typeConstraintExcluded As Integer = 0
+			Dim numberOfOneWayRelations As Integer = 0
 			Select Case propertyName
 				Case Nothing
 					' This type adds no one-way relations of its own. Because
-					' typeConstraintExcluded stays 0, the result equals the base type's answer.
-					Return typeConstraintExcluded > 0 Or MyBase.CheckOneWayRelations(Nothing)
+					' numberOfOneWayRelations stays 0, the result equals the base type's answer.
+					Return numberOfOneWayRelations > 0 Or MyBase.CheckOneWayRelations(Nothing)
 				Case Else
 					Return MyBase.CheckOneWayRelations(propertyName)
 			End Select

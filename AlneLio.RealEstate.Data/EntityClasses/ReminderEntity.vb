@@ -143,12 +143,12 @@ Namespace EntityClasses
 		''' <returns>true if the relation is a single sided / one way relation, false otherwise</returns>
 		<EditorBrowsableAttribute(EditorBrowsableState.Never)> _
 		Protected Overrides Function CheckOneWayRelations(ByVal propertyName As String) As Boolean
-			Dim toReturn As Integer = 0
-			' This entity declares no single-sided relations of its own, so toReturn stays 0 and
+			Dim numberOfOneWayRelations As Integer = 0
+			' This entity declares no single-sided relations of its own, so numberOfOneWayRelations stays 0 and
 			' the answer for both a null name and a named property comes from the base.
 			Select Case propertyName
 				Case Nothing
-					Return (toReturn > 0) Or MyBase.CheckOneWayRelations(Nothing)
+					Return (numberOfOneWayRelations > 0) Or MyBase.CheckOneWayRelations(Nothing)
 			End Select
 			Return MyBase.CheckOneWayRelations(propertyName)
 		End Function

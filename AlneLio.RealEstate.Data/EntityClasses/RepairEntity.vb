@@ -176,12 +176,12 @@ Namespace EntityClasses
 		''' <returns>true if no fetch for the related entity/entities can take place or false otherwise.</returns>
         <EditorBrowsable(EditorBrowsableState.Never)> _
 		Protected Overrides Function CheckOneWayRelations(ByVal propertyName As String) As Boolean
-			Dim toReturn As Integer = 0
+			Dim numberOfOneWayRelations As Integer = 0
 			Select Case propertyName
-				' No 1:1 relations exist here, so toReturn stays 0 and the answer is always the
+				' No 1:1 relations exist here, so numberOfOneWayRelations stays 0 and the answer is always the
 				' base's.
 				Case Nothing
-					Return (toReturn > 0) Or MyBase.CheckOneWayRelations(Nothing)
+					Return (numberOfOneWayRelations > 0) Or MyBase.CheckOneWayRelations(Nothing)
 				Case Else
 				Return MyBase.CheckOneWayRelations(propertyName)
 			End Select

@@ -155,10 +155,10 @@ Namespace EntityClasses
 		Protected Overrides Function CheckOneWayRelations(ByVal propertyName As String) As Boolean
 			' With no one-way relations on this entity the count stays 0, so a Nothing name
 			' returns the base result.
-			Dim defaultToReturn As Integer = 0
+			Dim numberOfOneWayRelations As Integer = 0
 			Select Case propertyName
 				Case Nothing
-					Return defaultToReturn > 0 Or MyBase.CheckOneWayRelations(Nothing)
+					Return numberOfOneWayRelations > 0 Or MyBase.CheckOneWayRelations(Nothing)
 				Case Else
 					Return MyBase.CheckOneWayRelations(propertyName)
 			End Select

@@ -105,7 +105,7 @@ Namespace EntityClasses
 		''' <summary> Checks for one-way relationships and if set, will determine whether to reset them on set of this entity </summary>
 		<System.ComponentModel.EditorBrowsable(System.ComponentModel.EditorBrowsableState.Never)> _
 		Protected Overrides Function CheckOneWayRelations(ByVal propertyName As String) As Boolean
-			Dim relatedEntitiesReset As Integer = 0
+			Dim numberOfOneWayRelations As Integer = 0
 			Select Case propertyName
 				Case Nothing
 				Case Else
@@ -115,9 +115,9 @@ Namespace EntityClasses
 			End Select
 				
 			
-			' relatedEntitiesReset is never incremented, so the result equals the base check for
+			' numberOfOneWayRelations is never incremented, so the result equals the base check for
 			' Nothing.
-			Return relatedEntitiesReset > 0 Or MyBase.CheckOneWayRelations(Nothing)
+			Return numberOfOneWayRelations > 0 Or MyBase.CheckOneWayRelations(Nothing)
 		End Function
 			
 		#Region "Related entity manipulation methods"

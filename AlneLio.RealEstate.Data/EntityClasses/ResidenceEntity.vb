@@ -155,11 +155,11 @@ Namespace EntityClasses
 		''' <summary>Checks if this entity has some additional one way relations, which are not visible from the pk or fk fields in this entity. </summary>
 		<EditorBrowsable(EditorBrowsableState.Never)> _
 		Protected Overrides Function CheckOneWayRelations(ByVal propertyName As String) As Boolean
-			' _amount stays 0, so for Nothing the result is the base class result alone.
-			Dim _amount As Integer = 0
+			' numberOfOneWayRelations stays 0, so for Nothing the result is the base class result alone.
+			Dim numberOfOneWayRelations As Integer = 0
 			Select Case propertyName
 				Case Nothing
-					Return _amount > 0 Or MyBase.CheckOneWayRelations(Nothing)
+					Return numberOfOneWayRelations > 0 Or MyBase.CheckOneWayRelations(Nothing)
 
 				Case Else
 					Return MyBase.CheckOneWayRelations(propertyName)

@@ -128,12 +128,12 @@ Namespace EntityClasses
 		''' <param name="propertyName">The name of the property which represents the relation to check.</param>
 		<EditorBrowsable(EditorBrowsableState.Never)> _
 		Protected Overrides Function CheckOneWayRelations(ByVal propertyName As String) As Boolean
-			Dim numberOfRelationsNotIncluded As Integer = 0
+			Dim numberOfOneWayRelations As Integer = 0
 			Select Case propertyName
 				Case Nothing
-					' numberOfRelationsNotIncluded is always 0 in this class, so the result comes
+					' numberOfOneWayRelations is always 0 in this class, so the result comes
 					' from the base class alone.
-					Return (numberOfRelationsNotIncluded > 0) Or MyBase.CheckOneWayRelations(Nothing)
+					Return (numberOfOneWayRelations > 0) Or MyBase.CheckOneWayRelations(Nothing)
 				Case Else
 					Return MyBase.CheckOneWayRelations(propertyName)
 			End Select

@@ -147,11 +147,11 @@ Namespace EntityClasses
 		''' <summary>Checks which related entities the field mapping say should be referenced by this entity are actually referenced. Throws for the first related entity mapped on a field which isn't referenced.</summary>
 		<EditorBrowsable(EditorBrowsableState.Never)> _
 		Protected Overrides Function CheckOneWayRelations(ByVal propertyName As String) As Boolean
-			Dim numberOfFoundMappedFields As Integer = 0
+			Dim numberOfOneWayRelations As Integer = 0
 
 			Select Case propertyName
 				Case Nothing
-					Return numberOfFoundMappedFields > 0 Or MyBase.CheckOneWayRelations(Nothing)
+					Return numberOfOneWayRelations > 0 Or MyBase.CheckOneWayRelations(Nothing)
 				Case Else
 					Return MyBase.CheckOneWayRelations(propertyName)
 			End Select

@@ -155,10 +155,10 @@ Namespace EntityClasses
         ''' <remarks Mode="Exclusive">Needs to be exclusively used inside the inheritance tree.</remarks>
         <EditorBrowsable(EditorBrowsableState.Never)> _
         Protected Overrides Function CheckOneWayRelations(ByVal propertyName As String) As Boolean
-            Dim toReturn As Integer = 0
+            Dim numberOfOneWayRelations As Integer = 0
             Select Case propertyName
                 Case Nothing
-                    Return toReturn > 0 Or MyBase.CheckOneWayRelations(Nothing)
+                    Return numberOfOneWayRelations > 0 Or MyBase.CheckOneWayRelations(Nothing)
                 Case Else
                     Return MyBase.CheckOneWayRelations(propertyName)
             End Select

@@ -131,10 +131,10 @@ Namespace EntityClasses
 
 		<EditorBrowsable(EditorBrowsableState.Never)> _
 		Protected Overrides Function CheckOneWayRelations(ByVal propertyName As String) As Boolean
-			Dim fieldIndex As Integer = 0
+			Dim numberOfOneWayRelations As Integer = 0
 			Select Case propertyName
 				Case Nothing
-					Return ((fieldIndex > 0) Or MyBase.CheckOneWayRelations(Nothing))
+					Return ((numberOfOneWayRelations > 0) Or MyBase.CheckOneWayRelations(Nothing))
 				Case Else
 					Return MyBase.CheckOneWayRelations(propertyName)
 			End Select

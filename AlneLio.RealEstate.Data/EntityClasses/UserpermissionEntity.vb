@@ -133,12 +133,12 @@ Namespace EntityClasses
 		''' <returns>True if a related entity is marked dirty due to a fieldchange, false otherwise.</returns>
 		<EditorBrowsable(EditorBrowsableState.Never)> _
 		Protected Overrides Function CheckOneWayRelations(ByVal propertyName as String) As Boolean
-		    Dim numberOfFieldChangesInRelationsCausingDirtyState As Integer = 0
+		    Dim numberOfOneWayRelations As Integer = 0
 		    Select Case propertyName
 		        Case Nothing
 		            ' No one-way relation adds to the count, so the result is whatever the base
 		            ' class reports.
-		            Return (numberOfFieldChangesInRelationsCausingDirtyState > 0) or MyBase.CheckOneWayRelations(Nothing)
+		            Return (numberOfOneWayRelations > 0) or MyBase.CheckOneWayRelations(Nothing)
 		        Case Else
 				    Return MyBase.CheckOneWayRelations(propertyName)
 		    End Select
