@@ -314,7 +314,7 @@ Namespace EntityClasses
             ' No collections of its own are added to either queue beyond the base class ones.
             MyBase.CreateMemberEntityCollectionsQueue(collectionsQueue, requiredQueue)
 
-            Dim containingCollection As IEntityCollection2 = Nothing
+            Dim toAdd As IEntityCollection2 = Nothing
             ' __LLBLGENPRO_USER_CODE_REGION_START CreateMemberEntityCollections
 
             ' __LLBLGENPRO_USER_CODE_REGION_END

@@ -272,7 +272,7 @@ Namespace EntityClasses
 		Protected Overrides Sub CreateMemberEntityCollectionsQueue(ByVal collectionsQueue As Queue(Of IEntityCollection2), ByVal requiredQueue As Queue(Of Boolean))
 			Call MyBase.CreateMemberEntityCollectionsQueue(collectionsQueue, requiredQueue)
 
-			Dim __newHandlerVariable As IEntityCollection2 = Nothing
+			Dim toAdd As IEntityCollection2 = Nothing
 		End Sub
 
 		''' <summary> Creates a new ITypeDefaultValue Instance which will provide the default values for fields having a default value defined in the catalog</summary>

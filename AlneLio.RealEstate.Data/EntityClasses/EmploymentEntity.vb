@@ -339,7 +339,7 @@ Namespace EntityClasses
 		''' <param name="requiredQueue">Queue with collections which have to be saved before the collections in collectionsQueue are saved.</param>
 		Protected Overrides Sub CreateMemberEntityCollectionsQueue(ByVal collectionsQueue As Queue(Of IEntityCollection2), requiredQueue As Queue(Of Boolean))
 			MyBase.CreateMemberEntityCollectionsQueue(collectionsQueue, requiredQueue)
-			Dim toReturn As IEntityCollection2 = Nothing
+			Dim toAdd As IEntityCollection2 = Nothing
 		End Sub
 
 

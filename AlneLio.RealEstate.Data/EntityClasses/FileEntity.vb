@@ -492,7 +492,7 @@ Namespace EntityClasses
 
 		Protected Overrides Sub CreateMemberEntityCollectionsQueue(ByVal collectionsQueue As Queue(Of IEntityCollection2), ByVal requiredQueue As Queue(Of Boolean))
 			MyBase.CreateMemberEntityCollectionsQueue(collectionsQueue, requiredQueue)
-			Dim toPersist As IEntityCollection2 = Nothing
+			Dim toAdd As IEntityCollection2 = Nothing
 			' __LLBLGENPRO_USER_CODE_REGION_START CreateMemberEntityCollectionsQueue
 			' __LLBLGENPRO_USER_CODE_REGION_END
 		End Sub

@@ -354,7 +354,7 @@ Namespace EntityClasses
 			MyBase.CreateMemberEntityCollectionsQueue(collectionsQueue, requiredQueue)
 
 			' __LLBLGENPRO_USER_CODE_REGION_START CreateMemberEntityCollectionsQueue
-			Dim toPullIns As IEntityCollection2 = Nothing
+			Dim toAdd As IEntityCollection2 = Nothing
 			' __LLBLGENPRO_USER_CODE_REGION_END
 
 		End Sub

@@ -274,7 +274,7 @@ Namespace EntityClasses
 		''' <summary>Creates in the passed in queue of member collections not yet created.</summary>
 		Protected Overrides Sub CreateMemberEntityCollectionsQueue(ByVal collectionsQueue As Queue(Of IEntityCollection2), ByVal requiredQueue As Queue(Of Boolean))
 			MyBase.CreateMemberEntityCollectionsQueue(collectionsQueue, requiredQueue)
-			Dim target As IEntityCollection2 = Nothing
+			Dim toAdd As IEntityCollection2 = Nothing
 
 		End Sub
 

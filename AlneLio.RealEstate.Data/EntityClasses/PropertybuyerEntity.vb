@@ -340,7 +340,7 @@ Namespace EntityClasses
 		''' <param name="requiredQueue">Queue with collections which are required for the insert or update action.</param>
 		Protected Overrides Sub CreateMemberEntityCollectionsQueue(ByVal collectionsQueue As Queue(Of IEntityCollection2), ByVal requiredQueue As Queue(Of Boolean))
 			MyBase.CreateMemberEntityCollectionsQueue(collectionsQueue, requiredQueue)
-			Dim toReturn As IEntityCollection2 = Nothing
+			Dim toAdd As IEntityCollection2 = Nothing
 		End Sub
 
 		''' <summary>Creates a new ITypeDefaultValue instance to be used to provide type default values to the UNDEFINED datafields inside this entity.</summary>

@@ -404,7 +404,7 @@ Namespace EntityClasses
 		''' as that would imply a fetch of the optional association which is not allowed for recursive saves.</remarks>
 		Protected Overrides Sub CreateMemberEntityCollectionsQueue(ByVal collectionsQueue As System.Collections.Generic.Queue(Of IEntityCollection2), ByVal requiredQueue As System.Collections.Generic.Queue(Of Boolean))
 			MyBase.CreateMemberEntityCollectionsQueue(collectionsQueue, requiredQueue)
-			Dim __tmp As IEntityCollection2 = Nothing
+			Dim toAdd As IEntityCollection2 = Nothing
 		End Sub
 
 		''' <summary>Creates the ITypeDefaultValue instance used to produce default values for field which have to be defaulted when InitClassMembers() is called.</summary>

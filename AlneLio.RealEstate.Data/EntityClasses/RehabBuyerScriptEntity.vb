@@ -320,7 +320,7 @@ Namespace EntityClasses
 		''' <param name="requiredQueue">The required queue.</param>
 		Protected Overrides Sub CreateMemberEntityCollectionsQueue(ByVal collectionsQueue As Queue(Of IEntityCollection2), ByVal requiredQueue As Queue(Of Boolean))
 			MyBase.CreateMemberEntityCollectionsQueue(collectionsQueue, requiredQueue)
-			Dim toReturn As IEntityCollection2 = Nothing
+			Dim toAdd As IEntityCollection2 = Nothing
 		End Sub
 
 		''' <summary>Creates the type default value provider.</summary>

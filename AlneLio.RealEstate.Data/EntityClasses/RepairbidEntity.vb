@@ -380,7 +380,7 @@ Namespace EntityClasses
 		''' <param name="requiredQueue">Queue to enqueue booleans which control whether an object is required to be added to the datacontainer. Only set for 1:1 relations</param>
 		Protected Overrides Sub CreateMemberEntityCollectionsQueue(ByVal collectionsQueue As Queue(Of IEntityCollection2), ByVal requiredQueue As Queue(Of Boolean))
 			MyBase.CreateMemberEntityCollectionsQueue(collectionsQueue, requiredQueue)
-			Dim toReturnNewInstance As IEntityCollection2 = Nothing
+			Dim toAdd As IEntityCollection2 = Nothing
 
 			' __LLBLGENPRO_USER_CODE_REGION_START CreateMemberEntityCollections
 			' __LLBLGENPRO_USER_CODE_REGION_END

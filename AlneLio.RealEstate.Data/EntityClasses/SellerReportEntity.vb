@@ -296,9 +296,9 @@ Namespace EntityClasses
 		''' <param name="requiredQueue">The required queue.</param>
 		Protected Overrides Sub CreateMemberEntityCollectionsQueue(ByVal collectionsQueue As Queue(Of IEntityCollection2), ByVal requiredQueue As Queue(Of Boolean))
 			' The base builds both queues first, and this type adds nothing after it.
-			' parentCollection is never used.
+			' toAdd is never used.
 			MyBase.CreateMemberEntityCollectionsQueue(collectionsQueue, requiredQueue)
-			Dim parentCollection As IEntityCollection2 = Nothing
+			Dim toAdd As IEntityCollection2 = Nothing
 
 			' no code in this method.
 

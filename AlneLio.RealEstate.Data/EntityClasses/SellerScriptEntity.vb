@@ -289,10 +289,10 @@ Namespace EntityClasses
 		''' <param name="collectionsQueue">The collections queue.</param>
 		''' <param name="requiredQueue">The required queue.</param>
 		Protected Overrides Sub CreateMemberEntityCollectionsQueue(ByVal collectionsQueue As Queue(Of IEntityCollection2), ByVal requiredQueue As Queue(Of Boolean))
-			' Both queues are filled by the base, and this type adds nothing. parentCollection is
+			' Both queues are filled by the base, and this type adds nothing. toAdd is
 			' never used.
 			MyBase.CreateMemberEntityCollectionsQueue(collectionsQueue, requiredQueue)
-			Dim parentCollection As IEntityCollection2 = Nothing
+			Dim toAdd As IEntityCollection2 = Nothing
 
 			' no code in this method.
 

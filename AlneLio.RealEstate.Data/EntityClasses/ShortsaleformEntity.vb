@@ -401,7 +401,7 @@ Namespace EntityClasses
 
         Protected Overrides Sub CreateMemberEntityCollectionsQueue(ByVal collectionsQueue As Queue(Of IEntityCollection2), ByVal requiredQueue As Queue(Of Boolean))
             MyBase.CreateMemberEntityCollectionsQueue(collectionsQueue, requiredQueue)
-            Dim toReturn As IEntityCollection2 = Nothing
+            Dim toAdd As IEntityCollection2 = Nothing
         End Sub
 
         Protected Overrides Function CreateTypeDefaultValueProvider() As ITypeDefaultValue
