@@ -101,8 +101,8 @@ Namespace EntityClasses
 		''' <remarks>Only useful in scenario's where IsJoinedTo() isn't true for the FK field specified</remarks>
 		Protected Overrides Sub PerformDesyncSetupFKFieldChange(ByVal fieldIndex As Integer)
 			Dim refreshRelatedEntity As Boolean = False
-			Dim relatedDesyncedByFieldIndex As ComparableReportFieldIndex = CType(fieldIndex,ComparableReportFieldIndex)
-			Select Case relatedDesyncedByFieldIndex
+			Dim fieldIndexEnum As ComparableReportFieldIndex = CType(fieldIndex,ComparableReportFieldIndex)
+			Select Case fieldIndexEnum
 				Case Else
 					refreshRelatedEntity = True					
 			End Select

@@ -141,8 +141,8 @@ Namespace EntityClasses
 		Protected Overrides Sub PerformDesyncSetupFKFieldChange(ByVal fieldIndex As Integer)
 
 
-			Dim iType As MaterialpictureFieldIndex = CType(fieldIndex,MaterialpictureFieldIndex)
-			Select Case iType
+			Dim fieldIndexEnum As MaterialpictureFieldIndex = CType(fieldIndex,MaterialpictureFieldIndex)
+			Select Case fieldIndexEnum
 				Case MaterialpictureFieldIndex.Material
 					' The FK field was changed directly, so the cached material is dropped and
 					' signalled. resetFKFields is False so the new FK value is kept.

@@ -101,7 +101,7 @@ Namespace EntityClasses
 
 
 		Protected Overrides Sub PerformDesyncSetupFKFieldChange(ByVal fieldIndex As Integer)
-			Dim dummyFieldIndexEnumInstance as PrivateLenderScriptFieldIndex = CType(fieldIndex, PrivateLenderScriptFieldIndex)
+			Dim fieldIndexEnum as PrivateLenderScriptFieldIndex = CType(fieldIndex, PrivateLenderScriptFieldIndex)
 			MyBase.PerformDesyncSetupFKFieldChange(fieldIndex)
 		End Sub
 		

@@ -85,7 +85,7 @@ Namespace EntityClasses
 
 		''' <summary> Performs the desync setup when a FK field has been set.</summary>
 		Protected Overrides Sub PerformDesyncSetupFKFieldChange(ByVal fieldIndex As Integer)
-			Dim l_fieldIndex As PropertyReportFieldIndex = CType(fieldIndex, PropertyReportFieldIndex)
+			Dim fieldIndexEnum As PropertyReportFieldIndex = CType(fieldIndex, PropertyReportFieldIndex)
 			MyBase.PerformDesyncSetupFKFieldChange(fieldIndex)
 		End Sub
 

@@ -108,8 +108,8 @@ Namespace EntityClasses
 		''' <param name="fieldIndex">The fieldindex.</param>
 		Protected Overrides Sub PerformDesyncSetupFKFieldChange(ByVal fieldIndex As Integer)
 			' No field of this entity needs extra desync handling, so only the base logic runs.
-			Dim currentFieldValue As ScriptFieldIndex = CType(fieldIndex, ScriptFieldIndex)
-			Select Case currentFieldValue
+			Dim fieldIndexEnum As ScriptFieldIndex = CType(fieldIndex, ScriptFieldIndex)
+			Select Case fieldIndexEnum
 				Case Else
 			End Select
 			MyBase.PerformDesyncSetupFKFieldChange(fieldIndex)
