@@ -638,21 +638,21 @@ Namespace EntityClasses
         Public Shared ReadOnly Property PrefetchPathBuyercriteria() As SD.LLBLGen.Pro.ORMSupportClasses.IPrefetchPathElement2
             Get
                 ' Every read builds a new element around a fresh, empty collection.
-                Return New SD.LLBLGen.Pro.ORMSupportClasses.PrefetchPathElement2(New EntityCollection(Of BuyercriteriaEntity)(EntityFactoryCache2.GetEntityFactory(GetType(BuyercriteriaEntityFactory))), Relations.BuyercriteriaEntityUsingBuyer, 7, 10, 0, Nothing, Nothing, Nothing, Nothing, "Buyercriteria", SD.LLBLGen.Pro.ORMSupportClasses.RelationType.OneToMany)
+                Return New SD.LLBLGen.Pro.ORMSupportClasses.PrefetchPathElement2(New EntityCollection(Of BuyercriteriaEntity)(EntityFactoryCache2.GetEntityFactory(GetType(BuyercriteriaEntityFactory))), Relations.BuyercriteriaEntityUsingBuyer, CInt(AlneLio.RealEstate.Data.EntityType.BuyerEntity), CInt(AlneLio.RealEstate.Data.EntityType.BuyercriteriaEntity), 0, Nothing, Nothing, Nothing, Nothing, "Buyercriteria", SD.LLBLGen.Pro.ORMSupportClasses.RelationType.OneToMany)
             End Get
         End Property
         
         ''' <summary>Returns a prefetchpath element which contains the relations to walk to perform the a prefetch of the related entities of type 'Loanpacket' for this entity.</summary>
         Public Shared ReadOnly Property PrefetchPathLoanpacket() As SD.LLBLGen.Pro.ORMSupportClasses.IPrefetchPathElement2
             Get
-                Return New SD.LLBLGen.Pro.ORMSupportClasses.PrefetchPathElement2(New EntityCollection(Of LoanpacketEntity)(EntityFactoryCache2.GetEntityFactory(GetType(LoanpacketEntityFactory))), Relations.LoanpacketEntityUsingBuyer, 7, 43, 0, Nothing, Nothing, Nothing, Nothing, "Loanpacket", SD.LLBLGen.Pro.ORMSupportClasses.RelationType.OneToMany)
+                Return New SD.LLBLGen.Pro.ORMSupportClasses.PrefetchPathElement2(New EntityCollection(Of LoanpacketEntity)(EntityFactoryCache2.GetEntityFactory(GetType(LoanpacketEntityFactory))), Relations.LoanpacketEntityUsingBuyer, CInt(AlneLio.RealEstate.Data.EntityType.BuyerEntity), CInt(AlneLio.RealEstate.Data.EntityType.LoanpacketEntity), 0, Nothing, Nothing, Nothing, Nothing, "Loanpacket", SD.LLBLGen.Pro.ORMSupportClasses.RelationType.OneToMany)
             End Get
         End Property
         
         ''' <summary>Returns a prefetchpath element which contains the relations to walk to perform the a prefetch of the related entities of type 'Propertybuyer' for this entity.</summary>
         Public Shared ReadOnly Property PrefetchPathPropertybuyer() As SD.LLBLGen.Pro.ORMSupportClasses.IPrefetchPathElement2
             Get
-                Return New SD.LLBLGen.Pro.ORMSupportClasses.PrefetchPathElement2(New EntityCollection(Of PropertybuyerEntity)(EntityFactoryCache2.GetEntityFactory(GetType(PropertybuyerEntityFactory))), Relations.PropertybuyerEntityUsingBuyer, 7, 56, 0, Nothing, Nothing, Nothing, Nothing, "Propertybuyer", SD.LLBLGen.Pro.ORMSupportClasses.RelationType.OneToMany)
+                Return New SD.LLBLGen.Pro.ORMSupportClasses.PrefetchPathElement2(New EntityCollection(Of PropertybuyerEntity)(EntityFactoryCache2.GetEntityFactory(GetType(PropertybuyerEntityFactory))), Relations.PropertybuyerEntityUsingBuyer, CInt(AlneLio.RealEstate.Data.EntityType.BuyerEntity), CInt(AlneLio.RealEstate.Data.EntityType.PropertybuyerEntity), 0, Nothing, Nothing, Nothing, Nothing, "Propertybuyer", SD.LLBLGen.Pro.ORMSupportClasses.RelationType.OneToMany)
             End Get
         End Property
         
@@ -666,7 +666,7 @@ Namespace EntityClasses
                 targetEntityPath.SetAliases(String.Empty, "Propertybuyer_")
                 linkEntityPath.Add(Relations.PropertybuyerEntityUsingBuyer, "__BuyerEntity__", "Propertybuyer_", JoinHint.None)
                 linkEntityPath.Add(PropertybuyerEntity.Relations.PropertyEntityUsingPropertyLead, "Propertybuyer_", String.Empty, JoinHint.None)
-                Return New SD.LLBLGen.Pro.ORMSupportClasses.PrefetchPathElement2(New EntityCollection(Of PropertyEntity)(EntityFactoryCache2.GetEntityFactory(GetType(PropertyEntityFactory))), targetEntityPath, 7, 55, 0, Nothing, Nothing, linkEntityPath, Nothing, "PropertyCollectionViaPropertybuyer", SD.LLBLGen.Pro.ORMSupportClasses.RelationType.ManyToMany)
+                Return New SD.LLBLGen.Pro.ORMSupportClasses.PrefetchPathElement2(New EntityCollection(Of PropertyEntity)(EntityFactoryCache2.GetEntityFactory(GetType(PropertyEntityFactory))), targetEntityPath, CInt(AlneLio.RealEstate.Data.EntityType.BuyerEntity), CInt(AlneLio.RealEstate.Data.EntityType.PropertyEntity), 0, Nothing, Nothing, linkEntityPath, Nothing, "PropertyCollectionViaPropertybuyer", SD.LLBLGen.Pro.ORMSupportClasses.RelationType.ManyToMany)
             End Get
         End Property
         
@@ -680,7 +680,7 @@ Namespace EntityClasses
                 targetEntityPath.SetAliases(String.Empty, "Loanpacket_")
                 linkEntityPath.Add(Relations.LoanpacketEntityUsingBuyer, "__BuyerEntity__", "Loanpacket_", JoinHint.None)
                 linkEntityPath.Add(LoanpacketEntity.Relations.PropertyleadEntityUsingPropertylead, "Loanpacket_", String.Empty, JoinHint.None)
-                Return New SD.LLBLGen.Pro.ORMSupportClasses.PrefetchPathElement2(New EntityCollection(Of PropertyleadEntity)(EntityFactoryCache2.GetEntityFactory(GetType(PropertyleadEntityFactory))), targetEntityPath, 7, 60, 0, Nothing, Nothing, linkEntityPath, Nothing, "PropertyleadCollectionViaLoanpacket", SD.LLBLGen.Pro.ORMSupportClasses.RelationType.ManyToMany)
+                Return New SD.LLBLGen.Pro.ORMSupportClasses.PrefetchPathElement2(New EntityCollection(Of PropertyleadEntity)(EntityFactoryCache2.GetEntityFactory(GetType(PropertyleadEntityFactory))), targetEntityPath, CInt(AlneLio.RealEstate.Data.EntityType.BuyerEntity), CInt(AlneLio.RealEstate.Data.EntityType.PropertyleadEntity), 0, Nothing, Nothing, linkEntityPath, Nothing, "PropertyleadCollectionViaLoanpacket", SD.LLBLGen.Pro.ORMSupportClasses.RelationType.ManyToMany)
             End Get
         End Property
         

@@ -377,14 +377,14 @@ Namespace EntityClasses
 			Get
 				' The value 8 matches LLBLGenProEntityTypeValue for this entity. The relation is
 				' many-to-one and loads into the Area_ member.
-				Return new PrefetchPathElement2(New EntityCollection(EntityFactoryCache2.GetEntityFactory(GetType(AreaEntityFactory))), BuyerareaEntity.Relations.AreaEntityUsingArea, 8, 3, 0, Nothing, Nothing, Nothing, Nothing, "Area_", RelationType.ManyToOne)
+				Return new PrefetchPathElement2(New EntityCollection(EntityFactoryCache2.GetEntityFactory(GetType(AreaEntityFactory))), BuyerareaEntity.Relations.AreaEntityUsingArea, CInt(AlneLio.RealEstate.Data.EntityType.BuyerareaEntity), CInt(AlneLio.RealEstate.Data.EntityType.AreaEntity), 0, Nothing, Nothing, Nothing, Nothing, "Area_", RelationType.ManyToOne)
 			End Get
 		End Property
 		Public Shared ReadOnly Property PrefetchPathBuyercriteria_() As IPrefetchPathElement2
 			Get
 				' The value 8 matches LLBLGenProEntityTypeValue. The relation is many-to-one and
 				' loads into the Buyercriteria_ member.
-				Return new PrefetchPathElement2(New EntityCollection(EntityFactoryCache2.GetEntityFactory(GetType(BuyercriteriaEntityFactory))), BuyerareaEntity.Relations.BuyercriteriaEntityUsingBuyercriteria, 8, 10, 0, Nothing, Nothing, Nothing, Nothing, "Buyercriteria_", RelationType.ManyToOne)
+				Return new PrefetchPathElement2(New EntityCollection(EntityFactoryCache2.GetEntityFactory(GetType(BuyercriteriaEntityFactory))), BuyerareaEntity.Relations.BuyercriteriaEntityUsingBuyercriteria, CInt(AlneLio.RealEstate.Data.EntityType.BuyerareaEntity), CInt(AlneLio.RealEstate.Data.EntityType.BuyercriteriaEntity), 0, Nothing, Nothing, Nothing, Nothing, "Buyercriteria_", RelationType.ManyToOne)
 			End Get
 		End Property
 		<Browsable(False), XmlIgnore> _

@@ -436,7 +436,7 @@ Namespace EntityClasses
 		''' <summary>Gets an instance of a prefetch path element object which is associated with this entity, and fetches the related entities of the relation to 'Buyerarea' which relation targets entities of type 'Buyerarea'</summary>
 		Public Shared ReadOnly Property PrefetchPathBuyerarea() As IPrefetchPathElement2
 			Get
-				Return New PrefetchPathElement2(New EntityCollection(Of BuyerareaEntity)(EntityFactoryCache2.GetEntityFactory(GetType(BuyerareaEntityFactory))), BuyercriteriaEntity.Relations.BuyerareaEntityUsingBuyercriteria, 10, 8, 0, Nothing, Nothing, Nothing, Nothing, "Buyerarea", RelationType.OneToMany)
+				Return New PrefetchPathElement2(New EntityCollection(Of BuyerareaEntity)(EntityFactoryCache2.GetEntityFactory(GetType(BuyerareaEntityFactory))), BuyercriteriaEntity.Relations.BuyerareaEntityUsingBuyercriteria, CInt(AlneLio.RealEstate.Data.EntityType.BuyercriteriaEntity), CInt(AlneLio.RealEstate.Data.EntityType.BuyerareaEntity), 0, Nothing, Nothing, Nothing, Nothing, "Buyerarea", RelationType.OneToMany)
 			End Get
 		End Property
 		''' <summary>Gets an instance of a prefetch path element object which is associated with this entity, and fetches the related entities of the relations 'Area' which relations target entities of type 'Area' using the related intermediate entities of a m:n relation</summary>
@@ -450,13 +450,13 @@ Namespace EntityClasses
 				relationToTarget.SetAliases(String.Empty, "Buyerarea_")
 				aliasedRelations.Add(BuyercriteriaEntity.Relations.BuyerareaEntityUsingBuyercriteria, "__BuyercriteriaEntity__", "Buyerarea_", JoinHint.None)
 				aliasedRelations.Add(BuyerareaEntity.Relations.AreaEntityUsingArea, "Buyerarea_", String.Empty, JoinHint.None)
-				Return New PrefetchPathElement2(New EntityCollection(Of AreaEntity)(EntityFactoryCache2.GetEntityFactory(GetType(AreaEntityFactory))), relationToTarget, 10, 3, 0, Nothing, Nothing, aliasedRelations, Nothing, "AreaCollectionViaBuyerarea", RelationType.ManyToMany)
+				Return New PrefetchPathElement2(New EntityCollection(Of AreaEntity)(EntityFactoryCache2.GetEntityFactory(GetType(AreaEntityFactory))), relationToTarget, CInt(AlneLio.RealEstate.Data.EntityType.BuyercriteriaEntity), CInt(AlneLio.RealEstate.Data.EntityType.AreaEntity), 0, Nothing, Nothing, aliasedRelations, Nothing, "AreaCollectionViaBuyerarea", RelationType.ManyToMany)
 			End Get
 		End Property
 		''' <summary>Gets an instance of a prefetch path element object which is associated with this entity, and fetches the related entities of the relation to 'Buyer' which relation targets entities of type 'Buyer'</summary>
 		Public Shared ReadOnly Property PrefetchPathBuyer_() As IPrefetchPathElement2
 			Get
-				Return New PrefetchPathElement2(New EntityCollection(EntityFactoryCache2.GetEntityFactory(GetType(BuyerEntityFactory))), BuyercriteriaEntity.Relations.BuyerEntityUsingBuyer, 10, 7, 0, Nothing, Nothing, Nothing, Nothing, "Buyer_", RelationType.ManyToOne)
+				Return New PrefetchPathElement2(New EntityCollection(EntityFactoryCache2.GetEntityFactory(GetType(BuyerEntityFactory))), BuyercriteriaEntity.Relations.BuyerEntityUsingBuyer, CInt(AlneLio.RealEstate.Data.EntityType.BuyercriteriaEntity), CInt(AlneLio.RealEstate.Data.EntityType.BuyerEntity), 0, Nothing, Nothing, Nothing, Nothing, "Buyer_", RelationType.ManyToOne)
 			End Get
 		End Property
 		<XmlIgnore()> _

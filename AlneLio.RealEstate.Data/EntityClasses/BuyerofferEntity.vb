@@ -527,7 +527,7 @@ Public Class BuyerofferEntity
 		Get
 			' A new empty collection is created on every access, so each prefetch path gets its
 			' own element. The relation is registered as one-to-one.
-			Return New PrefetchPathElement2(New HelperClasses.EntityCollection(EntityFactoryCache2.GetEntityFactory(GetType(FactoryClasses.ContactEntityFactory))), Relations.ContactEntityUsingContact, 11, 18, 0, Nothing, Nothing, Nothing, Nothing, "Contact_", RelationType.OneToOne)
+			Return New PrefetchPathElement2(New HelperClasses.EntityCollection(EntityFactoryCache2.GetEntityFactory(GetType(FactoryClasses.ContactEntityFactory))), Relations.ContactEntityUsingContact, CInt(AlneLio.RealEstate.Data.EntityType.BuyerofferEntity), CInt(AlneLio.RealEstate.Data.EntityType.ContactEntity), 0, Nothing, Nothing, Nothing, Nothing, "Contact_", RelationType.OneToOne)
 		End Get
 	End Property
 
@@ -536,7 +536,7 @@ Public Class BuyerofferEntity
 		Get
 			' Same construction as PrefetchPathContact_, for the lead. A fresh collection is
 			' created on every access.
-			Return New PrefetchPathElement2(New HelperClasses.EntityCollection(EntityFactoryCache2.GetEntityFactory(GetType(FactoryClasses.PropertyleadEntityFactory))), Relations.PropertyleadEntityUsingPropertylead, 11, 60, 0, Nothing, Nothing, Nothing, Nothing, "Propertylead_", RelationType.OneToOne)
+			Return New PrefetchPathElement2(New HelperClasses.EntityCollection(EntityFactoryCache2.GetEntityFactory(GetType(FactoryClasses.PropertyleadEntityFactory))), Relations.PropertyleadEntityUsingPropertylead, CInt(AlneLio.RealEstate.Data.EntityType.BuyerofferEntity), CInt(AlneLio.RealEstate.Data.EntityType.PropertyleadEntity), 0, Nothing, Nothing, Nothing, Nothing, "Propertylead_", RelationType.OneToOne)
 		End Get
 	End Property
 

@@ -440,7 +440,7 @@ Namespace EntityClasses
 				' Each read builds a new element with a new empty collection, so separate prefetch
 				' paths never share state. The literal 16 is the same one returned by
 				' LLBLGenProEntityTypeValue.
-				Return New PrefetchPathElement2(New EntityCollection(Of PropertycomparableEntity)(EntityFactoryCache2.GetEntityFactory(GetType(PropertycomparableEntityFactory))), Relations.PropertycomparableEntityUsingComparableid, 16, 58, 0, Nothing, Nothing, Nothing, Nothing, "Propertycomparable", SD.LLBLGen.Pro.ORMSupportClasses.RelationType.OneToMany)
+				Return New PrefetchPathElement2(New EntityCollection(Of PropertycomparableEntity)(EntityFactoryCache2.GetEntityFactory(GetType(PropertycomparableEntityFactory))), Relations.PropertycomparableEntityUsingComparableid, CInt(AlneLio.RealEstate.Data.EntityType.ComparablepropertyEntity), CInt(AlneLio.RealEstate.Data.EntityType.PropertycomparableEntity), 0, Nothing, Nothing, Nothing, Nothing, "Propertycomparable", SD.LLBLGen.Pro.ORMSupportClasses.RelationType.OneToMany)
 			End Get
 		End Property
 
@@ -450,7 +450,7 @@ Namespace EntityClasses
 			Get
 				' As with PrefetchPathPropertycomparable, a new element and collection are built
 				' on every read.
-				Return New PrefetchPathElement2(New EntityCollection(Of ShortsalecomparableEntity)(EntityFactoryCache2.GetEntityFactory(GetType(ShortsalecomparableEntityFactory))), Relations.ShortsalecomparableEntityUsingComparable, 16, 85, 0, Nothing, Nothing, Nothing, Nothing, "Shortsalecomparable", SD.LLBLGen.Pro.ORMSupportClasses.RelationType.OneToMany)
+				Return New PrefetchPathElement2(New EntityCollection(Of ShortsalecomparableEntity)(EntityFactoryCache2.GetEntityFactory(GetType(ShortsalecomparableEntityFactory))), Relations.ShortsalecomparableEntityUsingComparable, CInt(AlneLio.RealEstate.Data.EntityType.ComparablepropertyEntity), CInt(AlneLio.RealEstate.Data.EntityType.ShortsalecomparableEntity), 0, Nothing, Nothing, Nothing, Nothing, "Shortsalecomparable", SD.LLBLGen.Pro.ORMSupportClasses.RelationType.OneToMany)
 			End Get
 		End Property
 

@@ -531,7 +531,7 @@ Namespace EntityClasses
 			Get
 				' Each read builds a new element and a new empty collection, so one path element
 				' is never shared between prefetch paths.
-				Return New SD.LLBLGen.Pro.ORMSupportClasses.PrefetchPathElement2(New AlneLio.RealEstate.Data.HelperClasses.EntityCollection(Of RepairEntity)(EntityFactoryCache2.GetEntityFactory(GetType(FactoryClasses.RepairEntityFactory))), ContractorEntity.Relations.RepairEntityUsingContractor, 21, 72, 0, Nothing, Nothing, Nothing, Nothing, "Repair", SD.LLBLGen.Pro.ORMSupportClasses.RelationType.OneToMany)
+				Return New SD.LLBLGen.Pro.ORMSupportClasses.PrefetchPathElement2(New AlneLio.RealEstate.Data.HelperClasses.EntityCollection(Of RepairEntity)(EntityFactoryCache2.GetEntityFactory(GetType(FactoryClasses.RepairEntityFactory))), ContractorEntity.Relations.RepairEntityUsingContractor, CInt(AlneLio.RealEstate.Data.EntityType.ContractorEntity), CInt(AlneLio.RealEstate.Data.EntityType.RepairEntity), 0, Nothing, Nothing, Nothing, Nothing, "Repair", SD.LLBLGen.Pro.ORMSupportClasses.RelationType.OneToMany)
 			End Get
 		End Property
 
@@ -551,7 +551,7 @@ Namespace EntityClasses
 				' This is marked ManyToMany and carries the relation collection above. The
 				' intermediate Repair table is joined to reach Property, and the collection
 				' returned is PropertyEntity.
-				Return New SD.LLBLGen.Pro.ORMSupportClasses.PrefetchPathElement2(New AlneLio.RealEstate.Data.HelperClasses.EntityCollection(Of PropertyEntity)(EntityFactoryCache2.GetEntityFactory(GetType(FactoryClasses.PropertyEntityFactory))), intermediateRelation, 21, 55, 0, Nothing, Nothing, relationCollection, Nothing, "PropertyCollectionViaRepair", SD.LLBLGen.Pro.ORMSupportClasses.RelationType.ManyToMany)
+				Return New SD.LLBLGen.Pro.ORMSupportClasses.PrefetchPathElement2(New AlneLio.RealEstate.Data.HelperClasses.EntityCollection(Of PropertyEntity)(EntityFactoryCache2.GetEntityFactory(GetType(FactoryClasses.PropertyEntityFactory))), intermediateRelation, CInt(AlneLio.RealEstate.Data.EntityType.ContractorEntity), CInt(AlneLio.RealEstate.Data.EntityType.PropertyEntity), 0, Nothing, Nothing, relationCollection, Nothing, "PropertyCollectionViaRepair", SD.LLBLGen.Pro.ORMSupportClasses.RelationType.ManyToMany)
 			End Get
 		End Property
 

@@ -94,7 +94,7 @@ Namespace EntityClasses
 				' name "File_" must match MemberNames.File_ and the case in
 				' SetRelatedEntityProperty. A new element is built on every call, so changing one
 				' does not affect later ones.
-				Return New PrefetchPathElement2(New EntityCollection(EntityFactoryCache2.GetEntityFactory(GetType(FileEntityFactory))), Relations.FileEntityUsingDocumentid, 22, 29, 0, Nothing, Nothing, Nothing, Nothing, "File_", SD.LLBLGen.Pro.ORMSupportClasses.RelationType.OneToOne)
+				Return New PrefetchPathElement2(New EntityCollection(EntityFactoryCache2.GetEntityFactory(GetType(FileEntityFactory))), Relations.FileEntityUsingDocumentid, CInt(AlneLio.RealEstate.Data.EntityType.DocumentEntity), CInt(AlneLio.RealEstate.Data.EntityType.FileEntity), 0, Nothing, Nothing, Nothing, Nothing, "File_", SD.LLBLGen.Pro.ORMSupportClasses.RelationType.OneToOne)
 			End Get
 		End Property
 
@@ -103,42 +103,42 @@ Namespace EntityClasses
 			Get
 				' This follows the same pattern as PrefetchPathFile_; only the factory, relation,
 				' second number and name differ.
-				Return New PrefetchPathElement2(New EntityCollection(EntityFactoryCache2.GetEntityFactory(GetType(LoandocumentEntityFactory))), Relations.LoandocumentEntityUsingDocumentid, 22, 42, 0, Nothing, Nothing, Nothing, Nothing, "Loandocument", SD.LLBLGen.Pro.ORMSupportClasses.RelationType.OneToOne)
+				Return New PrefetchPathElement2(New EntityCollection(EntityFactoryCache2.GetEntityFactory(GetType(LoandocumentEntityFactory))), Relations.LoandocumentEntityUsingDocumentid, CInt(AlneLio.RealEstate.Data.EntityType.DocumentEntity), CInt(AlneLio.RealEstate.Data.EntityType.LoandocumentEntity), 0, Nothing, Nothing, Nothing, Nothing, "Loandocument", SD.LLBLGen.Pro.ORMSupportClasses.RelationType.OneToOne)
 			End Get
 		End Property
 
 		''' <summary>Prefetch path to fetch related entity 'Repairbid' to this entity. If set to Nothing, no prefetch path is active</summary>
 		Public Shared ReadOnly Property PrefetchPathRepairbid() As IPrefetchPathElement2
 			Get
-				Return New PrefetchPathElement2(New EntityCollection(EntityFactoryCache2.GetEntityFactory(GetType(RepairbidEntityFactory))), Relations.RepairbidEntityUsingDocumentid, 22, 73, 0, Nothing, Nothing, Nothing, Nothing, "Repairbid", SD.LLBLGen.Pro.ORMSupportClasses.RelationType.OneToOne)
+				Return New PrefetchPathElement2(New EntityCollection(EntityFactoryCache2.GetEntityFactory(GetType(RepairbidEntityFactory))), Relations.RepairbidEntityUsingDocumentid, CInt(AlneLio.RealEstate.Data.EntityType.DocumentEntity), CInt(AlneLio.RealEstate.Data.EntityType.RepairbidEntity), 0, Nothing, Nothing, Nothing, Nothing, "Repairbid", SD.LLBLGen.Pro.ORMSupportClasses.RelationType.OneToOne)
 			End Get
 		End Property
 
 		''' <summary>Prefetch path to fetch related entity 'Script' to this entity. If set to Nothing, no prefetch path is active</summary>
 		Public Shared ReadOnly Property PrefetchPathScript() As IPrefetchPathElement2
 			Get
-				Return New PrefetchPathElement2(New EntityCollection(EntityFactoryCache2.GetEntityFactory(GetType(ScriptEntityFactory))), Relations.ScriptEntityUsingDocumentid, 22, 78, 0, Nothing, Nothing, Nothing, Nothing, "Script", SD.LLBLGen.Pro.ORMSupportClasses.RelationType.OneToOne)
+				Return New PrefetchPathElement2(New EntityCollection(EntityFactoryCache2.GetEntityFactory(GetType(ScriptEntityFactory))), Relations.ScriptEntityUsingDocumentid, CInt(AlneLio.RealEstate.Data.EntityType.DocumentEntity), CInt(AlneLio.RealEstate.Data.EntityType.ScriptEntity), 0, Nothing, Nothing, Nothing, Nothing, "Script", SD.LLBLGen.Pro.ORMSupportClasses.RelationType.OneToOne)
 			End Get
 		End Property
 
 		''' <summary>Prefetch path to fetch related entity 'Shortsaleform' to this entity. If set to Nothing, no prefetch path is active</summary>
 		Public Shared ReadOnly Property PrefetchPathShortsaleform() As IPrefetchPathElement2
 			Get
-				Return New PrefetchPathElement2(New EntityCollection(EntityFactoryCache2.GetEntityFactory(GetType(ShortsaleformEntityFactory))), Relations.ShortsaleformEntityUsingDocumentid, 22, 86, 0, Nothing, Nothing, Nothing, Nothing, "Shortsaleform", SD.LLBLGen.Pro.ORMSupportClasses.RelationType.OneToOne)
+				Return New PrefetchPathElement2(New EntityCollection(EntityFactoryCache2.GetEntityFactory(GetType(ShortsaleformEntityFactory))), Relations.ShortsaleformEntityUsingDocumentid, CInt(AlneLio.RealEstate.Data.EntityType.DocumentEntity), CInt(AlneLio.RealEstate.Data.EntityType.ShortsaleformEntity), 0, Nothing, Nothing, Nothing, Nothing, "Shortsaleform", SD.LLBLGen.Pro.ORMSupportClasses.RelationType.OneToOne)
 			End Get
 		End Property
 
 		''' <summary>Prefetch path to fetch related entity 'Shortsalerequirement' to this entity. If set to Nothing, no prefetch path is active</summary>
 		Public Shared ReadOnly Property PrefetchPathShortsalerequirement() As IPrefetchPathElement2
 			Get
-				Return New PrefetchPathElement2(New EntityCollection(EntityFactoryCache2.GetEntityFactory(GetType(ShortsalerequirementEntityFactory))), Relations.ShortsalerequirementEntityUsingDocumentid, 22, 87, 0, Nothing, Nothing, Nothing, Nothing, "Shortsalerequirement", SD.LLBLGen.Pro.ORMSupportClasses.RelationType.OneToOne)
+				Return New PrefetchPathElement2(New EntityCollection(EntityFactoryCache2.GetEntityFactory(GetType(ShortsalerequirementEntityFactory))), Relations.ShortsalerequirementEntityUsingDocumentid, CInt(AlneLio.RealEstate.Data.EntityType.DocumentEntity), CInt(AlneLio.RealEstate.Data.EntityType.ShortsalerequirementEntity), 0, Nothing, Nothing, Nothing, Nothing, "Shortsalerequirement", SD.LLBLGen.Pro.ORMSupportClasses.RelationType.OneToOne)
 			End Get
 		End Property
 
 		''' <summary>Prefetch path to fetch related entity 'Template' to this entity. If set to Nothing, no prefetch path is active</summary>
 		Public Shared ReadOnly Property PrefetchPathTemplate() As IPrefetchPathElement2
 			Get
-				Return New PrefetchPathElement2(New EntityCollection(EntityFactoryCache2.GetEntityFactory(GetType(TemplateEntityFactory))), Relations.TemplateEntityUsingDocumentid, 22, 92, 0, Nothing, Nothing, Nothing, Nothing, "Template", SD.LLBLGen.Pro.ORMSupportClasses.RelationType.OneToOne)
+				Return New PrefetchPathElement2(New EntityCollection(EntityFactoryCache2.GetEntityFactory(GetType(TemplateEntityFactory))), Relations.TemplateEntityUsingDocumentid, CInt(AlneLio.RealEstate.Data.EntityType.DocumentEntity), CInt(AlneLio.RealEstate.Data.EntityType.TemplateEntity), 0, Nothing, Nothing, Nothing, Nothing, "Template", SD.LLBLGen.Pro.ORMSupportClasses.RelationType.OneToOne)
 			End Get
 		End Property
 

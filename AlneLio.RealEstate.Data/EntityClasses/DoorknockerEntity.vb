@@ -540,7 +540,7 @@ Namespace EntityClasses
 			Get
 				' The first number, 23, equals LLBLGenProEntityTypeValue. A new collection is
 				' built on every access, so separate prefetch paths never share one.
-				Return New PrefetchPathElement2(New EntityCollection(Of DoorknockerscheduleEntity)(EntityFactoryCache2.GetEntityFactory(GetType(DoorknockerscheduleEntityFactory))), Relations.DoorknockerscheduleEntityUsingDoorknocker, 23, 24, 0, Nothing, Nothing, Nothing, Nothing, "Doorknockerschedule", SD.LLBLGen.Pro.ORMSupportClasses.RelationType.OneToMany)
+				Return New PrefetchPathElement2(New EntityCollection(Of DoorknockerscheduleEntity)(EntityFactoryCache2.GetEntityFactory(GetType(DoorknockerscheduleEntityFactory))), Relations.DoorknockerscheduleEntityUsingDoorknocker, CInt(AlneLio.RealEstate.Data.EntityType.DoorknockerEntity), CInt(AlneLio.RealEstate.Data.EntityType.DoorknockerscheduleEntity), 0, Nothing, Nothing, Nothing, Nothing, "Doorknockerschedule", SD.LLBLGen.Pro.ORMSupportClasses.RelationType.OneToMany)
 			End Get
 		End Property
 
@@ -559,7 +559,7 @@ Namespace EntityClasses
 				relationMember.Add(DoorknockerscheduleEntity.Relations.PropertyleadEntityUsingProperty, "Doorknockerschedule_", String.Empty, JoinHint.None)
 				' The first number, 23, is this entity's LLBLGenProEntityTypeValue. The path is
 				' ManyToMany because leads are reached through the schedule join.
-				Return New PrefetchPathElement2(New EntityCollection(Of PropertyleadEntity)(EntityFactoryCache2.GetEntityFactory(GetType(PropertyleadEntityFactory))), relationToUse, 23, 60, 0, Nothing, Nothing, relationMember, Nothing, "PropertyleadCollectionViaDoorknockerschedule", SD.LLBLGen.Pro.ORMSupportClasses.RelationType.ManyToMany)
+				Return New PrefetchPathElement2(New EntityCollection(Of PropertyleadEntity)(EntityFactoryCache2.GetEntityFactory(GetType(PropertyleadEntityFactory))), relationToUse, CInt(AlneLio.RealEstate.Data.EntityType.DoorknockerEntity), CInt(AlneLio.RealEstate.Data.EntityType.PropertyleadEntity), 0, Nothing, Nothing, relationMember, Nothing, "PropertyleadCollectionViaDoorknockerschedule", SD.LLBLGen.Pro.ORMSupportClasses.RelationType.ManyToMany)
 			End Get
 		End Property
 

@@ -447,7 +447,7 @@ Namespace EntityClasses
 			Get
 				' The 25 here is the same value LLBLGenProEntityTypeValue returns. ManyToOne is
 				' used because many accounts can point to one user.
-				Return new PrefetchPathElement2(New EntityCollection(EntityFactoryCache2.GetEntityFactory(GetType(UserEntityFactory))), EmailaccountEntity.Relations.UserEntityUsingUser, 25, 94, 0, Nothing, Nothing, Nothing, Nothing, "User_", SD.LLBLGen.Pro.ORMSupportClasses.RelationType.ManyToOne)
+				Return new PrefetchPathElement2(New EntityCollection(EntityFactoryCache2.GetEntityFactory(GetType(UserEntityFactory))), EmailaccountEntity.Relations.UserEntityUsingUser, CInt(AlneLio.RealEstate.Data.EntityType.EmailaccountEntity), CInt(AlneLio.RealEstate.Data.EntityType.UserEntity), 0, Nothing, Nothing, Nothing, Nothing, "User_", SD.LLBLGen.Pro.ORMSupportClasses.RelationType.ManyToOne)
 			End Get
 		End Property
 

@@ -543,7 +543,7 @@ Namespace EntityClasses
 			Get
 				' The property name "Contact_" passed here is how fetched contacts come back
 				' through SetRelatedEntityProperty, so the two strings must stay equal.
-				Return New PrefetchPathElement2(New AlneLio.RealEstate.Data.HelperClasses.EntityCollection(EntityFactoryCache2.GetEntityFactory(GetType(ContactEntityFactory))), EmploymentEntity.Relations.ContactEntityUsingContactId, 26, 18, 0, Nothing, Nothing, Nothing, Nothing, "Contact_", RelationType.ManyToOne)
+				Return New PrefetchPathElement2(New AlneLio.RealEstate.Data.HelperClasses.EntityCollection(EntityFactoryCache2.GetEntityFactory(GetType(ContactEntityFactory))), EmploymentEntity.Relations.ContactEntityUsingContactId, CInt(AlneLio.RealEstate.Data.EntityType.EmploymentEntity), CInt(AlneLio.RealEstate.Data.EntityType.ContactEntity), 0, Nothing, Nothing, Nothing, Nothing, "Contact_", RelationType.ManyToOne)
 			End Get
 		End Property
 

@@ -525,7 +525,7 @@ Namespace EntityClasses
             Get
                 ' 39 is this entity's type value, the same number returned by
                 ' LLBLGenProEntityTypeValue.
-                Return New PrefetchPathElement2(New AlneLio.RealEstate.Data.HelperClasses.EntityCollection(Of LetterrecipientEntity)(EntityFactoryCache2.GetEntityFactory(GetType(LetterrecipientEntityFactory))), Relations.LetterrecipientEntityUsingLetterschedule, 39, 38, 0, Nothing, Nothing, Nothing, Nothing, "Letterrecipient", SD.LLBLGen.Pro.ORMSupportClasses.RelationType.OneToMany)
+                Return New PrefetchPathElement2(New AlneLio.RealEstate.Data.HelperClasses.EntityCollection(Of LetterrecipientEntity)(EntityFactoryCache2.GetEntityFactory(GetType(LetterrecipientEntityFactory))), Relations.LetterrecipientEntityUsingLetterschedule, CInt(AlneLio.RealEstate.Data.EntityType.LetterscheduleEntity), CInt(AlneLio.RealEstate.Data.EntityType.LetterrecipientEntity), 0, Nothing, Nothing, Nothing, Nothing, "Letterrecipient", SD.LLBLGen.Pro.ORMSupportClasses.RelationType.OneToMany)
             End Get
         End Property
 
@@ -539,19 +539,19 @@ Namespace EntityClasses
                 objectRelation.SetAliases(String.Empty, "Letterrecipient_")
                 relationHelpers.Add(Relations.LetterrecipientEntityUsingLetterschedule, "__LetterscheduleEntity__", "Letterrecipient_", JoinHint.None)
                 relationHelpers.Add(LetterrecipientEntity.Relations.ContactEntityUsingContact, "Letterrecipient_", String.Empty, JoinHint.None)
-                Return New PrefetchPathElement2(New AlneLio.RealEstate.Data.HelperClasses.EntityCollection(Of ContactEntity)(EntityFactoryCache2.GetEntityFactory(GetType(ContactEntityFactory))), objectRelation, 39, 18, 0, Nothing, Nothing, relationHelpers, Nothing, "ContactCollectionViaLetterrecipient", SD.LLBLGen.Pro.ORMSupportClasses.RelationType.ManyToMany)
+                Return New PrefetchPathElement2(New AlneLio.RealEstate.Data.HelperClasses.EntityCollection(Of ContactEntity)(EntityFactoryCache2.GetEntityFactory(GetType(ContactEntityFactory))), objectRelation, CInt(AlneLio.RealEstate.Data.EntityType.LetterscheduleEntity), CInt(AlneLio.RealEstate.Data.EntityType.ContactEntity), 0, Nothing, Nothing, relationHelpers, Nothing, "ContactCollectionViaLetterrecipient", SD.LLBLGen.Pro.ORMSupportClasses.RelationType.ManyToMany)
             End Get
         End Property
 
         Public Shared ReadOnly Property PrefetchPathLettercampaign_() As IPrefetchPathElement2
             Get
-                Return New PrefetchPathElement2(New AlneLio.RealEstate.Data.HelperClasses.EntityCollection(EntityFactoryCache2.GetEntityFactory(GetType(LettercampaignEntityFactory))), Relations.LettercampaignEntityUsingLettercampaign, 39, 37, 0, Nothing, Nothing, Nothing, Nothing, "Lettercampaign_", SD.LLBLGen.Pro.ORMSupportClasses.RelationType.ManyToOne)
+                Return New PrefetchPathElement2(New AlneLio.RealEstate.Data.HelperClasses.EntityCollection(EntityFactoryCache2.GetEntityFactory(GetType(LettercampaignEntityFactory))), Relations.LettercampaignEntityUsingLettercampaign, CInt(AlneLio.RealEstate.Data.EntityType.LetterscheduleEntity), CInt(AlneLio.RealEstate.Data.EntityType.LettercampaignEntity), 0, Nothing, Nothing, Nothing, Nothing, "Lettercampaign_", SD.LLBLGen.Pro.ORMSupportClasses.RelationType.ManyToOne)
             End Get
         End Property
 
         Public Shared ReadOnly Property PrefetchPathTemplate() As IPrefetchPathElement2
             Get
-                Return New PrefetchPathElement2(New AlneLio.RealEstate.Data.HelperClasses.EntityCollection(EntityFactoryCache2.GetEntityFactory(GetType(TemplateEntityFactory))), Relations.TemplateEntityUsingLettertemplate, 39, 92, 0, Nothing, Nothing, Nothing, Nothing, "Template", SD.LLBLGen.Pro.ORMSupportClasses.RelationType.ManyToOne)
+                Return New PrefetchPathElement2(New AlneLio.RealEstate.Data.HelperClasses.EntityCollection(EntityFactoryCache2.GetEntityFactory(GetType(TemplateEntityFactory))), Relations.TemplateEntityUsingLettertemplate, CInt(AlneLio.RealEstate.Data.EntityType.LetterscheduleEntity), CInt(AlneLio.RealEstate.Data.EntityType.TemplateEntity), 0, Nothing, Nothing, Nothing, Nothing, "Template", SD.LLBLGen.Pro.ORMSupportClasses.RelationType.ManyToOne)
             End Get
         End Property
 

@@ -480,7 +480,7 @@ Namespace EntityClasses
 			Get
 				' A new element is built on each call, so one caller's changes to it do not affect
 				' others. 42 is this entity's type value, the same as LLBLGenProEntityTypeValue.
-				Dim toReturn As IPrefetchPathElement2 = New PrefetchPathElement2(New EntityCollection(EntityFactoryCache2.GetEntityFactory(GetType(LoanpacketEntityFactory))), Relations.LoanpacketEntityUsingLoanpacket, 42, 43, 0, Nothing, Nothing, Nothing, Nothing, "Loanpacket_", SD.LLBLGen.Pro.ORMSupportClasses.RelationType.OneToOne)
+				Dim toReturn As IPrefetchPathElement2 = New PrefetchPathElement2(New EntityCollection(EntityFactoryCache2.GetEntityFactory(GetType(LoanpacketEntityFactory))), Relations.LoanpacketEntityUsingLoanpacket, CInt(AlneLio.RealEstate.Data.EntityType.LoandocumentEntity), CInt(AlneLio.RealEstate.Data.EntityType.LoanpacketEntity), 0, Nothing, Nothing, Nothing, Nothing, "Loanpacket_", SD.LLBLGen.Pro.ORMSupportClasses.RelationType.OneToOne)
 				Return toReturn
 			End Get
 		End Property
@@ -490,7 +490,7 @@ Namespace EntityClasses
 			Get
 				' A new element is built on each call. 42 is this entity's type value, the same as
 				' LLBLGenProEntityTypeValue.
-				Dim toReturn As IPrefetchPathElement2 = New PrefetchPathElement2(New EntityCollection(EntityFactoryCache2.GetEntityFactory(GetType(DocumentEntityFactory))), Relations.DocumentEntityUsingDocumentid, 42, 22, 0, Nothing, Nothing, Nothing, Nothing, "Document", SD.LLBLGen.Pro.ORMSupportClasses.RelationType.ManyToOne)
+				Dim toReturn As IPrefetchPathElement2 = New PrefetchPathElement2(New EntityCollection(EntityFactoryCache2.GetEntityFactory(GetType(DocumentEntityFactory))), Relations.DocumentEntityUsingDocumentid, CInt(AlneLio.RealEstate.Data.EntityType.LoandocumentEntity), CInt(AlneLio.RealEstate.Data.EntityType.DocumentEntity), 0, Nothing, Nothing, Nothing, Nothing, "Document", SD.LLBLGen.Pro.ORMSupportClasses.RelationType.ManyToOne)
 				Return toReturn
 			End Get
 		End Property

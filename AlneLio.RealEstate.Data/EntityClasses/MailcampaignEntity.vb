@@ -499,7 +499,7 @@ Namespace EntityClasses
             Get
                 ' The 44 is the same value LLBLGenProEntityTypeValue returns for this entity. A
                 ' new collection and a new element are built on every read.
-                Return New PrefetchPathElement2(New EntityCollection(Of MailcampaignletterEntity)(EntityFactoryCache2.GetEntityFactory(GetType(MailcampaignletterEntityFactory))), Relations.MailcampaignletterEntityUsingMailcampaign, 44, 45, 0, Nothing, Nothing, Nothing, Nothing, "Mailcampaignletter", RelationType.OneToMany)
+                Return New PrefetchPathElement2(New EntityCollection(Of MailcampaignletterEntity)(EntityFactoryCache2.GetEntityFactory(GetType(MailcampaignletterEntityFactory))), Relations.MailcampaignletterEntityUsingMailcampaign, CInt(AlneLio.RealEstate.Data.EntityType.MailcampaignEntity), CInt(AlneLio.RealEstate.Data.EntityType.MailcampaignletterEntity), 0, Nothing, Nothing, Nothing, Nothing, "Mailcampaignletter", RelationType.OneToMany)
             End Get
         End Property
 
@@ -518,7 +518,7 @@ Namespace EntityClasses
 
                 ' The first number is again this entity's type value, 44. The relation type is
                 ' many-to-many, through the letters.
-                Return New PrefetchPathElement2(New EntityCollection(Of TemplateEntity)(EntityFactoryCache2.GetEntityFactory(GetType(TemplateEntityFactory))), controllingRelationEntityUsingMailcampaignletter, 44, 92, 0, Nothing, Nothing, relationsToGoDownTheGraph, Nothing, "TemplateCollectionViaMailcampaignletter", RelationType.ManyToMany)
+                Return New PrefetchPathElement2(New EntityCollection(Of TemplateEntity)(EntityFactoryCache2.GetEntityFactory(GetType(TemplateEntityFactory))), controllingRelationEntityUsingMailcampaignletter, CInt(AlneLio.RealEstate.Data.EntityType.MailcampaignEntity), CInt(AlneLio.RealEstate.Data.EntityType.TemplateEntity), 0, Nothing, Nothing, relationsToGoDownTheGraph, Nothing, "TemplateCollectionViaMailcampaignletter", RelationType.ManyToMany)
             End Get
         End Property
 

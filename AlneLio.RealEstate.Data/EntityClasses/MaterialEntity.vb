@@ -412,21 +412,21 @@ Namespace EntityClasses
 		''' <summary> Creates a new PrefetchPathElement2 object which contains all the information to prefetch the related entities of type 'Materialpicture' for this entity.</summary>
 		Public Shared ReadOnly Property PrefetchPathMaterialpicture() As IPrefetchPathElement2
 			Get
-				Return New PrefetchPathElement2(New AlneLio.RealEstate.Data.HelperClasses.EntityCollection(Of MaterialpictureEntity)(EntityFactoryCache2.GetEntityFactory(GetType(MaterialpictureEntityFactory))), Relations.MaterialpictureEntityUsingMaterial, 47, 48, 0, Nothing, Nothing, Nothing, Nothing, "Materialpicture", RelationType.OneToMany)
+				Return New PrefetchPathElement2(New AlneLio.RealEstate.Data.HelperClasses.EntityCollection(Of MaterialpictureEntity)(EntityFactoryCache2.GetEntityFactory(GetType(MaterialpictureEntityFactory))), Relations.MaterialpictureEntityUsingMaterial, CInt(AlneLio.RealEstate.Data.EntityType.MaterialEntity), CInt(AlneLio.RealEstate.Data.EntityType.MaterialpictureEntity), 0, Nothing, Nothing, Nothing, Nothing, "Materialpicture", RelationType.OneToMany)
 			End Get
 		End Property
 
 		''' <summary> Creates a new PrefetchPathElement2 object which contains all the information to prefetch the related entities of type 'Repairmaterial' for this entity.</summary>
 		Public Shared ReadOnly Property PrefetchPathRepairmaterial() As IPrefetchPathElement2
 			Get
-				Return New PrefetchPathElement2(New AlneLio.RealEstate.Data.HelperClasses.EntityCollection(Of RepairmaterialEntity)(EntityFactoryCache2.GetEntityFactory(GetType(RepairmaterialEntityFactory))), Relations.RepairmaterialEntityUsingMaterial, 47, 74, 0, Nothing, Nothing, Nothing, Nothing, "Repairmaterial", RelationType.OneToMany)
+				Return New PrefetchPathElement2(New AlneLio.RealEstate.Data.HelperClasses.EntityCollection(Of RepairmaterialEntity)(EntityFactoryCache2.GetEntityFactory(GetType(RepairmaterialEntityFactory))), Relations.RepairmaterialEntityUsingMaterial, CInt(AlneLio.RealEstate.Data.EntityType.MaterialEntity), CInt(AlneLio.RealEstate.Data.EntityType.RepairmaterialEntity), 0, Nothing, Nothing, Nothing, Nothing, "Repairmaterial", RelationType.OneToMany)
 			End Get
 		End Property
 
 		''' <summary> Creates a new PrefetchPathElement2 object which contains all the information to prefetch the related entities of type 'Suppliermaterial' for this entity.</summary>
 		Public Shared ReadOnly Property PrefetchPathSuppliermaterial() As IPrefetchPathElement2
 			Get
-				Return New PrefetchPathElement2(New AlneLio.RealEstate.Data.HelperClasses.EntityCollection(Of SuppliermaterialEntity)(EntityFactoryCache2.GetEntityFactory(GetType(SuppliermaterialEntityFactory))), Relations.SuppliermaterialEntityUsingMaterial, 47, 90, 0, Nothing, Nothing, Nothing, Nothing, "Suppliermaterial", RelationType.OneToMany)
+				Return New PrefetchPathElement2(New AlneLio.RealEstate.Data.HelperClasses.EntityCollection(Of SuppliermaterialEntity)(EntityFactoryCache2.GetEntityFactory(GetType(SuppliermaterialEntityFactory))), Relations.SuppliermaterialEntityUsingMaterial, CInt(AlneLio.RealEstate.Data.EntityType.MaterialEntity), CInt(AlneLio.RealEstate.Data.EntityType.SuppliermaterialEntity), 0, Nothing, Nothing, Nothing, Nothing, "Suppliermaterial", RelationType.OneToMany)
 			End Get
 		End Property
 
@@ -439,7 +439,7 @@ Namespace EntityClasses
 				intermediateRelation.SetAliases(String.Empty, "Suppliermaterial_")
 				relationsToAdd.Add(Relations.SuppliermaterialEntityUsingMaterial, "__MaterialEntity__", "Suppliermaterial_", JoinHint.None)
 				relationsToAdd.Add(SuppliermaterialEntity.Relations.SupplierEntityUsingSupplier, "Suppliermaterial_", String.Empty, JoinHint.None)
-				Return New PrefetchPathElement2(New AlneLio.RealEstate.Data.HelperClasses.EntityCollection(Of SupplierEntity)(EntityFactoryCache2.GetEntityFactory(GetType(SupplierEntityFactory))), intermediateRelation, 47, 89, 0, Nothing, Nothing, relationsToAdd, Nothing, "SupplierCollectionViaSuppliermaterial", RelationType.ManyToMany)
+				Return New PrefetchPathElement2(New AlneLio.RealEstate.Data.HelperClasses.EntityCollection(Of SupplierEntity)(EntityFactoryCache2.GetEntityFactory(GetType(SupplierEntityFactory))), intermediateRelation, CInt(AlneLio.RealEstate.Data.EntityType.MaterialEntity), CInt(AlneLio.RealEstate.Data.EntityType.SupplierEntity), 0, Nothing, Nothing, relationsToAdd, Nothing, "SupplierCollectionViaSuppliermaterial", RelationType.ManyToMany)
 			End Get
 		End Property
 

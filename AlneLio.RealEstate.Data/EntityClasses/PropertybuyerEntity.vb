@@ -516,7 +516,7 @@ Namespace EntityClasses
 			Get
 				' The first number is this entity's type value, which is 56, the same as
 				' LLBLGenProEntityTypeValue. The collection is fresh on every call.
-				Return New PrefetchPathElement2(New HelperClasses.EntityCollection(EntityFactoryCache2.GetEntityFactory(GetType(BuyerEntityFactory))), Relations.BuyerEntityUsingBuyer, 56, 7, 0, Nothing, Nothing, Nothing, Nothing, "Buyer_", RelationType.ManyToOne)
+				Return New PrefetchPathElement2(New HelperClasses.EntityCollection(EntityFactoryCache2.GetEntityFactory(GetType(BuyerEntityFactory))), Relations.BuyerEntityUsingBuyer, CInt(AlneLio.RealEstate.Data.EntityType.PropertybuyerEntity), CInt(AlneLio.RealEstate.Data.EntityType.BuyerEntity), 0, Nothing, Nothing, Nothing, Nothing, "Buyer_", RelationType.ManyToOne)
 			End Get
 		End Property
 
@@ -525,7 +525,7 @@ Namespace EntityClasses
 			Get
 				' Like PrefetchPathBuyer_, but follows the PropertyLead relation. The name
 				' "Property_" must match the case handled in SetRelatedEntityProperty.
-				Return New PrefetchPathElement2(New HelperClasses.EntityCollection(EntityFactoryCache2.GetEntityFactory(GetType(PropertyEntityFactory))), Relations.PropertyEntityUsingPropertyLead, 56, 55, 0, Nothing, Nothing, Nothing, Nothing, "Property_", RelationType.ManyToOne)
+				Return New PrefetchPathElement2(New HelperClasses.EntityCollection(EntityFactoryCache2.GetEntityFactory(GetType(PropertyEntityFactory))), Relations.PropertyEntityUsingPropertyLead, CInt(AlneLio.RealEstate.Data.EntityType.PropertybuyerEntity), CInt(AlneLio.RealEstate.Data.EntityType.PropertyEntity), 0, Nothing, Nothing, Nothing, Nothing, "Property_", RelationType.ManyToOne)
 			End Get
 		End Property
 

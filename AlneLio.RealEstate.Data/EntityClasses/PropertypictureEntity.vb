@@ -405,7 +405,7 @@ Namespace EntityClasses
 		''' <summary>returns a new IPrefetchPathElement2 object which contains the information to prefetch the Property_ property of this PropertypictureEntity</summary>
 		Public Shared ReadOnly Property PrefetchPathProperty_() as IPrefetchPathElement2
 			Get
-				Return New PrefetchPathElement2(New EntityCollection(EntityFactoryCache2.GetEntityFactory(GetType(PropertyEntityFactory))), PropertypictureEntity.Relations.PropertyEntityUsingPropertyid, 62, 55, 0, Nothing, Nothing, Nothing, Nothing, "Property_", RelationType.ManyToOne)
+				Return New PrefetchPathElement2(New EntityCollection(EntityFactoryCache2.GetEntityFactory(GetType(PropertyEntityFactory))), PropertypictureEntity.Relations.PropertyEntityUsingPropertyid, CInt(AlneLio.RealEstate.Data.EntityType.PropertypictureEntity), CInt(AlneLio.RealEstate.Data.EntityType.PropertyEntity), 0, Nothing, Nothing, Nothing, Nothing, "Property_", RelationType.ManyToOne)
 			End Get
 		End Property
 

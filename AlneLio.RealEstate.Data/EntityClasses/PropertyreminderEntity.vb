@@ -533,7 +533,7 @@ Namespace EntityClasses
 				' The first number, 63, is the same value LLBLGenProEntityTypeValue returns for
 				' this entity. The element is built fresh on each read, so callers can change it
 				' without affecting others.
-				Return New PrefetchPathElement2(New AlneLio.RealEstate.Data.HelperClasses.EntityCollection(SD.LLBLGen.Pro.ORMSupportClasses.EntityFactoryCache2.GetEntityFactory(GetType(PropertyleadEntityFactory))), PropertyreminderEntity.Relations.PropertyleadEntityUsingPropertylead, 63, 60, 0, Nothing, Nothing, Nothing, Nothing, "Propertylead_", RelationType.ManyToOne)
+				Return New PrefetchPathElement2(New AlneLio.RealEstate.Data.HelperClasses.EntityCollection(SD.LLBLGen.Pro.ORMSupportClasses.EntityFactoryCache2.GetEntityFactory(GetType(PropertyleadEntityFactory))), PropertyreminderEntity.Relations.PropertyleadEntityUsingPropertylead, CInt(AlneLio.RealEstate.Data.EntityType.PropertyreminderEntity), CInt(AlneLio.RealEstate.Data.EntityType.PropertyleadEntity), 0, Nothing, Nothing, Nothing, Nothing, "Propertylead_", RelationType.ManyToOne)
 			End Get
 		End Property
 
@@ -541,7 +541,7 @@ Namespace EntityClasses
 		Public Shared ReadOnly Property PrefetchPathReminder_() As IPrefetchPathElement2
 			Get
 				' Built fresh on each read, like PrefetchPathPropertylead_.
-				Return New PrefetchPathElement2(New AlneLio.RealEstate.Data.HelperClasses.EntityCollection(SD.LLBLGen.Pro.ORMSupportClasses.EntityFactoryCache2.GetEntityFactory(GetType(ReminderEntityFactory))), PropertyreminderEntity.Relations.ReminderEntityUsingReminder, 63, 71, 0, Nothing, Nothing, Nothing, Nothing, "Reminder_", RelationType.ManyToOne)
+				Return New PrefetchPathElement2(New AlneLio.RealEstate.Data.HelperClasses.EntityCollection(SD.LLBLGen.Pro.ORMSupportClasses.EntityFactoryCache2.GetEntityFactory(GetType(ReminderEntityFactory))), PropertyreminderEntity.Relations.ReminderEntityUsingReminder, CInt(AlneLio.RealEstate.Data.EntityType.PropertyreminderEntity), CInt(AlneLio.RealEstate.Data.EntityType.ReminderEntity), 0, Nothing, Nothing, Nothing, Nothing, "Reminder_", RelationType.ManyToOne)
 			End Get
 		End Property
 

@@ -548,7 +548,7 @@ Namespace EntityClasses
 			Get
 				' The prefetch is many-to-one: each estimate gets at most one lead, matched on the
 				' FK field.
-				Return New PrefetchPathElement2(New EntityCollection(EntityFactoryCache2.GetEntityFactory(GetType(PropertyleadEntityFactory))), Relations.PropertyleadEntityUsingPropertylead, 64, 60, 0, Nothing, Nothing, Nothing, Nothing, "Propertylead_", SD.LLBLGen.Pro.ORMSupportClasses.RelationType.ManyToOne)
+				Return New PrefetchPathElement2(New EntityCollection(EntityFactoryCache2.GetEntityFactory(GetType(PropertyleadEntityFactory))), Relations.PropertyleadEntityUsingPropertylead, CInt(AlneLio.RealEstate.Data.EntityType.PropertyrepairestimateEntity), CInt(AlneLio.RealEstate.Data.EntityType.PropertyleadEntity), 0, Nothing, Nothing, Nothing, Nothing, "Propertylead_", SD.LLBLGen.Pro.ORMSupportClasses.RelationType.ManyToOne)
 			End Get
 		End Property
 

@@ -722,28 +722,28 @@ Namespace EntityClasses
 			Get
 				' Each call builds a new element and an empty collection. The 72 passed here is
 				' the value LLBLGenProEntityTypeValue returns for this entity.
-				Return New PrefetchPathElement2(New AlneLio.RealEstate.Data.HelperClasses.EntityCollection(Of FileEntity)(EntityFactoryCache2.GetEntityFactory(GetType(FileEntityFactory))), Relations.FileEntityUsingRepair, 72, 29, 0, Nothing, Nothing, Nothing, Nothing, "File", RelationType.OneToMany)
+				Return New PrefetchPathElement2(New AlneLio.RealEstate.Data.HelperClasses.EntityCollection(Of FileEntity)(EntityFactoryCache2.GetEntityFactory(GetType(FileEntityFactory))), Relations.FileEntityUsingRepair, CInt(AlneLio.RealEstate.Data.EntityType.RepairEntity), CInt(AlneLio.RealEstate.Data.EntityType.FileEntity), 0, Nothing, Nothing, Nothing, Nothing, "File", RelationType.OneToMany)
 			End Get
 		End Property
 
 		''' <summary> Creates a new PrefetchPathElement2 object which contains all the information to prefetch the related entities of type 'Note' for this entity.</summary>
 		Public Shared ReadOnly Property PrefetchPathNote() As IPrefetchPathElement2
 			Get
-				Return New PrefetchPathElement2(New AlneLio.RealEstate.Data.HelperClasses.EntityCollection(Of NoteEntity)(EntityFactoryCache2.GetEntityFactory(GetType(NoteEntityFactory))), Relations.NoteEntityUsingRepair, 72, 49, 0, Nothing, Nothing, Nothing, Nothing, "Note", RelationType.OneToMany)
+				Return New PrefetchPathElement2(New AlneLio.RealEstate.Data.HelperClasses.EntityCollection(Of NoteEntity)(EntityFactoryCache2.GetEntityFactory(GetType(NoteEntityFactory))), Relations.NoteEntityUsingRepair, CInt(AlneLio.RealEstate.Data.EntityType.RepairEntity), CInt(AlneLio.RealEstate.Data.EntityType.NoteEntity), 0, Nothing, Nothing, Nothing, Nothing, "Note", RelationType.OneToMany)
 			End Get
 		End Property
 
 		''' <summary> Creates a new PrefetchPathElement2 object which contains all the information to prefetch the related entities of type 'Repairbid' for this entity.</summary>
 		Public Shared ReadOnly Property PrefetchPathRepairbid() As IPrefetchPathElement2
 			Get
-				Return New PrefetchPathElement2(New AlneLio.RealEstate.Data.HelperClasses.EntityCollection(Of RepairbidEntity)(EntityFactoryCache2.GetEntityFactory(GetType(RepairbidEntityFactory))), Relations.RepairbidEntityUsingRepair, 72, 73, 0, Nothing, Nothing, Nothing, Nothing, "Repairbid", RelationType.OneToMany)
+				Return New PrefetchPathElement2(New AlneLio.RealEstate.Data.HelperClasses.EntityCollection(Of RepairbidEntity)(EntityFactoryCache2.GetEntityFactory(GetType(RepairbidEntityFactory))), Relations.RepairbidEntityUsingRepair, CInt(AlneLio.RealEstate.Data.EntityType.RepairEntity), CInt(AlneLio.RealEstate.Data.EntityType.RepairbidEntity), 0, Nothing, Nothing, Nothing, Nothing, "Repairbid", RelationType.OneToMany)
 			End Get
 		End Property
 
 		''' <summary> Creates a new PrefetchPathElement2 object which contains all the information to prefetch the related entities of type 'Repairmaterial' for this entity.</summary>
 		Public Shared ReadOnly Property PrefetchPathRepairmaterial() As IPrefetchPathElement2
 			Get
-				Return New PrefetchPathElement2(New AlneLio.RealEstate.Data.HelperClasses.EntityCollection(Of RepairmaterialEntity)(EntityFactoryCache2.GetEntityFactory(GetType(RepairmaterialEntityFactory))), Relations.RepairmaterialEntityUsingRepair, 72, 74, 0, Nothing, Nothing, Nothing, Nothing, "Repairmaterial", RelationType.OneToMany)
+				Return New PrefetchPathElement2(New AlneLio.RealEstate.Data.HelperClasses.EntityCollection(Of RepairmaterialEntity)(EntityFactoryCache2.GetEntityFactory(GetType(RepairmaterialEntityFactory))), Relations.RepairmaterialEntityUsingRepair, CInt(AlneLio.RealEstate.Data.EntityType.RepairEntity), CInt(AlneLio.RealEstate.Data.EntityType.RepairmaterialEntity), 0, Nothing, Nothing, Nothing, Nothing, "Repairmaterial", RelationType.OneToMany)
 			End Get
 		End Property
 
@@ -759,7 +759,7 @@ Namespace EntityClasses
 				intermediateRelation.SetAliases(String.Empty, "Repairbid_")
 				relationsToAdd.Add(Relations.RepairbidEntityUsingRepair, "__RepairEntity__", "Repairbid_", JoinHint.None)
 				relationsToAdd.Add(RepairbidEntity.Relations.ContactEntityUsingContact, "Repairbid_", String.Empty, JoinHint.None)
-				Return New PrefetchPathElement2(New AlneLio.RealEstate.Data.HelperClasses.EntityCollection(Of ContactEntity)(EntityFactoryCache2.GetEntityFactory(GetType(ContactEntityFactory))), intermediateRelation, 72, 18, 0, Nothing, Nothing, relationsToAdd, Nothing, "ContactCollectionViaRepairbid", RelationType.ManyToMany)
+				Return New PrefetchPathElement2(New AlneLio.RealEstate.Data.HelperClasses.EntityCollection(Of ContactEntity)(EntityFactoryCache2.GetEntityFactory(GetType(ContactEntityFactory))), intermediateRelation, CInt(AlneLio.RealEstate.Data.EntityType.RepairEntity), CInt(AlneLio.RealEstate.Data.EntityType.ContactEntity), 0, Nothing, Nothing, relationsToAdd, Nothing, "ContactCollectionViaRepairbid", RelationType.ManyToMany)
 			End Get
 		End Property
 
@@ -774,7 +774,7 @@ Namespace EntityClasses
 				intermediateRelation.SetAliases(String.Empty, "Note_")
 				relationsToAdd.Add(Relations.NoteEntityUsingRepair, "__RepairEntity__", "Note_", JoinHint.None)
 				relationsToAdd.Add(NoteEntity.Relations.LienEntityUsingLien, "Note_", String.Empty, JoinHint.None)
-				Return New PrefetchPathElement2(New AlneLio.RealEstate.Data.HelperClasses.EntityCollection(Of LienEntity)(EntityFactoryCache2.GetEntityFactory(GetType(LienEntityFactory))), intermediateRelation, 72, 41, 0, Nothing, Nothing, relationsToAdd, Nothing, "LienCollectionViaNote", RelationType.ManyToMany)
+				Return New PrefetchPathElement2(New AlneLio.RealEstate.Data.HelperClasses.EntityCollection(Of LienEntity)(EntityFactoryCache2.GetEntityFactory(GetType(LienEntityFactory))), intermediateRelation, CInt(AlneLio.RealEstate.Data.EntityType.RepairEntity), CInt(AlneLio.RealEstate.Data.EntityType.LienEntity), 0, Nothing, Nothing, relationsToAdd, Nothing, "LienCollectionViaNote", RelationType.ManyToMany)
 			End Get
 		End Property
 
@@ -790,7 +790,7 @@ Namespace EntityClasses
 				intermediateRelation.SetAliases(String.Empty, "Repairmaterial_")
 				relationsToAdd.Add(Relations.RepairmaterialEntityUsingRepair, "__RepairEntity__", "Repairmaterial_", JoinHint.None)
 				relationsToAdd.Add(RepairmaterialEntity.Relations.MaterialEntityUsingMaterial, "Repairmaterial_", String.Empty, JoinHint.None)
-				Return New PrefetchPathElement2(New AlneLio.RealEstate.Data.HelperClasses.EntityCollection(Of MaterialEntity)(EntityFactoryCache2.GetEntityFactory(GetType(MaterialEntityFactory))), intermediateRelation, 72, 47, 0, Nothing, Nothing, relationsToAdd, Nothing, "MaterialCollectionViaRepairmaterial", RelationType.ManyToMany)
+				Return New PrefetchPathElement2(New AlneLio.RealEstate.Data.HelperClasses.EntityCollection(Of MaterialEntity)(EntityFactoryCache2.GetEntityFactory(GetType(MaterialEntityFactory))), intermediateRelation, CInt(AlneLio.RealEstate.Data.EntityType.RepairEntity), CInt(AlneLio.RealEstate.Data.EntityType.MaterialEntity), 0, Nothing, Nothing, relationsToAdd, Nothing, "MaterialCollectionViaRepairmaterial", RelationType.ManyToMany)
 			End Get
 		End Property
 
@@ -799,14 +799,14 @@ Namespace EntityClasses
 			Get
 				' Many-to-one paths use the non-generic collection, because a single contractor is
 				' fetched into it.
-				Return New PrefetchPathElement2(New AlneLio.RealEstate.Data.HelperClasses.EntityCollection(EntityFactoryCache2.GetEntityFactory(GetType(ContractorEntityFactory))), Relations.ContractorEntityUsingContractor, 72, 21, 0, Nothing, Nothing, Nothing, Nothing, "Contractor_", RelationType.ManyToOne)
+				Return New PrefetchPathElement2(New AlneLio.RealEstate.Data.HelperClasses.EntityCollection(EntityFactoryCache2.GetEntityFactory(GetType(ContractorEntityFactory))), Relations.ContractorEntityUsingContractor, CInt(AlneLio.RealEstate.Data.EntityType.RepairEntity), CInt(AlneLio.RealEstate.Data.EntityType.ContractorEntity), 0, Nothing, Nothing, Nothing, Nothing, "Contractor_", RelationType.ManyToOne)
 			End Get
 		End Property
 
 		''' <summary> Creates a new PrefetchPathElement2 object which contains all the information to prefetch the related entity of type 'Property' for this entity.</summary>
 		Public Shared ReadOnly Property PrefetchPathProperty() As IPrefetchPathElement2
 			Get
-				Return New PrefetchPathElement2(New AlneLio.RealEstate.Data.HelperClasses.EntityCollection(EntityFactoryCache2.GetEntityFactory(GetType(PropertyEntityFactory))), Relations.PropertyEntityUsingPropertylead, 72, 55, 0, Nothing, Nothing, Nothing, Nothing, "Property", RelationType.ManyToOne)
+				Return New PrefetchPathElement2(New AlneLio.RealEstate.Data.HelperClasses.EntityCollection(EntityFactoryCache2.GetEntityFactory(GetType(PropertyEntityFactory))), Relations.PropertyEntityUsingPropertylead, CInt(AlneLio.RealEstate.Data.EntityType.RepairEntity), CInt(AlneLio.RealEstate.Data.EntityType.PropertyEntity), 0, Nothing, Nothing, Nothing, Nothing, "Property", RelationType.ManyToOne)
 			End Get
 		End Property
 

@@ -475,7 +475,7 @@ Namespace EntityClasses
 		Public Shared ReadOnly Property PrefetchPathContact_() As IPrefetchPathElement2
 			Get
 				' 76 matches LLBLGenProEntityTypeValue for this entity.
-				Return New PrefetchPathElement2(New EntityCollection(EntityFactoryCache2.GetEntityFactory(GetType(ContactEntityFactory))), ResidenceEntity.Relations.ContactEntityUsingContact, 76, 18, 0, Nothing, Nothing, Nothing, Nothing, "Contact_", RelationType.OneToOne)
+				Return New PrefetchPathElement2(New EntityCollection(EntityFactoryCache2.GetEntityFactory(GetType(ContactEntityFactory))), ResidenceEntity.Relations.ContactEntityUsingContact, CInt(AlneLio.RealEstate.Data.EntityType.ResidenceEntity), CInt(AlneLio.RealEstate.Data.EntityType.ContactEntity), 0, Nothing, Nothing, Nothing, Nothing, "Contact_", RelationType.OneToOne)
 			End Get
 		End Property
 

@@ -457,7 +457,7 @@ Namespace EntityClasses
 				' The name "Suppliermaterial" must equal the Case string in
 				' SetRelatedEntityProperty so that fetched rows are added to this entity's
 				' collection. The number 89 here matches LLBLGenProEntityTypeValue.
-				Return New PrefetchPathElement2(New EntityCollection(Of SuppliermaterialEntity)(EntityFactoryCache2.GetEntityFactory(GetType(SuppliermaterialEntityFactory))), SupplierEntity.Relations.SuppliermaterialEntityUsingSupplier, 89, 90, 0, Nothing, Nothing, Nothing, Nothing, "Suppliermaterial", RelationType.OneToMany)
+				Return New PrefetchPathElement2(New EntityCollection(Of SuppliermaterialEntity)(EntityFactoryCache2.GetEntityFactory(GetType(SuppliermaterialEntityFactory))), SupplierEntity.Relations.SuppliermaterialEntityUsingSupplier, CInt(AlneLio.RealEstate.Data.EntityType.SupplierEntity), CInt(AlneLio.RealEstate.Data.EntityType.SuppliermaterialEntity), 0, Nothing, Nothing, Nothing, Nothing, "Suppliermaterial", RelationType.OneToMany)
 			End Get
 		End Property
 
@@ -475,7 +475,7 @@ Namespace EntityClasses
 				relationCollection.Add(SuppliermaterialEntity.Relations.MaterialEntityUsingMaterial, "Suppliermaterial_", String.Empty, JoinHint.None)
 				' The name "MaterialCollectionViaSuppliermaterial" must equal the Case string in
 				' SetRelatedEntityProperty, or fetched materials fall through to the base class.
-				Return New PrefetchPathElement2(New EntityCollection(Of MaterialEntity)(EntityFactoryCache2.GetEntityFactory(GetType(MaterialEntityFactory))), intermediateRelation, 89, 47, 0, Nothing, Nothing, relationCollection, Nothing, "MaterialCollectionViaSuppliermaterial", RelationType.ManyToMany)
+				Return New PrefetchPathElement2(New EntityCollection(Of MaterialEntity)(EntityFactoryCache2.GetEntityFactory(GetType(MaterialEntityFactory))), intermediateRelation, CInt(AlneLio.RealEstate.Data.EntityType.SupplierEntity), CInt(AlneLio.RealEstate.Data.EntityType.MaterialEntity), 0, Nothing, Nothing, relationCollection, Nothing, "MaterialCollectionViaSuppliermaterial", RelationType.ManyToMany)
 			End Get
 		End Property
 

@@ -476,21 +476,21 @@ Namespace EntityClasses
 				' 94 must equal LLBLGenProEntityTypeValue; the relation must be the one-to-many
 				' from this user to its email accounts, keyed by the same "Emailaccount" name used
 				' in SetRelatedEntity.
-				Return New PrefetchPathElement2(New EntityCollection(Of EmailaccountEntity)(EntityFactoryCache2.GetEntityFactory(GetType(EmailaccountEntityFactory))), UserEntity.Relations.EmailaccountEntityUsingUser, 94, 25, 0, Nothing, Nothing, Nothing, Nothing, "Emailaccount", RelationType.OneToMany)
+				Return New PrefetchPathElement2(New EntityCollection(Of EmailaccountEntity)(EntityFactoryCache2.GetEntityFactory(GetType(EmailaccountEntityFactory))), UserEntity.Relations.EmailaccountEntityUsingUser, CInt(AlneLio.RealEstate.Data.EntityType.UserEntity), CInt(AlneLio.RealEstate.Data.EntityType.EmailaccountEntity), 0, Nothing, Nothing, Nothing, Nothing, "Emailaccount", RelationType.OneToMany)
 			End Get
 		End Property
 
 		''' <summary> Creates a new PrefetchPathElement2 object which contains all the information to prefetch the related entities of type 'Layout'.</summary>
 		Public Shared ReadOnly Property PrefetchPathLayout() As IPrefetchPathElement2
 			Get
-				Return New PrefetchPathElement2(New EntityCollection(Of LayoutEntity)(EntityFactoryCache2.GetEntityFactory(GetType(LayoutEntityFactory))), UserEntity.Relations.LayoutEntityUsingUser, 94, 33, 0, Nothing, Nothing, Nothing, Nothing, "Layout", RelationType.OneToMany)
+				Return New PrefetchPathElement2(New EntityCollection(Of LayoutEntity)(EntityFactoryCache2.GetEntityFactory(GetType(LayoutEntityFactory))), UserEntity.Relations.LayoutEntityUsingUser, CInt(AlneLio.RealEstate.Data.EntityType.UserEntity), CInt(AlneLio.RealEstate.Data.EntityType.LayoutEntity), 0, Nothing, Nothing, Nothing, Nothing, "Layout", RelationType.OneToMany)
 			End Get
 		End Property
 
 		''' <summary> Creates a new PrefetchPathElement2 object which contains all the information to prefetch the related entities of type 'Userpermission'.</summary>
 		Public Shared ReadOnly Property PrefetchPathUserpermission() As IPrefetchPathElement2
 			Get
-				Return New PrefetchPathElement2(New EntityCollection(Of UserpermissionEntity)(EntityFactoryCache2.GetEntityFactory(GetType(UserpermissionEntityFactory))), UserEntity.Relations.UserpermissionEntityUsingUser, 94, 95, 0, Nothing, Nothing, Nothing, Nothing, "Userpermission", RelationType.OneToMany)
+				Return New PrefetchPathElement2(New EntityCollection(Of UserpermissionEntity)(EntityFactoryCache2.GetEntityFactory(GetType(UserpermissionEntityFactory))), UserEntity.Relations.UserpermissionEntityUsingUser, CInt(AlneLio.RealEstate.Data.EntityType.UserEntity), CInt(AlneLio.RealEstate.Data.EntityType.UserpermissionEntity), 0, Nothing, Nothing, Nothing, Nothing, "Userpermission", RelationType.OneToMany)
 			End Get
 		End Property
 

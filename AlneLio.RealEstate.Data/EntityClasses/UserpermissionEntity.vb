@@ -462,7 +462,7 @@ Namespace EntityClasses
 			Get
 				' 95 is the same value LLBLGenProEntityTypeValue returns for this entity. The
 				' relation is many-to-one, so at most one user is fetched per permission.
-				return New PrefetchPathElement2(New EntityCollection(EntityFactoryCache2.GetEntityFactory(GetType(UserEntityFactory))), UserpermissionEntity.Relations.UserEntityUsingUser, 95, 94, 0, Nothing, Nothing, Nothing, Nothing, "User_", SD.LLBLGen.Pro.ORMSupportClasses.RelationType.ManyToOne)
+				return New PrefetchPathElement2(New EntityCollection(EntityFactoryCache2.GetEntityFactory(GetType(UserEntityFactory))), UserpermissionEntity.Relations.UserEntityUsingUser, CInt(AlneLio.RealEstate.Data.EntityType.UserpermissionEntity), CInt(AlneLio.RealEstate.Data.EntityType.UserEntity), 0, Nothing, Nothing, Nothing, Nothing, "User_", SD.LLBLGen.Pro.ORMSupportClasses.RelationType.ManyToOne)
 			End Get
 		End Property
 		' __LLBLGENPRO_USER_CODE_REGION_START CustomEntityCode
