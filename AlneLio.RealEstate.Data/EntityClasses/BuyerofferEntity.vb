@@ -138,12 +138,12 @@ Public Class BuyerofferEntity
 	''' <returns>True if another entity has to be saved before this entity, otherwise false.</returns>
 	<EditorBrowsableAttribute(EditorBrowsableState.Never)> _
 	Protected Overrides Function CheckOneWayRelations(ByVal propertyName As String) As Boolean
-		Dim toReturn As Integer = 0
+		Dim numberOfOneWayRelations As Integer = 0
 		Select Case propertyName
 			Case Nothing
 				' This type adds no one-way relations of its own, so the answer for every property
 				' name comes from the base.
-				Return toReturn > 0 Or MyBase.CheckOneWayRelations(Nothing)
+				Return numberOfOneWayRelations > 0 Or MyBase.CheckOneWayRelations(Nothing)
 			Case Else
 				Return MyBase.CheckOneWayRelations(propertyName)
 		End Select
@@ -527,7 +527,7 @@ Public Class BuyerofferEntity
 		Get
 			' A new empty collection is created on every access, so each prefetch path gets its
 			' own element. The relation is registered as one-to-one.
-			Return New PrefetchPathElement2(New HelperClasses.EntityCollection(EntityFactoryCache2.GetEntityFactory(GetType(FactoryClasses.ContactEntityFactory))), Relations.ContactEntityUsingContact, 11, 18, 0, Nothing, Nothing, Nothing, Nothing, "Contact_", RelationType.OneToOne)
+			Return New PrefetchPathElement2(New HelperClasses.EntityCollection(EntityFactoryCache2.GetEntityFactory(GetType(FactoryClasses.ContactEntityFactory))), Relations.ContactEntityUsingContact, CInt(AlneLio.RealEstate.Data.EntityType.BuyerofferEntity), CInt(AlneLio.RealEstate.Data.EntityType.ContactEntity), 0, Nothing, Nothing, Nothing, Nothing, "Contact_", RelationType.OneToOne)
 		End Get
 	End Property
 
@@ -536,7 +536,7 @@ Public Class BuyerofferEntity
 		Get
 			' Same construction as PrefetchPathContact_, for the lead. A fresh collection is
 			' created on every access.
-			Return New PrefetchPathElement2(New HelperClasses.EntityCollection(EntityFactoryCache2.GetEntityFactory(GetType(FactoryClasses.PropertyleadEntityFactory))), Relations.PropertyleadEntityUsingPropertylead, 11, 60, 0, Nothing, Nothing, Nothing, Nothing, "Propertylead_", RelationType.OneToOne)
+			Return New PrefetchPathElement2(New HelperClasses.EntityCollection(EntityFactoryCache2.GetEntityFactory(GetType(FactoryClasses.PropertyleadEntityFactory))), Relations.PropertyleadEntityUsingPropertylead, CInt(AlneLio.RealEstate.Data.EntityType.BuyerofferEntity), CInt(AlneLio.RealEstate.Data.EntityType.PropertyleadEntity), 0, Nothing, Nothing, Nothing, Nothing, "Propertylead_", RelationType.OneToOne)
 		End Get
 	End Property
 

@@ -140,10 +140,10 @@ Namespace EntityClasses
         Protected Overrides Function CheckOneWayRelations(ByVal propertyName As String) As Boolean
             ' No relation here has to be persisted first, so the result always comes from the base
             ' class.
-            Dim mustPersistNow As Integer = 0
+            Dim numberOfOneWayRelations As Integer = 0
             Select Case propertyName
                 Case Nothing
-                    Return (mustPersistNow > 0) Or MyBase.CheckOneWayRelations(Nothing)
+                    Return (numberOfOneWayRelations > 0) Or MyBase.CheckOneWayRelations(Nothing)
                 Case Else
                     Return MyBase.CheckOneWayRelations(propertyName)
             End Select
@@ -314,7 +314,7 @@ Namespace EntityClasses
             ' No collections of its own are added to either queue beyond the base class ones.
             MyBase.CreateMemberEntityCollectionsQueue(collectionsQueue, requiredQueue)
 
-            Dim containingCollection As IEntityCollection2 = Nothing
+            Dim toAdd As IEntityCollection2 = Nothing
             ' __LLBLGENPRO_USER_CODE_REGION_START CreateMemberEntityCollections
 
             ' __LLBLGENPRO_USER_CODE_REGION_END

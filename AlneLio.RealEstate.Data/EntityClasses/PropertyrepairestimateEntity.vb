@@ -404,7 +404,7 @@ Namespace EntityClasses
 		''' as that would imply a fetch of the optional association which is not allowed for recursive saves.</remarks>
 		Protected Overrides Sub CreateMemberEntityCollectionsQueue(ByVal collectionsQueue As System.Collections.Generic.Queue(Of IEntityCollection2), ByVal requiredQueue As System.Collections.Generic.Queue(Of Boolean))
 			MyBase.CreateMemberEntityCollectionsQueue(collectionsQueue, requiredQueue)
-			Dim __tmp As IEntityCollection2 = Nothing
+			Dim toAdd As IEntityCollection2 = Nothing
 		End Sub
 
 		''' <summary>Creates the ITypeDefaultValue instance used to produce default values for field which have to be defaulted when InitClassMembers() is called.</summary>
@@ -548,7 +548,7 @@ Namespace EntityClasses
 			Get
 				' The prefetch is many-to-one: each estimate gets at most one lead, matched on the
 				' FK field.
-				Return New PrefetchPathElement2(New EntityCollection(EntityFactoryCache2.GetEntityFactory(GetType(PropertyleadEntityFactory))), Relations.PropertyleadEntityUsingPropertylead, 64, 60, 0, Nothing, Nothing, Nothing, Nothing, "Propertylead_", SD.LLBLGen.Pro.ORMSupportClasses.RelationType.ManyToOne)
+				Return New PrefetchPathElement2(New EntityCollection(EntityFactoryCache2.GetEntityFactory(GetType(PropertyleadEntityFactory))), Relations.PropertyleadEntityUsingPropertylead, CInt(AlneLio.RealEstate.Data.EntityType.PropertyrepairestimateEntity), CInt(AlneLio.RealEstate.Data.EntityType.PropertyleadEntity), 0, Nothing, Nothing, Nothing, Nothing, "Propertylead_", SD.LLBLGen.Pro.ORMSupportClasses.RelationType.ManyToOne)
 			End Get
 		End Property
 

@@ -155,10 +155,10 @@ Namespace EntityClasses
 		Protected Overrides Function CheckOneWayRelations(ByVal propertyName As String) As Boolean
 			' With no one-way relations on this entity the count stays 0, so a Nothing name
 			' returns the base result.
-			Dim defaultToReturn As Integer = 0
+			Dim numberOfOneWayRelations As Integer = 0
 			Select Case propertyName
 				Case Nothing
-					Return defaultToReturn > 0 Or MyBase.CheckOneWayRelations(Nothing)
+					Return numberOfOneWayRelations > 0 Or MyBase.CheckOneWayRelations(Nothing)
 				Case Else
 					Return MyBase.CheckOneWayRelations(propertyName)
 			End Select
@@ -380,7 +380,7 @@ Namespace EntityClasses
 		''' <param name="requiredQueue">Queue to enqueue booleans which control whether an object is required to be added to the datacontainer. Only set for 1:1 relations</param>
 		Protected Overrides Sub CreateMemberEntityCollectionsQueue(ByVal collectionsQueue As Queue(Of IEntityCollection2), ByVal requiredQueue As Queue(Of Boolean))
 			MyBase.CreateMemberEntityCollectionsQueue(collectionsQueue, requiredQueue)
-			Dim toReturnNewInstance As IEntityCollection2 = Nothing
+			Dim toAdd As IEntityCollection2 = Nothing
 
 			' __LLBLGENPRO_USER_CODE_REGION_START CreateMemberEntityCollections
 			' __LLBLGENPRO_USER_CODE_REGION_END

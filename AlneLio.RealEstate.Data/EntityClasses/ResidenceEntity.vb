@@ -155,11 +155,11 @@ Namespace EntityClasses
 		''' <summary>Checks if this entity has some additional one way relations, which are not visible from the pk or fk fields in this entity. </summary>
 		<EditorBrowsable(EditorBrowsableState.Never)> _
 		Protected Overrides Function CheckOneWayRelations(ByVal propertyName As String) As Boolean
-			' _amount stays 0, so for Nothing the result is the base class result alone.
-			Dim _amount As Integer = 0
+			' numberOfOneWayRelations stays 0, so for Nothing the result is the base class result alone.
+			Dim numberOfOneWayRelations As Integer = 0
 			Select Case propertyName
 				Case Nothing
-					Return _amount > 0 Or MyBase.CheckOneWayRelations(Nothing)
+					Return numberOfOneWayRelations > 0 Or MyBase.CheckOneWayRelations(Nothing)
 
 				Case Else
 					Return MyBase.CheckOneWayRelations(propertyName)
@@ -475,7 +475,7 @@ Namespace EntityClasses
 		Public Shared ReadOnly Property PrefetchPathContact_() As IPrefetchPathElement2
 			Get
 				' 76 matches LLBLGenProEntityTypeValue for this entity.
-				Return New PrefetchPathElement2(New EntityCollection(EntityFactoryCache2.GetEntityFactory(GetType(ContactEntityFactory))), ResidenceEntity.Relations.ContactEntityUsingContact, 76, 18, 0, Nothing, Nothing, Nothing, Nothing, "Contact_", RelationType.OneToOne)
+				Return New PrefetchPathElement2(New EntityCollection(EntityFactoryCache2.GetEntityFactory(GetType(ContactEntityFactory))), ResidenceEntity.Relations.ContactEntityUsingContact, CInt(AlneLio.RealEstate.Data.EntityType.ResidenceEntity), CInt(AlneLio.RealEstate.Data.EntityType.ContactEntity), 0, Nothing, Nothing, Nothing, Nothing, "Contact_", RelationType.OneToOne)
 			End Get
 		End Property
 

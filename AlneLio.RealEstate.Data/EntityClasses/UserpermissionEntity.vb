@@ -133,12 +133,12 @@ Namespace EntityClasses
 		''' <returns>True if a related entity is marked dirty due to a fieldchange, false otherwise.</returns>
 		<EditorBrowsable(EditorBrowsableState.Never)> _
 		Protected Overrides Function CheckOneWayRelations(ByVal propertyName as String) As Boolean
-		    Dim numberOfFieldChangesInRelationsCausingDirtyState As Integer = 0
+		    Dim numberOfOneWayRelations As Integer = 0
 		    Select Case propertyName
 		        Case Nothing
 		            ' No one-way relation adds to the count, so the result is whatever the base
 		            ' class reports.
-		            Return (numberOfFieldChangesInRelationsCausingDirtyState > 0) or MyBase.CheckOneWayRelations(Nothing)
+		            Return (numberOfOneWayRelations > 0) or MyBase.CheckOneWayRelations(Nothing)
 		        Case Else
 				    Return MyBase.CheckOneWayRelations(propertyName)
 		    End Select
@@ -462,7 +462,7 @@ Namespace EntityClasses
 			Get
 				' 95 is the same value LLBLGenProEntityTypeValue returns for this entity. The
 				' relation is many-to-one, so at most one user is fetched per permission.
-				return New PrefetchPathElement2(New EntityCollection(EntityFactoryCache2.GetEntityFactory(GetType(UserEntityFactory))), UserpermissionEntity.Relations.UserEntityUsingUser, 95, 94, 0, Nothing, Nothing, Nothing, Nothing, "User_", SD.LLBLGen.Pro.ORMSupportClasses.RelationType.ManyToOne)
+				return New PrefetchPathElement2(New EntityCollection(EntityFactoryCache2.GetEntityFactory(GetType(UserEntityFactory))), UserpermissionEntity.Relations.UserEntityUsingUser, CInt(AlneLio.RealEstate.Data.EntityType.UserpermissionEntity), CInt(AlneLio.RealEstate.Data.EntityType.UserEntity), 0, Nothing, Nothing, Nothing, Nothing, "User_", SD.LLBLGen.Pro.ORMSupportClasses.RelationType.ManyToOne)
 			End Get
 		End Property
 		' __LLBLGENPRO_USER_CODE_REGION_START CustomEntityCode
