@@ -111,47 +111,47 @@ Public Class ContactsTests
     End Function
 
     <Fact>
-    Public Sub D7_AgentRoundTrip()
+    Public Sub AgentRoundTrip()
         RoundTrip(New AgentItem, "UiAgentDetail1", "FirstName", "Firstname", Function(e) TypeOf e Is AgentEntity)
     End Sub
 
     <Fact>
-    Public Sub D9_ForeclosureOwnerRoundTrip()
+    Public Sub ForeclosureOwnerRoundTrip()
         RoundTrip(New ForeclosureOwnerItem, "UiSellerInformation1", "FirstName", "Firstname", Function(e) CType(e, SellerEntity).Module = "Foreclosure")
     End Sub
 
     <Fact>
-    Public Sub D11_RetailBuyerRoundTrip()
+    Public Sub RetailBuyerRoundTrip()
         RoundTrip(New RetailBuyerItem, "UiRetailBuyerDetail1", "FirstName", "Firstname", Function(e) CType(e, BuyerEntity).Discriminator = 0)
     End Sub
 
     <Fact>
-    Public Sub D12_RehabBuyerRoundTrip()
+    Public Sub RehabBuyerRoundTrip()
         RoundTrip(New RehabBuyerItem, "UiRehabBuyerDetail1", "FirstName", "Firstname", Function(e) CType(e, BuyerEntity).Discriminator = 1)
     End Sub
 
     <Fact>
-    Public Sub D13_LandlordRoundTrip()
+    Public Sub LandlordRoundTrip()
         RoundTrip(New LandlordItem, "UiLandlordBuyerDetail1", "FirstName", "Firstname", Function(e) CType(e, BuyerEntity).Discriminator = 2)
     End Sub
 
     <Fact>
-    Public Sub D14_OwnerFinanceBuyerRoundTrip()
+    Public Sub OwnerFinanceBuyerRoundTrip()
         RoundTrip(New OwnerFinanceItem, "UiOwnerFinanceBuyerDetail1", "FirstName", "Firstname", Function(e) CType(e, BuyerEntity).Discriminator = 3)
     End Sub
 
     <Fact>
-    Public Sub D15_WorkEquityBuyerRoundTrip()
+    Public Sub WorkEquityBuyerRoundTrip()
         RoundTrip(New WorkEquityBuyerItem, "UiWorkEquityBuyerDetail1", "FirstName", "Firstname", Function(e) CType(e, BuyerEntity).Discriminator = 4)
     End Sub
 
     <Fact>
-    Public Sub D19_NoteBuyerRoundTrip()
+    Public Sub NoteBuyerRoundTrip()
         RoundTrip(New NoteBuyerItem, "UiNoteBuyerDetail1", "Company", "Companyname", Function(e) CType(e, LenderEntity).Discriminator = 2)
     End Sub
 
     <Fact>
-    Public Sub D19_NoteDeletedOnASavedNoteBuyerIsGoneAfterSave()
+    Public Sub NoteDeletedOnASavedNoteBuyerIsGoneAfterSave()
         Dim item As New NoteBuyerItem
         Dim name As String = "Notes " & Guid.NewGuid().ToString("N").Substring(0, 6)
         Dim form As frmDetail = NewDetail(item)
@@ -169,47 +169,47 @@ Public Class ContactsTests
     End Sub
 
     <Fact>
-    Public Sub D20_HardMoneyLenderRoundTrip()
+    Public Sub HardMoneyLenderRoundTrip()
         RoundTrip(New HardmoneyItem, "UiHardMoneyDetail1", "Company", "Companyname", Function(e) CType(e, LenderEntity).Discriminator = 1)
     End Sub
 
     <Fact>
-    Public Sub D21_ForeclosureBankRoundTrip()
+    Public Sub ForeclosureBankRoundTrip()
         RoundTrip(New ForeclosureBankItem, "UiBankDetail1", "Company", "Companyname", Function(e) CType(e, LenderEntity).Discriminator = 0)
     End Sub
 
     <Fact>
-    Public Sub D22_BankRoundTrip()
+    Public Sub BankRoundTrip()
         RoundTrip(New BankItem, "UiBankDetail1", "Company", "Companyname", Function(e) CType(e, LenderEntity).Discriminator = 0)
     End Sub
 
     <Fact>
-    Public Sub D23_PrivateLenderRoundTrip()
+    Public Sub PrivateLenderRoundTrip()
         RoundTrip(New PrivateLenderItem, "UiPrivateLenderDetail1", "Company", "Companyname", Function(e) CType(e, LenderEntity).Discriminator = 3)
     End Sub
 
     <Fact>
-    Public Sub D24_SupplierRoundTrip()
+    Public Sub SupplierRoundTrip()
         RoundTrip(New SupplierItem, "UiSupplierDetail1", "FirstName", "Firstname", Function(e) TypeOf e Is SupplierEntity)
     End Sub
 
     <Fact>
-    Public Sub D25_ContractorRoundTrip()
+    Public Sub ContractorRoundTrip()
         RoundTrip(New ContractorItem, "UiContractorDetail1", "FirstName", "Firstname", Function(e) TypeOf e Is ContractorEntity)
     End Sub
 
     <Fact>
-    Public Sub D26_TeamMemberRoundTrip()
+    Public Sub TeamMemberRoundTrip()
         RoundTrip(New TeamMemberItem, "UiTeamDetail1", "FirstName", "Firstname", Function(e) TypeOf e Is TeamEntity)
     End Sub
 
     <Fact>
-    Public Sub D27_BirdogRoundTrip()
+    Public Sub BirdogRoundTrip()
         RoundTrip(New BirdogItem, "UiBirdogDetail1", "FirstName", "Firstname", Function(e) TypeOf e Is BirdogEntity)
     End Sub
 
     <Fact>
-    Public Sub D28_DoorknockerRoundTrip()
+    Public Sub DoorknockerRoundTrip()
         RoundTrip(New DoorknockerItem, "UiDoorKnockerDetail1", "FirstName", "Firstname", Function(e) TypeOf e Is DoorknockerEntity)
     End Sub
 
@@ -257,7 +257,7 @@ Public Class ContactsTests
     End Class
 
     <Fact>
-    Public Sub D5_FileAttachedToASellerIsSavedBackByteForByte()
+    Public Sub FileAttachedToASellerIsSavedBackByteForByte()
         Dim item As New PropertyOwnerItem
         Dim form As frmDetail = NewDetail(item)
         Part(form, "UiSellerInformation1").FirstName = "Files"
@@ -284,7 +284,7 @@ Public Class ContactsTests
     End Sub
 
     <Fact>
-    Public Sub D2_ListExportsToTheFiveFormatsWithItsRows()
+    Public Sub ListExportsToTheFiveFormatsWithItsRows()
         Dim item As New AgentItem
         Dim form As frmDetail = NewDetail(item)
         Part(form, "UiAgentDetail1").FirstName = "Exported"
@@ -327,7 +327,7 @@ Public Class ContactsTests
     End Function
 
     <Fact>
-    Public Sub D3_CallOnAContactIsSavedAndReopenedWithItsText()
+    Public Sub CallOnAContactIsSavedAndReopenedWithItsText()
         Dim again As frmDetail = SellerWithPageEntry(Of frmCall)("UiCalls1", "NewCall", "Caller", "Asked for the price")
         Dim calls As IEntityCollection2 = Part(again, "UiCalls1").Calls
         Assert.Equal(1, calls.Count)
@@ -336,7 +336,7 @@ Public Class ContactsTests
     End Sub
 
     <Fact>
-    Public Sub D4_NoteOnAContactIsSavedAndPreviewed()
+    Public Sub NoteOnAContactIsSavedAndPreviewed()
         Dim again As frmDetail = SellerWithPageEntry(Of frmNote)("UiNotes1", "NewNote", "Noted", "Roof is new")
         Dim notes As Object = Part(again, "UiNotes1")
         Assert.Equal(1, notes.Notes.Count)
@@ -347,7 +347,7 @@ Public Class ContactsTests
     End Sub
 
     <Fact>
-    Public Sub D4_NoteReopensBoldAndPreviewFromItsPageKeepsIt()
+    Public Sub NoteReopensBoldAndPreviewFromItsPageKeepsIt()
         Dim again As frmDetail = SellerWithPageEntry(Of frmNote)("UiNotes1", "NewNote", "Bolded", "\b Gate code\b0")
         Dim notes As Object = Part(again, "UiNotes1")
         Dim reopened As frmNote = Opened(Of frmNote)(Sub() notes.OpenNote())
@@ -357,7 +357,7 @@ Public Class ContactsTests
     End Sub
 
     <Fact>
-    Public Sub D1_RowEditedInTheGridKeepsItsValueAfterSaveAndRefresh()
+    Public Sub RowEditedInTheGridKeepsItsValueAfterSaveAndRefresh()
         Dim item As New TeamMemberItem
         Dim form As frmDetail = NewDetail(item)
         Part(form, "UiTeamDetail1").FirstName = "Grid"
@@ -418,7 +418,7 @@ Public Class ContactsTests
     End Class
 
     <Fact>
-    Public Sub D31_ServiceAreaOfAnAgentIsKeptAfterSaveAndReopen()
+    Public Sub ServiceAreaOfAnAgentIsKeptAfterSaveAndReopen()
         Dim area As New AreaEntity
         area.Areaname = "Riverside " & Guid.NewGuid().ToString("N").Substring(0, 6)
         Assert.True(Database.SaveEntity(area))
@@ -437,7 +437,7 @@ Public Class ContactsTests
     End Sub
 
     <Fact>
-    Public Sub D31_AreaAddedToASavedContractorOrDoorknockerIsKept()
+    Public Sub AreaAddedToASavedContractorOrDoorknockerIsKept()
         Dim area As New AreaEntity
         area.Areaname = "Hillside " & Guid.NewGuid().ToString("N").Substring(0, 6)
         Assert.True(Database.SaveEntity(area))
@@ -464,7 +464,7 @@ Public Class ContactsTests
     End Sub
 
     <Fact>
-    Public Sub D6_FieldHiddenByCustomizeStaysHiddenOnTheNextForm()
+    Public Sub FieldHiddenByCustomizeStaysHiddenOnTheNextForm()
         Dim appData As String = Environment.GetEnvironmentVariable("XDG_DATA_HOME")
         Environment.SetEnvironmentVariable("XDG_DATA_HOME", Folder)
         Try
@@ -488,7 +488,7 @@ Public Class ContactsTests
     End Sub
 
     <Fact>
-    Public Sub D28_VisitAddedForAChosenLeadIsKeptWithTheDoorknocker()
+    Public Sub VisitAddedForAChosenLeadIsKeptWithTheDoorknocker()
         Dim lead As New PropertyleadEntity
         lead.Address = Guid.NewGuid().ToString("N").Substring(0, 6) & " Elm St"
         lead.Module = PropertyModuleTypes.GetModuleName(PropertyModuleTypes.Modules.ForeclosureProperty)
@@ -514,7 +514,7 @@ Public Class ContactsTests
     End Sub
 
     <Fact>
-    Public Sub D28_VisitDialogClosedWithNoLeadChosenAddsNothing()
+    Public Sub VisitDialogClosedWithNoLeadChosenAddsNothing()
         Dim form As frmDetail = NewDetail(New DoorknockerItem)
         Answer.Dispose()
         Using New PickAnswer("Address", Nothing)
@@ -525,7 +525,7 @@ Public Class ContactsTests
     End Sub
 
     <Fact>
-    Public Sub D8_PropertiesChosenForASellerAreLinkedAndReopened()
+    Public Sub PropertiesChosenForASellerAreLinkedAndReopened()
         Dim leads As New List(Of PropertyleadEntity)
         For Each street As String In {"Oak", "Ash"}
             Dim lead As New PropertyleadEntity
@@ -574,7 +574,7 @@ Public Class ContactsTests
     End Class
 
     <Fact>
-    Public Sub D18_EmploymentAndResidenceAreSavedWithTheBuyer()
+    Public Sub EmploymentAndResidenceAreSavedWithTheBuyer()
         Dim item As New RetailBuyerItem
         Dim form As frmDetail = NewDetail(item)
         Part(form, "UiRetailBuyerDetail1").FirstName = "History"
@@ -605,7 +605,7 @@ Public Class ContactsTests
     End Function
 
     <Fact>
-    Public Sub D16_CriteriaWithANoteAreSavedWithTheBuyerAndARemovedNoteIsDeleted()
+    Public Sub CriteriaWithANoteAreSavedWithTheBuyerAndARemovedNoteIsDeleted()
         Dim item As New RehabBuyerItem
         Dim form As frmDetail = NewDetail(item)
         Part(form, "UiRehabBuyerDetail1").FirstName = "Wants"
@@ -635,7 +635,7 @@ Public Class ContactsTests
     End Sub
 
     <Fact>
-    Public Sub D19_LiensHeldByANoteBuyerAreListedAndOpen()
+    Public Sub LiensHeldByANoteBuyerAreListedAndOpen()
         Dim item As New NoteBuyerItem
         Dim form As frmDetail = NewDetail(item)
         Part(form, "UiNoteBuyerDetail1").Company = "Paper Co"
@@ -668,7 +668,7 @@ Public Class ContactsTests
     End Sub
 
     <Fact>
-    Public Sub D21_BankKeepsItsShortSaleDocumentsAndLiens()
+    Public Sub BankKeepsItsShortSaleDocumentsAndLiens()
         Dim item As New ForeclosureBankItem
         SaveBankWithDocument(item, "Short Bank", "hardship")
         Dim bank As LenderEntity = Rows(item, "Companyname", "Short Bank").Single()
@@ -685,7 +685,7 @@ Public Class ContactsTests
     End Sub
 
     <Fact>
-    Public Sub D21_ShortSaleDocumentRemovedFromABankIsDeletedOnSave()
+    Public Sub ShortSaleDocumentRemovedFromABankIsDeletedOnSave()
         Dim item As New ForeclosureBankItem
         SaveBankWithDocument(item, "Drop Bank", "payoff")
 
@@ -699,7 +699,7 @@ Public Class ContactsTests
     End Sub
 
     <Fact>
-    Public Sub D27_LeadsBroughtByABirdogAreListedOnItsPropertiesPage()
+    Public Sub LeadsBroughtByABirdogAreListedOnItsPropertiesPage()
         Dim item As New BirdogItem
         Dim form As frmDetail = NewDetail(item)
         Part(form, "UiBirdogDetail1").FirstName = "Scout"
@@ -715,7 +715,7 @@ Public Class ContactsTests
     End Sub
 
     <Fact>
-    Public Sub D24_MaterialOfASupplierIsSavedAndReopensInItsForm()
+    Public Sub MaterialOfASupplierIsSavedAndReopensInItsForm()
         Dim item As New SupplierItem
         Dim form As frmDetail = NewDetail(item)
         Part(form, "UiSupplierDetail1").FirstName = "Lumber"
@@ -734,7 +734,7 @@ Public Class ContactsTests
     End Sub
 
     <Fact>
-    Public Sub D24_PriceTypedOnANewMaterialLinkIsSavedWithTheSupplier()
+    Public Sub PriceTypedOnANewMaterialLinkIsSavedWithTheSupplier()
         Dim item As New SupplierItem
         Dim form As frmDetail = NewDetail(item)
         Part(form, "UiSupplierDetail1").FirstName = "Priced"
@@ -753,7 +753,7 @@ Public Class ContactsTests
     End Sub
 
     <Fact>
-    Public Sub D25_ContractorShowsItsRepairsAndSavesABidBackToDisk()
+    Public Sub ContractorShowsItsRepairsAndSavesABidBackToDisk()
         Dim item As New ContractorItem
         Dim form As frmDetail = NewDetail(item)
         Part(form, "UiContractorDetail1").FirstName = "Builder"
@@ -783,7 +783,7 @@ Public Class ContactsTests
     End Sub
 
     <Fact>
-    Public Sub D25_DeleteOnARepairWindowRemovesThatRepairNotTheOnePickedInTheCalendar()
+    Public Sub DeleteOnARepairWindowRemovesThatRepairNotTheOnePickedInTheCalendar()
         Dim item As New ContractorItem
         Dim form As frmDetail = NewDetail(item)
         Part(form, "UiContractorDetail1").FirstName = "Fixer"
@@ -810,7 +810,7 @@ Public Class ContactsTests
     End Sub
 
     <Fact>
-    Public Sub D17_LoanPacketWithADocumentIsSavedAndTheDocumentComesBackIdentical()
+    Public Sub LoanPacketWithADocumentIsSavedAndTheDocumentComesBackIdentical()
         Dim item As New RetailBuyerItem
         Dim form As frmDetail = NewDetail(item)
         Part(form, "UiRetailBuyerDetail1").FirstName = "Borrower"
@@ -843,7 +843,7 @@ Public Class ContactsTests
     End Sub
 
     <Fact>
-    Public Sub D17_RehabBuyerLoanPacketComesBackWhenTheBuyerIsOpenedAgain()
+    Public Sub RehabBuyerLoanPacketComesBackWhenTheBuyerIsOpenedAgain()
         Dim item As New RehabBuyerItem
         Dim name As String = "Rehab" & Guid.NewGuid().ToString("N").Substring(0, 8)
         Dim form As frmDetail = NewDetail(item)
@@ -859,7 +859,7 @@ Public Class ContactsTests
     End Sub
 
     <Fact>
-    Public Sub D8_PropertyOwnerRoundTrip()
+    Public Sub PropertyOwnerRoundTrip()
         RoundTrip(New PropertyOwnerItem, "UiSellerInformation1", "FirstName", "Firstname", Function(e) CType(e, SellerEntity).Module = "Seller Lead")
     End Sub
 

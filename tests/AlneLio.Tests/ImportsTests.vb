@@ -147,7 +147,7 @@ Public Class ImportsTests
     End Function
 
     <Fact>
-    Public Sub I1_PropertyLeadsComeWithTheirSellersAndLiens()
+    Public Sub PropertyLeadsComeWithTheirSellersAndLiens()
         Dim list As New frmPropertyLeadList
         Dim ui As uiListBase = Import(list, {"Property", "Seller1", "Lien1"},
             "Address,Asking Price,First Name,Last Name,Lien Amount,Lender Name",
@@ -177,7 +177,7 @@ Public Class ImportsTests
     End Sub
 
     <Fact>
-    Public Sub I2_SellersComeWithTheirProperties()
+    Public Sub SellersComeWithTheirProperties()
         Dim list As New frmSellerList
         Import(list, {"Property", "Seller1"}, "Address,First Name,Last Name", "7 Bay Rd,Eve,Kim", "8 Bay Rd,Fay,Lum", "9 Bay Rd,Gil,Moe")
         Assert.Contains("Kim", Listed(list, "Lastname"))
@@ -187,7 +187,7 @@ Public Class ImportsTests
     End Sub
 
     <Fact>
-    Public Sub I3_MLSPropertiesAreListedAsMLS()
+    Public Sub MLSPropertiesAreListedAsMLS()
         Dim list As New frmMLSPropertyList
         Import(list, {"Property"}, "Address,MLS Number", "1 MLS Way,M1", "2 MLS Way,M2", "3 MLS Way,M3")
         Assert.Equal({"1 MLS Way", "2 MLS Way", "3 MLS Way"}, Listed(list, "Address").Where(Function(a) a.EndsWith("MLS Way")))
@@ -195,7 +195,7 @@ Public Class ImportsTests
     End Sub
 
     <Fact>
-    Public Sub I3_MLSPropertiesImportedOnAnAgentsListingPageBelongToTheAgent()
+    Public Sub MLSPropertiesImportedOnAnAgentsListingPageBelongToTheAgent()
         Dim form As New frmAgent(New AgentEntity)
         Dim agent As AgentEntity = Part(form, "Agent")
         Import(form, {"Property"}, "Address", "1 Agent Ave", "2 Agent Ave", "3 Agent Ave")
@@ -207,7 +207,7 @@ Public Class ImportsTests
     End Sub
 
     <Fact>
-    Public Sub I4_EachInventoryKindIsListedInItsOwnList()
+    Public Sub EachInventoryKindIsListedInItsOwnList()
         Dim kinds As frmContactList() = {New frmForeclosurePropertyList, New frmRehabPropertyList, New frmRetailInventoryList,
                                          New frmWholesaleInventoryList, New frmOwnerFinanceInventoryList, New frmWorkEquityInventoryList}
         For Each list In kinds
@@ -221,14 +221,14 @@ Public Class ImportsTests
     End Sub
 
     <Fact>
-    Public Sub I5_ComparablesAreListed()
+    Public Sub ComparablesAreListed()
         Dim list As New frmComparableList
         Import(list, {"Property"}, "Address,Sales Price", "1 Comp Ct,100", "2 Comp Ct,200", "3 Comp Ct,300")
         Assert.Equal({"1 Comp Ct", "2 Comp Ct", "3 Comp Ct"}, Listed(list, "Address").Where(Function(a) a.EndsWith("Comp Ct")))
     End Sub
 
     <Fact>
-    Public Sub I5_ComparablesImportedOnAPropertyAreLinkedToIt()
+    Public Sub ComparablesImportedOnAPropertyAreLinkedToIt()
         Dim lead As New PropertyleadEntity With {.Address = "1 Subject Rd"}
         Dim form As New frmPropertyLead(lead)
         Import(form, {"Property"}, "Address", "1 Near Ct", "2 Near Ct", "3 Near Ct")
@@ -237,7 +237,7 @@ Public Class ImportsTests
     End Sub
 
     <Fact>
-    Public Sub I6_EachBuyerKindIsListedInItsOwnList()
+    Public Sub EachBuyerKindIsListedInItsOwnList()
         Dim kinds As frmContactList() = {New frmRetailList, New frmRehabBuyersList, New frmLandlordList, New frmOwnerFinanceList, New frmWorkEquityBuyersList}
         For Each list In kinds
             Import(list, {"Buyer"}, "Last Name", list.GetType().Name & " 1", list.GetType().Name & " 2", list.GetType().Name & " 3")
@@ -249,7 +249,7 @@ Public Class ImportsTests
     End Sub
 
     <Fact>
-    Public Sub I7_EachLenderKindIsListedInItsOwnList()
+    Public Sub EachLenderKindIsListedInItsOwnList()
         Dim kinds As frmContactList() = {New frmNotebuyerList, New frmHardMoneyList, New frmBankList, New frmPrivateLenderList}
         For Each list In kinds
             Import(list, {"Lender"}, "Last Name", list.GetType().Name & " 1", list.GetType().Name & " 2", list.GetType().Name & " 3")
@@ -261,21 +261,21 @@ Public Class ImportsTests
     End Sub
 
     <Fact>
-    Public Sub I7_BanksImportedOnTheBankListAreListed()
+    Public Sub BanksImportedOnTheBankListAreListed()
         Dim list As frmContactList = New AlneLio.RealEstate.Builder.ForeclosureBankItem().ListForm
         Import(list, {"Lender"}, "Last Name", "Bank I7 1", "Bank I7 2")
         Assert.Equal({"Bank I7 1", "Bank I7 2"}, Listed(list, "Lastname").Where(Function(n) n IsNot Nothing AndAlso n.StartsWith("Bank I7")))
     End Sub
 
     <Fact>
-    Public Sub I8_AgentsComeWithTheirCompanyNames()
+    Public Sub AgentsComeWithTheirCompanyNames()
         Dim list As New frmAgentList
         Import(list, {"Agent"}, "Last Name,Company Name", "Agent I8 1,Co 1", "Agent I8 2,Co 2")
         Assert.Equal({"Co 1", "Co 2"}, Listed(list, "Companyname").Where(Function(n) n IsNot Nothing AndAlso n.StartsWith("Co ")))
     End Sub
 
     <Fact>
-    Public Sub I8_OtherContactsAreListed()
+    Public Sub OtherContactsAreListed()
         Dim kinds As frmContactList() = {New frmAgentList, New frmBirdogList, New frmContractorList, New frmDoorknockerList, New frmSupplierList, New frmTeamList}
         For Each list In kinds
             Import(list, {"Agent", "Birdog", "Contractor", "Doorknocker", "Supplier", "Team"}, "Last Name",

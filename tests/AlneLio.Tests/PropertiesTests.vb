@@ -153,7 +153,7 @@ Public Class PropertiesTests
 #End Region
 
     <Fact>
-    Public Sub P13_FMVIsSquareFeetTimesTheAveragePricePerSquareFootOfTheComparables()
+    Public Sub FMVIsSquareFeetTimesTheAveragePricePerSquareFootOfTheComparables()
         Dim item As New PropertyLeadItem
         item.ListForm.Show()
         Dim form As frmDetail = Opened(AddressOf item.NewDetail)
@@ -177,7 +177,7 @@ Public Class PropertiesTests
     End Sub
 
     <Fact>
-    Public Sub B10_AreaWithEstimateRowsIsSavedAndShownAgain()
+    Public Sub AreaWithEstimateRowsIsSavedAndShownAgain()
         Dim list As New frmAreaList
         list.Show()
         Dim form As frmDetail = Opened(AddressOf list.NewEntity)
@@ -207,7 +207,7 @@ Public Class PropertiesTests
     End Sub
 
     <Fact>
-    Public Sub P16_CostEstimatesFromTheAreaCatalogueFollowTheirRule()
+    Public Sub CostEstimatesFromTheAreaCatalogueFollowTheirRule()
         Dim area As New AreaEntity
         area.Areaname = "Catalogue " & Guid.NewGuid().ToString("N").Substring(0, 6)
         area.Daysonmarket = 30
@@ -260,7 +260,7 @@ Public Class PropertiesTests
     End Function
 
     <Fact>
-    Public Sub P15_OfferTypedInTheOfferDialogIsSavedWithTheProperty()
+    Public Sub OfferTypedInTheOfferDialogIsSavedWithTheProperty()
         Dim address As String = "Offer " & Guid.NewGuid().ToString("N").Substring(0, 6)
         Dim form As frmDetail = NewLead(address)
         Answer.Dispose()
@@ -280,7 +280,7 @@ Public Class PropertiesTests
     End Sub
 
     <Fact>
-    Public Sub P18_LienIsSavedWithThePropertyAndLowersTheEquity()
+    Public Sub LienIsSavedWithThePropertyAndLowersTheEquity()
         Dim address As String = "Lien " & Guid.NewGuid().ToString("N").Substring(0, 6)
         Dim form As frmDetail = NewLead(address)
         Dim info As Object = Part(form, "UiPropertyInformation1")
@@ -299,7 +299,7 @@ Public Class PropertiesTests
     End Sub
 
     <Fact>
-    Public Sub P20_LegalDescriptionTypedInTheDialogIsSavedWithTheProperty()
+    Public Sub LegalDescriptionTypedInTheDialogIsSavedWithTheProperty()
         Dim address As String = "Legal " & Guid.NewGuid().ToString("N").Substring(0, 6)
         Dim form As frmDetail = NewLead(address)
         Answer.Dispose()
@@ -330,7 +330,7 @@ Public Class PropertiesTests
     End Sub
 
     <Fact>
-    Public Sub P11_OwnerChosenForThePropertyIsLinkedToIt()
+    Public Sub OwnerChosenForThePropertyIsLinkedToIt()
         Dim seller As New SellerEntity
         seller.Firstname = "Owner " & Guid.NewGuid().ToString("N").Substring(0, 6)
         Assert.True(Database.SaveEntity(seller))
@@ -348,7 +348,7 @@ Public Class PropertiesTests
     End Sub
 
     <Fact>
-    Public Sub P11_OwnerMadeWithNewOnTheOwnersPageIsLinkedToIt()
+    Public Sub OwnerMadeWithNewOnTheOwnersPageIsLinkedToIt()
         Dim address As String = "New owner " & Guid.NewGuid().ToString("N").Substring(0, 6)
         Dim form As frmDetail = NewLead(address)
         Dim owner As frmDetail = Opened(Sub() Part(form, "itmSellerNew").PerformClick())
@@ -359,7 +359,7 @@ Public Class PropertiesTests
     End Sub
 
     <Fact>
-    Public Sub P3_LienNewOnAForeclosureLeadOpensTheLienAndIsSaved()
+    Public Sub LienNewOnAForeclosureLeadOpensTheLienAndIsSaved()
         Dim address As String = "FC lien " & Guid.NewGuid().ToString("N").Substring(0, 6)
         Dim item As New ForeclosureLeadItem
         item.ListForm.Show()
@@ -376,7 +376,7 @@ Public Class PropertiesTests
     End Sub
 
     <Fact>
-    Public Sub P12_ComparablesChosenInTheSearchAreLinkedToTheProperty()
+    Public Sub ComparablesChosenInTheSearchAreLinkedToTheProperty()
         Dim ids As New List(Of String)
         For Each size As Integer In {900, 1000}
             Dim comp As New ComparablepropertyEntity
@@ -399,7 +399,7 @@ Public Class PropertiesTests
     End Sub
 
     <Fact>
-    Public Sub P12_SearchInTheComparablesDialogListsTheComparablesOfTheBedsAndPriceTyped()
+    Public Sub SearchInTheComparablesDialogListsTheComparablesOfTheBedsAndPriceTyped()
         Dim ids As New List(Of String)
         For Each beds As Integer In {3, 2}
             Dim comp As New ComparablepropertyEntity
@@ -428,7 +428,7 @@ Public Class PropertiesTests
     End Sub
 
     <Fact>
-    Public Sub P17_RepairTypedOnTheRehabPropertyIsSavedWithIt()
+    Public Sub RepairTypedOnTheRehabPropertyIsSavedWithIt()
         Dim item As New RehabInventoryItem
         item.ListForm.Show()
         Dim form As frmDetail = Opened(AddressOf item.NewDetail)
@@ -458,47 +458,47 @@ Public Class PropertiesTests
     End Sub
 
     <Fact>
-    Public Sub P1_PropertyLeadRoundTrip()
+    Public Sub PropertyLeadRoundTrip()
         RoundTrip(New PropertyLeadItem, GetType(frmPropertyLead), OfModule(PropertyModuleTypes.Modules.PropertyLead))
     End Sub
 
     <Fact>
-    Public Sub P2_MLSPropertyRoundTrip()
+    Public Sub MLSPropertyRoundTrip()
         RoundTrip(New MLSPropertyItem, GetType(frmMLSProperty), OfModule(PropertyModuleTypes.Modules.MLSProperty))
     End Sub
 
     <Fact>
-    Public Sub P3_ForeclosureLeadRoundTrip()
+    Public Sub ForeclosureLeadRoundTrip()
         RoundTrip(New ForeclosureLeadItem, GetType(frmForeclosureProperty), OfModule(PropertyModuleTypes.Modules.ForeclosureProperty))
     End Sub
 
     <Fact>
-    Public Sub P4_RetailInventoryRoundTrip()
+    Public Sub RetailInventoryRoundTrip()
         RoundTrip(New RetailInventoryItem, GetType(frmRetailProperty), OfModule(PropertyModuleTypes.Modules.RetailInventory))
     End Sub
 
     <Fact>
-    Public Sub P5_WholesaleInventoryRoundTrip()
+    Public Sub WholesaleInventoryRoundTrip()
         RoundTrip(New WholesaleInventoryItem, GetType(frmWholesaleProperty), OfModule(PropertyModuleTypes.Modules.WholesaleInventory))
     End Sub
 
     <Fact>
-    Public Sub P6_RehabInventoryRoundTrip()
+    Public Sub RehabInventoryRoundTrip()
         RoundTrip(New RehabInventoryItem, GetType(frmRehabProperty), OfModule(PropertyModuleTypes.Modules.RehabProperty))
     End Sub
 
     <Fact>
-    Public Sub P7_OwnerFinanceInventoryRoundTrip()
+    Public Sub OwnerFinanceInventoryRoundTrip()
         RoundTrip(New OwnerFinanceInventoryItem, GetType(frmOwnerFinanceProperty), OfModule(PropertyModuleTypes.Modules.OwnerFinanceProperty))
     End Sub
 
     <Fact>
-    Public Sub P8_WorkEquityInventoryRoundTrip()
+    Public Sub WorkEquityInventoryRoundTrip()
         RoundTrip(New WorkEquityInventoryItem, GetType(frmWorkEquityProperty), OfModule(PropertyModuleTypes.Modules.WorkEquityProperty))
     End Sub
 
     <Fact>
-    Public Sub P9_ComparableRoundTrip()
+    Public Sub ComparableRoundTrip()
         RoundTrip(New PropertyComparableItem, GetType(frmComparable), Function(e) TypeOf e Is ComparablepropertyEntity)
     End Sub
 
@@ -518,7 +518,7 @@ Public Class PropertiesTests
     End Sub
 
     <Fact>
-    Public Sub P8_AreaPickedOnASavedWorkEquityPropertyReplacesItsAreaAndRenamesNone()
+    Public Sub AreaPickedOnASavedWorkEquityPropertyReplacesItsAreaAndRenamesNone()
         Dim areas As AreaEntity() = TwoAreas()
         Dim lead As New PropertyleadEntity With {.Address = "Area " & areas(0).Areaname, .Area = areas(0).Areaid,
                                                  .Module = PropertyModuleTypes.GetModuleName(PropertyModuleTypes.Modules.WorkEquityProperty)}
@@ -540,7 +540,7 @@ Public Class PropertiesTests
     End Sub
 
     <Fact>
-    Public Sub P9_AreaPickedOnANewComparableIsSavedWithIt()
+    Public Sub AreaPickedOnANewComparableIsSavedWithIt()
         Dim area As AreaEntity = TwoAreas()(0)
         Dim item As New PropertyComparableItem
         item.ListForm.Show()
@@ -590,7 +590,7 @@ Public Class PropertiesTests
     End Class
 
     <Fact>
-    Public Sub P10_PropertyEditedInTheGridKeepsItsValueAndIsExported()
+    Public Sub PropertyEditedInTheGridKeepsItsValueAndIsExported()
         Dim item As New PropertyLeadItem
         Dim address As String = "Grid " & Guid.NewGuid().ToString("N").Substring(0, 6)
         Dim form As frmDetail = NewLead(address)
@@ -615,7 +615,7 @@ Public Class PropertiesTests
     End Sub
 
     <Fact>
-    Public Sub C3_LeadListShowsTheBathsOfASavedLead()
+    Public Sub LeadListShowsTheBathsOfASavedLead()
         Dim item As New PropertyLeadItem
         Dim address As String = "Baths " & Guid.NewGuid().ToString("N").Substring(0, 6)
         CObj(NewLead(address)).Save()
@@ -642,7 +642,7 @@ Public Class PropertiesTests
     End Sub
 
     <Fact>
-    Public Sub P14_PicturesLoadedOnThePropertyAreSavedAndBrowsedAfterReopen()
+    Public Sub PicturesLoadedOnThePropertyAreSavedAndBrowsedAfterReopen()
         Dim address As String = "Pictures " & Guid.NewGuid().ToString("N").Substring(0, 6)
         Dim form As frmDetail = NewLead(address)
         Answer.Dispose()
@@ -664,7 +664,7 @@ Public Class PropertiesTests
     End Sub
 
     <Fact>
-    Public Sub P14_DeleteRemovesThePictureOnDisplay()
+    Public Sub DeleteRemovesThePictureOnDisplay()
         Dim address As String = "Picture delete " & Guid.NewGuid().ToString("N").Substring(0, 6)
         Dim form As frmDetail = NewLead(address)
         Answer.Dispose()
@@ -679,7 +679,7 @@ Public Class PropertiesTests
     End Sub
 
     <Fact>
-    Public Sub P19_ForeclosureLienKeepsItsAuctionAndShortSaleData()
+    Public Sub ForeclosureLienKeepsItsAuctionAndShortSaleData()
         Dim item As New ForeclosureBankItem
         item.ListForm.Show()
         Dim bankForm As frmDetail = Opened(AddressOf item.NewDetail)

@@ -87,7 +87,7 @@ Public Class ReminderTests
 #End Region
 
     <Fact>
-    Public Sub C2_ReminderForTwoSellersShowsOnBothAndInTheCalendarUntilDeletedThere()
+    Public Sub ReminderForTwoSellersShowsOnBothAndInTheCalendarUntilDeletedThere()
         Dim a As SellerEntity = NewSeller("Ann", "Reminded"), b As SellerEntity = NewSeller("Bob", "Reminded")
         NewSeller("Cid", "Other")
         Dim picked As New EntityCollection(New FactoryClasses.SellerEntityFactory)
@@ -141,7 +141,7 @@ Public Class ReminderTests
     End Sub
 
     <Fact>
-    Public Sub C6_C7_CampaignOfTwoLettersSchedulesThemOnTheStartDateAnd14DaysLater()
+    Public Sub CampaignOfTwoLettersSchedulesThemOnTheStartDateAnd14DaysLater()
         Dim intro As New LettertemplateEntity With {.Name = "Intro " & Guid.NewGuid().ToString("N")}
         Dim follow As New LettertemplateEntity With {.Name = "Follow " & Guid.NewGuid().ToString("N")}
         Assert.True(Database.SaveEntity(intro)) : Assert.True(Database.SaveEntity(follow))
@@ -210,7 +210,7 @@ Public Class ReminderTests
 
 
     <Fact>
-    Public Sub C6_RemoveWithTwoLettersSelectedRemovesJustThoseTwo()
+    Public Sub RemoveWithTwoLettersSelectedRemovesJustThoseTwo()
         Dim names As New List(Of String)
         For i As Integer = 1 To 3
             Dim template As New LettertemplateEntity With {.Name = "Letter" & i & " " & Guid.NewGuid().ToString("N")}
@@ -235,7 +235,7 @@ Public Class ReminderTests
     End Sub
 
     <Fact>
-    Public Sub C5_C8_LetterForTwoSellersIsPrintedMergedAndARemovedRecipientStaysRemoved()
+    Public Sub LetterForTwoSellersIsPrintedMergedAndARemovedRecipientStaysRemoved()
         Dim letter As New LettertemplateEntity With {.Name = "Letter " & Guid.NewGuid().ToString("N")}
         Assert.True(Database.SaveEntity(letter))
         Dim body As New TXTextControl.TextControl
@@ -293,7 +293,7 @@ Public Class ReminderTests
 
 
     <Fact>
-    Public Sub C6_LetterRemovedAndBroughtBackByRefreshIsKeptOnSave()
+    Public Sub LetterRemovedAndBroughtBackByRefreshIsKeptOnSave()
         Dim campaign As New MailcampaignEntity With {.Name = "Refresh " & Guid.NewGuid().ToString("N").Substring(0, 6)}
         For Each days As Integer In {0, 14}
             Dim template As New LettertemplateEntity With {.Name = "Day " & days & " " & Guid.NewGuid().ToString("N")}
@@ -341,7 +341,7 @@ Public Class ReminderTests
     End Function
 
     <Fact>
-    Public Sub B6_SellerSearchByNameAndOwnedPropertyPriceListsTheTwoMatches()
+    Public Sub SellerSearchByNameAndOwnedPropertyPriceListsTheTwoMatches()
         Dim last As String = "Own" & Guid.NewGuid().ToString("N").Substring(0, 8)
         Dim expected As New List(Of String)
         For Each price As Decimal In {50000D, 120000D, 180000D, 400000D}
@@ -371,7 +371,7 @@ Public Class ReminderTests
     End Sub
 
     <Fact>
-    Public Sub B7_BuyerSearchByPriceRangeListsTheTwoMatches()
+    Public Sub BuyerSearchByPriceRangeListsTheTwoMatches()
         Dim expected As New List(Of String)
         For Each price As Decimal In {10001D, 20002D, 30003D, 40004D, 50005D}
             Dim buyer As New BuyerEntity With {.Firstname = "B" & price, .Pricerange = price, .Discriminator = 0}
@@ -386,7 +386,7 @@ Public Class ReminderTests
     End Sub
 
     <Fact>
-    Public Sub B7_LandlordSearchByFundingTypeAloneListsTheMatch()
+    Public Sub LandlordSearchByFundingTypeAloneListsTheMatch()
         Dim funding As String = "Fund" & Guid.NewGuid().ToString("N").Substring(0, 8)
         Dim landlord As New BuyerEntity With {.Firstname = "Landlord", .Fundingtype = funding, .Discriminator = 2}
         Assert.True(Database.SaveEntity(landlord))
@@ -402,7 +402,7 @@ Public Class ReminderTests
     End Sub
 
     <Fact>
-    Public Sub B8_LenderSearchByLoanAmountAndPaymentTypeListsTheTwoMatches()
+    Public Sub LenderSearchByLoanAmountAndPaymentTypeListsTheTwoMatches()
         Dim expected As New List(Of String)
         For Each range As Decimal() In {({1D, 10D}), ({5D, 777777D}), ({777777D, 900000D}), ({800000D, 900000D}), ({1D, 900000D})}
             Dim lender As New LenderEntity With {.Firstname = "L" & range(0), .Minloanamount = range(0), .Maxloanamount = range(1), .Discriminator = 0}
@@ -418,7 +418,7 @@ Public Class ReminderTests
     End Sub
 
     <Fact>
-    Public Sub B8_LenderSearchByPaymentTypeAloneListsTheLendersOfThatType()
+    Public Sub LenderSearchByPaymentTypeAloneListsTheLendersOfThatType()
         Dim lender As New LenderEntity With {.Firstname = "LP", .Paymenttype = "Amoritized", .Discriminator = 0}
         Assert.True(Database.SaveEntity(lender))
         Dim found As List(Of IEntity2) = Search(Of dlgLenderSearch)(New frmLenderSearch, Sub(d) d.PaymentType = "Amoritized")
@@ -427,7 +427,7 @@ Public Class ReminderTests
     End Sub
 
     <Fact>
-    Public Sub B8_LenderSearchByAreaAloneLeavesTheLoanAmountEmptyAndItsMenusOpenTheirLists()
+    Public Sub LenderSearchByAreaAloneLeavesTheLoanAmountEmptyAndItsMenusOpenTheirLists()
         Dim area As String = "Area" & Guid.NewGuid().ToString("N").Substring(0, 8)
         Dim lender As New LenderEntity With {.Firstname = "LA", .Lendingarea = area, .Discriminator = 0}
         Assert.True(Database.SaveEntity(lender))
@@ -444,7 +444,7 @@ Public Class ReminderTests
     End Sub
 
     <Fact>
-    Public Sub B9_PropertySearchListsTheTwoMatchesOfTheTickedKinds()
+    Public Sub PropertySearchListsTheTwoMatchesOfTheTickedKinds()
         Dim expected As New List(Of String) From {Lead(611111D, PropertyModuleTypes.Modules.Property).Propertyleadid, Lead(622222D, PropertyModuleTypes.Modules.Rehab).Propertyleadid}
         Lead(633333D, PropertyModuleTypes.Modules.MLS)
         Lead(10D, PropertyModuleTypes.Modules.Property)
@@ -459,7 +459,7 @@ Public Class ReminderTests
 
 
     <Fact>
-    Public Sub C3_C1_ReminderOnTwoPropertiesAndRemoveOnBothDeletesOnlyTheLinks()
+    Public Sub ReminderOnTwoPropertiesAndRemoveOnBothDeletesOnlyTheLinks()
         Dim one As PropertyleadEntity = Lead(1D, PropertyModuleTypes.Modules.Property), two As PropertyleadEntity = Lead(2D, PropertyModuleTypes.Modules.Property)
         Dim picked As New EntityCollection(New FactoryClasses.PropertyleadEntityFactory)
         picked.Add(one) : picked.Add(two)
@@ -494,7 +494,7 @@ Public Class ReminderTests
 
 
     <Fact>
-    Public Sub C4_ReminderAddedOnASellersPageIsSavedWithTheSellerAndPreviewed()
+    Public Sub ReminderAddedOnASellersPageIsSavedWithTheSellerAndPreviewed()
         Dim seller As SellerEntity = NewSeller("Gus", "Page")
         Dim form As Form = ContactFactory.GetDetailForm(seller)
         AnswerReminder("Page reminder")
@@ -508,7 +508,7 @@ Public Class ReminderTests
     End Sub
 
     <Fact>
-    Public Sub C4_ReminderEditedOnARetailBuyersPageIsSavedWithTheBuyer()
+    Public Sub ReminderEditedOnARetailBuyersPageIsSavedWithTheBuyer()
         Dim buyer As New BuyerEntity With {.Firstname = "Rita", .Lastname = "Page", .Discriminator = 0}
         Assert.True(Database.SaveEntity(buyer))
         Dim form As Form = ContactFactory.GetDetailForm(buyer)

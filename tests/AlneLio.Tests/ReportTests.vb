@@ -159,7 +159,7 @@ Public Class ReportTests
     End Class
 
     <Fact>
-    Public Sub R1_ReportIsSavedListedReopenedAndDeletedWithItsLayoutFile()
+    Public Sub ReportIsSavedListedReopenedAndDeletedWithItsLayoutFile()
         Dim item As New SellerReportItem
         Dim form As frmReport = DesignReport(item, "SellerStatus", "Sellingreason")
         Dim report As ReportEntity = Part(form, "ReportItem")
@@ -181,7 +181,7 @@ Public Class ReportTests
     End Sub
 
     <Fact>
-    Public Sub R1_ReportDeletedFromItsListLeavesNoLayoutFile()
+    Public Sub ReportDeletedFromItsListLeavesNoLayoutFile()
         Dim item As New PropertyReportItem
         Dim report As ReportEntity = Part(DesignReport(item, "Status", "Askingprice"), "ReportItem")
         Dim layoutFile As String = Folder & Trim(report.Reportid) & ".repx"
@@ -195,7 +195,7 @@ Public Class ReportTests
     End Sub
 
     <Fact>
-    Public Sub R2_ReportOnSelectedSellersPreviewsExactlyThoseSellers()
+    Public Sub ReportOnSelectedSellersPreviewsExactlyThoseSellers()
         Dim sellers As List(Of SellerEntity) = NewSellers(4)
         Dim report As ReportEntity = Part(DesignReport(New SellerReportItem, "SellerStatus", "Sellingreason"), "ReportItem")
         Answer.Pick = report
@@ -212,7 +212,7 @@ Public Class ReportTests
     End Sub
 
     <Fact>
-    Public Sub R2_ReportOnASelectedPropertyWithTwoOwnersListsItOnce()
+    Public Sub ReportOnASelectedPropertyWithTwoOwnersListsItOnce()
         Dim lead As New PropertyleadEntity With {.Address = "9 Oak St", .Module = PropertyModuleTypes.GetModuleName(PropertyModuleTypes.Modules.PropertyLead)}
         Assert.True(Database.SaveEntity(lead))
         For Each seller As SellerEntity In NewSellers(2)
@@ -227,7 +227,7 @@ Public Class ReportTests
     End Sub
 
     <Fact>
-    Public Sub R2_ReportWithoutItsLayoutFileShowsTheErrorAndNoPreview()
+    Public Sub ReportWithoutItsLayoutFileShowsTheErrorAndNoPreview()
         Dim seller As SellerEntity = NewSellers(1)(0)
         Dim report As New SellerReportEntity With {.Name = "No file"}
         Assert.True(Database.SaveEntity(report))
@@ -242,7 +242,7 @@ Public Class ReportTests
     End Sub
 
     <Fact>
-    Public Sub R3_ChartIsSavedRestoredAndDeletedWithItsLayoutInOneFolder()
+    Public Sub ChartIsSavedRestoredAndDeletedWithItsLayoutInOneFolder()
         Dim item As New SellerChartItem
         Dim form As frmChart = DesignChart(item, "Seller City", "Seller Zip Code")
         Dim chart As ChartEntity = Part(form, "chart")
@@ -266,7 +266,7 @@ Public Class ReportTests
     End Sub
 
     <Fact>
-    Public Sub R3_LenderChartListListsLenderChartsOnly()
+    Public Sub LenderChartListListsLenderChartsOnly()
         Dim lender As New LenderChartEntity With {.Name = "Lender chart"}
         Dim seller As New SellerChartEntity With {.Name = "Seller chart"}
         Assert.True(Database.SaveEntity(lender))
@@ -280,7 +280,7 @@ Public Class ReportTests
     End Sub
 
     <Fact>
-    Public Sub R4_ChartOfSelectedPropertiesHasOnePointPerProperty()
+    Public Sub ChartOfSelectedPropertiesHasOnePointPerProperty()
         Dim leads As New List(Of PropertyleadEntity)
         For Each price As Decimal In {120000D, 360000D, 240000D, 90000D}
             leads.Add(New PropertyleadEntity With {.City = "C" & price, .Askingprice = price, .Module = PropertyModuleTypes.GetModuleName(PropertyModuleTypes.Modules.PropertyLead)})
@@ -301,7 +301,7 @@ Public Class ReportTests
     End Sub
 
     <Fact>
-    Public Sub R5_ChartExportsWriteFilesThatHoldTheChart()
+    Public Sub ChartExportsWriteFilesThatHoldTheChart()
         Dim form As frmChart = DesignChart(New PropertyChartItem, "Property City", "Asking Price")
         Dim name As String = Path.Combine(Folder, "export")
         For Each export As String In {"PDF", "Excel", "HTML", "MHT"}

@@ -118,7 +118,7 @@ Public Class ScriptTests
     End Class
 
     <Fact>
-    Public Sub S1_SavedScriptIsListedInItsOwnKindAndOpensInTheScriptWindow()
+    Public Sub SavedScriptIsListedInItsOwnKindAndOpensInTheScriptWindow()
         Dim name As String = "S1 " & Guid.NewGuid().ToString("N").Substring(0, 8)
         Dim form As frmScript = NewScript(New HardMoneyScriptItem)
         Assert.Equal("Hardmoney Lender", CType(Part(form, "RibbonPageGroup1"), DevExpress.XtraBars.Ribbon.RibbonPageGroup).Text)
@@ -134,7 +134,7 @@ Public Class ScriptTests
     End Sub
 
     <Fact>
-    Public Sub S2_ScriptIsNamedAndReopensWithItsFieldsWhereTheUserPutThem()
+    Public Sub ScriptIsNamedAndReopensWithItsFieldsWhereTheUserPutThem()
         Dim name As String = "S2 " & Guid.NewGuid().ToString("N").Substring(0, 8)
         Dim item As New SellerScriptItem
         Dim form As frmScript = NewScript(item)
@@ -159,7 +159,7 @@ Public Class ScriptTests
     End Sub
 
     <Fact>
-    Public Sub S6_DeletedScriptLeavesTheListAndItsLayoutFile()
+    Public Sub DeletedScriptLeavesTheListAndItsLayoutFile()
         Dim name As String = "S6 " & Guid.NewGuid().ToString("N").Substring(0, 8)
         Dim item As New RetailBuyerScriptItem
         Dim form As frmScript = NewScript(item)
@@ -195,7 +195,7 @@ Public Class ScriptTests
     End Function
 
     <Fact>
-    Public Sub S3_SellerScriptSavesSellerWithPropertyLeadAndRefreshMakesTheNext()
+    Public Sub SellerScriptSavesSellerWithPropertyLeadAndRefreshMakesTheNext()
         Dim stamp As String = TwoCallers(New SellerScriptItem, Sub(f, s)
                                                                    Type(f, "PropertyAddress", "1 Main " & s)
                                                                    Type(f, "LienLoanType1", "First")
@@ -218,7 +218,7 @@ Public Class ScriptTests
     End Sub
 
     <Fact>
-    Public Sub S4_RetailBuyerScriptSavesTwoRetailBuyers()
+    Public Sub RetailBuyerScriptSavesTwoRetailBuyers()
         Dim stamp As String = TwoCallers(New RetailBuyerScriptItem, Nothing)
         For Each name As String In {"A" & stamp, "B" & stamp}
             Dim buyer As BuyerEntity = Listed(New RetailBuyerItem().ListForm, "Firstname", name).Single()
@@ -227,7 +227,7 @@ Public Class ScriptTests
     End Sub
 
     <Fact>
-    Public Sub S5_HardMoneyScriptSavesTwoHardMoneyLenders()
+    Public Sub HardMoneyScriptSavesTwoHardMoneyLenders()
         Dim stamp As String = TwoCallers(New HardMoneyScriptItem, Sub(f, s)
                                                                       Type(f, "LenderCity", "Austin")
                                                                       Type(f, "LenderState", "TX")

@@ -158,7 +158,7 @@ Public Class TemplatesTests
 #End Region
 
     <Fact>
-    Public Sub T1_BuyingTemplateSavesListsAndReopensWithItsField()
+    Public Sub BuyingTemplateSavesListsAndReopensWithItsField()
         Dim item As New BuyingTemplateItem
         item.ListForm.Show()
         Dim ui As uiListBase = Part(item.ListForm, "uiList")
@@ -176,7 +176,7 @@ Public Class TemplatesTests
     End Sub
 
     <Fact>
-    Public Sub T2_SellingTemplateOffersTheSellingFields()
+    Public Sub SellingTemplateOffersTheSellingFields()
         Dim item As New SellingTemplateItem
         Dim form As frmTemplate = NewTemplate(item)
         Assert.Equal("Selling Template", form.Text)
@@ -190,14 +190,14 @@ Public Class TemplatesTests
     End Sub
 
     <Fact>
-    Public Sub T3_ShortSaleTemplateOffersTheLienFields()
+    Public Sub ShortSaleTemplateOffersTheLienFields()
         Dim form As frmTemplate = NewTemplate(New ShortSaleTemplateItem)
         Dim tree As DevExpress.XtraTreeList.TreeList = CType(Part(form, "UiMergeFieldTreeList1"), uiMergeFieldTreeList).FieldTree
         Assert.Equal({"Lien Fields", "Offer Fields", "Property Fields", "Seller Fields", "User Fields"}, tree.Nodes.Cast(Of TreeNode)().Select(Function(n) n.Text).ToArray())
     End Sub
 
     <Fact>
-    Public Sub T4_LetterListHoldsOnlyLetterTemplates()
+    Public Sub LetterListHoldsOnlyLetterTemplates()
         SaveTemplate(New BuyingTemplateItem, "Not a letter", "Offer")
         Dim item As New LetterTemplateItem
         Dim doc As TemplateEntity = SaveTemplate(item, "Welcome", "Dear ", "<<Full Name>>")
@@ -211,7 +211,7 @@ Public Class TemplatesTests
     End Sub
 
     <Fact>
-    Public Sub T5_EnvelopeTemplateIsDeletedWithItsFile()
+    Public Sub EnvelopeTemplateIsDeletedWithItsFile()
         Dim item As New EnvelopeTemplateItem
         Dim doc As TemplateEntity = SaveTemplate(item, "Window envelope", "<<Address>>")
         Assert.True(File.Exists(Folder & doc.Templateid))
@@ -227,7 +227,7 @@ Public Class TemplatesTests
     End Sub
 
     <Fact>
-    Public Sub T6_EditedTemplateKeepsBoldAndWritesPdf()
+    Public Sub EditedTemplateKeepsBoldAndWritesPdf()
         Dim form As frmTemplate = NewTemplate(New LetterTemplateItem)
         Dim body As TXTextControl.TextControl = Editor(form)
         body.Selection.Text = "Dear "
@@ -258,7 +258,7 @@ Public Class TemplatesTests
     End Sub
 
     <Fact>
-    Public Sub T6_ChangeAllToACaseOnlyCorrectionChangesEachCopyOnce()
+    Public Sub ChangeAllToACaseOnlyCorrectionChangesEachCopyOnce()
         Dim form As frmTemplate = NewTemplate(New LetterTemplateItem)
         Editor(form).Selection.Text = "Ask about my iphone and your iphone"
         Answer = Sub(dialog As Form)
@@ -272,7 +272,7 @@ Public Class TemplatesTests
     End Sub
 
     <Fact>
-    Public Sub T7_LettersArePrintedForTheSelectedSellers()
+    Public Sub LettersArePrintedForTheSelectedSellers()
         Dim template As TemplateEntity = SaveTemplate(New LetterTemplateItem, "Offer letter", "Dear ", "<<Full Name>>", ", ", "<<Address>>")
         NewSeller("Ann", "Lee", "1 Elm St")
         NewSeller("Bob", "Ray", "2 Oak Ave")
@@ -292,7 +292,7 @@ Public Class TemplatesTests
     End Sub
 
     <Fact>
-    Public Sub T8_EnvelopesArePrintedFromEnvelopeTemplatesOnly()
+    Public Sub EnvelopesArePrintedFromEnvelopeTemplatesOnly()
         SaveTemplate(New LetterTemplateItem, "Letter, not envelope", "<<Address>>")
         SaveTemplate(New EnvelopeTemplateItem, "Plain envelope", "<<Full Name>>", vbCrLf, "<<Address>>")
         NewSeller("Cy", "Moe", "3 Pine Rd")
@@ -308,7 +308,7 @@ Public Class TemplatesTests
     End Sub
 
     <Fact>
-    Public Sub T9_PurchaseFormHoldsThePropertyAddressAndPrice()
+    Public Sub PurchaseFormHoldsThePropertyAddressAndPrice()
         Dim template As TemplateEntity = SaveTemplate(New BuyingTemplateItem, "Purchase form", "<<Property Address>>", " for ", "<<Property AskingPrice>>")
         Dim lead As New PropertyleadEntity
         lead.Address = "9 Hill Rd"
@@ -323,7 +323,7 @@ Public Class TemplatesTests
     End Sub
 
     <Fact>
-    Public Sub T11_ShortSaleFormMergesTheLienIntoAShortSaleTemplate()
+    Public Sub ShortSaleFormMergesTheLienIntoAShortSaleTemplate()
         Dim template As TemplateEntity = SaveTemplate(New ShortSaleTemplateItem, "Payoff request", "<<Lien Amount>>", " case ", "<<Attorney CaseNumber>>")
         Dim lien As New LienEntity
         lien.Lienamount = 95000D
@@ -337,7 +337,7 @@ Public Class TemplatesTests
     End Sub
 
     <Fact>
-    Public Sub T12_NoteKeepsItsFormattedText()
+    Public Sub NoteKeepsItsFormattedText()
         Dim notes As New uiNotes
         notes.NewNote()
         Dim form As frmNote = Application.OpenForms.OfType(Of frmNote)().Last()
@@ -358,7 +358,7 @@ Public Class TemplatesTests
     End Sub
 
     <Fact>
-    Public Sub T13_StatisticsCountTheDocument()
+    Public Sub StatisticsCountTheDocument()
         Dim body As New TXTextControl.TextControl
         body.CreateControl()
         body.Selection.Text = "One two  three" & vbCrLf & "four"
