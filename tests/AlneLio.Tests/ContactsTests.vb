@@ -10,7 +10,7 @@ Imports AlneLio.RealEstate.Data.EntityClasses
 Imports AlneLio.RealEstate.Data.HelperClasses
 
 ''' <summary>
-''' The contact jobs (D1-D31) as the main menu runs them: the menu item's list form, New/Open on its
+''' The contact jobs as the main menu runs them: the menu item's list form, New/Open on its
 ''' list control, the detail form's fields and Save, the list's Save, on one file made by SetupDatabase.
 ''' </summary>
 <Collection("Database")>

@@ -98,7 +98,7 @@ Public Class DataLayerTests
 
     <Fact>
     Public Sub SupplierSearchFiltersOnTheSuppliersCityAndState()
-        ' D30: the Supplier list's Search, by city and state.
+        ' The Supplier list's Search, by city and state.
         For Each place In {"Austin TX", "Boston MA"}
             Dim supplier As New SupplierEntity
             supplier.City = place.Split(" "c)(0)

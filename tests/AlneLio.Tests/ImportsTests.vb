@@ -9,7 +9,7 @@ Imports AlneLio.RealEstate.Data.EntityClasses
 Imports AlneLio.RealEstate.Data.HelperClasses
 
 ''' <summary>
-''' The import jobs (I1-I8) as a user runs them: Import on a list form opens the wizard, the file is
+''' The import jobs as a user runs them: Import on a list form opens the wizard, the file is
 ''' picked, its columns are mapped on the named pages and imported, Finished saves; then the list and
 ''' a fresh load from the file made by SetupDatabase are checked.
 ''' </summary>

@@ -9,7 +9,7 @@ Imports AlneLio.RealEstate.Data.EntityClasses
 Imports AlneLio.RealEstate.Data.HelperClasses
 
 ''' <summary>
-''' The property jobs (P1-P23) and areas (B10) as the main menu runs them: the menu item's list form,
+''' The property jobs and areas as the main menu runs them: the menu item's list form,
 ''' New/Open on its list control, the detail form's fields and Save, on one file made by SetupDatabase.
 ''' </summary>
 <Collection("Database")>

@@ -7,7 +7,7 @@ Imports AlneLio.RealEstate.Data.EntityClasses
 Imports AlneLio.RealEstate.Data.HelperClasses
 
 ''' <summary>
-''' The reminder, letter and search jobs (C1-C8, B6-B9) through the classes the list and search
+''' The reminder, letter and search jobs through the classes the list and search
 ''' windows call, on one file made by SetupDatabase.
 ''' </summary>
 <Collection("Database")>
@@ -105,7 +105,7 @@ Public Class ReminderTests
             Assert.Equal("Call back", ReminderBuilder.GetContactReminders(seller).Single().Subject)
         Next
 
-        ' C1: the Reminders window shows it on its date with both sellers; Open edits it, and Delete
+        ' The Reminders window shows it on its date with both sellers; Open edits it, and Delete
         ' and Save remove it from both.
         Dim window As New frmSchedule
         Dim calendar As uiSchedule = Part(window, "UiReminder1")
@@ -146,7 +146,7 @@ Public Class ReminderTests
         Dim follow As New LettertemplateEntity With {.Name = "Follow " & Guid.NewGuid().ToString("N")}
         Assert.True(Database.SaveEntity(intro)) : Assert.True(Database.SaveEntity(follow))
 
-        ' C6: New on the Mail Campaigns list, Letter Add picks both templates, the second is set
+        ' New on the Mail Campaigns list, Letter Add picks both templates, the second is set
         ' to day 14, Save.
         Dim list As uiListBase = Part(New frmMailCampaignList, "uiList")
         list.NewEntity()
@@ -175,7 +175,7 @@ Public Class ReminderTests
         Assert.Equal("Spring", reopened.Name)
         Assert.Equal({0, 14}, reopened.Mailcampaignletter.Select(Function(l) l.Maildays).OrderBy(Function(x) x))
 
-        ' C7: the campaign applied to a seller from a chosen date schedules both letters.
+        ' The campaign applied to a seller from a chosen date schedules both letters.
         Dim seller As SellerEntity = NewSeller("Dee", "Campaign")
         Dim start As Date = Date.Today.AddDays(5)
         Answer.Fill(Of dlgMailCampaignSelection)(Sub(d)
@@ -196,7 +196,7 @@ Public Class ReminderTests
         Assert.Equal({intro.Templateid, follow.Templateid}, mine.Select(Function(l) l.Lettertemplate))
         Assert.All(mine, Sub(l) Assert.Equal(seller.Contactid, l.Letterrecipient.Single().Contact))
 
-        ' C8: Delete Campaign on one of its letters removes both letters from the window and the file.
+        ' Delete Campaign on one of its letters removes both letters from the window and the file.
         Dim window2 As New frmMailingSchedule
         Dim calendar As uiMailShedule = Part(window2, "UiMailShedule1")
         SelectAppointment(calendar, calendar.LetterSchedule.Single(Function(l) l.Letterscheduleid = mine(0).Letterscheduleid))
@@ -245,7 +245,7 @@ Public Class ReminderTests
         Dim a As SellerEntity = NewSeller("Eve", "Letter"), b As SellerEntity = NewSeller("Fay", "Letter")
         Dim due As Date = Date.Today.AddDays(2)
 
-        ' C5: Schedule > Letter on the two sellers, with the template and date picked.
+        ' Schedule > Letter on the two sellers, with the template and date picked.
         Answer.Fill(Of dlgLetterSelection)(Sub(d)
                                                Dim rows As IEnumerable = CType(Part(Part(d, "GridControl1"), "DataSource"), IEnumerable)
                                                SelectRows(Part(d, "GridControl1"), rows.Cast(Of TemplateEntity)().Where(Function(t) t.Templateid = letter.Templateid).Cast(Of Object)().ToList())
@@ -258,7 +258,7 @@ Public Class ReminderTests
         schedule.SetLetterSchedule()
         Assert.Contains("Letters", Answer.Captions)
 
-        ' C8: the letter shows on its date; Print Letter previews one merged page per recipient, each with text.
+        ' The letter shows on its date; Print Letter previews one merged page per recipient, each with text.
         Dim window As New frmMailingSchedule
         Dim calendar As uiMailShedule = Part(window, "UiMailShedule1")
         Dim scheduled As LetterscheduleEntity = calendar.LetterSchedule.Single(Function(l) l.Lettertemplate = letter.Templateid)
@@ -471,7 +471,7 @@ Public Class ReminderTests
         AnswerReminder("Call")
         Call New ScheduleContactItem(seller).SetReminders()
 
-        ' C1: selecting the reminder lists both properties and no contacts of the one selected
+        ' Selecting the reminder lists both properties and no contacts of the one selected
         ' before; Remove on both deletes only the links, the second while the background save of
         ' the first may still run.
         Dim window As New frmSchedule

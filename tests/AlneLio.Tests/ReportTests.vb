@@ -12,7 +12,7 @@ Imports AlneLio.RealEstate.Data.Builder
 Imports AlneLio.RealEstate.Data.FactoryClasses
 
 ''' <summary>
-''' The report and chart jobs (R1-R5) as the main menu's Reports and Charts groups and the lists'
+''' The report and chart jobs as the main menu's Reports and Charts groups and the lists'
 ''' Report and Chart items run them: design, save, list, reopen, delete, run on selected rows, export.
 ''' </summary>
 <Collection("Database")>

@@ -8,7 +8,7 @@ Imports AlneLio.RealEstate.Data.EntityClasses
 Imports AlneLio.RealEstate.Data.HelperClasses
 
 ''' <summary>
-''' The call-script jobs (S1-S6) as the main menu's Scripts group runs them: the menu item's script
+''' The call-script jobs as the main menu's Scripts group runs them: the menu item's script
 ''' list, New on it, the script window's fields, Save, Refresh, layout Save and Delete.
 ''' </summary>
 <Collection("Database")>

@@ -28,7 +28,7 @@ Public Class StartTests
         Return New Encrypt().Decrypt(activation.ActivationTrialPeriod)
     End Function
 
-    ''' <summary>A1/A4/A6: each Trial start counts down and is saved; Cancel stops; at 0 the trial ends.</summary>
+    ''' <summary>Each Trial start counts down and is saved; Cancel stops; at 0 the trial ends.</summary>
     <Fact>
     Public Sub TrialStartCountsDownCancelStopsAndZeroEnds()
         NewDatabase()
@@ -67,7 +67,7 @@ Public Class StartTests
         Application.DoEvents()
     End Sub
 
-    ''' <summary>A1/A2/A4/A6/A7/A8/B12: the shell starts on a new data folder through Trial to the main window; its Close saves the open contact lists' layouts.</summary>
+    ''' <summary>The shell starts on a new data folder through Trial to the main window; its Close saves the open contact lists' layouts.</summary>
     <Fact>
     Public Sub ShellStartsThroughTrialToTheMainWindowAndCloseSavesLayouts()
         Dim folder As String = UseTempFolder()
@@ -95,7 +95,7 @@ Public Class StartTests
         Assert.True(File.Exists(layout))
     End Sub
 
-    ''' <summary>A6: Cancel on the activation dialog closes the shell in its Load; showing it then ends quietly, as Application.Run shows it.</summary>
+    ''' <summary>Cancel on the activation dialog closes the shell in its Load; showing it then ends quietly, as Application.Run shows it.</summary>
     <Fact>
     Public Sub ShellClosedByCancelInItsLoadEndsQuietly()
         UseTempFolder()
@@ -107,7 +107,7 @@ Public Class StartTests
         End Using
     End Sub
 
-    ''' <summary>B1: a skin picked in the main window's gallery is stored on the user and applied when the main window loads again.</summary>
+    ''' <summary>A skin picked in the main window's gallery is stored on the user and applied when the main window loads again.</summary>
     <Fact>
     Public Sub SkinPickedInTheGalleryIsStoredAndAppliedAgain()
         NewDatabase()
@@ -132,7 +132,7 @@ Public Class StartTests
         Assert.Equal(skin, DevExpress.LookAndFeel.UserLookAndFeel.Default.SkinName)
     End Sub
 
-    ''' <summary>B1: a skin picked while the save of the one before still runs is applied at once and is the one stored.</summary>
+    ''' <summary>A skin picked while the save of the one before still runs is applied at once and is the one stored.</summary>
     <Fact>
     Public Sub SkinPickedWhileTheLastOneIsSavingIsAppliedAndStored()
         NewDatabase()
@@ -153,7 +153,7 @@ Public Class StartTests
         Assert.Equal(skin, stored.Skin)
     End Sub
 
-    ''' <summary>B2: Open's menu closed with Select on the Contacts page while no list is picked opens nothing.</summary>
+    ''' <summary>Open's menu closed with Select on the Contacts page while no list is picked opens nothing.</summary>
     <Fact>
     Public Sub OpenMenuSelectedWithNoListPickedOpensNothing()
         NewDatabase()
@@ -169,7 +169,7 @@ Public Class StartTests
         End Using
     End Sub
 
-    ''' <summary>B11: the profile dialog that Users opens saves what is typed into it on the current user.</summary>
+    ''' <summary>The profile dialog that Users opens saves what is typed into it on the current user.</summary>
     <Fact>
     Public Sub ProfileDialogSavesTheCurrentUser()
         NewDatabase()
@@ -191,7 +191,7 @@ Public Class StartTests
         Assert.Equal("Springfield", stored.City)
     End Sub
 
-    ''' <summary>B3/M7: New > Contacts > Property Owner opens an empty seller detail form in its own window.</summary>
+    ''' <summary>New > Contacts > Property Owner opens an empty seller detail form in its own window.</summary>
     <Fact>
     Public Sub NewMenuItemOpensAnEmptyDetailForm()
         NewDatabase()
@@ -210,7 +210,7 @@ Public Class StartTests
         End Using
     End Sub
 
-    ''' <summary>A7: the automatic login of frmContainer finds the Admin user the setup seeds; a wrong password is refused.</summary>
+    ''' <summary>The automatic login of frmContainer finds the Admin user the setup seeds; a wrong password is refused.</summary>
     <Fact>
     Public Sub AutoLoginFindsTheSeededAdmin()
         NewDatabase()
@@ -220,7 +220,7 @@ Public Class StartTests
         Assert.Equal("Admin", user.User.Userid)
     End Sub
 
-    ''' <summary>B4/B5/M1/M2: every gallery caption finds its menu item; Property Owner opens the seller list.</summary>
+    ''' <summary>Every gallery caption finds its menu item; Property Owner opens the seller list.</summary>
     <Fact>
     Public Sub GalleryCaptionsFindTheirMenuItems()
         NewDatabase()
@@ -277,7 +277,7 @@ Public Class StartTests
         GetType(Database).GetMethod("RestoreWorker_RunWorkerCompleted", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(db, {Nothing, New System.ComponentModel.RunWorkerCompletedEventArgs(work.Result, Nothing, False)})
     End Sub
 
-    ''' <summary>K1/K2: a backup holds the data file; restoring it drops records saved after it; a zip without the data file is refused.</summary>
+    ''' <summary>A backup holds the data file; restoring it drops records saved after it; a zip without the data file is refused.</summary>
     <Fact>
     Public Sub BackupThenRestoreDropsLaterRecords()
         Dim db As Database = NewDatabase()
@@ -319,7 +319,7 @@ Public Class StartTests
         Assert.Equal("Before", kept.Areaname)
     End Sub
 
-    ''' <summary>B2: a list opened again after its own Close is the same window, shown whole in its tab; the main window keeps its size.</summary>
+    ''' <summary>A list opened again after its own Close is the same window, shown whole in its tab; the main window keeps its size.</summary>
     <Fact>
     Public Sub ListOpenedAgainAfterItsCloseIsShownWhole()
         UseTempFolder()
@@ -348,7 +348,7 @@ Public Class StartTests
         End Using
     End Sub
 
-    ''' <summary>B2/B4/B5/M1-M6: a contact, template or script list whose window is closed opens again from frmMain's menu, in the shell, with its rows.</summary>
+    ''' <summary>A contact, template or script list whose window is closed opens again from frmMain's menu, in the shell, with its rows.</summary>
     <Fact>
     Public Sub ListOpenedAgainAfterItsWindowIsClosedShowsItsRows()
         UseTempFolder()
@@ -402,7 +402,7 @@ Public Class StartTests
         GetType(DataGridView).GetMethod(handler, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {New MouseEventArgs(MouseButtons.Left, 1, x, grid.ColumnHeadersHeight \ 2, 0)})
     End Sub
 
-    ''' <summary>B12: a contact list's column whose header is dropped on the first header takes its place, and the saved layout puts it there again in the list opened next.</summary>
+    ''' <summary>A contact list's column whose header is dropped on the first header takes its place, and the saved layout puts it there again in the list opened next.</summary>
     <Fact>
     Public Sub ColumnMovedByItsHeaderKeepsItsPlaceInTheSavedLayout()
         NewDatabase()

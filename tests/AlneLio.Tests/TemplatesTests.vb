@@ -9,7 +9,7 @@ Imports AlneLio.RealEstate.Data.EntityClasses
 Imports AlneLio.RealEstate.Data.HelperClasses
 
 ''' <summary>
-''' The template, letter and document jobs (T1-T13) as the program runs them: the Templates menu
+''' The template, letter and document jobs as the program runs them: the Templates menu
 ''' items' lists, frmTemplate's ribbon, the list's Print items and the mail merges, on one file
 ''' made by SetupDatabase.
 ''' </summary>
