@@ -1,5 +1,5 @@
 ' Stand-in for ComponentOne C1Spell (namespace C1.Win.C1Spell): only the members this program calls
-' (006 uiTextControl, uiTemplateTextControl, frmDocument, frmTemplate). Words are checked against the
+' (uiTextControl, uiTemplateTextControl, frmDocument, frmTemplate). Words are checked against the
 ' word list named by MainDictFile (one word a line; C1SP_AE.dct beside the binaries by default),
 ' with a plain dialog offering Ignore, Ignore All, Change, Change All and Cancel.
 Imports System.ComponentModel

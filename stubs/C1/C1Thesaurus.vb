@@ -1,5 +1,5 @@
 ' Stand-in for ComponentOne C1Thesaurus (namespace C1.Win.C1Thesaurus): only the members this program
-' calls (006 frmDocument, frmTemplate set MainThesFile; no line of the program looks a word up).
+' calls (frmDocument, frmTemplate set MainThesFile; no line of the program looks a word up).
 Imports System.ComponentModel
 
 Namespace C1.Win.C1Thesaurus

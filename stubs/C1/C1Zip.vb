@@ -1,5 +1,5 @@
 ' Stand-in for ComponentOne C1Zip (namespace C1.C1Zip): only the members this program calls
-' (005 Database backup and restore), doing the work with System.IO.Compression.
+' (Database backup and restore), doing the work with System.IO.Compression.
 Imports System.IO
 Imports System.IO.Compression
 

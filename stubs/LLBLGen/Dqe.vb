@@ -28,7 +28,7 @@ Namespace SD.LLBLGen.Pro.DQE.SqlServer
     Public Class SchemaNameOverwriteHashtable
         Inherits Dictionary(Of String, String)
     End Class
-    ''' <summary>SQL Server engine; only the 004 adapter names it and nothing runs it.</summary>
+    ''' <summary>SQL Server engine; only the AlneLio.Company adapter names it and nothing runs it.</summary>
     Public Class DynamicQueryEngine
         Inherits SD.LLBLGen.Pro.ORMSupportClasses.DynamicQueryEngineBase
         Public Shared Property ArithAbortOn As Boolean

@@ -1,4 +1,4 @@
-' Stand-in for TX Text Control (namespace TXTextControl): the enums this program uses (006 uiTextControl,
+' Stand-in for TX Text Control (namespace TXTextControl): the enums this program uses (uiTextControl,
 ' uiTemplateTextControl, frmTemplate and the dlgHyperLink / dlgPageNumbers / dlgHeaderSettings dialogs).
 ' Both spellings the two editors use are given (e.g. HeaderFooterType.Header and .HeaderOddPages).
 

@@ -1,5 +1,5 @@
 ' Stand-in for TX Text Control (namespace TXTextControl): the selection of a TextControl or of a header
-' or footer, with its character, list and paragraph formatting, as 006 uiTextControl and the dialogs use it.
+' or footer, with its character, list and paragraph formatting, as uiTextControl and the dialogs use it.
 Imports System.Drawing
 Imports System.Text.RegularExpressions
 Imports System.Windows.Forms

@@ -1,5 +1,5 @@
 ' Stand-in for TX Text Control (namespace TXTextControl): TextControl, the word processor control of
-' 006 uiTextControl / uiTemplateTextControl (frmDocument, frmTemplate, frmCall, frmNote and their dialogs),
+' uiTextControl / uiTemplateTextControl (frmDocument, frmTemplate, frmCall, frmNote and their dialogs),
 ' built on RichTextBox. Documents load and save as RTF, plain text, or the internal format: an XML
 ' document holding the RTF and exact text of the body, headers and footers with their merge fields,
 ' page numbers, links, images, tables and text frames. Positions are 0-based, sizes in twips.

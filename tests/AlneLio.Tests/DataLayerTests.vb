@@ -6,7 +6,7 @@ Imports AlneLio.RealEstate.Data.EntityClasses
 Imports AlneLio.RealEstate.Data.HelperClasses
 
 ''' <summary>
-''' The data layer through 005's Database and Builder calls, on one file made by SetupDatabase:
+''' The data layer through its Database and Builder calls, on one file made by SetupDatabase:
 ''' a seller with a note, owning a property lead in Springfield.
 ''' </summary>
 <Collection("Database")>

@@ -4,7 +4,7 @@ Imports AlneLio.RealEstate.BelnoZo
 Imports AlneLio.RealEstate.Data
 
 ''' <summary>
-''' Every form, user control and dialog of 001, 002 and 006 constructs once, so that each
+''' Every form, user control and dialog of the Builder, JalraTra and BelnoZo parts constructs once, so that each
 ''' key its designer reads from its .resx (and from My.Resources) is found.
 ''' </summary>
 <Collection("Database")>

@@ -2,7 +2,7 @@ Imports System.Drawing
 Imports DevExpress.XtraRichTextEdit
 
 ''' <summary>
-''' The 003 rich-text library through its own inserters, modifiers, history and formatter.
+''' The rich-text library through its own inserters, modifiers, history and formatter.
 ''' </summary>
 Public Class RichTextTests
 
