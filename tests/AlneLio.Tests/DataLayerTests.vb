@@ -6,7 +6,7 @@ Imports AlneLio.RealEstate.Data.EntityClasses
 Imports AlneLio.RealEstate.Data.HelperClasses
 
 ''' <summary>
-''' The data layer through 005's Database and Builder calls, on one file made by SetupDatabase:
+''' The data layer through its Database and Builder calls, on one file made by SetupDatabase:
 ''' a seller with a note, owning a property lead in Springfield.
 ''' </summary>
 <Collection("Database")>
@@ -98,7 +98,7 @@ Public Class DataLayerTests
 
     <Fact>
     Public Sub SupplierSearchFiltersOnTheSuppliersCityAndState()
-        ' D30: the Supplier list's Search, by city and state.
+        ' The Supplier list's Search, by city and state.
         For Each place In {"Austin TX", "Boston MA"}
             Dim supplier As New SupplierEntity
             supplier.City = place.Split(" "c)(0)
