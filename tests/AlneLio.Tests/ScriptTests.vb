@@ -222,7 +222,7 @@ Public Class ScriptTests
         Dim stamp As String = TwoCallers(New RetailBuyerScriptItem, Nothing)
         For Each name As String In {"A" & stamp, "B" & stamp}
             Dim buyer As BuyerEntity = Listed(New RetailBuyerItem().ListForm, "Firstname", name).Single()
-            Assert.Equal(0, CInt(buyer.Discriminator))
+            Assert.Equal(0, buyer.Discriminator)
         Next
     End Sub
 
@@ -234,7 +234,7 @@ Public Class ScriptTests
                                                                   End Sub)
         For Each name As String In {"A" & stamp, "B" & stamp}
             Dim lender As LenderEntity = Listed(New HardmoneyItem().ListForm, "Firstname", name).Single()
-            Assert.Equal(1, CInt(lender.Discriminator))
+            Assert.Equal(1, lender.Discriminator)
         Next
         Dim first As LenderEntity = Listed(New HardmoneyItem().ListForm, "Firstname", "A" & stamp).Single()
         Assert.Equal({"Austin", "TX"}, {first.City, first.State})
