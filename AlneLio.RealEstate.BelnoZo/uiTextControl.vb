@@ -385,10 +385,9 @@ Partial Public Class uiTextControl
     End Sub
 
     Public Sub Underline()
-        Dim underlineSingle As FontUnderlineStyle = FontUnderlineStyle.Single
-        ' The underline toggles between two values. Any state other than the first value,
+        ' The underline toggles between Single and None. Any state other than Single,
         ' including a mixed selection, is switched to it.
-        If CInt(TextControl.Selection.Underline) = underlineSingle Then
+        If CInt(TextControl.Selection.Underline) = FontUnderlineStyle.Single Then
             TextControl.Selection.Underline = FontUnderlineStyle.None
         Else
             TextControl.Selection.Underline = FontUnderlineStyle.Single
