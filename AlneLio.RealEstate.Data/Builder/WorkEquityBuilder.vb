@@ -59,7 +59,7 @@ Public Class WorkEquityBuilder
 
             If WorkType <> "" Then
                 WorkType = "%" + WorkType + "%"
-                workfilter.Add(New FieldLikePredicate(BuyerFields.Fundingtype, WorkType))
+                workfilter.Add(New FieldLikePredicate(BuyerFields.Worktype, WorkType))
             End If
 
             If FICO <> Nothing Then

@@ -402,6 +402,22 @@ Public Class ReminderTests
     End Sub
 
     <Fact>
+    Public Sub WorkEquitySearchByWorkTypeAloneListsTheBuyerOfThatWorkType()
+        Dim work As String = "Work" & Guid.NewGuid().ToString("N").Substring(0, 8)
+        Dim buyer As New BuyerEntity With {.Firstname = "Worker", .Worktype = work, .Fundingtype = "Cash", .Discriminator = BuyerBuilder.BuyerTypes.WorkEquity}
+        Assert.True(Database.SaveEntity(buyer))
+        ' The text in another buyer's funding type must not match.
+        Assert.True(Database.SaveEntity(New BuyerEntity With {.Firstname = "Funder", .Worktype = "Painting", .Fundingtype = work, .Discriminator = BuyerBuilder.BuyerTypes.WorkEquity}))
+        Dim window As New frmWorkEquityBuyersList
+        Answer.Fill(Of dlgWorkEquityBuyerSearch)(Sub(d)
+                                                     d.WorkType = work
+                                                     CType(Part(d, "btnOK"), DevExpress.XtraEditors.SimpleButton).PerformClick()
+                                                 End Sub)
+        window.Search()
+        Assert.Equal({buyer.Contactid}, CType(Part(window, "uiList"), uiListBase).Entities.Cast(Of BuyerEntity)().Select(Function(b) b.Contactid))
+    End Sub
+
+    <Fact>
     Public Sub LenderSearchByLoanAmountAndPaymentTypeListsTheTwoMatches()
         Dim expected As New List(Of String)
         For Each range As Decimal() In {({1D, 10D}), ({5D, 777777D}), ({777777D, 900000D}), ({800000D, 900000D}), ({1D, 900000D})}
