@@ -323,7 +323,8 @@ Namespace Firebird
 		Private Sub InitClass(ByVal connectionString As String, ByVal keepConnectionOpen As Boolean)
 			Me.ConnectionString = connectionString
 			Me.KeepConnectionOpen = keepConnectionOpen
-			Me.CommandTimeOut = -1
+			' 0 lets a command run without a time limit; the provider rejects a negative timeout.
+			Me.CommandTimeOut = 0
 		End Sub
 
 

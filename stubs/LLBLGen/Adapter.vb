@@ -327,7 +327,7 @@ Namespace SD.LLBLGen.Pro.ORMSupportClasses
             OpenConnection()
             Dim cmd = _conn.CreateCommand()
             cmd.Transaction = _tx
-            If CommandTimeOut > 0 Then cmd.CommandTimeout = CommandTimeOut
+            cmd.CommandTimeout = CommandTimeOut
             Return cmd
         End Function
         Private Function Execute(cmd As IDbCommand) As Integer
