@@ -14,8 +14,10 @@ Partial Public Class frmRehabBuyer
 
         InitializeComponent()
         Buyer = value
-        ' Buyer must be assigned before SetFields, which reads it throughout.
+        ' Buyer must be assigned before SetFields, which reads it throughout. The trackers go on
+        ' after SetFields, onto the collections it loaded, so removed rows are deleted on Save.
         SetFields()
+        SetTrackers()
     End Sub
 
     Private ReminderTracker As New Data.HelperClasses.EntityCollection(Of Data.EntityClasses.ReminderEntity)

@@ -169,6 +169,22 @@ Public Class ContactsTests
     End Sub
 
     <Fact>
+    Public Sub NoteDeletedOnASavedRehabBuyerIsGoneAfterSave()
+        Dim item As New RehabBuyerItem
+        Dim name As String = "Rehab " & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim form As frmDetail = NewDetail(item)
+        Part(form, "UiRehabBuyerDetail1").FirstName = name
+        Dim entry As frmNote = Opened(Of frmNote)(Sub() Part(form, "UiNotes1").NewNote())
+        Part(entry, "UiTextControl1").RTFControlText = "{\rtf1\ansi Wants a yard\par}"
+        entry.Save()
+        CallByName(form, "Save", CallType.Method)
+        Dim again As frmDetail = OpenDetail(item, Rows(item, "Firstname", name).Single())
+        Part(again, "UiNotes1").Delete()
+        CallByName(again, "Save", CallType.Method)
+        Assert.Empty(Part(OpenDetail(item, Rows(item, "Firstname", name).Single()), "UiNotes1").Notes)
+    End Sub
+
+    <Fact>
     Public Sub HardMoneyLenderRoundTrip()
         RoundTrip(New HardmoneyItem, "UiHardMoneyDetail1", "Company", "Companyname", Function(e) CType(e, LenderEntity).Discriminator = 1)
     End Sub
