@@ -40,7 +40,7 @@ Public Class uiWholesaleAnalyzer
             For i = 1 To DaysonMarket
                 Cashflowyear = New CashflowYear
                 Cashflowyear.Year = i
-                Cashflowyear.CashROI = Cashflowyear.CashROI + (WholesaleProfit / InitialInvestment)
+                Cashflowyear.CashROI = Cashflowyear.CashROI + (WholesaleProfit / -InitialInvestment)
                 Items.Add(Cashflowyear)
             Next
 
