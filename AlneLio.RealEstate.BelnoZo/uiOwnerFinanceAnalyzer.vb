@@ -42,9 +42,10 @@ Public Class uiOwnerFinanceAnalyzer
 
 
             Dim rr As Double    'reinvestment rate
-            Dim ir As Double    'investment rate
+            Dim ir As Double    'yearly cash flow: twelve payments received on the sold loan
 
             rr = dlg.MIRRReinvest
+            ir = -monthlyPayment * 12
 
             Dim agi(maxYears - 1) As Double
 

@@ -726,4 +726,37 @@ Public Class PropertiesTests
         Assert.Empty(Answer.Captions)
     End Sub
 
+    ''' <summary>
+    ''' Analyse a deal: each row's cash ROI is the cash flow over the investment. Wholesale: $15,000 profit
+    ''' on $5,000 invested is 3.0. Owner finance: $100,000 sold at 6 % over 15 years pays $843.86 a month,
+    ''' $10,126.28 a year, on $20,000 invested is 0.5063.
+    ''' </summary>
+    <Fact>
+    Public Sub AnalyzersCashROIIsTheCashFlowOverTheInvestment()
+        ' The analyzer dialogs are answered by ModalDo alone.
+        Answer.Dispose()
+        Dim wholesale As New uiWholesaleAnalyzer
+        Dim dlgWholesale As dlgWholesalerAnalyzer = Part(wholesale, "dlgWholesale")
+        dlgWholesale.WholesalingProfit = 15000
+        dlgWholesale.InitialInvestment = 5000
+        dlgWholesale.DaysonMarket = 3
+        Using New ModalDo(GetType(dlgWholesalerAnalyzer), Sub(dlg) Part(dlg, "btnOK").PerformClick())
+            Raise(wholesale, "OpenDlg")
+        End Using
+        Assert.Equal({3.0, 3.0, 3.0}, wholesale.Items.Select(Function(y) y.CashROI).ToArray())
+
+        Dim finance As New uiOwnerFinanceAnalyzer
+        Dim dlgFinance As dlgOwnerFinanceAnalyzer = Part(finance, "dlg")
+        dlgFinance.SoldLoanAmount = 100000
+        dlgFinance.SoldInterestRate = 0.06
+        dlgFinance.FinancingTerm = 15
+        dlgFinance.InitialInvestment = 20000
+        Using New ModalDo(GetType(dlgOwnerFinanceAnalyzer), Sub(dlg) Part(dlg, "btnOK").PerformClick())
+            Raise(finance, "OpenDlg")
+        End Using
+        Assert.Equal(30, finance.Items.Count)
+        Assert.All(finance.Items, Sub(y) Assert.Equal(0.5063, y.CashROI, 4))
+        Answer = New DialogAnswer(DialogResult.Yes)
+    End Sub
+
 End Class
