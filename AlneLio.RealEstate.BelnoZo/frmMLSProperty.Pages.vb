@@ -99,7 +99,7 @@ Partial Public Class frmMLSProperty
 
     Private Sub UiPropertyInformation1_SquareFeet_Changed(ByVal value As String) Handles UiPropertyInformation1.SquareFeet_Changed
         ' The value is read again from the control's SquareFeet rather than taken from the
-        ' argument. CDec throws if that text is not numeric.
+        ' argument.
         If PropertyLead IsNot Nothing Then PropertyLead.Squarefeet = CDec(UiPropertyInformation1.SquareFeet)
     End Sub
 

@@ -169,8 +169,7 @@ Partial Public Class frmPropertyLead
                         Handles UiPropertyInformation1.SquareFeet_Changed
 
         If PropertyLead IsNot Nothing Then
-            ' This reads the control's SquareFeet rather than the value argument. CDec raises an
-            ' exception for text that is not numeric.
+            ' This reads the control's SquareFeet rather than the value argument.
             PropertyLead.Squarefeet = CDec(UiPropertyInformation1.SquareFeet)
         End If
 

@@ -188,8 +188,7 @@ Partial Public Class frmRetailProperty
 
         If Not Me.PropertyLead Is Nothing Then
 
-            ' The value comes from the control's SquareFeet property, not from the event argument;
-            ' non-numeric text makes CDec throw.
+            ' The value comes from the control's SquareFeet property, not from the event argument.
             CType(Me.PropertyLead, PropertyEntity).Squarefeet = CDec(UiPropertyInformation1.SquareFeet)
 
         End If

@@ -11,7 +11,7 @@ Partial Class frmWholesaleProperty
 
     ''' <summary>
     ''' The value argument is not used; the square footage is read from the control's SquareFeet
-    ''' property and converted with CDec, so that text must be numeric.
+    ''' property, which reads "0" when the field is cleared.
     ''' </summary>
     Private Sub UiPropertyInformation1_SquareFeet_Changed(ByVal value As String) Handles UiPropertyInformation1.SquareFeet_Changed
         If PropertyLead IsNot Nothing Then

@@ -149,7 +149,6 @@ Partial Public Class frmWorkEquityProperty
     Private Sub UiPropertyInformation1_SquareFeet_Changed(ByVal value As String) Handles UiPropertyInformation1.SquareFeet_Changed
         If Not PropertyLead Is Nothing Then
             ' The value comes from the control's SquareFeet property, not from the event argument.
-            ' CDec throws on empty or non-numeric text.
             PropertyLead.Squarefeet = CDec(UiPropertyInformation1.SquareFeet)
         End If
     End Sub

@@ -239,7 +239,8 @@ Partial Public Class uiMLSPropertyDetail
 
     Property SquareFeet() As String
         Get
-            Return txtSqFeet.Text
+            ' The editor's value rather than its display text ("1,200"); a cleared field reads "0".
+            Return CStr(CDec(txtSqFeet.EditValue))
         End Get
         Set(ByVal value As String)
             txtSqFeet.Text = value

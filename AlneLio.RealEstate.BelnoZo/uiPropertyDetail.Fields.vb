@@ -237,7 +237,8 @@ Partial Public Class uiPropertyDetail
     End Property
     Public Property SquareFeet As String
         Get
-            Return txtSqFeet.Text
+            ' The editor's value rather than its display text ("1,200.00"); a cleared field reads "0".
+            Return CStr(CDec(txtSqFeet.EditValue))
         End Get
         Set(value As String)
             txtSqFeet.Text = value

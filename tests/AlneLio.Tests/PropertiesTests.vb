@@ -177,6 +177,21 @@ Public Class PropertiesTests
     End Sub
 
     <Fact>
+    Public Sub ClearingTheSquareFeetOfALoadedPropertyStoresZero()
+        For Each item As AlneLio.RealEstate.Builder.MenuItem In {New PropertyLeadItem, New WholesaleInventoryItem}
+            item.ListForm.Show()
+            Dim form As frmDetail = Opened(AddressOf item.NewDetail)
+            ' The text box inside the editor, as the user types into it.
+            Dim box As Control = CType(Part(Part(form, "UiPropertyInformation1"), "txtSqFeet"), Control).Controls(0)
+            box.Text = "1200"
+            Assert.Equal(1200D, CType(Part(form, "PropertyLead"), PropertyleadEntity).Squarefeet)
+            box.Text = ""
+            Assert.Equal(0D, CType(Part(form, "PropertyLead"), PropertyleadEntity).Squarefeet)
+        Next
+        Assert.Empty(Answer.Captions)
+    End Sub
+
+    <Fact>
     Public Sub AreaWithEstimateRowsIsSavedAndShownAgain()
         Dim list As New frmAreaList
         list.Show()
