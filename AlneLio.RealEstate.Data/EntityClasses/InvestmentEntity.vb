@@ -363,11 +363,14 @@ Namespace EntityClasses
 		''' <param name="relatedEntity">Instance to set as the related entity of type entityType</param>
 		Private Sub SetupSyncLender(ByVal relatedEntity As IEntity2)
 			' Any earlier lender is detached first, with both signalling and key reset. Only then
-			' is the new one attached and hooked to OnLenderPropertyChanged.
-			DesetupSyncLender(True, True)
+			' is the new one attached and hooked to OnLenderPropertyChanged. Setting the same
+			' lender again leaves the existing sync in place.
+			If Not _lender Is relatedEntity Then
+				DesetupSyncLender(True, True)
 
-			_lender = CType(relatedEntity, LenderEntity)
-			Me.PerformSetupSyncRelatedEntity(_lender, New PropertyChangedEventHandler(AddressOf OnLenderPropertyChanged), "Lender", Relations.LenderEntityUsingPrivatelender, True)
+				_lender = CType(relatedEntity, LenderEntity)
+				Me.PerformSetupSyncRelatedEntity(_lender, New PropertyChangedEventHandler(AddressOf OnLenderPropertyChanged), "Lender", Relations.LenderEntityUsingPrivatelender, True)
+			End If
 		End Sub
 
 		''' <summary>Handles property changed events of related entity</summary>

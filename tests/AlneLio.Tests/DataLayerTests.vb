@@ -173,4 +173,24 @@ Public Class DataLayerTests
         Assert.Equal("Ann", fetched.Firstname)
     End Sub
 
+    <Fact>
+    Public Sub SettingTheSameLenderAgainKeepsTheInvestmentInItsGraph()
+        ' As the runtime does when it sets a lender that an investment already has: the investment
+        ' stays in the lender's collection and is saved with the lender.
+        Dim lender As New LenderEntity
+        lender.Companyname = "First Capital"
+        lender.Discriminator = LenderBuilder.LenderTypes.Bank
+        Dim investment As New InvestmentEntity
+        investment.Amount = 5000
+        investment.Lender = lender
+        investment.SetRelatedEntity(lender, "Lender")
+        Assert.True(Database.SaveEntity(lender), String.Join(" | ", Answer.Captions))
+
+        Dim filter As New PredicateExpression
+        filter.Add(InvestmentFields.Privatelender = lender.Lenderid)
+        Dim investments As New EntityCollection(Of InvestmentEntity)
+        Database.GetCollection(investments, New RelationPredicateBucket(filter))
+        Assert.Equal(5000D, Assert.Single(investments).Amount)
+    End Sub
+
 End Class
