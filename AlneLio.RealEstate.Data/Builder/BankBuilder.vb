@@ -72,7 +72,7 @@ Public Class BankBuilder
             End If
 
             If MinFico <> Nothing Then
-                LenderFilter.Add(New FieldCompareValuePredicate(LenderFields.Minficoscore, Nothing, ComparisonOperator.GreaterEqual, MinFico))
+                LenderFilter.Add(New FieldCompareValuePredicate(LenderFields.Minficoscore, Nothing, ComparisonOperator.LessEqual, MinFico))
             End If
 
             If MaxLTV <> Nothing Then

@@ -75,7 +75,7 @@ Namespace Builder
                     filter.Add(New FieldCompareValuePredicate(LenderFields.Points, Nothing, ComparisonOperator.GreaterEqual, Points))
                 End If
                 If MinFico <> 0 Then
-                    filter.Add(New FieldCompareValuePredicate(LenderFields.Minficoscore, Nothing, ComparisonOperator.GreaterEqual, MinFico))
+                    filter.Add(New FieldCompareValuePredicate(LenderFields.Minficoscore, Nothing, ComparisonOperator.LessEqual, MinFico))
                 End If
                 If MaxLTV <> 0 Then
                     filter.Add(New FieldCompareValuePredicate(LenderFields.Maxltv, Nothing, ComparisonOperator.GreaterEqual, MaxLTV))

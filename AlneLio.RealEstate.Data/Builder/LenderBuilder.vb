@@ -51,11 +51,12 @@ Namespace Builder
                 End If
                 If Points <> 0 Then
                     ' This matches lenders whose stored value is at least the argument, and the
-                    ' same holds for the FICO and LTV conditions below.
+                    ' same holds for the LTV condition below. The FICO condition keeps lenders
+                    ' whose minimum score is at most the borrower's score.
                     filter.Add(New FieldCompareValuePredicate(LenderFields.Points, Nothing, ComparisonOperator.GreaterEqual, Points))
                 End If
                 If MinFico <> 0 Then
-                    filter.Add(New FieldCompareValuePredicate(LenderFields.Minficoscore, Nothing, ComparisonOperator.GreaterEqual, MinFico))
+                    filter.Add(New FieldCompareValuePredicate(LenderFields.Minficoscore, Nothing, ComparisonOperator.LessEqual, MinFico))
                 End If
                 If MaxLTV <> 0 Then
                     filter.Add(New FieldCompareValuePredicate(LenderFields.Maxltv, Nothing, ComparisonOperator.GreaterEqual, MaxLTV))

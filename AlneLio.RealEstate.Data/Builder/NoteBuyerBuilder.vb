@@ -85,8 +85,8 @@ Public Class NoteBuyerBuilder
                 myFilter.Add(New FieldCompareValuePredicate(LenderFields.Fundingtime, Nothing, ComparisonOperator.Equal, FundingTime))
             End If
             If MinFico <> Nothing Then
-                ' Keeps lenders whose stored minimum FICO is at or above the value passed.
-                myFilter.Add(New FieldCompareValuePredicate(LenderFields.Minficoscore, Nothing, ComparisonOperator.GreaterEqual, MinFico))
+                ' Keeps lenders whose stored minimum FICO is at or below the value passed.
+                myFilter.Add(New FieldCompareValuePredicate(LenderFields.Minficoscore, Nothing, ComparisonOperator.LessEqual, MinFico))
             End If
             If MaxLTV <> Nothing Then
                 myFilter.Add(New FieldCompareValuePredicate(LenderFields.Maxltv, Nothing, ComparisonOperator.GreaterEqual, MaxLTV))

@@ -104,7 +104,7 @@ Public Class PrivateLenderBuilder
 
 
             If MinFico <> 0 Then
-                filter.Add(LenderFields.Minficoscore >= MinFico)
+                filter.Add(LenderFields.Minficoscore <= MinFico)
             End If
 
             If MaxLTV <> 0 Then

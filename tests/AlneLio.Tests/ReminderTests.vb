@@ -443,6 +443,20 @@ Public Class ReminderTests
     End Sub
 
     <Fact>
+    Public Sub LenderSearchByBorrowerFicoListsTheLendersWhoseMinimumItMeets()
+        Dim area As String = "Fico" & Guid.NewGuid().ToString("N").Substring(0, 8)
+        Dim lender As New LenderEntity With {.Firstname = "LF", .Lendingarea = area, .Minficoscore = 600D, .Discriminator = 0}
+        Assert.True(Database.SaveEntity(lender))
+        Assert.True(Database.SaveEntity(New LenderEntity With {.Firstname = "LG", .Lendingarea = area, .Minficoscore = 700D, .Discriminator = 0}))
+        Dim found As List(Of IEntity2) = Search(Of dlgLenderSearch)(New frmLenderSearch, Sub(d)
+                                                                                             d.LendingArea = area
+                                                                                             d.MinimumFICO = 650
+                                                                                             d.PaymentType = "<Null>"
+                                                                                         End Sub)
+        Assert.Equal({lender.Contactid}, found.Cast(Of LenderEntity)().Select(Function(s) s.Contactid))
+    End Sub
+
+    <Fact>
     Public Sub LenderSearchByAreaAloneLeavesTheLoanAmountEmptyAndItsMenusOpenTheirLists()
         Dim area As String = "Area" & Guid.NewGuid().ToString("N").Substring(0, 8)
         Dim lender As New LenderEntity With {.Firstname = "LA", .Lendingarea = area, .Discriminator = 0}
