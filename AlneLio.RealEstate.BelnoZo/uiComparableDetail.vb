@@ -178,7 +178,8 @@ Public Class uiComparableDetail
 
     Public Property SquareFeet() As String
         Get
-            Return txtSqFeet.Text
+            ' The editor's value rather than its display text ("1,200"); a cleared field reads "0".
+            Return CStr(CDec(txtSqFeet.EditValue))
         End Get
         Set(ByVal value As String)
             txtSqFeet.Text = value

@@ -188,6 +188,15 @@ Public Class PropertiesTests
             box.Text = ""
             Assert.Equal(0D, CType(Part(form, "PropertyLead"), PropertyleadEntity).Squarefeet)
         Next
+        ' A comparable whose square feet are cleared is saved with 0.
+        Dim comparables As New PropertyComparableItem
+        comparables.ListForm.Show()
+        Dim comparable As frmDetail = Opened(AddressOf comparables.NewDetail)
+        Dim address As String = "1 " & Guid.NewGuid().ToString("N").Substring(0, 8)
+        Part(comparable, "UiPropertyInformation1").Address = address
+        Part(comparable, "UiPropertyInformation1").SquareFeet = ""
+        CObj(comparable).Save()
+        Assert.Equal(0D, Rows(comparables, address).Single().Squarefeet)
         Assert.Empty(Answer.Captions)
     End Sub
 
