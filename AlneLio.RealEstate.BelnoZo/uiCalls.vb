@@ -7,10 +7,10 @@ Imports AlneLio.RealEstate.Data.RelationClasses
 Public Class uiCalls
 
     ''' <summary>
-    ''' Assigning a new window to this WithEvents field unhooks the previous one, so only the most
-    ''' recently opened call window's Delete, New and Save events reach this panel.
+    ''' The most recently opened call window; ShowDetails hooks each window's Delete, New and Save
+    ''' events as it opens, so every open call window reaches this panel.
     ''' </summary>
-    Private WithEvents frm As frmCall
+    Private frm As frmCall
     Event OpenNote_Click(ByVal frm As Form)
 
     Public Sub New()
@@ -45,6 +45,9 @@ Public Class uiCalls
     End Sub
     Private Sub ShowDetails(ByVal Calllog As CalllogEntity)
         frm = New frmCall()
+        AddHandler frm.Delete_Clicked, AddressOf frmNote_Delete_Clicked
+        AddHandler frm.New_Clicked, AddressOf frmNote_New_Clicked
+        AddHandler frm.Save_Clicked, AddressOf frmNote_Save_Clicked
         frm.CallDetail = Calllog
         ' Raised before Show, so handlers get the window before it is displayed.
         RaiseEvent OpenNote_Click(frm)
@@ -103,7 +106,7 @@ Public Class uiCalls
     End Sub
 
 
-    Private Sub frmNote_Delete_Clicked(ByVal Document As CalllogEntity) Handles frm.Delete_Clicked
+    Private Sub frmNote_Delete_Clicked(ByVal Document As CalllogEntity)
         If Not Document Is Nothing Then
             Try
                 Me.Calls.Remove(Document)
@@ -119,12 +122,12 @@ Public Class uiCalls
 
     End Sub
 
-    Private Sub frmNote_New_Clicked(ByVal sender As Object) Handles frm.New_Clicked
+    Private Sub frmNote_New_Clicked(ByVal sender As Object)
         Me.NewCall()
 
     End Sub
 
-    Private Sub frmNote_Save_Clicked(ByVal Document As CalllogEntity) Handles frm.Save_Clicked
+    Private Sub frmNote_Save_Clicked(ByVal Document As CalllogEntity)
         ' Existing calls are already in Calls, so only new ones are added.
         If Document.IsNew Then Me.Calls.Add(Document)
 

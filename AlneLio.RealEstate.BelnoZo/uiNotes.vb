@@ -8,7 +8,7 @@ Public Class uiNotes
     Private _Notes As New EntityCollection(Of NoteEntity)
 
     Public Event OpenNote_Click(ByVal frm As System.Windows.Forms.Form)
-    Private WithEvents frmNote As frmNote
+    Private frmNote As frmNote
     Sub New()
 
         ' This call is required by the Windows Form Designer.
@@ -42,9 +42,11 @@ Public Class uiNotes
     End Sub
     Private Sub ShowDetails(ByVal Note As NoteEntity)
 
-        ' Each call replaces the form held here, so WithEvents handlers only follow the most
-        ' recently opened note window.
+        ' Each window is hooked as it opens, so every open note window stays handled.
         frmNote = New frmNote
+        AddHandler frmNote.Delete_Clicked, AddressOf frmNote_Delete_Clicked
+        AddHandler frmNote.New_Clicked, AddressOf frmNote_New_Clicked
+        AddHandler frmNote.Save_Clicked, AddressOf frmNote_Save_Clicked
         ' Raised before NoteDetail is set and the form is shown, so handlers get the form before
         ' it appears.
         RaiseEvent OpenNote_Click(frmNote)
@@ -87,7 +89,7 @@ Public Class uiNotes
         Me.UiNotePad1.NoteText = CurrentROw.Note
         Me.UiNotePad1.PrintPreview()
     End Sub
-    Private Sub frmNote_Delete_Clicked(ByVal Document As NoteEntity) Handles frmNote.Delete_Clicked
+    Private Sub frmNote_Delete_Clicked(ByVal Document As NoteEntity)
         If Document Is Nothing Then Exit Sub
         Try
             ' Removed from the list before the database delete; any failure is only shown in a
@@ -101,12 +103,12 @@ Public Class uiNotes
 
     End Sub
 
-    Private Sub frmNote_New_Clicked(ByVal sender As Object) Handles frmNote.New_Clicked
+    Private Sub frmNote_New_Clicked(ByVal sender As Object)
         Me.NewNote()
     End Sub
 
 
-    Private Sub frmNote_Save_Clicked(ByVal Document As NoteEntity) Handles frmNote.Save_Clicked
+    Private Sub frmNote_Save_Clicked(ByVal Document As NoteEntity)
         ' Adds the saved note only if it is not already in the list, so saving an open note again
         ' does not add a duplicate.
         For Each TestNote As NoteEntity In Me.Notes

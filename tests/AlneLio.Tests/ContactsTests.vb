@@ -349,6 +349,10 @@ Public Class ContactsTests
         Assert.Equal(1, calls.Count)
         Dim reopened As frmCall = Opened(Of frmCall)(Sub() Part(again, "UiCalls1").OpenCall())
         Assert.Contains("Asked for the price", CStr(Part(reopened, "UiTextControl1").RTFControlText))
+        ' A second call window opened after it; deleting in the first still reaches the list.
+        Opened(Of frmCall)(Sub() Part(again, "UiCalls1").NewCall())
+        reopened.Delete()
+        Assert.Equal(0, calls.Count)
     End Sub
 
     <Fact>

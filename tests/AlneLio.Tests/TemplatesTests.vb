@@ -345,6 +345,8 @@ Public Class TemplatesTests
         Editor(form).Selection.Start = 0
         Editor(form).Selection.Length = 6
         Editor(form).Selection.Bold = True
+        ' A second note window opened before the first is saved; the first stays handled.
+        notes.NewNote()
         form.Save()
         notes.SaveAll()
         Dim stored As New EntityCollection(Of NoteEntity)
