@@ -389,14 +389,15 @@ Public Class frmMailingSchedule
 
     Private Sub UiMailShedule1_LetterSelected(ByVal Letter As LetterscheduleEntity) Handles UiMailShedule1.LetterSelected
 
-        ' A letter with no recipients sets Entities to Nothing, not to an empty collection.
+        ' A letter with no recipients gets an empty collection, so the list's commands can test
+        ' Count and Clear it.
         If Letter.Letterrecipient.Count > 0 Then
 
             UiContactList1.Entities = LetterBuilder.GetLetterContacts(Letter)
 
         Else
 
-            UiContactList1.Entities = Nothing
+            UiContactList1.Entities = New EntityCollection(Of ContactEntity)
 
         End If
 
@@ -428,7 +429,7 @@ Public Class frmMailingSchedule
 
         ' Envelopes go only to the selected contacts, while Print Letter merges every contact in
         ' the list.
-        If UiContactList1.Entities.Count = 0 Then Exit Sub
+        If UiContactList1.Entities Is Nothing OrElse UiContactList1.Entities.Count = 0 Then Exit Sub
 
         PrintItem.PrintEnvelopes(UiContactList1.SelectedContacts)
 

@@ -289,6 +289,23 @@ Public Class ReminderTests
         LetterBuilder.GetLetterRecipients(reread)
         Assert.Equal({b.Contactid}, reread.Letterrecipient.Select(Function(r) r.Contact))
         Assert.NotEqual(Date.MinValue, reread.Printdate)
+
+        ' With the other recipient removed too, the letter selected in a new window has none:
+        ' Print Envelope and Print Letter do nothing, as Print Envelope does before a letter is
+        ' selected.
+        SelectRows(Part(recipients, "GridControl1"), {recipients.Entities.Cast(Of ContactEntity)().Single(Function(c) c.Contactid = b.Contactid)})
+        Click(window, "itmContactRemoveLetter")
+        Do While CType(Part(window, "UpdateUOW"), System.ComponentModel.BackgroundWorker).IsBusy : Application.DoEvents() : Loop
+        Dim again As New frmMailingSchedule
+        Click(again, "itmPrintEnvelope")
+        Dim calendar2 As uiMailShedule = Part(again, "UiMailShedule1")
+        SelectAppointment(calendar2, calendar2.LetterSchedule.Single(Function(l) l.Letterscheduleid = scheduled.Letterscheduleid))
+        Click(again, "itmPrintEnvelope")
+        Click(again, "itmPrintLetter")
+        ' Delete Letter then empties the list without error.
+        Click(again, "itmDeleteLetter")
+        Do While CType(Part(again, "UpdateUOW"), System.ComponentModel.BackgroundWorker).IsBusy : Application.DoEvents() : Loop
+        Assert.DoesNotContain("Delete Error", Answer.Captions)
     End Sub
 
 
