@@ -308,8 +308,10 @@ Public Class Database
     End Sub
 
     Private Sub BackupWorker_RunWorkerCompleted(ByVal sender As System.Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackupWorker.RunWorkerCompleted
-        ' This runs whether DoWork finished or threw, so the progress dialog always closes.
+        ' This runs whether DoWork finished or threw, so the progress dialog always closes and
+        ' an error DoWork threw is shown.
         Progress.Close()
+        If e.Error IsNot Nothing Then XtraMessageBox.Show(e.Error.ToString, "Data Backup Error")
     End Sub
 
     Public Sub RestoreData()
@@ -383,6 +385,7 @@ Public Class Database
 
     Private Sub RestoreWorker_RunWorkerCompleted(ByVal sender As System.Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles RestoreWorker.RunWorkerCompleted
         Progress.Close()
+        If e.Error IsNot Nothing Then XtraMessageBox.Show(e.Error.ToString, "Data Restore Error")
         ' A refusal is told here, on the form's thread, once the progress dialog is gone.
         If e.Error Is Nothing AndAlso TypeOf e.Result Is String Then XtraMessageBox.Show(CStr(e.Result), "Backup File Error")
     End Sub

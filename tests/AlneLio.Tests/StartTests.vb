@@ -239,11 +239,12 @@ Public Class StartTests
         End Using
     End Sub
 
-    ''' <summary>Types the file name into the file dialog and presses its Save/Open button, as a user would; answers other windows with OK.</summary>
+    ''' <summary>Types the file name into the file dialog and presses its Save/Open button, as a user would; answers other windows with OK and records their captions.</summary>
     Private Class FileAnswer
         Implements IDisposable
         Private WithEvents Timer As New Timer With {.Interval = 200}
         Private ReadOnly FileName As String
+        Public ReadOnly Captions As New List(Of String)
         Public Sub New(ByVal fileName As String)
             Me.FileName = fileName
             Timer.Start()
@@ -256,6 +257,7 @@ Public Class StartTests
                     name.Text = FileName
                     ok.PerformClick()
                 Else
+                    Captions.Add(form.Text)
                     form.DialogResult = DialogResult.OK
                 End If
             Next
@@ -317,6 +319,13 @@ Public Class StartTests
         End Using
         Database.GetEntity(kept)
         Assert.Equal("Before", kept.Areaname)
+
+        ' A backup into a folder that does not exist fails in the worker and is told.
+        Using answer As New FileAnswer(Path.Combine(zips, "missing", "backup.zip"))
+            db.BackupData()
+            WaitWorker(db, "_BackupWorker")
+            Assert.Contains("Data Backup Error", answer.Captions)
+        End Using
     End Sub
 
     ''' <summary>A list opened again after its own Close is the same window, shown whole in its tab; the main window keeps its size.</summary>
